@@ -1,0 +1,307 @@
+Imports LanraNix.TaxSoftware.Enums
+Imports LanraNix.TaxSoftware.ViewModel
+Imports LanraNix.Utilities
+
+Partial Class DataList
+    Inherits Form
+
+    ' View points to ViewModel
+
+    Public Property SelectedFiler As FilerVm
+    Public Property SelectedIrsForm As IrsFormType
+
+    'defined for before leave the module
+
+    ' defined for update form click
+
+    Private Sub DataList_Load(eventSender As System.Object, eventArgs As System.EventArgs) Handles MyBase.Load
+
+        ' Pins the screen to the top-left corner and in front of sibling windows.
+        Me.Top = 0
+        Me.Left = 0
+        Me.BringToFront()
+
+
+        ' Runs before the filer lookup below, which reads cboCompany.Items.
+        CopyVmToView()
+        dgvRecipFormsNotReadyForFiling.ClearSelection()
+        dgvRecipFormsReadyForFiling.ClearSelection()
+
+        gbxRecipients.ForeColor = Color.Blue
+
+        ' Zero means no filer was passed in, so the combo keeps its own selection. If a nonzero id
+        ' matches no item, cbInx stays 0 and the first filer is selected, but txtCompList is left
+        ' unchanged.
+        If CurrentFilerId <> 0 Then
+            Dim cbInx As Integer = 0
+            ' Every item in cboCompany must be a FilerVm, or the typed loop throws
+            ' InvalidCastException.
+            For Each itemFiler As FilerVm In cboCompany.Items
+                If itemFiler.Id = CurrentFilerId Then
+                    cbInx = cboCompany.Items.IndexOf(itemFiler)
+                    txtCompList.Text = itemFiler.FullPayerName
+                    Exit For
+                End If
+            Next
+            cboCompany.SelectedIndex = cbInx
+        End If
+
+    End Sub
+
+    Public Sub CollectingRecipients()
+        If Me.SelectedFiler IsNot Nothing Then
+            ' Summary forms (W3, 1096, W3C, 1094B, 1094C) skip the not-ready query, so that grid
+            ' keeps whatever rows it already had.
+            If Me.SelectedIrsForm <> IrsFormType.W3Uc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1096Uc AndAlso Me.SelectedIrsForm <> IrsFormType.W3CUc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1094Buc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1094Cuc Then
+                ' Populates datagridview with Recipients that do not have an election for this IrsForm yet.
+                _vm.PopulateNotFillRecipients(Me.SelectedFiler.Id, dgvRecipFormsNotReadyForFiling, TopColIndex)
+            End If
+
+            ' W2C and W3C use the correction query for the ready list. Every other form uses the
+            ' general one.
+            If (SelectedIrsForm = IrsFormType.W2CUc) Or (SelectedIrsForm = IrsFormType.W3CUc) Then
+                ' Populates datagridview with Recipients that have an election for this IrsForm and has data entered.
+                _vm.PopulateW2CFilledRecipients(Me.SelectedFiler.Id, dgvRecipFormsReadyForFiling, GetFillingMethod(), ColName)
+            Else
+                ' Populates datagridview with Recipients that have an election for this IrsForm and has data entered.
+                _vm.PopulateFilledRecipients(Me.SelectedFiler.Id, dgvRecipFormsReadyForFiling, GetFillingMethod(), ColName)
+            End If
+
+            ' Selection is cleared after the reload so that neither grid shows a highlighted row
+            ' before the user picks one.
+            dgvRecipFormsNotReadyForFiling.Refresh()
+            dgvRecipFormsReadyForFiling.Refresh()
+            dgvRecipFormsNotReadyForFiling.ClearSelection()
+            dgvRecipFormsReadyForFiling.ClearSelection()
+            ' Provide the user with information about the current recipient form data for a particular filer.
+            _vm.SetRecordCount(dgvRecipFormsNotReadyForFiling, pnlCount1, dgvRecipFormsReadyForFiling, pnlCount2)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Filters both grids by hasText. The not-ready query is skipped for W3, 1096, W3C and 1094B.
+    ''' </summary>
+    Private Sub CollectingRecipientsVm(ByVal hasText As String)
+        If SelectedFiler IsNot Nothing Then
+            If Not Me.SelectedIrsForm = IrsFormType.W3Uc And Not Me.SelectedIrsForm = IrsFormType.Form1096Uc AndAlso Me.SelectedIrsForm <> IrsFormType.W3CUc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1094Buc Then
+                _vm.PopulateNotFillRecipientsChange(Me.SelectedFiler.Id, dgvRecipFormsNotReadyForFiling, hasText, TopColIndex)
+            End If
+
+            If (SelectedIrsForm = IrsFormType.W2CUc) Or (SelectedIrsForm = IrsFormType.W3CUc) Then
+                _vm.PopulateFilledW2CRecipientsChange(Me.SelectedFiler.Id, dgvRecipFormsReadyForFiling, hasText, ColName)
+            Else
+                _vm.PopulateFilledRecipientsChange(Me.SelectedFiler.Id, dgvRecipFormsReadyForFiling, hasText, ColName)
+            End If
+
+            dgvRecipFormsNotReadyForFiling.Refresh()
+            dgvRecipFormsReadyForFiling.Refresh()
+            dgvRecipFormsNotReadyForFiling.ClearSelection()
+            dgvRecipFormsReadyForFiling.ClearSelection()
+            ' Counts are set last so they reflect the rows just loaded.
+            _vm.SetRecordCount(dgvRecipFormsNotReadyForFiling, pnlCount1, dgvRecipFormsReadyForFiling, pnlCount2)
+        End If
+
+    End Sub
+
+    Private Sub txtSearch_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSearch.TextChanged
+        ' Each keystroke runs the filtered queries again. The editor is then reset so it does not
+        ' keep a recipient that may have left the filtered lists.
+        CollectingRecipientsVm(txtSearch.Text)
+        ResetButton()
+    End Sub
+    ''' <summary>
+    ''' Returns the id in column 0 of the first selected row, or -1 when nothing is selected. sender
+    ''' must be a DataGridView.
+    ''' </summary>
+    Public Function DgvGetRecipientVm(ByVal sender As Object) As Integer
+        Dim RecipientId As Integer
+        Dim myTag As DataGridView = TryCast(sender, DataGridView)
+            If myTag.SelectedRows.Count > 0 Then
+                RecipientId = CInt(myTag.SelectedRows(0).Cells(0).Value)
+            Else
+                RecipientId = -1
+            End If
+        Return RecipientId
+    End Function
+
+    ''' <summary>
+    ''' Returns Nothing unless sender is a DataGridView with exactly one selected row. A multi-row
+    ''' selection also gives Nothing. The value comes from column 5.
+    ''' </summary>
+    Private Function dgvClientIdVM(ByVal sender As Object) As String
+        Dim myTag As DataGridView = TryCast(sender, DataGridView)
+        If myTag Is Nothing Then
+            Return Nothing
+        End If
+        If myTag.SelectedRows.Count <> 1 Then
+            Return Nothing
+        End If
+
+        Return CStr(myTag.SelectedRows(0).Cells(5).Value)
+    End Function
+
+    ''' <summary>
+    ''' Returns -1 when the active editor reports no changes, or when SelectedIrsForm has no case
+    ''' below (IsChanges stays False). Otherwise it returns the xMsgBox result.
+    ''' </summary>
+    Public Function UnsavedPopup()
+
+        Dim IsChanges As Boolean
+        Dim result As Integer = -1
+
+        Select Case SelectedIrsForm
+            Case IrsFormType.Form1099MiscUc
+                IsChanges = IrsForm1099MiscUc1.Changes()
+            Case IrsFormType.W2Uc
+                IsChanges = UcIrsFormW2.Changes()
+            Case IrsFormType.Form1098Uc
+                IsChanges = IrsForm1098Uc1.Changes()
+            Case IrsFormType.Form3921Uc
+                IsChanges = IrsForm3921Uc1.Changes()
+            Case IrsFormType.Form3922Uc
+                IsChanges = IrsForm3922Uc1.Changes()
+            Case IrsFormType.Form1098Tuc
+                ' Late binding is case-insensitive, so changes() reaches the same Changes member.
+                IsChanges = IrsForm1098Tuc1.changes()
+            Case IrsFormType.Form1099IntUc
+                IsChanges = IrsForm1099IntUc1.Changes()
+            Case IrsFormType.Form1099OidUc
+                IsChanges = IrsForm1099OidUc1.Changes()
+            Case IrsFormType.W2GUc
+                IsChanges = IrsFormW2GUc1.changes()
+            Case IrsFormType.W2CUc
+                IsChanges = IrsFormW2Cuc1.Changes()
+            Case IrsFormType.Form5498EsaUc
+                IsChanges = IrsForm5498EsaUc1.Changes()
+            Case IrsFormType.Form1098Euc
+                IsChanges = IrsForm1098Euc1.Changes()
+            Case IrsFormType.Form5498SaUc
+                IsChanges = IrsForm5498SaUc1.Changes()
+            Case IrsFormType.Form5498Uc
+                IsChanges = IrsForm5498Uc1.Changes()
+            Case IrsFormType.Form1099CucNew
+                IsChanges = IrsForm1099Cuc1.Changes()
+            Case IrsFormType.Form1099LtcUc
+                IsChanges = IrsForm1099LtcUc1.Changes()
+            Case IrsFormType.Form1099SaUc
+                IsChanges = IrsForm1099SaUc1.Changes()
+            Case IrsFormType.Form1099CapUc
+                IsChanges = IrsForm1099CapUc1.Changes()
+            Case IrsFormType.Form1099Auc
+                IsChanges = IrsForm1099Auc1.Changes()
+            Case IrsFormType.Form1099Quc
+                IsChanges = IrsForm1099Quc1.Changes()
+            Case IrsFormType.Form1099PatrUc
+                IsChanges = IrsForm1099PatrUc1.Changes()
+            Case IrsFormType.Form1099Buc
+                IsChanges = IrsForm1099Buc1.Changes()
+            Case IrsFormType.Form1099DivUc
+                IsChanges = IrsForm1099DivUc1.Changes()
+            Case IrsFormType.Form1099Suc
+                IsChanges = IrsForm1099Suc1.Changes()
+            Case IrsFormType.Form1099Ruc
+                IsChanges = IrsForm1099Ruc1.Changes()
+            Case IrsFormType.Form1099GUc
+                IsChanges = IrsForm1099Guc1.Changes()
+            Case IrsFormType.Form1095Buc
+                IsChanges = IrsForm1095Buc1.Changes()
+            Case IrsFormType.Form1095Cuc
+                IsChanges = IrsForm1095Cuc1.Changes()
+            Case IrsFormType.Form1094Buc
+                IsChanges = IrsForm1094Bvb1.Changes()
+            Case IrsFormType.Form1094Cuc
+                IsChanges = IrsForm1094Cuc1.Changes()
+        End Select
+
+        If IsChanges = True Then
+            result = MyMsg.xMsgBox(QueryBuilder.StrDataEditedUpdate, EnumUtil.GetEnumDescription(SelectedIrsForm),
+                MyMsg.FlagType.MB_ICONQUESTION, MyMsg.DefaultButton.MB_DEFBUTTON3, 0, 0, "Yes", "No", Nothing, Nothing, 0)
+        End If
+        Return result
+
+    End Function
+
+    Private Sub btnResizeDisplaySections_Click(sender As Object, e As EventArgs) Handles btnResizeDisplaySections.Click
+        splitcontainerMain.Panel1Collapsed = Not splitcontainerMain.Panel1Collapsed
+        ' The label follows the new state. A collapsed panel reads "<-- Show Selectors" and an
+        ' expanded one reads "<-- Hide Selectors".
+        btnResizeDisplaySections.Text = $"<-- {If(splitcontainerMain.Panel1Collapsed, "Show", "Hide")} Selectors"
+    End Sub
+    ''' <summary>
+    ''' Clears the active form editor. The other editors are left alone.
+    ''' </summary>
+    Private Sub ResetButton()
+        Select Case SelectedIrsForm
+            Case IrsFormType.Form1099MiscUc
+                IrsForm1099MiscUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.W2Uc
+                UcIrsFormW2.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1098Uc
+                IrsForm1098Uc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form3921Uc
+                IrsForm3921Uc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form3922Uc
+                IrsForm3922Uc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1098Tuc
+                IrsForm1098Tuc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099IntUc
+                IrsForm1099IntUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099SaUc
+                IrsForm1099SaUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099OidUc
+                IrsForm1099OidUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099LtcUc
+                IrsForm1099LtcUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.W2GUc
+                IrsFormW2GUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.W2CUc
+                IrsFormW2Cuc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form5498EsaUc
+                IrsForm5498EsaUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form5498SaUc
+                IrsForm5498SaUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form5498Uc
+                IrsForm5498Uc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1098Euc
+                IrsForm1098Euc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099CucNew
+                IrsForm1099Cuc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099CapUc
+                IrsForm1099CapUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099Auc
+                IrsForm1099Auc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099Quc
+                IrsForm1099Quc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099PatrUc
+                IrsForm1099PatrUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099Buc
+                IrsForm1099Buc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1095Buc
+                IrsForm1095Buc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099DivUc
+                IrsForm1099DivUc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099Suc
+                IrsForm1099Suc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099Ruc
+                IrsForm1099Ruc1.ResetWithoutRecipient(True)
+            Case IrsFormType.Form1099GUc
+                IrsForm1099Guc1.ResetWithoutRecipient(True)
+            ' W3 also shows the filing method controls again after its reset.
+            Case IrsFormType.W3Uc
+                UcIrsFormW3.ResetWithoutRecipient(True)
+                lbFilingMethod.Visible = True
+                cbGetEfile.Visible = True
+            Case IrsFormType.Form1094Cuc
+                IrsForm1094Cuc1.ResetWithoutRecipient(True)
+            ' 1096 resets no editor. It only shows the filing method controls again.
+            Case IrsFormType.Form1096Uc
+                lbFilingMethod.Visible = True
+                cbGetEfile.Visible = True
+            Case IrsFormType.Form1095Cuc
+                IrsForm1095Cuc1.ResetWithoutRecipient(True)
+            ' These forms are matched so that they fall through with no action.
+            Case IrsFormType.Form1097BtcUc, IrsFormType.Form1098CUc, IrsFormType.Form1098QUc, IrsFormType.Form1099KUc, IrsFormType.Form1099QaUc, IrsFormType.Form5498QaUc
+
+        End Select
+    End Sub
+
+End Class

@@ -1,0 +1,77 @@
+Imports System.Windows.Forms
+
+Partial Class IrsForm1096Uc
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents lblFormYear As Label
+    Public WithEvents Label2 As Label
+    Public WithEvents Label8 As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Panel6 As Panel
+    Public WithEvents Label3 As Label
+    Public WithEvents Label6 As Label
+    Public WithEvents Label19 As Label
+    Friend WithEvents Panel5 As Panel
+    Public WithEvents txtFilerEntityName1 As TextBox
+    Public WithEvents Label1 As Label
+    Public WithEvents Label4 As Label
+    Public WithEvents txtFilerAddressLine2 As TextBox
+    Public WithEvents txtFilerAddressLine1 As TextBox
+    Public WithEvents Label5 As Label
+    Public WithEvents txtFilerPhone As TextBox
+    Public WithEvents txtFilerAddressCityStateZip As TextBox
+    Friend WithEvents Panel7 As Panel
+    Public WithEvents Label9 As Label
+    Friend WithEvents Panel17 As Panel
+    Friend WithEvents Panel15 As Panel
+    Friend WithEvents Panel13 As Panel
+    Friend WithEvents Panel10 As Panel
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Panel16 As Panel
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents Panel12 As Panel
+    Friend WithEvents Panel11 As Panel
+    Friend WithEvents PrintDialog1 As PrintDialog
+    Friend WithEvents Panel22 As Panel
+    Public WithEvents txtFaxNum As TextBox
+    Public WithEvents Label13 As Label
+    Friend WithEvents Panel21 As Panel
+    Public WithEvents txtPhone As TextBox
+    Public WithEvents Label12 As Label
+    Friend WithEvents Panel18 As Panel
+    Friend WithEvents Panel19 As Panel
+    Public WithEvents txtPersonName As TextBox
+    Public WithEvents Label10 As Label
+    Public WithEvents txtEmailAddress As TextBox
+    Public WithEvents Label11 As Label
+    Friend WithEvents Panel20 As Panel
+    Friend WithEvents Panel23 As Panel
+    Friend WithEvents Panel24 As Panel
+    Friend WithEvents Panel28 As Panel
+    Friend WithEvents Panel27 As Panel
+    Friend WithEvents Panel26 As Panel
+    Friend WithEvents Panel25 As Panel
+    Public WithEvents txtTaxpayerNo As TextBox
+    Public WithEvents Label26 As Label
+    Public WithEvents txtFederal As TextBox
+    Public WithEvents Label16 As Label
+    Public WithEvents txtTotalForm As TextBox
+    Public WithEvents Label15 As Label
+    Public WithEvents txtSSN As TextBox
+    Public WithEvents Label14 As Label
+    Public WithEvents txtTotalAmout As TextBox
+    Public WithEvents Label17 As Label
+    Public WithEvents Label53 As Label
+    Public WithEvents Label18 As Label
+    Friend WithEvents Panel29 As Panel
+    Public WithEvents Label20 As Label
+    Friend WithEvents Panel30 As Panel
+    Friend WithEvents Panel31 As Panel
+    Public WithEvents Label22 As Label
+    Friend WithEvents chkNEC As CheckBox
+    Public WithEvents Label21 As Label
+End Class

@@ -1,0 +1,65 @@
+Partial Class IrsForm1099GUc
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents Label43 As System.Windows.Forms.Label
+    Public WithEvents txtAmtRTAA As System.Windows.Forms.TextBox
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents txtFilerName As System.Windows.Forms.TextBox
+    Public WithEvents txtFilerAddressLine1 As System.Windows.Forms.TextBox
+    Public WithEvents txtFilerAddressLine2 As System.Windows.Forms.TextBox
+    Public WithEvents txtFilerAddressCityStateZip As System.Windows.Forms.TextBox
+    Public WithEvents Label32 As System.Windows.Forms.Label
+    Public WithEvents Label46 As System.Windows.Forms.Label
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Public WithEvents txtFilerPhone As System.Windows.Forms.TextBox
+    Public WithEvents lblInstruction As System.Windows.Forms.Label
+    Public WithEvents txtRecipientNameMiddleInitial As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientNameLast As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientNameFirst As System.Windows.Forms.TextBox
+    Public WithEvents Label41 As System.Windows.Forms.Label
+    Public WithEvents Label59 As System.Windows.Forms.Label
+    Public WithEvents txtRecipientNameSuffix As System.Windows.Forms.TextBox
+    Public WithEvents Label42 As System.Windows.Forms.Label
+    Public WithEvents Label40 As System.Windows.Forms.Label
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Public WithEvents chkIsSsnRecipient As System.Windows.Forms.CheckBox
+    Public WithEvents txtTaxpayerNo As System.Windows.Forms.TextBox
+    Public WithEvents Label38 As System.Windows.Forms.Label
+    Public WithEvents txtFederalNum As System.Windows.Forms.TextBox
+    Public WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents Label57 As System.Windows.Forms.Label
+    Public WithEvents txtAmtAgriculture As System.Windows.Forms.TextBox
+    Public WithEvents Label24_17 As System.Windows.Forms.Label
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents txtAmtGrants As System.Windows.Forms.TextBox
+    Public WithEvents Label24_8 As System.Windows.Forms.Label
+    Public WithEvents txtRecipientAddressLine2 As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientAddressCityStateZip As System.Windows.Forms.TextBox
+    Public WithEvents lblSSNMessage As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Public WithEvents txtRecipientAddressLine1 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Public WithEvents txtAmtStateRefunds As System.Windows.Forms.TextBox
+    Public WithEvents Label24_12 As System.Windows.Forms.Label
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Public WithEvents txtAccountNumber As System.Windows.Forms.TextBox
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents lblFormYear As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Public WithEvents txtAmtUnemployment As System.Windows.Forms.TextBox
+
+End Class
