@@ -67,8 +67,8 @@ Partial Friend Class DataList
                     ' default. The answer is kept in RetVar for the checks below.
                     StringUtil.RetVar = MyMsg.xMsgBox(String.Format(QueryBuilder.StrDataEditedNew, EnumUtil.GetEnumDescription(SelectedIrsForm)),
                                                       EnumUtil.GetEnumDescription(SelectedIrsForm),
-                                                      MyMsg.FlagType.Question,
-                                                      MyMsg.DefaultButton.DefaultButton3,
+                                                      MyMsg.FlagType.mbQuestion,
+                                                      MyMsg.DefaultButton.mbDefaultButton3,
                                                       0, 0, "Yes", "No", "Cancel", Nothing, 0)
                 End If
                 ' This runs even for forms in _listOfSpecialIrsForms. Those get no question,
@@ -90,7 +90,7 @@ Partial Friend Class DataList
             ' grid had a selection), opens a blank entry for the filer. A form type not listed
             ' here opens nothing, but the controls below are still re-enabled.
             Select Case SelectedIrsForm
-                Case IrsFormType.F1099Misc
+                Case IrsFormType._1099misc
                     ' When recpId came from the ready grid and RetVar is neither Yes nor No,
                     ' neither branch runs and no view model is set.
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
@@ -101,7 +101,7 @@ Partial Friend Class DataList
                         IrsForm1099MiscUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.W2
+                Case IrsFormType._W2
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         UcIrsFormW2.SetNewViewModel(recpId, filerId)
@@ -110,7 +110,7 @@ Partial Friend Class DataList
                         UcIrsFormW2.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1098
+                Case IrsFormType._1098
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1098Uc1.SetNewViewModel(recpId, filerId)
@@ -119,7 +119,7 @@ Partial Friend Class DataList
                         IrsForm1098Uc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1098E
+                Case IrsFormType._1098e
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1098Euc1.SetNewViewModel(recpId, filerId)
@@ -128,7 +128,7 @@ Partial Friend Class DataList
                         IrsForm1098Euc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1098T
+                Case IrsFormType._1098t
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1098Tuc1.SetNewViewModel(recpId, filerId)
@@ -137,7 +137,7 @@ Partial Friend Class DataList
                         IrsForm1098Tuc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099A
+                Case IrsFormType._1099a
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099Auc1.SetNewViewModel(recpId, filerId)
@@ -146,7 +146,7 @@ Partial Friend Class DataList
                         IrsForm1099Auc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099B
+                Case IrsFormType._1099b
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099Buc1.SetNewViewModel(recpId, filerId)
@@ -155,7 +155,7 @@ Partial Friend Class DataList
                         IrsForm1099Buc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099C
+                Case IrsFormType._1099c
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099Cuc1.SetNewViewModel(recpId, filerId)
@@ -164,7 +164,7 @@ Partial Friend Class DataList
                         IrsForm1099Cuc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Cap
+                Case IrsFormType._1099cap
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099CapUc1.SetNewViewModel(recpId, filerId)
@@ -173,7 +173,7 @@ Partial Friend Class DataList
                         IrsForm1099CapUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Div
+                Case IrsFormType._1099div
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099DivUc1.SetNewViewModel(recpId, filerId)
@@ -182,7 +182,7 @@ Partial Friend Class DataList
                         IrsForm1099DivUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099G
+                Case IrsFormType._1099g
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099Guc1.SetNewViewModel(recpId, filerId)
@@ -191,7 +191,7 @@ Partial Friend Class DataList
                         IrsForm1099Guc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Int
+                Case IrsFormType._1099int
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099IntUc1.SetNewViewModel(recpId, filerId)
@@ -200,7 +200,7 @@ Partial Friend Class DataList
                         IrsForm1099IntUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Ltc
+                Case IrsFormType._1099ltc
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099LtcUc1.SetNewViewModel(recpId, filerId)
@@ -209,7 +209,7 @@ Partial Friend Class DataList
                         IrsForm1099LtcUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Oid
+                Case IrsFormType._1099oid
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099OidUc1.SetNewViewModel(recpId, filerId)
@@ -218,7 +218,7 @@ Partial Friend Class DataList
                         IrsForm1099OidUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Patr
+                Case IrsFormType._1099patr
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099PatrUc1.SetNewViewModel(recpId, filerId)
@@ -227,7 +227,7 @@ Partial Friend Class DataList
                         IrsForm1099PatrUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Q
+                Case IrsFormType._1099q
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099Quc1.SetNewViewModel(recpId, filerId)
@@ -236,7 +236,7 @@ Partial Friend Class DataList
                         IrsForm1099Quc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099R
+                Case IrsFormType._1099r
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099Ruc1.SetNewViewModel(recpId, filerId)
@@ -245,7 +245,7 @@ Partial Friend Class DataList
                         IrsForm1099Ruc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099S
+                Case IrsFormType._1099s
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099Suc1.SetNewViewModel(recpId, filerId)
@@ -254,7 +254,7 @@ Partial Friend Class DataList
                         IrsForm1099Suc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1099Sa
+                Case IrsFormType._1099sa
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1099SaUc1.SetNewViewModel(recpId, filerId)
@@ -263,7 +263,7 @@ Partial Friend Class DataList
                         IrsForm1099SaUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F3921
+                Case IrsFormType._3921
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm3921Uc1.SetNewViewModel(recpId, filerId)
@@ -272,7 +272,7 @@ Partial Friend Class DataList
                         IrsForm3921Uc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F3922
+                Case IrsFormType._3922
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm3922Uc1.SetNewViewModel(recpId, filerId)
@@ -281,7 +281,7 @@ Partial Friend Class DataList
                         IrsForm3922Uc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F5498
+                Case IrsFormType._5498
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm5498Uc1.SetNewViewModel(recpId, filerId)
@@ -290,7 +290,7 @@ Partial Friend Class DataList
                         IrsForm5498Uc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F5498Esa
+                Case IrsFormType._5498esa
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm5498EsaUc1.SetNewViewModel(recpId, filerId)
@@ -299,7 +299,7 @@ Partial Friend Class DataList
                         IrsForm5498EsaUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F5498Sa
+                Case IrsFormType._5498sa
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm5498SaUc1.SetNewViewModel(recpId, filerId)
@@ -308,7 +308,7 @@ Partial Friend Class DataList
                         IrsForm5498SaUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.W2G
+                Case IrsFormType._W2g
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsFormW2GUc1.SetNewViewModel(recpId, filerId)
@@ -317,7 +317,7 @@ Partial Friend Class DataList
                         IrsFormW2GUc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.W2Counterpart
+                Case IrsFormType._W2c
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsFormW2Cuc1.SetNewViewModel(recpId, filerId)
@@ -326,7 +326,7 @@ Partial Friend Class DataList
                         IrsFormW2Cuc1.SetNewViewModelByBtn(filerId)
                     End If
 
-                Case IrsFormType.F1095C
+                Case IrsFormType._1095C
                     If StringUtil.RetVar = MsgBoxResult.Yes Then
                         'create new view model for Uc1
                         IrsForm1095Cuc1.SetNewViewModel(recpId, filerId)

@@ -52,14 +52,14 @@ Partial Class DataList
         If Me.SelectedFiler IsNot Nothing Then
             ' Summary forms (W3, 1096, W3C, 1094B, 1094C) skip the not-ready query, so that grid
             ' keeps whatever rows it already had.
-            If Me.SelectedIrsForm <> IrsFormType.W3Uc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1096Uc AndAlso Me.SelectedIrsForm <> IrsFormType.W3CUc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1094Buc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1094Cuc Then
+            If Me.SelectedIrsForm <> IrsFormType._W3 AndAlso Me.SelectedIrsForm <> IrsFormType._1096 AndAlso Me.SelectedIrsForm <> IrsFormType._W3C AndAlso Me.SelectedIrsForm <> IrsFormType._1094B AndAlso Me.SelectedIrsForm <> IrsFormType._1094C Then
                 ' Populates datagridview with Recipients that do not have an election for this IrsForm yet.
                 _vm.PopulateNotFillRecipients(Me.SelectedFiler.Id, dgvRecipFormsNotReadyForFiling, TopColIndex)
             End If
 
             ' W2C and W3C use the correction query for the ready list. Every other form uses the
             ' general one.
-            If (SelectedIrsForm = IrsFormType.W2CUc) Or (SelectedIrsForm = IrsFormType.W3CUc) Then
+            If (SelectedIrsForm = IrsFormType._W2c) Or (SelectedIrsForm = IrsFormType._W3C) Then
                 ' Populates datagridview with Recipients that have an election for this IrsForm and has data entered.
                 _vm.PopulateW2CFilledRecipients(Me.SelectedFiler.Id, dgvRecipFormsReadyForFiling, GetFillingMethod(), ColName)
             Else
@@ -82,11 +82,11 @@ Partial Class DataList
     ''' </summary>
     Private Sub CollectingRecipientsVm(ByVal hasText As String)
         If SelectedFiler IsNot Nothing Then
-            If Not Me.SelectedIrsForm = IrsFormType.W3Uc And Not Me.SelectedIrsForm = IrsFormType.Form1096Uc AndAlso Me.SelectedIrsForm <> IrsFormType.W3CUc AndAlso Me.SelectedIrsForm <> IrsFormType.Form1094Buc Then
+            If Not Me.SelectedIrsForm = IrsFormType._W3 And Not Me.SelectedIrsForm = IrsFormType._1096 AndAlso Me.SelectedIrsForm <> IrsFormType._W3C AndAlso Me.SelectedIrsForm <> IrsFormType._1094B Then
                 _vm.PopulateNotFillRecipientsChange(Me.SelectedFiler.Id, dgvRecipFormsNotReadyForFiling, hasText, TopColIndex)
             End If
 
-            If (SelectedIrsForm = IrsFormType.W2CUc) Or (SelectedIrsForm = IrsFormType.W3CUc) Then
+            If (SelectedIrsForm = IrsFormType._W2c) Or (SelectedIrsForm = IrsFormType._W3C) Then
                 _vm.PopulateFilledW2CRecipientsChange(Me.SelectedFiler.Id, dgvRecipFormsReadyForFiling, hasText, ColName)
             Else
                 _vm.PopulateFilledRecipientsChange(Me.SelectedFiler.Id, dgvRecipFormsReadyForFiling, hasText, ColName)
@@ -149,72 +149,72 @@ Partial Class DataList
         Dim result As Integer = -1
 
         Select Case SelectedIrsForm
-            Case IrsFormType.Form1099MiscUc
+            Case IrsFormType._1099misc
                 IsChanges = IrsForm1099MiscUc1.Changes()
-            Case IrsFormType.W2Uc
+            Case IrsFormType._W2
                 IsChanges = UcIrsFormW2.Changes()
-            Case IrsFormType.Form1098Uc
+            Case IrsFormType._1098
                 IsChanges = IrsForm1098Uc1.Changes()
-            Case IrsFormType.Form3921Uc
+            Case IrsFormType._3921
                 IsChanges = IrsForm3921Uc1.Changes()
-            Case IrsFormType.Form3922Uc
+            Case IrsFormType._3922
                 IsChanges = IrsForm3922Uc1.Changes()
-            Case IrsFormType.Form1098Tuc
+            Case IrsFormType._1098t
                 ' Late binding is case-insensitive, so changes() reaches the same Changes member.
                 IsChanges = IrsForm1098Tuc1.changes()
-            Case IrsFormType.Form1099IntUc
+            Case IrsFormType._1099int
                 IsChanges = IrsForm1099IntUc1.Changes()
-            Case IrsFormType.Form1099OidUc
+            Case IrsFormType._1099oid
                 IsChanges = IrsForm1099OidUc1.Changes()
-            Case IrsFormType.W2GUc
+            Case IrsFormType._W2g
                 IsChanges = IrsFormW2GUc1.changes()
-            Case IrsFormType.W2CUc
+            Case IrsFormType._W2c
                 IsChanges = IrsFormW2Cuc1.Changes()
-            Case IrsFormType.Form5498EsaUc
+            Case IrsFormType._5498esa
                 IsChanges = IrsForm5498EsaUc1.Changes()
-            Case IrsFormType.Form1098Euc
+            Case IrsFormType._1098e
                 IsChanges = IrsForm1098Euc1.Changes()
-            Case IrsFormType.Form5498SaUc
+            Case IrsFormType._5498sa
                 IsChanges = IrsForm5498SaUc1.Changes()
-            Case IrsFormType.Form5498Uc
+            Case IrsFormType._5498
                 IsChanges = IrsForm5498Uc1.Changes()
-            Case IrsFormType.Form1099CucNew
+            Case IrsFormType._1099c
                 IsChanges = IrsForm1099Cuc1.Changes()
-            Case IrsFormType.Form1099LtcUc
+            Case IrsFormType._1099ltc
                 IsChanges = IrsForm1099LtcUc1.Changes()
-            Case IrsFormType.Form1099SaUc
+            Case IrsFormType._1099sa
                 IsChanges = IrsForm1099SaUc1.Changes()
-            Case IrsFormType.Form1099CapUc
+            Case IrsFormType._1099cap
                 IsChanges = IrsForm1099CapUc1.Changes()
-            Case IrsFormType.Form1099Auc
+            Case IrsFormType._1099a
                 IsChanges = IrsForm1099Auc1.Changes()
-            Case IrsFormType.Form1099Quc
+            Case IrsFormType._1099q
                 IsChanges = IrsForm1099Quc1.Changes()
-            Case IrsFormType.Form1099PatrUc
+            Case IrsFormType._1099patr
                 IsChanges = IrsForm1099PatrUc1.Changes()
-            Case IrsFormType.Form1099Buc
+            Case IrsFormType._1099b
                 IsChanges = IrsForm1099Buc1.Changes()
-            Case IrsFormType.Form1099DivUc
+            Case IrsFormType._1099div
                 IsChanges = IrsForm1099DivUc1.Changes()
-            Case IrsFormType.Form1099Suc
+            Case IrsFormType._1099s
                 IsChanges = IrsForm1099Suc1.Changes()
-            Case IrsFormType.Form1099Ruc
+            Case IrsFormType._1099r
                 IsChanges = IrsForm1099Ruc1.Changes()
-            Case IrsFormType.Form1099GUc
+            Case IrsFormType._1099g
                 IsChanges = IrsForm1099Guc1.Changes()
-            Case IrsFormType.Form1095Buc
+            Case IrsFormType._1095B
                 IsChanges = IrsForm1095Buc1.Changes()
-            Case IrsFormType.Form1095Cuc
+            Case IrsFormType._1095C
                 IsChanges = IrsForm1095Cuc1.Changes()
-            Case IrsFormType.Form1094Buc
+            Case IrsFormType._1094B
                 IsChanges = IrsForm1094Bvb1.Changes()
-            Case IrsFormType.Form1094Cuc
+            Case IrsFormType._1094C
                 IsChanges = IrsForm1094Cuc1.Changes()
         End Select
 
         If IsChanges = True Then
             result = MyMsg.xMsgBox(QueryBuilder.StrDataEditedUpdate, EnumUtil.GetEnumDescription(SelectedIrsForm),
-                MyMsg.FlagType.MB_ICONQUESTION, MyMsg.DefaultButton.MB_DEFBUTTON3, 0, 0, "Yes", "No", Nothing, Nothing, 0)
+                MyMsg.FlagType.mbQuestion, MyMsg.DefaultButton.mbDefaultButton3, 0, 0, "Yes", "No", Nothing, Nothing, 0)
         End If
         Return result
 
@@ -231,75 +231,75 @@ Partial Class DataList
     ''' </summary>
     Private Sub ResetButton()
         Select Case SelectedIrsForm
-            Case IrsFormType.Form1099MiscUc
+            Case IrsFormType._1099misc
                 IrsForm1099MiscUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.W2Uc
+            Case IrsFormType._W2
                 UcIrsFormW2.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1098Uc
+            Case IrsFormType._1098
                 IrsForm1098Uc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form3921Uc
+            Case IrsFormType._3921
                 IrsForm3921Uc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form3922Uc
+            Case IrsFormType._3922
                 IrsForm3922Uc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1098Tuc
+            Case IrsFormType._1098t
                 IrsForm1098Tuc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099IntUc
+            Case IrsFormType._1099int
                 IrsForm1099IntUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099SaUc
+            Case IrsFormType._1099sa
                 IrsForm1099SaUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099OidUc
+            Case IrsFormType._1099oid
                 IrsForm1099OidUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099LtcUc
+            Case IrsFormType._1099ltc
                 IrsForm1099LtcUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.W2GUc
+            Case IrsFormType._W2g
                 IrsFormW2GUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.W2CUc
+            Case IrsFormType._W2c
                 IrsFormW2Cuc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form5498EsaUc
+            Case IrsFormType._5498esa
                 IrsForm5498EsaUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form5498SaUc
+            Case IrsFormType._5498sa
                 IrsForm5498SaUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form5498Uc
+            Case IrsFormType._5498
                 IrsForm5498Uc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1098Euc
+            Case IrsFormType._1098e
                 IrsForm1098Euc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099CucNew
+            Case IrsFormType._1099c
                 IrsForm1099Cuc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099CapUc
+            Case IrsFormType._1099cap
                 IrsForm1099CapUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099Auc
+            Case IrsFormType._1099a
                 IrsForm1099Auc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099Quc
+            Case IrsFormType._1099q
                 IrsForm1099Quc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099PatrUc
+            Case IrsFormType._1099patr
                 IrsForm1099PatrUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099Buc
+            Case IrsFormType._1099b
                 IrsForm1099Buc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1095Buc
+            Case IrsFormType._1095B
                 IrsForm1095Buc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099DivUc
+            Case IrsFormType._1099div
                 IrsForm1099DivUc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099Suc
+            Case IrsFormType._1099s
                 IrsForm1099Suc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099Ruc
+            Case IrsFormType._1099r
                 IrsForm1099Ruc1.ResetWithoutRecipient(True)
-            Case IrsFormType.Form1099GUc
+            Case IrsFormType._1099g
                 IrsForm1099Guc1.ResetWithoutRecipient(True)
             ' W3 also shows the filing method controls again after its reset.
-            Case IrsFormType.W3Uc
+            Case IrsFormType._W3
                 UcIrsFormW3.ResetWithoutRecipient(True)
                 lbFilingMethod.Visible = True
                 cbGetEfile.Visible = True
-            Case IrsFormType.Form1094Cuc
+            Case IrsFormType._1094C
                 IrsForm1094Cuc1.ResetWithoutRecipient(True)
             ' 1096 resets no editor. It only shows the filing method controls again.
-            Case IrsFormType.Form1096Uc
+            Case IrsFormType._1096
                 lbFilingMethod.Visible = True
                 cbGetEfile.Visible = True
-            Case IrsFormType.Form1095Cuc
+            Case IrsFormType._1095C
                 IrsForm1095Cuc1.ResetWithoutRecipient(True)
             ' These forms are matched so that they fall through with no action.
-            Case IrsFormType.Form1097BtcUc, IrsFormType.Form1098CUc, IrsFormType.Form1098QUc, IrsFormType.Form1099KUc, IrsFormType.Form1099QaUc, IrsFormType.Form5498QaUc
+            Case IrsFormType._1097btc, IrsFormType._1098c, IrsFormType._1098q, IrsFormType._1099k, IrsFormType._1099qa, IrsFormType._5498qa
 
         End Select
     End Sub

@@ -46,67 +46,67 @@ Partial Friend Class DataList
                 ' Form3491, Form1099Msc, Form1098Cap, Form1099k and any type not listed load
                 ' nothing, so the editor keeps whatever it showed before.
                 Select Case SelectedIrsForm
-                    Case Is = IrsFormType.Form1095B
+                    Case Is = IrsFormType._1095B
                         IrsForm1095Buc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1095C
+                    Case Is = IrsFormType._1095C
                         IrsForm1095Cuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form3491
-                    Case Is = IrsFormType.Form1099Msc
-                    Case Is = IrsFormType.Form1098
+                    Case Is = IrsFormType._1096
+                    Case Is = IrsFormType._1097btc
+                    Case Is = IrsFormType._1098
                         IrsForm1098Uc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1098Cap
-                    Case Is = IrsFormType.Form1098E
+                    Case Is = IrsFormType._1098c
+                    Case Is = IrsFormType._1098e
                         IrsForm1098Euc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1098T
+                    Case Is = IrsFormType._1098t
                         IrsForm1098Tuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099a
+                    Case Is = IrsFormType._1099a
                         IrsForm1099Auc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099b
+                    Case Is = IrsFormType._1099b
                         IrsForm1099Buc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099c
+                    Case Is = IrsFormType._1099c
                         IrsForm1099Cuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099cap
+                    Case Is = IrsFormType._1099cap
                         IrsForm1099CapUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099Div
+                    Case Is = IrsFormType._1099div
                         IrsForm1099DivUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099G
+                    Case Is = IrsFormType._1099g
                         IrsForm1099Guc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099Int
+                    Case Is = IrsFormType._1099int
                         IrsForm1099IntUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099k
-                    Case Is = IrsFormType.Form1099Ltc
+                    Case Is = IrsFormType._1099k
+                    Case Is = IrsFormType._1099ltc
                         IrsForm1099LtcUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099Misc
+                    Case Is = IrsFormType._1099misc
                         IrsForm1099MiscUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099Oid
+                    Case Is = IrsFormType._1099oid
                         IrsForm1099OidUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099Patr
+                    Case Is = IrsFormType._1099patr
                         IrsForm1099PatrUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099Q
+                    Case Is = IrsFormType._1099q
                         IrsForm1099Quc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099R
+                    Case Is = IrsFormType._1099r
                         IrsForm1099Ruc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099S
+                    Case Is = IrsFormType._1099s
                         IrsForm1099Suc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form1099Sa
+                    Case Is = IrsFormType._1099sa
                         IrsForm1099SaUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form3921
+                    Case Is = IrsFormType._3921
                         IrsForm3921Uc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form3922
+                    Case Is = IrsFormType._3922
                         IrsForm3922Uc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form5498
+                    Case Is = IrsFormType._5498
                         IrsForm5498Uc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form5498Esa
+                    Case Is = IrsFormType._5498esa
                         IrsForm5498EsaUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.Form5498Sa
+                    Case Is = IrsFormType._5498sa
                         IrsForm5498SaUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.FormW2
+                    Case Is = IrsFormType._W2
                         UcIrsFormW2.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.FormW2c
+                    Case Is = IrsFormType._W2c
                         IrsFormW2Cuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.FormW2G
+                    Case Is = IrsFormType._W2g
                         IrsFormW2GUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
-                    Case Is = IrsFormType.FormW3c
+                    Case Is = IrsFormType._W3C
                         ' W-3c calls SetViewModel rather than SetNewViewModel, with the same
                         ' arguments.
                         IrsFormW3Cuc1.SetViewModel(_selectedRecipientId, CurrentFilerId)

@@ -34,61 +34,61 @@ Partial Class DataList
             ' with no case here deletes nothing, yet the lists are still reloaded and the buttons
             ' disabled.
             Select Case SelectedIrsForm
-                Case IrsFormType.F1099MISC
+                Case IrsFormType._1099misc
                     IrsForm1099MiscUc1.Delete()
-                Case IrsFormType.W2
+                Case IrsFormType._W2
                     UcIrsFormW2.Delete()
-                Case IrsFormType.F1098
+                Case IrsFormType._1098
                     IrsForm1098Uc1.Delete()
-                Case IrsFormType.F3921
+                Case IrsFormType._3921
                     IrsForm3921Uc1.Delete()
-                Case IrsFormType.F3922
+                Case IrsFormType._3922
                     IrsForm3922Uc1.Delete()
-                Case IrsFormType.F1098T
+                Case IrsFormType._1098t
                     IrsForm1098Tuc1.Delete()
-                Case IrsFormType.F1099INT
+                Case IrsFormType._1099int
                     IrsForm1099IntUc1.Delete()
-                Case IrsFormType.F1099SA
+                Case IrsFormType._1099sa
                     IrsForm1099SaUc1.Delete()
-                Case IrsFormType.F1099W2G
+                Case IrsFormType._W2g
                     IrsFormW2GUc1.Delete()
-                Case IrsFormType.F1099W2C
+                Case IrsFormType._W2c
                     IrsFormW2Cuc1.Delete()
-                Case IrsFormType.F1099OID
+                Case IrsFormType._1099oid
                     IrsForm1099OidUc1.Delete()
-                Case IrsFormType.F5498ESA
+                Case IrsFormType._5498esa
                     IrsForm5498EsaUc1.Delete()
-                Case IrsFormType.F5498SA
+                Case IrsFormType._5498sa
                     IrsForm5498SaUc1.Delete()
-                Case IrsFormType.F5498
+                Case IrsFormType._5498
                     IrsForm5498Uc1.Delete()
-                Case IrsFormType.F1098E
+                Case IrsFormType._1098e
                     IrsForm1098Euc1.Delete()
-                Case IrsFormType.F1099C
+                Case IrsFormType._1099c
                     IrsForm1099Cuc1.Delete()
-                Case IrsFormType.F1099CAP
+                Case IrsFormType._1099cap
                     IrsForm1099CapUc1.Delete()
-                Case IrsFormType.F1099A
+                Case IrsFormType._1099a
                     IrsForm1099Auc1.Delete()
-                Case IrsFormType.F1099Q
+                Case IrsFormType._1099q
                     IrsForm1099Quc1.Delete()
-                Case IrsFormType.F1099PATR
+                Case IrsFormType._1099patr
                     IrsForm1099PatrUc1.Delete()
-                Case IrsFormType.F1099B
+                Case IrsFormType._1099b
                     IrsForm1099Buc1.Delete()
-                Case IrsFormType.F1095B
+                Case IrsFormType._1095B
                     IrsForm1095Buc1.Delete()
-                Case IrsFormType.F1095C
+                Case IrsFormType._1095C
                     IrsForm1095Cuc1.Delete()
-                Case IrsFormType.F1099LTC
+                Case IrsFormType._1099ltc
                     IrsForm1099LtcUc1.Delete()
-                Case IrsFormType.F1099DIV
+                Case IrsFormType._1099div
                     IrsForm1099DivUc1.Delete()
-                Case IrsFormType.F1099S
+                Case IrsFormType._1099s
                     IrsForm1099Suc1.Delete()
-                Case IrsFormType.F1099R
+                Case IrsFormType._1099r
                     IrsForm1099Ruc1.Delete()
-                Case IrsFormType.F1099G
+                Case IrsFormType._1099g
                     IrsForm1099Guc1.Delete()
             End Select
             ' Recipients are reloaded before counting so the two count labels show the lists after
@@ -156,80 +156,80 @@ Partial Class DataList
             ' form name.
             Dim FCompanyPrint As New TaxPrint(CurrentMdiHostVm, Nothing, Nothing)
             Select Case SelectedIrsForm
-                Case IrsFormType.F1099MISC
+                Case IrsFormType._1099misc
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-MISC")
-                Case IrsFormType.W2
+                Case IrsFormType._W2
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "W-2")
-                Case IrsFormType.F1098
+                Case IrsFormType._1098
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1098")
-                Case IrsFormType.F3921
+                Case IrsFormType._3921
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "3921")
-                Case IrsFormType.F3922
+                Case IrsFormType._3922
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "3922")
-                Case IrsFormType.F1098T
+                Case IrsFormType._1098t
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1098-T")
-                Case IrsFormType.F1099INT
+                Case IrsFormType._1099int
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-INT")
-                Case IrsFormType.F1099W2G
+                Case IrsFormType._W2g
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "W-2G")
-                Case IrsFormType.F1099W2C
+                Case IrsFormType._W2c
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "W-2C")
-                Case IrsFormType.F1099OID
+                Case IrsFormType._1099oid
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-OID")
-                Case IrsFormType.F1099LTC
+                Case IrsFormType._1099ltc
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-LTC")
-                Case IrsFormType.F1099SA
+                Case IrsFormType._1099sa
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-SA")
-                Case IrsFormType.F5498ESA
+                Case IrsFormType._5498esa
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "5498-ESA")
-                Case IrsFormType.F5498SA
+                Case IrsFormType._5498sa
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "5498-SA")
-                Case IrsFormType.F5498
+                Case IrsFormType._5498
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "5498")
-                Case IrsFormType.F1098E
+                Case IrsFormType._1098e
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1098-E")
-                Case IrsFormType.F1099C
+                Case IrsFormType._1099c
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-C")
-                Case IrsFormType.F1099CAP
+                Case IrsFormType._1099cap
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-CAP")
-                Case IrsFormType.F1099A
+                Case IrsFormType._1099a
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-A")
-                Case IrsFormType.F1099Q
+                Case IrsFormType._1099q
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-Q")
-                Case IrsFormType.F1099PATR
+                Case IrsFormType._1099patr
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-PATR")
-                Case IrsFormType.F1099B
+                Case IrsFormType._1099b
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-B")
-                Case IrsFormType.F1095B
+                Case IrsFormType._1095B
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1095-B")
-                Case IrsFormType.F1099DIV
+                Case IrsFormType._1099div
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-DIV")
-                Case IrsFormType.F1099S
+                Case IrsFormType._1099s
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-S")
-                Case IrsFormType.F1099R
+                Case IrsFormType._1099r
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-R")
-                Case IrsFormType.F1099G
+                Case IrsFormType._1099g
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1099-G")
-                Case IrsFormType.F1096
+                Case IrsFormType._W3
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "W-3")
                     lbFilingMethod.Visible = True
                     cbGetEfile.Visible = True
-                Case IrsFormType.F1096C
+                Case IrsFormType._W3C
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "W-3C")
-                Case IrsFormType.F1095BT
+                Case IrsFormType._1094B
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1094-B")
-                Case IrsFormType.F1095CT
+                Case IrsFormType._1094C
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1094-C")
                     lbFilingMethod.Visible = True
                     cbGetEfile.Visible = True
-                Case IrsFormType.F1094C
+                Case IrsFormType._1096
                     ' For this type the form name comes from the 1096 control instead of a fixed
                     ' string.
                     Dim formName As String = IrsForm1096Uc1.GetFormName()
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, formName)
                     lbFilingMethod.Visible = True
                     cbGetEfile.Visible = True
-                Case IrsFormType.F1095C
+                Case IrsFormType._1095C
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1095-C")
             End Select
             FCompanyPrint.Show()

@@ -11,7 +11,7 @@ Partial Friend Class DataList
     Private Sub cbGetEfile_SelectedValueChanged(sender As Object, e As EventArgs) Handles cbGetEfile.SelectedValueChanged
 
         Select Case SelectedIrsForm
-            Case SelectedIrsForm.IrsFormW3CUC
+            Case SelectedIrsForm._W3
                 Dim w3cucc As New IrsFormw3Uc
 
                 ' Index 0 and no selection (-1) skip loading entirely, so the grids and buttons
@@ -108,7 +108,7 @@ Partial Friend Class DataList
                     End If
                 End If
                 Exit Select
-            Case SelectedIrsForm.IrsFormW2C
+            Case SelectedIrsForm._W3C
                 If cboCompany.SelectedIndex() > 0 Then
                     Me.IrsFormW3Cuc1.ResetWithoutRecipient()
                     _vm.PopulateW2CFilledRecipients(SelectedFiler.Id, Me.dgvRecipFormsReadyForFiling, GetFillingMethod(), ColName)
@@ -126,7 +126,7 @@ Partial Friend Class DataList
                         dgvRecipFormsReadyForFiling.DataSource = Nothing
                     End If
                 End If
-            Case SelectedIrsForm.IrsForm1094CCUC
+            Case SelectedIrsForm._1094C
                 If cboCompany.SelectedIndex() > 0 Then
 
                     IrsForm1094Cuc1.ResetWithoutRecipient()
@@ -147,7 +147,7 @@ Partial Friend Class DataList
 
                     End If
                 End If
-            Case SelectedIrsForm.IrsForm1094BVB
+            Case SelectedIrsForm._1094B
                 ' A SetTaxForm result of "1" is treated as no 1094-B forms for this method. Both
                 ' grids are then cleared.
                 If IrsForm1094Bvb1.SetTaxForm(IrsForm1094Bvb1.GetFormType, SelectedFiler.Id, GetFillingMethod) = "1" Then
@@ -163,7 +163,7 @@ Partial Friend Class DataList
                 cbGetEfile.Visible = True
 
                 Exit Select
-            Case SelectedIrsForm.IrsForm1096CUC
+            Case SelectedIrsForm._1096
 
                 ' Field locking is applied before the form loads. The total and federal amount
                 ' fields are locked for e-file and all but are never unlocked here for paper.
@@ -197,9 +197,9 @@ Partial Friend Class DataList
                 lbFilingMethod.Visible = True
                 cbGetEfile.Visible = True
                 Exit Select
-            Case SelectedIrsForm.IrsForm1095BVB
+            Case SelectedIrsForm._1095B
 
-            Case SelectedIrsForm.IrsForm1095CVB
+            Case SelectedIrsForm._1095C
 
         End Select
 

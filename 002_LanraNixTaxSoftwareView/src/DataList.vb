@@ -63,12 +63,12 @@ Partial Class DataList
     ''' </summary>
     Private ReadOnly _listOfSpecialIrsForms As New List(Of IrsFormType) From
             {
-                IrsFormType.F1098,
-                IrsFormType.F1099Misc,
-                IrsFormType.F1099R,
-                IrsFormType.Fw2,
-                IrsFormType.Fw2C,
-                IrsFormType.Fw3C
+                IrsFormType._1098,
+                IrsFormType._1099misc,
+                IrsFormType._1099r,
+                IrsFormType._W2,
+                IrsFormType._W2c,
+                IrsFormType._W3C
             }
 
 

@@ -96,19 +96,19 @@ Partial Public Class IrsFormw3Uc
             ' The stored text is compared with enum descriptions, so at most one payer box is
             ' checked. Boxes are never cleared first, and an unmatched value leaves them as they
             ' were.
-            If Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.X941) Then
+            If Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.Regular_941) Then
                 cbIs941.CheckState = CheckState.Checked
             ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.Military) Then
                 cbIsMilitary.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.X943) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.Agricultural_943) Then
                 cbIs943.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.X944) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.Annual_944) Then
                 cbIs944.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.CT1) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.Railroad_CT1) Then
                 cbIsCT1.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.HshldEmp) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.HouseholdEmployer) Then
                 cbIsHshld.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.MedicareGovt) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer = Utilities.EnumUtil.GetEnumDescription(KindOfPayerEnum.MedicareGovEmp) Then
                 cbIsMedicare.CheckState = CheckState.Checked
             End If
 
@@ -118,13 +118,13 @@ Partial Public Class IrsFormw3Uc
             ' and an unmatched value changes nothing.
             If Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.NoneApply) Then
                 cbIsNoneApply.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.X501c) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.NonGovt_501c) Then
                 cbIs501c.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.StLocalNon501c) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.StateOrLocal_Non501c) Then
                 cbIsStateLocalNon501c.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.StLocal501c) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.StateOrLocal_501c) Then
                 cbIsStateLocal501c.CheckState = CheckState.Checked
-            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.Federal) Then
+            ElseIf Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer = Utilities.EnumUtil.GetEnumDescription(KindOfEmployerEnum.FederalGovt) Then
                 cbIsFederal.CheckState = CheckState.Checked
             End If
 

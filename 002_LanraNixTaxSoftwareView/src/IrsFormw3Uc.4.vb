@@ -99,34 +99,34 @@ Partial Public Class IrsFormw3Uc
         ' 944, CT1, Hshld, Medicare. Any state other than Unchecked, Indeterminate included,
         ' counts as checked.
         If cbIs941.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.X941)
+            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.Regular_941)
         ElseIf cbIsMilitary.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.IsMilitary)
+            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.Military)
         ElseIf cbIs943.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.X943)
+            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.Agricultural_943)
         ElseIf cbIs944.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.X944)
+            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.Annual_944)
         ElseIf cbIsCT1.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.IsCT1)
+            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.Railroad_CT1)
         ElseIf cbIsHshld.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.IsHshld)
+            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.HouseholdEmployer)
         ElseIf cbIsMedicare.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.IsMedicare)
+            Vm.KindOfPayer = EnumUtil.GetEnumDescription(KindOfPayerEnum.MedicareGovEmp)
         ElseIf Vm.IsThirdPartySickPay Then
             'reset kind of payer to blank when  Is Third-party sick pay checkbox is checked without check other kind of payer
             Vm.KindOfPayer = String.Empty
         End If
         'vm.KindOfEmployer is one 
         If cbIsNoneApply.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.IsNoneApply)
+            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.NoneApply)
         ElseIf cbIs501c.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.Is501c)
+            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.NonGovt_501c)
         ElseIf cbIsStateLocalNon501c.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.IsStateLocalNon501c)
+            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.StateOrLocal_Non501c)
         ElseIf cbIsStateLocal501c.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.IsStateLocal501c)
+            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.StateOrLocal_501c)
         ElseIf cbIsFederal.CheckState <> CheckState.Unchecked Then
-            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.IsFederalGovernment)
+            Vm.KindOfEmployer = EnumUtil.GetEnumDescription(KindOfEmployerEnum.FederalGovt)
         End If
 
         Vm.Establishment = txtEstablishmentNumber.Text

@@ -92,7 +92,7 @@ Partial Class MdiHost
             ' Menus are built only when application settings exist. Otherwise the designer menus
             ' stay as they are.
             If CurrMdiHostVm.GetApplicationSettings <> String.Empty Then
-                If CurrMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.LSL Then
+                If CurrMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.LaserLinkBasic Then
                     menu.MenuLsl()
                     MainMenuStrip1 = New MenuStrip
                     ' An XL copy does not get the upgrade item or its separator.
@@ -101,7 +101,7 @@ Partial Class MdiHost
                         mnuDivider5.Visible = False
                         mnuUpgradeToXL.Visible = False
                     End If
-                ElseIf CurrMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.TFP Then
+                ElseIf CurrMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.TfpBasic Then
                     menu.MenuTfp()
                     MainMenuStrip1 = New MenuStrip
                 Else

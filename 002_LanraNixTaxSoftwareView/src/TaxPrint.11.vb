@@ -17,139 +17,139 @@ Partial Friend Class TaxPrint
 		' list would set StrFormLink and the form text.
 		If optW2.Checked Then
 			StrFormLink = "W2"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.W2)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2)
 		End If
 		If optW2C.Checked Then
 			StrFormLink = "W2C"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.W2C)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2c)
 		End If
 		If optW3.Checked Then
 			StrFormLink = "W3"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.W3)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W3)
 		End If
 		If optW3C.Checked Then
 			StrFormLink = "W3C"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.W3C)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W3C)
 		End If
 		If optW2G.Checked Then
 			StrFormLink = "W2G"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.W2G)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2g)
 		End If
 		
 		If opt99A.Checked Then
 			StrFormLink = "1099A"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099A)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099a)
 		End If
 		If opt99B.Checked Then
 			StrFormLink = "1099B"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099B)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099b)
 		End If
 		If opt99C.Checked Then
 			StrFormLink = "1099C"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099C)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099c)
 		End If
 		If opt99CAP.Checked Then
 			StrFormLink = "1099CAP"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099CAP)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099cap)
 		End If
 		If opt99DIV.Checked Then
 			StrFormLink = "1099DIV"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099DIV)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099div)
 		End If
 		If opt99G.Checked Then
 			StrFormLink = "1099G"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099G)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099g)
 		End If
 		If opt99INT.Checked Then
 			StrFormLink = "1099INT"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099INT)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099int)
 		End If
 		If opt99LTC.Checked Then
 			StrFormLink = "1099LTC"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099LTC)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099ltc)
 		End If
 		If opt99MISC.Checked Then
 			StrFormLink = "1099MISC"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099MISC)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099misc)
 		End If
 		If opt99MSA.Checked Then
 			StrFormLink = "1099MSA"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099MSA)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099msa)
 		End If
 		If opt99OID.Checked Then
 			StrFormLink = "1099OID"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099OID)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099oid)
 		End If
 		If opt99PATR.Checked Then
 			StrFormLink = "1099PATR"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099PATR)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099patr)
 		End If
 		If opt99Q.Checked Then
 			StrFormLink = "1099Q"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Q)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099q)
 		End If
 		If opt99R.Checked Then
 			StrFormLink = "1099R"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099R)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099r)
 		End If
 		If opt99S.Checked Then
 			StrFormLink = "1099S"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099S)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099s)
 		End If
 		
 		If opt98.Checked Then
 			StrFormLink = "1098"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1098)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098)
 		End If
 		If opt98E.Checked Then
 			StrFormLink = "1098E"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1098E)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098e)
 		End If
 		If opt98T.Checked Then
 			StrFormLink = "1098T"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1098T)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098t)
 		End If
 		
 		If opt3921.Checked Then
 			StrFormLink = "3921"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form3921)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3921)
 		End If
 		If opt3922.Checked Then
 			StrFormLink = "3922"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form3922)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3922)
 		End If
 		
 		If opt5498.Checked Then
 			StrFormLink = "5498"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498)
 		End If
 		If opt5498ESA.Checked Then
 			StrFormLink = "5498ESA"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498ESA)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498esa)
 		End If
 		If opt5498MSA.Checked Then
 			StrFormLink = "5498MSA"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498MSA)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498msa)
 		End If
 		
 		If opt1095B.Checked Then
 			StrFormLink = "1095B"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1095B)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095B)
 		End If
 		
 		If opt1094B.Checked Then
 			StrFormLink = "1094B"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1094B)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B)
 		End If
 		
 		If opt1095C.Checked Then
 			StrFormLink = "1095C"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1095C)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095C)
 		End If
 		
 		If opt1094C.Checked Then
 			StrFormLink = "1094C"
-			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1094C)
+			cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C)
 		End If
 
 		' The payer counts as unchosen when it is empty or shows either placeholder text.
@@ -167,7 +167,7 @@ Partial Friend Class TaxPrint
 			txtCompID.Text = cboPayer.SelectedValue.ToString
 
 			'issue 01252
-			If cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.form1095B) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.form1095C) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.form1094B) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.form1094C) Then
+			If cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1095B) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1095C) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1094B) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
 				' EnableFrames(True) is skipped for 1094/1095 forms, so their frames keep whatever
 				' state they had before.
 				EnableFrames(True)
@@ -214,7 +214,7 @@ Partial Friend Class TaxPrint
 
 		' For ACA forms the format frame is locked, Copy A is cleared, and the copy labels are
 		' fixed. All other forms take their labels from the view model.
-		If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1095C) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1094B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1094C) Then
+		If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095C) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
 			fraFormat.Enabled = False
 			chkA.CheckState = System.Windows.Forms.CheckState.Unchecked
 			chkA.Text = "IRS Copy"
@@ -247,7 +247,7 @@ Partial Friend Class TaxPrint
 
 		'issue 1077
 		'truncates the ssn
-		If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.form1099MISC) Then
+		If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099misc) Then
 			TruncateSsn(True)
 		End If
 		'nsoft-1116

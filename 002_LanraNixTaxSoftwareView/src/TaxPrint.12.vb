@@ -448,7 +448,7 @@ Partial Friend Class TaxPrint
         If eventSender.Checked Then
             ' Keeps cboTaxForm in step when the option is clicked directly rather than chosen
             ' from the combo.
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094B)
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B)
             Off1099()
             ' OffW2 runs after Off1099, so fra1099 ends up visible.
             OffW2()
@@ -503,7 +503,7 @@ Partial Friend Class TaxPrint
 
     Private Sub opt1094C_CheckedChanged(eventSender As Object, eventArgs As EventArgs) Handles opt1094C.CheckedChanged
         If eventSender.Checked Then
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C)
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C)
             Off1099()
             OffW2()
             LineUpDown1095()

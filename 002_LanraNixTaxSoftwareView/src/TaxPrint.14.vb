@@ -29,7 +29,7 @@ Partial Friend Class TaxPrint
         Dim boolValue As Boolean
 
         If eventSender.Checked Then
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1099MISC)
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1099misc)
 
             ResetTaxBoolean()
             ' Set after ResetTaxBoolean, so this flag ends True whatever that call writes.
@@ -399,7 +399,7 @@ Partial Friend Class TaxPrint
             fraCopy.Enabled = True
 
             Dim boolValue As Boolean
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1095C) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1095C) Then
                 boolValue = True
                 FormatAca(boolValue)
             Else
@@ -409,7 +409,7 @@ Partial Friend Class TaxPrint
 
             ' The bonus layout applies only to 1099-MISC with opt1096 unchecked. chkD is hidden
             ' while it shows, and made visible again when laser is deselected.
-            If opt1096.CheckState = 0 And cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1099MISC) Then
+            If opt1096.CheckState = 0 And cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1099misc) Then
                 boolValue = True
                 BonusMisc(boolValue)
                 chkD.Visible = False
@@ -428,19 +428,19 @@ Partial Friend Class TaxPrint
                 chkPrintInstructions.Visible = False
             End If
 
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.W2) And (chkB.CheckState = 1 Or chkC.CheckState = 1) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._W2) And (chkB.CheckState = 1 Or chkC.CheckState = 1) Then
                 chkPrintInstructions.Visible = True
             End If
 
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1094B) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1094B) Then
                 chkPrintInstructions.Visible = False
             End If
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1094C) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1094C) Then
                 chkPrintInstructions.Visible = False
             End If
 
             ' w2 to be printed on multiform
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.W2) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._W2) Then
                 ' DisplayPrintTotalBox is called again after W2MultiFormFormat, so it runs once
                 ' more with the multiform layout in place.
                 W2MultiFormFormat()
@@ -456,7 +456,7 @@ Partial Friend Class TaxPrint
 
     Private Sub optPortrait_CheckedChanged(eventSender As Object, eventArgs As EventArgs) Handles optPortrait.CheckedChanged
         If eventSender.Checked Then
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1095C) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1095C) Then
                 ' Continuation is switched on only for 1095-B or 1095-C with chkA checked and
                 ' neither chkB nor chkC checked.
                 If Not chkB.CheckState = 1 AndAlso Not chkC.CheckState = 1 AndAlso chkA.CheckState = 1 Then
@@ -486,7 +486,7 @@ Partial Friend Class TaxPrint
                 boolValue = True
                 FormatAca(boolValue)
             End If
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1095C) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1095B) OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1095C) Then
                 boolValue = True
                 FormatAca(boolValue)
             Else
@@ -495,7 +495,7 @@ Partial Friend Class TaxPrint
             End If
             fraOrientation.Visible = False
 
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.Form1099MISC) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._1099misc) Then
                 boolValue = False
                 BonusMisc(boolValue)
             End If
@@ -511,7 +511,7 @@ Partial Friend Class TaxPrint
             chkPrintInstructions.CheckState = 0
             chkPrintInstructions.Visible = False
 
-            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.W2) Then
+            If cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._W2) Then
                 W2MultiFormFormat()
                 DisplayPrintTotalBox()
             End If
@@ -520,7 +520,7 @@ Partial Friend Class TaxPrint
 
     Private Sub optW2_CheckedChanged(eventSender As Object, eventArgs As EventArgs) Handles optW2.CheckedChanged
         If eventSender.Checked Then
-            ' This literal must stay equal to GetEnumDescription(IrsFormType.W2).
+            ' This literal must stay equal to GetEnumDescription(IrsFormType._W2).
             ' optLaser_CheckedChanged and optPreprinted_CheckedChanged compare cboTaxForm.Text
             ' with that description to pick the W-2 multiform layout.
             cboTaxForm.Text = "W-2"
@@ -800,13 +800,13 @@ Partial Friend Class TaxPrint
         ' W-2c counts as selected when either its radio is checked or cboTaxForm shows its
         ' description, since optW2C_CheckedChanged never sets cboTaxForm.Text. The ElseIf is the
         ' exact negation, so one branch always runs.
-        If optW2C.Checked OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.W2C) Then
+        If optW2C.Checked OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._W2c) Then
             fraYearW2C.Visible = True
-        ElseIf Not optW2C.Checked AndAlso Not cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.W2C) Then
+        ElseIf Not optW2C.Checked AndAlso Not cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._W2c) Then
             fraYearW2C.Visible = False
         End If
 
-        If optW3C.Checked OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType.W3C) Then
+        If optW3C.Checked OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(Enums.IrsFormType._W3C) Then
             fraYear.Visible = True
         Else
             fraYear.Visible = False

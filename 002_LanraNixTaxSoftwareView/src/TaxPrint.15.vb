@@ -616,9 +616,9 @@ Partial Friend Class TaxPrint
         _intCount = 0
         ' These forms never show Total or Void. The 1096 box is tested by CheckState = 1, which is
         ' Checked. W-2G is excluded only when 2-up is off.
-        If (cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form_W2G) And opt2Up.Checked = False) _
-            Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form_3922) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098E) _
-            Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098T) _
+        If (cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2g) And opt2Up.Checked = False) _
+            Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3922) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098e) _
+            Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098t) _
             Or opt1094B.Checked = True Or opt1094C.Checked = True _
             Or optW3.Checked = True Or optW3C.Checked = True Or opt1096.CheckState = 1 Then
             chkTotal.Visible = False
@@ -646,14 +646,14 @@ Partial Friend Class TaxPrint
             ' Total is offered only when neither bonus box (chkBB, chkB2) is checked. W-2G,
             ' 1099-LTC, 1099-PATR, 1099-CAP and 3921 need copy D; every other form needs copy C.
             If chkBB.CheckState = 0 And chkB2.CheckState = 0 Then
-                If ((cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form_W2G) _
-                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form_1099Ltc) _
-                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form_1099Patr) _
-                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form_1099Cap) _
-                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form_3921)) And chkD.CheckState = Windows.Forms.CheckState.Checked) _
-                    Or (cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_W2G) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_1099Ltc) _
-                    And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_3921) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_1099Patr) _
-                    And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_1099Cap) And chkC.CheckState = Windows.Forms.CheckState.Checked) Then
+                If ((cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2g) _
+                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099ltc) _
+                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099patr) _
+                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099cap) _
+                    Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3921)) And chkD.CheckState = Windows.Forms.CheckState.Checked) _
+                    Or (cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._W2g) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1099ltc) _
+                    And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._3921) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1099patr) _
+                    And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1099cap) And chkC.CheckState = Windows.Forms.CheckState.Checked) Then
                     chkTotal.Visible = True
                 End If
             End If
@@ -672,9 +672,9 @@ Partial Friend Class TaxPrint
         ' any form outside the five listed, even when nothing is selected or a bonus box is
         ' checked.
         If chkC.CheckState = 1 Then
-            If cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_W2G) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_1099Patr) _
-                And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_1099Ltc) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_1099Cap) _
-                And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form_3921) Then
+            If cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._W2g) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1099patr) _
+                And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1099ltc) And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1099cap) _
+                And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._3921) Then
                 chkTotal.Visible = True
             End If
         End If

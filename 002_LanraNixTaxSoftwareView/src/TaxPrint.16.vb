@@ -229,10 +229,10 @@ Partial Friend Class TaxPrint
     Private Sub CopyFormatAca()
         ' The window title is also tested. After LabelPrintAca sets it to "ACA Form Printing",
         ' this test stays true whatever cboTaxForm shows.
-        If Me.Text.Contains("ACA") OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094B) OrElse
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C) OrElse
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095B) OrElse
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095C) Then
+        If Me.Text.Contains("ACA") OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B) OrElse
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) OrElse
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095B) OrElse
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095C) Then
             ScreenUIforAca()
         End If
     End Sub

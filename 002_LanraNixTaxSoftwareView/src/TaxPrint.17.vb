@@ -66,98 +66,98 @@ Partial Friend Class TaxPrint
             ' and both lists stay empty. Later this leaves the message blank instead of asking
             ' for a proper form.
             If Not cboTaxForm.Text = _vm.SelectTaxForm Then
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098) Then
                     _vm1098.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098E) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098e) Then
                     _vm1098E.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098T) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098t) Then
                     _vm1098T.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099A) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099a) Then
                     _vm1099A.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099B) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099b) Then
                     _vm1099B.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099C) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099c) Then
                     _vm1099C.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Cap) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099cap) Then
                     _vm1099Cap.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Div) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099div) Then
                     _vm1099Div.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099G) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099g) Then
                     _vm1099G.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Int) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099int) Then
                     _vm1099Int.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Ltc) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099ltc) Then
                     _vm1099Ltc.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Misc) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099misc) Then
                     _vm1099Misc.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress, ProcessIds)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Oid) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099oid) Then
                     _vm1099OId.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Patr) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099patr) Then
                     _vm1099Patr.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Q) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099q) Then
                     _vm1099Q.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099R) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099r) Then
                     _vm1099R.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
 
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099S) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099s) Then
                     _vm1099S.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Sa) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099sa) Then
                     _vm1099Sa.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2G) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2g) Then
                     _vmW2G.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form3921) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3921) Then
                     _vm3921.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form3922) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3922) Then
                     _vm3922.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
 
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498) Then
                     _vm5498.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498ESA) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498esa) Then
                     _vm5498Esa.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498SA) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498sa) Then
                     _vm5498Sa.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2) Then
                     ' W-2 takes no corrected flag. In that position W-3 passes cboState, W-2C
                     ' passes cboYearW2C and W-3C passes cboYear.
                     _vmw2.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW3) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W3) Then
                     _vmw3.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, cboState.Text, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2C) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2c) Then
                     _vmw2C.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, cboYearW2C.Text, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW3C) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W3C) Then
                     _vmw3C.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, cboYear.Text, iFillingMethod, IsAddress)
                 End If
 
                 ' Any state other than Unchecked, including Indeterminate, loads continuation
                 ' recipients instead of the regular list.
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095B) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095B) Then
                     If chkContinuation.CheckState = CheckState.Unchecked Then
                         _vm1095B.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                     Else
@@ -165,7 +165,7 @@ Partial Friend Class TaxPrint
                     End If
 
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095C) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095C) Then
                     If chkContinuation.CheckState = CheckState.Unchecked Then
                         _vm1095C.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                     Else
@@ -173,10 +173,10 @@ Partial Friend Class TaxPrint
                     End If
                 End If
 
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094B) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B) Then
                     _vm1094B.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
                     _vm1094C.PopulateRecipientsForPrinting(_currFilerVm.Id, lstPayees, lstPrinted, cboTaxForm.Text, cboSort.Text, txtSearch.Text, blnCorrected, iFillingMethod, IsAddress)
                 End If
             Else

@@ -110,7 +110,7 @@ Partial Class TaxPrint
             checkCountMsg.MdiParent = MdiParent
             ' The ACA edition shows Panel2 in a 175-pixel window. Every other edition shows Panel1
             ' at 215.
-            If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.Aca Then
+            If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaBasic Then
                 checkCountMsg.Panel2.Visible = True
                 checkCountMsg.Height = 175
             Else
@@ -141,123 +141,123 @@ Partial Class TaxPrint
         ' Matching is by the enum's description text, so each combo item must equal
         ' GetEnumDescription exactly. Text that matches no branch leaves every option and
         ' _taxFormTable untouched.
-        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2) Then
+        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2) Then
             optW2.Checked = True
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW3) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W3) Then
             optW3.Checked = True
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2C) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2c) Then
             optW2C.Checked = True
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW3C) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W3C) Then
             optW3C.Checked = True
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099A) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099a) Then
             opt99A.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099A"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099B) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099b) Then
             opt99B.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099B"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099C) Then ' Fix Value 1099-C
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099c) Then ' Fix Value 1099-C
             opt99C.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099C"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Cap) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099cap) Then
             opt99CAP.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Cap"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Div) Then ' Fix Value 1099-Div
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099div) Then ' Fix Value 1099-Div
             opt99DIV.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Div"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099G) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099g) Then
             opt99G.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099G"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Int) Then ' Fix Value 1099-Int
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099int) Then ' Fix Value 1099-Int
             opt99INT.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Int"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Ltc) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099ltc) Then
             opt99LTC.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Ltc"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Misc) Then ' Fix Value 1099-Misc
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099misc) Then ' Fix Value 1099-Misc
             opt99MISC.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Misc"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Oid) Then ' Fix Value 1099-OID
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099oid) Then ' Fix Value 1099-OID
             opt99OID.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Oid"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Patr) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099patr) Then
             opt99PATR.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Patr"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Q) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099q) Then
             opt99Q.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Q"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099R) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099r) Then
             opt99R.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099R"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099S) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099s) Then
             opt99S.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099S"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Sa) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099sa) Then
             'Refer to 1099SA
             opt99MSA.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1099Sa"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form3921) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3921) Then
             opt3921.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData3921"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form3922) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3922) Then
             opt3922.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData3922"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498) Then ' Fix Value 5498
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498) Then ' Fix Value 5498
             opt5498.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData5498"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498Esa) Then ' Fix Value 5498-ESA
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498esa) Then ' Fix Value 5498-ESA
             opt5498ESA.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData5498Esa"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498Sa) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498sa) Then
             opt5498MSA.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData5498Sa"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2G) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2g) Then
             optW2G.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormDataW2G"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098) Then
             opt98.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1098"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098E) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098e) Then
             opt98E.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1098E"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1098T) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1098t) Then
             opt98T.Checked = True
             opt1096.Enabled = True
             _taxFormTable = "IrsFormData1098T"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095B) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095B) Then
             opt1095B.Checked = True
             opt1096.Enabled = False
             _taxFormTable = "IrsFormData1095B"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095C) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095C) Then
             opt1095C.Checked = True
             opt1096.Enabled = False
             _taxFormTable = "IrsFormData1095C"
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094B) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B) Then
             opt1094B.Checked = True
             opt1096.Enabled = False
-        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C) Then
+        ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
             opt1094C.Checked = True
             opt1096.Enabled = False
         End If
@@ -272,19 +272,19 @@ Partial Class TaxPrint
         ' Any ACA window, and any 1094/1095 form in any window, gets IRS/Employee/Employer copy
         ' labels and the ACA copy layout.
         If Text.Contains("ACA") OrElse
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095B) OrElse
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1095C) OrElse
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094B) OrElse
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C) Then
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095B) OrElse
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1095C) OrElse
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B) OrElse
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
             optA.Text = _vm.CopyIrs
             optB.Text = _vm.CopyEmployee
             optC.Text = _vm.CopyEmployer
             Result = True
             CopySelectionForAca(Result)
-        ElseIf cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form1095B) AndAlso
-            cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form1095C) AndAlso
-            cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form1094B) AndAlso
-            cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form1094C) Then
+        ElseIf cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1095B) AndAlso
+            cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1095C) AndAlso
+            cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1094B) AndAlso
+            cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
             Result = False
             CopySelectionForAca(Result)
         End If
@@ -351,16 +351,16 @@ Partial Class TaxPrint
             chkPrintInstructions.Visible = True
         End If
         ' W-2 and 1099-R also offer instructions when copy C is selected with laser.
-        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099R) Then
+        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099r) Then
             If optLaser.Checked AndAlso (optC.Checked Or optB.Checked) Then
                 chkPrintInstructions.Visible = True
             End If
         End If
         ' 1094 summaries never offer instructions, whatever the earlier tests decided.
-        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094B) Then
+        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B) Then
             chkPrintInstructions.Visible = False
         End If
-        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C) Then
+        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
             chkPrintInstructions.Visible = False
         End If
         ' For 1094/1095 forms copy B is kept as the only checked copy among A, B and C.
@@ -406,7 +406,7 @@ Partial Class TaxPrint
             If chkC.CheckState = CheckState.Checked Then
                 ' With laser and copy C, only W-2G offers instructions here. Every other form has
                 ' the box hidden and cleared.
-                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2G) Then
+                If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2g) Then
                     chkPrintInstructions.Visible = True
                 Else
                     chkPrintInstructions.Visible = False
@@ -419,8 +419,8 @@ Partial Class TaxPrint
         End If
         ' For W-2, 1099-LTC and 1099-R this overrides the block above: with laser, instructions
         ' show while copy B or C is checked.
-        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099Ltc) Or
-            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099R) Then 'C Changed
+        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099ltc) Or
+            cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099r) Then 'C Changed
             If optLaser.Checked Then
                 If chkC.CheckState = CheckState.Checked OrElse chkB.CheckState = CheckState.Checked Then
                     chkPrintInstructions.Visible = True

@@ -24,7 +24,7 @@ Partial Friend Class TaxPrint
         Dim myhelpfile As String
         ' The help file depends on the software version. Any version other than Aca or Accubooks
         ' uses HelpfileTfp. The path is relative to the application directory.
-        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.Aca Then
+        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaBasic Then
             myhelpfile = _currMdiHostVm.HelpFileAca
         ElseIf _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.Accubooks Then
             myhelpfile = _currMdiHostVm.Helpfile
@@ -64,13 +64,13 @@ Partial Friend Class TaxPrint
         If optLaser.Checked = True Then
             ' Form 1041-B never offers instructions through copy B, only through copy C. Offering
             ' instructions with copy B also clears chkB2.
-            If chkB.CheckState = CheckState.Checked And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType.Form1041B) Then
+            If chkB.CheckState = CheckState.Checked And cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1041b) Then
                 chkPrintInstructions.Visible = True
                 chkB2.CheckState = CheckState.Unchecked
             Else
                 If chkC.CheckState = CheckState.Checked Then
                     ' With copy C, instructions are offered only for 1094-C, W-2 and 1041-B.
-                    If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1041B) Then
+                    If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2) Or cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1041b) Then
                         Me.chkPrintInstructions.Visible = True
                     Else
                         chkPrintInstructions.Visible = False
@@ -112,7 +112,7 @@ Partial Friend Class TaxPrint
         ' changed.
         cboState.Items.Clear()
         fra96Info.Visible = True
-        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW3) Then
+        If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W3) Then
             fra96Info.Text = _vm.TitleW3
         Else
             fra96Info.Text = _vm.Title1096
@@ -269,16 +269,16 @@ Partial Friend Class TaxPrint
             ' forms.
             If Src = "ACA" Then
                 retval = True
-            ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1042S) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099K) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099LTC) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099MISC) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1099R) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form3921) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form5498) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.FormW2) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094B) _
-                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.Form1094C) Then
+            ElseIf cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1042s) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099k) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099ltc) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099misc) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099r) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._3921) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._5498) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._W2) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094B) _
+                OrElse cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
                 retval = True
             End If
 

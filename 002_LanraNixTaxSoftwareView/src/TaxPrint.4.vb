@@ -41,7 +41,7 @@ Partial Friend Class TaxPrint
             ' Reached when the list has rows but none is selected. The wording depends on whether
             ' the product runs as the ACA edition.
             If lstSSN.Items.Count = 0 Then
-                If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.ACA Then
+                If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaBasic Then
                     MsgBox("Please select employee(s) from the top window first.",
                         MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Print ACA Form")
                 Else

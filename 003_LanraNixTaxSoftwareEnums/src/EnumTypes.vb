@@ -80,8 +80,8 @@ Public Enum UsaStateEnum
 End Enum
 
 ''' <summary>
-''' NotSet (-1) is kept apart from NONE (0). The later members take the implicit values 1, 2 and
-''' 3.
+''' NotSet (-1) is kept apart from NONE (0). The later members take the implicit values 1 to 9
+''' in declaration order.
 ''' </summary>
 Public Enum ApplicationPermissionEnum
     NotSet = -1
@@ -89,6 +89,12 @@ Public Enum ApplicationPermissionEnum
     AcaBasic
     LaserLinkBasic
     TfpBasic
+    AcaSponsor
+    Accubooks
+    Basic
+    PayerW
+    Payroll
+    fetb
 End Enum
 
 Public Enum UpdateCheckerURLSource

@@ -63,6 +63,10 @@ Public Enum IrsFormType
     <Description("W-2G")> _W2g
     <Description("W-3")> _W3
     <Description("W-3C")> _W3C
+    <Description("1041-B")> _1041b
+    <Description("1042-S")> _1042s
+    <Description("1099-MSA")> _1099msa
+    <Description("5498-MSA")> _5498msa
 End Enum
 
 ''' <summary>
@@ -107,6 +111,10 @@ Public Enum IrsFormTypeWithRecipientEnum
     _W2g
     _W3
     _W3C
+    _1041b
+    _1042s
+    _1099msa
+    _5498msa
 End Enum
 
 ''' <summary>
