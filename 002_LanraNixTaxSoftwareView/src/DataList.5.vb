@@ -43,7 +43,7 @@ Partial Friend Class DataList
                 CmdCancel.Enabled = False
                 CmdCancel.Visible = False
 
-                ' Form3491, Form1099Msc, Form1098Cap, Form1099k and any type not listed load
+                ' _1096, _1097btc, _1098c, _1099k and any type not listed load
                 ' nothing, so the editor keeps whatever it showed before.
                 Select Case SelectedIrsForm
                     Case Is = IrsFormType._1095B
