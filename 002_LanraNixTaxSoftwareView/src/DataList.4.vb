@@ -7,9 +7,6 @@ Partial Class DataList
 
     ' View points to ViewModel
 
-    Public Property SelectedFiler As FilerVm
-    Public Property SelectedIrsForm As IrsFormType
-
     'defined for before leave the module
 
     ' defined for update form click
@@ -78,11 +75,12 @@ Partial Class DataList
         End If
     End Sub
     ''' <summary>
-    ''' Filters both grids by hasText. The not-ready query is skipped for W3, 1096, W3C and 1094B.
+    ''' Filters both grids by hasText. The not-ready query is skipped for W3, 1096, W3C, 1094B and
+    ''' 1094C, as in CollectingRecipients.
     ''' </summary>
     Private Sub CollectingRecipientsVm(ByVal hasText As String)
         If SelectedFiler IsNot Nothing Then
-            If Not Me.SelectedIrsForm = IrsFormType._W3 And Not Me.SelectedIrsForm = IrsFormType._1096 AndAlso Me.SelectedIrsForm <> IrsFormType._W3C AndAlso Me.SelectedIrsForm <> IrsFormType._1094B Then
+            If Not Me.SelectedIrsForm = IrsFormType._W3 And Not Me.SelectedIrsForm = IrsFormType._1096 AndAlso Me.SelectedIrsForm <> IrsFormType._W3C AndAlso Me.SelectedIrsForm <> IrsFormType._1094B AndAlso Me.SelectedIrsForm <> IrsFormType._1094C Then
                 _vm.PopulateNotFillRecipientsChange(Me.SelectedFiler.Id, dgvRecipFormsNotReadyForFiling, hasText, TopColIndex)
             End If
 
@@ -232,72 +230,72 @@ Partial Class DataList
     Private Sub ResetButton()
         Select Case SelectedIrsForm
             Case IrsFormType._1099misc
-                IrsForm1099MiscUc1.ResetWithoutRecipient(True)
+                IrsForm1099MiscUc1.ResetWithoutRecipient()
             Case IrsFormType._W2
-                UcIrsFormW2.ResetWithoutRecipient(True)
+                UcIrsFormW2.ResetWithoutRecipient()
             Case IrsFormType._1098
-                IrsForm1098Uc1.ResetWithoutRecipient(True)
+                IrsForm1098Uc1.ResetWithoutRecipient()
             Case IrsFormType._3921
-                IrsForm3921Uc1.ResetWithoutRecipient(True)
+                IrsForm3921Uc1.ResetWithoutRecipient()
             Case IrsFormType._3922
-                IrsForm3922Uc1.ResetWithoutRecipient(True)
+                IrsForm3922Uc1.ResetWithoutRecipient()
             Case IrsFormType._1098t
-                IrsForm1098Tuc1.ResetWithoutRecipient(True)
+                IrsForm1098Tuc1.ResetWithoutRecipient()
             Case IrsFormType._1099int
-                IrsForm1099IntUc1.ResetWithoutRecipient(True)
+                IrsForm1099IntUc1.ResetWithoutRecipient()
             Case IrsFormType._1099sa
-                IrsForm1099SaUc1.ResetWithoutRecipient(True)
+                IrsForm1099SaUc1.ResetWithoutRecipient()
             Case IrsFormType._1099oid
-                IrsForm1099OidUc1.ResetWithoutRecipient(True)
+                IrsForm1099OidUc1.ResetWithoutRecipient()
             Case IrsFormType._1099ltc
-                IrsForm1099LtcUc1.ResetWithoutRecipient(True)
+                IrsForm1099LtcUc1.ResetWithoutRecipient()
             Case IrsFormType._W2g
-                IrsFormW2GUc1.ResetWithoutRecipient(True)
+                IrsFormW2GUc1.ResetWithoutRecipient()
             Case IrsFormType._W2c
-                IrsFormW2Cuc1.ResetWithoutRecipient(True)
+                IrsFormW2Cuc1.ResetWithoutRecipient()
             Case IrsFormType._5498esa
-                IrsForm5498EsaUc1.ResetWithoutRecipient(True)
+                IrsForm5498EsaUc1.ResetWithoutRecipient()
             Case IrsFormType._5498sa
-                IrsForm5498SaUc1.ResetWithoutRecipient(True)
+                IrsForm5498SaUc1.ResetWithoutRecipient()
             Case IrsFormType._5498
-                IrsForm5498Uc1.ResetWithoutRecipient(True)
+                IrsForm5498Uc1.ResetWithoutRecipient()
             Case IrsFormType._1098e
-                IrsForm1098Euc1.ResetWithoutRecipient(True)
+                IrsForm1098Euc1.ResetWithoutRecipient()
             Case IrsFormType._1099c
-                IrsForm1099Cuc1.ResetWithoutRecipient(True)
+                IrsForm1099Cuc1.ResetWithoutRecipient()
             Case IrsFormType._1099cap
-                IrsForm1099CapUc1.ResetWithoutRecipient(True)
+                IrsForm1099CapUc1.ResetWithoutRecipient()
             Case IrsFormType._1099a
-                IrsForm1099Auc1.ResetWithoutRecipient(True)
+                IrsForm1099Auc1.ResetWithoutRecipient()
             Case IrsFormType._1099q
-                IrsForm1099Quc1.ResetWithoutRecipient(True)
+                IrsForm1099Quc1.ResetWithoutRecipient()
             Case IrsFormType._1099patr
-                IrsForm1099PatrUc1.ResetWithoutRecipient(True)
+                IrsForm1099PatrUc1.ResetWithoutRecipient()
             Case IrsFormType._1099b
-                IrsForm1099Buc1.ResetWithoutRecipient(True)
+                IrsForm1099Buc1.ResetWithoutRecipient()
             Case IrsFormType._1095B
-                IrsForm1095Buc1.ResetWithoutRecipient(True)
+                IrsForm1095Buc1.ResetWithoutRecipient()
             Case IrsFormType._1099div
-                IrsForm1099DivUc1.ResetWithoutRecipient(True)
+                IrsForm1099DivUc1.ResetWithoutRecipient()
             Case IrsFormType._1099s
-                IrsForm1099Suc1.ResetWithoutRecipient(True)
+                IrsForm1099Suc1.ResetWithoutRecipient()
             Case IrsFormType._1099r
-                IrsForm1099Ruc1.ResetWithoutRecipient(True)
+                IrsForm1099Ruc1.ResetWithoutRecipient()
             Case IrsFormType._1099g
-                IrsForm1099Guc1.ResetWithoutRecipient(True)
+                IrsForm1099Guc1.ResetWithoutRecipient()
             ' W3 also shows the filing method controls again after its reset.
             Case IrsFormType._W3
-                UcIrsFormW3.ResetWithoutRecipient(True)
+                UcIrsFormW3.ResetWithoutRecipient()
                 lbFilingMethod.Visible = True
                 cbGetEfile.Visible = True
             Case IrsFormType._1094C
-                IrsForm1094Cuc1.ResetWithoutRecipient(True)
+                IrsForm1094Cuc1.ResetWithoutRecipient()
             ' 1096 resets no editor. It only shows the filing method controls again.
             Case IrsFormType._1096
                 lbFilingMethod.Visible = True
                 cbGetEfile.Visible = True
             Case IrsFormType._1095C
-                IrsForm1095Cuc1.ResetWithoutRecipient(True)
+                IrsForm1095Cuc1.ResetWithoutRecipient()
             ' These forms are matched so that they fall through with no action.
             Case IrsFormType._1097btc, IrsFormType._1098c, IrsFormType._1098q, IrsFormType._1099k, IrsFormType._1099qa, IrsFormType._5498qa
 

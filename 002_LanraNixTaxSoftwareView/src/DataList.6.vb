@@ -246,9 +246,9 @@ Partial Class DataList
     End Sub
 
     Private Sub CmdCancel_Click(sender As Object, e As EventArgs) Handles CmdCancel.Click
-        ' The 1099-MISC control is reset for the selected filer whatever form type is selected.
-        ' Delete is then offered again and Cancel hidden.
-        IrsForm1099MiscUc1.SetNewViewModelByBtn(SelectedFiler.Id)
+        ' The control of the selected form type is reset for the selected filer. Delete is then
+        ' offered again and Cancel hidden.
+        FormControl().SetNewViewModelByBtn(SelectedFiler.Id)
         cmdDelete.Enabled = True
         cmdDelete.Visible = True
         CmdCancel.Enabled = False

@@ -12,7 +12,7 @@ Partial Friend Class DataList
 
         Select Case SelectedIrsForm
             Case SelectedIrsForm._W3
-                Dim w3cucc As New IrsFormw3Uc
+                Dim w3cucc As IrsFormw3Uc = UcIrsFormW3
 
                 ' Index 0 and no selection (-1) skip loading entirely, so the grids and buttons
                 ' keep their previous state.

@@ -43,7 +43,7 @@ Partial Class DataList
     Private ReadOnly _vm As DataListVm
 
     Dim _selectedRecipientId As Integer
-    Dim _selectedtransId As Integer
+    Dim _selectedtransId As String
     ''' <summary>
     ''' CA File AA006451 - Made the currentFiler to public scope
     ''' </summary>

@@ -23,6 +23,9 @@ Partial Public Class IrsForm1099IntUc
     Private _currentRecipientVm As RecipientVm
     Public BChange As Boolean = False
     Private _payerId As Integer
+    ' The rows of the not-ready and ready grids to select again after a recipient is edited.
+    Private _fillNum As Integer
+    Private _readyFillNum As Integer
     ''' <summary>
     ''' Field initializers run before the constructor body and _currentRecipientVm has no
     ''' initializer, so this model is built with Nothing for the recipient. Recipient and payer data
