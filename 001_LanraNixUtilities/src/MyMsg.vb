@@ -312,4 +312,28 @@ Public Module MyMsg
             'Do Nothing
         End Try
     End Sub
+    ''' <summary>
+    ''' ShowMsgBox's call on VB's MsgBox, for where the user32 hook can't run: the captions pick the
+    ''' buttons as ShowMsgBox does (three: Yes/No/Cancel, two: Yes/No, otherwise OK), shown with
+    ''' their standard texts; position and icon path are not used.
+    ''' </summary>
+    Public Function xMsgBox(ByRef sPrompt As String,
+                            ByRef sTitle As String,
+                            ByRef lFlagType As FlagType,
+                            ByRef lDefaultButton As DefaultButton,
+                            Optional ByRef lLeft As Object = 0,
+                            Optional ByRef lTop As Object = 0,
+                            Optional ByRef sText1 As Object = Nothing,
+                            Optional ByRef sText2 As Object = Nothing,
+                            Optional ByRef sText3 As Object = Nothing,
+                            Optional ByRef sIconPath As Object = Nothing,
+                            Optional ByRef hwndThreadOwner As Integer = 0) As MsgBoxResult
+        Dim buttons As MsgBoxStyle = MsgBoxStyle.OkOnly
+        If (sText1 <> String.Empty) AndAlso (sText2 <> String.Empty) AndAlso (sText3 <> String.Empty) Then
+            buttons = MsgBoxStyle.YesNoCancel
+        ElseIf (sText1 <> String.Empty) AndAlso (sText2 <> String.Empty) Then
+            buttons = MsgBoxStyle.YesNo
+        End If
+        Return MsgBox(sPrompt, CType(buttons + lFlagType + lDefaultButton, MsgBoxStyle), sTitle)
+    End Function
 End Module

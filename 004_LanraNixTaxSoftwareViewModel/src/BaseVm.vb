@@ -6,6 +6,8 @@ Imports System.Configuration
 ''' </summary>
 Public Class BaseVm
     Public Shared Property SoftwareTitle As String = ""
+    ''' <summary>The tax year the forms of this edition are for.</summary>
+    Public Shared Property SoftwareTaxYear As Integer = 2019
 
     Public Shared ReadOnly Property ConnectionString As String
         Get
