@@ -219,7 +219,7 @@ Partial Class MdiHost
 
         Try
             Dim frm As Form = Me.MdiChildren.FirstOrDefault(Function(f)
-                                                                Return f Is My.Forms.ManagePayersAndRecipients.GetType
+                                                                Return TypeOf f Is ManagePayersAndRecipients
                                                             End Function)
             If frm IsNot Nothing Then
                 frm.Show()
