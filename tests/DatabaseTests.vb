@@ -9,6 +9,13 @@ Public Class DatabaseTests
             Assert.True(IO.File.Exists(BaseVm.DatabasePath))
             Assert.StartsWith(db.Folder, BaseVm.DatabasePath)
             Assert.Equal(0, db.Query("SELECT COUNT(*) AS n FROM BusinessEntity").Rows(0)("n"))
+            ' Every update script succeeds on it, and again when the next version comes.
+            MdiHostVm.CurrentVersion = "v1.0.0.0"
+            Call New DbUpdateVm().Update()
+            MdiHostVm.CurrentVersion = "v1.0.0.1"
+            Call New DbUpdateVm().Update()
+            Assert.Equal("v1.0.0.1", db.Query("SELECT TitleVersion FROM Setting").Rows(0)(0))
+            Assert.Equal(0, db.Query("SELECT COUNT(*) FROM sqlite_master WHERE type = 'view' AND sql LIKE '%SELECT 1 AS x%'").Rows(0)(0))
         End Using
     End Sub
 

@@ -30,7 +30,7 @@ Public Class DbUpdate
     Private Sub ProgressBar_ValueChanged(sender As Object, e As DbUpdateVm.ValueEventArgs)
        Dim invoker As New MethodInvoker(Sub() ProgressBar1.Value = e.Value)
         If Me.InvokeRequired Then
-            ProgressBar1.Invoke(invoker, e)
+            ProgressBar1.Invoke(invoker)
         Else
             invoker()
         End If

@@ -1,7 +1,6 @@
--- DRAFT schema, inferred from the SQL texts in LanraNix.Utilities.QueryBuilder (first commit).
--- To be checked against the code that reads and writes each table; where they disagree, the code wins.
--- placeholder views; every update script then runs once (SQLite 3.40), and the SELECT/UPDATE/INSERT texts run on the
--- result, except the cases listed in database.md section 7 (S1, S2, S11; reruns of one-shot scripts, S5).
+-- The program's database as an older release shipped it: the tables the code reads and writes, before
+-- QueryBuilder's update scripts. At the first start Setting has no TitleVersion, so DbUpdateVm runs those scripts:
+-- they add the later columns and tables and replace the placeholder views at the end of this file.
 -- Types: BIT/BOOLEAN -> System.Data.SQLite maps to Boolean (MenuBuilder compares IsUsed.ToString with "True");
 -- DECIMAL(13,2) amounts; DATE dates; NCHAR/VARCHAR text (SQLite does not enforce lengths).
 -- ===== core entities (assumed, never created by QueryBuilder) =====
@@ -528,3 +527,23 @@ CREATE VIEW viewForm1094BPerRecipientPerFiler AS SELECT 1 AS x;
 CREATE VIEW viewForm1094CPerRecipientPerFiler AS SELECT 1 AS x;
 CREATE VIEW viewForm1095BPerRecipientPerFiler AS SELECT 1 AS x;
 CREATE VIEW viewForm1095CPerRecipientPerFiler AS SELECT 1 AS x;
+
+-- ===== rows the program needs
+-- The shipped edition (the title picks menus, icons and help) and the one preparer row of an unregistered copy:
+-- registration writes its product key, product name and flags.
+INSERT INTO Setting (Id, SoftwareTitle) VALUES (1, 'LaserLink for 2019');
+INSERT INTO Preparer (Id, ProductKey, IsAccountCreated, hasTutorials, IsEfileGuide, IsTestPrint, showEFileMessage, isCorrectMessage,
+  IsEfilePromoted, IsRegistered, IsUsed, IsEfilePopUp) VALUES (1, '', 0, 1, 0, 0, 1, 1, 0, 0, 0, 0);
+-- Every form view joins the recipient's country code to lkupCountry.
+INSERT INTO lkupCountry (Code, Name, IsDelete) VALUES ('US', 'UNITED STATES', '');
+INSERT INTO lkupStateOrProvince (StateOrProvinceCode, Name) VALUES
+  ('AL', 'Alabama'), ('AK', 'Alaska'), ('AS', 'American Samoa'), ('AZ', 'Arizona'), ('AR', 'Arkansas'), ('CA', 'California'),
+  ('CO', 'Colorado'), ('CT', 'Connecticut'), ('DE', 'Delaware'), ('DC', 'District of Columbia'), ('FL', 'Florida'), ('GA', 'Georgia'),
+  ('GU', 'Guam'), ('HI', 'Hawaii'), ('ID', 'Idaho'), ('IL', 'Illinois'), ('IN', 'Indiana'), ('IA', 'Iowa'), ('KS', 'Kansas'),
+  ('KY', 'Kentucky'), ('LA', 'Louisiana'), ('ME', 'Maine'), ('MD', 'Maryland'), ('MA', 'Massachusetts'), ('MI', 'Michigan'),
+  ('MN', 'Minnesota'), ('MS', 'Mississippi'), ('MO', 'Missouri'), ('MT', 'Montana'), ('NE', 'Nebraska'), ('NV', 'Nevada'),
+  ('NH', 'New Hampshire'), ('NJ', 'New Jersey'), ('NM', 'New Mexico'), ('NY', 'New York'), ('NC', 'North Carolina'),
+  ('ND', 'North Dakota'), ('MP', 'Northern Mariana Islands'), ('OH', 'Ohio'), ('OK', 'Oklahoma'), ('OR', 'Oregon'),
+  ('PA', 'Pennsylvania'), ('PR', 'Puerto Rico'), ('RI', 'Rhode Island'), ('SC', 'South Carolina'), ('SD', 'South Dakota'),
+  ('TN', 'Tennessee'), ('TX', 'Texas'), ('UT', 'Utah'), ('VT', 'Vermont'), ('VI', 'Virgin Islands'), ('VA', 'Virginia'),
+  ('WA', 'Washington'), ('WV', 'West Virginia'), ('WI', 'Wisconsin'), ('WY', 'Wyoming');
