@@ -15,6 +15,7 @@ Public Class DatabaseTests
             MdiHostVm.CurrentVersion = "v1.0.0.1"
             Call New DbUpdateVm().Update()
             Assert.Equal("v1.0.0.1", db.Query("SELECT TitleVersion FROM Setting").Rows(0)(0))
+            Assert.Equal(1, db.Query("SELECT COUNT(*) FROM Preparer WHERE ProductKey = '' AND IsRegistered = 0").Rows(0)(0))
             Assert.Equal(0, db.Query("SELECT COUNT(*) FROM sqlite_master WHERE type = 'view' AND sql LIKE '%SELECT 1 AS x%'").Rows(0)(0))
         End Using
     End Sub
