@@ -1,5 +1,8 @@
 Imports System.IO
 
+' |DataDirectory| is one setting for the whole process, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Gives each test its own database: the program's connection string resolves |DataDirectory|
 ''' to a new temporary folder, and the database is made there from the shipped schema.

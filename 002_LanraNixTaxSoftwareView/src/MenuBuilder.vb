@@ -431,7 +431,7 @@ Public Class MenuBuilder
         ' "&&" is needed to show one literal ampersand.
         MdiHost.mnuData.Text = "Companies && Employees"
         MdiHost.mnuManageFilersAndRecipients.Text = "Manage Companies && Employees"
-        MdiHost.mnuPayerRecipients.Text = "Company/Employees Report"
+        MdiHost.mnuPayerRecipients.Text = "Company/Employee Report"
         MdiHost.mnuTaxForm.Text = "Forms"
         MdiHost.mnuTaxPrint.Text = "Print ACA Forms"
         ' Totals is hidden only in this edition. The other methods do not touch it, so it

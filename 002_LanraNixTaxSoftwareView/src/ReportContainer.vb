@@ -78,9 +78,9 @@ Public Class ReportContainer
             If ReportContainerVm.Dt2 IsNot Nothing Then
                 If dt2.Rows.Count > 0 Then
                     ' AndAlso binds tighter than OrElse, so this reads (button visible and its
-                    ' text is "View Payer List") or a 1095 continuation form. The text "View Payer
-                    ' List" means the payee page is showing.
-                    If btReport.Visible AndAlso btReport.Text.Contains("View Payer List") OrElse Form = "1095-B2" OrElse Form = "1095-C2" Then
+                    ' text is "View Payer List") or a 1095 continuation page. The text "View Payer
+                    ' List" means the payee page is showing, "View Main 1095-x" the continuation.
+                    If btReport.Visible AndAlso btReport.Text.Contains("View Payer List") OrElse btReport.Text.Contains("View Main 1095-") Then
                         ReportBindingSource.DataMember = "Table2"
                     Else
                         ReportBindingSource.DataMember = "Table1"

@@ -503,6 +503,10 @@ CREATE TABLE IrsFormData1096 (
 CREATE TABLE Temp1096 (                        -- read by Create1096/Update1096; creator not in first commit
   FilerId INTEGER, totalForms INT, FederalIncomeTaxWithheld DECIMAL(16,2), TotalAmount DECIMAL(16,2), WithNEC INT);
 
+-- ===== import errors: one row per error the current-year tax form import finds; read by the Import Error List report =====
+CREATE TABLE ExcelError (Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL, FormType VARCHAR(20) COLLATE NOCASE, RowNumber INT,
+  ColumnName VARCHAR(40) COLLATE NOCASE, ErrorDescription VARCHAR(200));
+CREATE VIEW vwExcelErrors AS SELECT Id, FormType, RowNumber, ColumnName, ErrorDescription FROM ExcelError;
 
 
 -- ===== views: every CreateView* script (and CreateTable1094C) runs DROP VIEW without IF EXISTS, so each view must exist first.
