@@ -5,10 +5,11 @@
 Public Class ReportViewer
     Inherits ContainerControl
 
-    Private ReadOnly _title As New Label With {.Name = "lblReportTitle", .Dock = DockStyle.Top, .Height = 28,
+    ' The title band is as tall as the renderer's toolbar, so controls the host lays over it cover no rows.
+    Private ReadOnly _title As New Label With {.Name = "lblReportTitle", .Dock = DockStyle.Top, .Height = 66,
+        .TextAlign = Drawing.ContentAlignment.MiddleLeft, .Padding = New Padding(8, 0, 0, 0),
         .Font = New Drawing.Font(Drawing.SystemFonts.DefaultFont.FontFamily, 12, Drawing.FontStyle.Bold)}
-    Private ReadOnly _pages As New FlowLayoutPanel With {.Name = "pnlReport", .Dock = DockStyle.Fill, .AutoScroll = True,
-        .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
+    Private ReadOnly _pages As New Panel With {.Name = "pnlReport", .Dock = DockStyle.Fill, .AutoScroll = True}
 
     Public Property ProcessingMode As ProcessingMode = ProcessingMode.Local
     Private _localReport As New LocalReport
@@ -41,13 +42,15 @@ Public Class ReportViewer
     Public Sub RefreshReport()
         Clear()
         _title.Text = LocalReport.DisplayName
-        For Each source In LocalReport.DataSources
-            If source.Value Is Nothing Then Continue For
+        ' One data source fills the viewer; several are stacked, each in a band of its own.
+        Dim sources = LocalReport.DataSources.Where(Function(d) d.Value IsNot Nothing).ToList()
+        For Each source In sources
             Dim grid As New DataGridView With {.Name = source.Name, .ReadOnly = True, .AllowUserToAddRows = False,
                 .AllowUserToDeleteRows = False, .RowHeadersVisible = False,
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells,
-                .Width = Math.Max(200, ClientSize.Width - 24), .Height = Math.Max(120, ClientSize.Height - _title.Height - 24)}
+                .Dock = If(sources.Count = 1, DockStyle.Fill, DockStyle.Top), .Height = 240}
             _pages.Controls.Add(grid)
+            grid.BringToFront()
             grid.DataSource = source.Value
         Next
     End Sub
