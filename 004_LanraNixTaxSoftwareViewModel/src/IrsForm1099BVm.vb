@@ -1,0 +1,78 @@
+Imports System.Globalization
+
+''' <summary>1099-B (proceeds from broker and barter exchange transactions): the boxes of the form, saved to IrsFormData1099b.</summary>
+Public Class IrsForm1099BVm
+    Inherits BaseIrsFormVm
+
+    Public Property Form8949Code As String
+    Public Property Form8949CodeDescription As String
+    Public Property PropertyDescription As String
+    Public Property Cusip As String
+    Public Property DateAcquired As String
+    Public Property DateSold As String
+    Public Property AmtProceeds As String
+    Public Property AmtCost As String
+    Public Property AmtMarketDiscount As String
+    Public Property AmtWashSales As String
+    Public Property AmtFederalTax As String
+    Public Property AmtCurrentClosedContract As String
+    Public Property AmtPriorOpenContract As String
+    Public Property AmtCurrentOpenContract As String
+    Public Property AmtAggregateProfit As String
+    Public Property AmtBartering As String
+    Public Property IsSecondTaxIdNoted As Boolean
+    Public Property IsIrsReported As Boolean
+    Public Property IsLongTerm As Boolean
+    Public Property IsOrdinary As Boolean
+    Public Property IsShortTerm As Boolean
+    Public Property IsNoncovered As Boolean
+    Public Property IsLossNotAllowed As Boolean
+    Public Property IsGrossProceeds As Boolean
+    Public Property IsNetProceeds As Boolean
+    Public Property IsCollectibles As Boolean
+    Public Property IsQof As Boolean
+    Public Property IsFatca As Boolean
+
+    ''' <summary>The ways a date box may be written (the boxes show MM/DD/YYYY).</summary>
+    Friend Shared ReadOnly DateFormats As String() = {"MM/dd/yyyy", "M/d/yyyy"}
+
+    Public Sub New(ByVal recipient As RecipientVm)
+        MyBase.New(recipient)
+    End Sub
+
+    Protected Overrides ReadOnly Property TableName As String = "IrsFormData1099b"
+
+    ''' <summary>A date box's value for its column: Nothing (NULL) when blank or not a date.</summary>
+    Friend Shared Function DateOf(ByVal text As String) As Object
+        Dim value As Date
+        If Date.TryParseExact(If(text, "").Trim(), DateFormats, CultureInfo.InvariantCulture, DateTimeStyles.None, value) Then Return value
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The table as CreateTable1099B rebuilds it gives IsPrinted and IsEFile no default, so a new
+    ''' form starts them at 0; saving it again leaves them as they are.
+    ''' </summary>
+    Protected Overrides Function TaxColumns() As Dictionary(Of String, Object)
+        Dim columns = New Dictionary(Of String, Object) From {
+            {"AccountNumber", AccountNumber}, {"IsVoid", IsVoid}, {"IsCorrected", IsCorrected},
+            {"IsFATCA", IsFatca}, {"IsSecondTaxIdNoted", IsSecondTaxIdNoted}, {"CUSIP", Cusip},
+            {"FORM8949Code", Form8949Code}, {"FORM8949CodeDescription", Form8949CodeDescription},
+            {"PropertyDescription", PropertyDescription}, {"DateAcquired", DateOf(DateAcquired)}, {"DateSold", DateOf(DateSold)},
+            {"AmtProceeds", Amount(AmtProceeds)}, {"AmtCost", Amount(AmtCost)}, {"AmtMarketDiscount", Amount(AmtMarketDiscount)},
+            {"AmtWashSales", Amount(AmtWashSales)}, {"AmtFederalTax", Amount(AmtFederalTax)},
+            {"IsShortTerm", IsShortTerm}, {"IsLongTerm", IsLongTerm}, {"IsOrdinary", IsOrdinary}, {"IsIrsReported", IsIrsReported},
+            {"IsNoncovered", IsNoncovered}, {"IsGrossProceeds", IsGrossProceeds}, {"IsNetProceeds", IsNetProceeds},
+            {"IsLossNotAllowed", IsLossNotAllowed}, {"IsCollectibles", IsCollectibles}, {"IsQOF", IsQof},
+            {"AmtCurrentClosedContract", Amount(AmtCurrentClosedContract)}, {"AmtPriorOpenContract", Amount(AmtPriorOpenContract)},
+            {"AmtCurrentOpenContract", Amount(AmtCurrentOpenContract)}, {"AmtAggregateProfit", Amount(AmtAggregateProfit)},
+            {"AmtBartering", Amount(AmtBartering)},
+            {"State1", State1}, {"State2", State2}, {"StateIdNo1", StateIdNo1}, {"StateIdNo2", StateIdNo2},
+            {"StateTaxWithheld1", Amount(StateTaxWithheld1)}, {"StateTaxWithheld2", Amount(StateTaxWithheld2)}}
+        If String.IsNullOrEmpty(TransId) Then
+            columns.Add("IsPrinted", False)
+            columns.Add("IsEFile", False)
+        End If
+        Return columns
+    End Function
+End Class
