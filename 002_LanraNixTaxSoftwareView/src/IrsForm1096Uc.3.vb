@@ -140,12 +140,12 @@ Partial Public Class IrsForm1096Uc
             If DtTax.Rows.Count > 0 Then
                 dataListForm.btnSave.Enabled = True
                 If DtTax.Rows.Count > 1 Then
-                    ' Only the first two rows are combined, and WithNEC comes from row 0. CInt
-                    ' rounds to a whole number, so amounts 12.75 and 3.50 sum to 16.25 and show as
-                    ' 16.
-                    Dim total As Integer = CInt(DtTax.Rows(0)("totalForms") + DtTax.Rows(1)("totalForms"))
-                    Dim fedTax As Integer = CInt(DtTax.Rows(0)("FederalIncomeTaxWithheld") + DtTax.Rows(1)("FederalIncomeTaxWithheld"))
-                    Dim totalTax As Integer = CInt(DtTax.Rows(0)("TotalAmount") + DtTax.Rows(1)("TotalAmount"))
+                    ' Only the first two rows are combined, and WithNEC comes from row 0. Each value
+                    ' is read as a number before adding, so text columns are summed, not joined, and
+                    ' amounts keep their cents: 12.75 and 3.50 give 16.25.
+                    Dim total As Integer = CInt(DtTax.Rows(0)("totalForms")) + CInt(DtTax.Rows(1)("totalForms"))
+                    Dim fedTax As Decimal = CDec(DtTax.Rows(0)("FederalIncomeTaxWithheld")) + CDec(DtTax.Rows(1)("FederalIncomeTaxWithheld"))
+                    Dim totalTax As Decimal = CDec(DtTax.Rows(0)("TotalAmount")) + CDec(DtTax.Rows(1)("TotalAmount"))
                     chkNEC.CheckState = If(CType(DtTax.Rows(0)("WithNEC"), Boolean), CheckState.Checked, CheckState.Unchecked)
                     txtTotalForm.Text = total
                     txtFederal.Text = fedTax
@@ -235,36 +235,36 @@ Partial Public Class IrsForm1096Uc
                 ' After a type with data is selected, the parent's cbGetEfile is set to "All".
                 TryCast(Me.ParentForm, DataList).cbGetEfile.Text = "All"
             End If
-            ' This maps the control name to the printed form label. A name with no Case, including
-            ' an empty GetFormType, leaves GetFormName unchanged.
+            ' This maps the control name to the printed form label; each Case is spelled as its box's
+            ' Name. A name with no Case, including an empty GetFormType, leaves GetFormName unchanged.
             Select Case GetFormType
                 Case "IrsFormData1098"
                     GetFormName = "1098"
                 Case "IrsFormData1098E"
                     GetFormName = "1098-E"
-                Case "IrsFormData1098T"
+                Case "IrsFormData1098t"
                     GetFormName = "1098-T"
                 Case "IrsFormData1099A"
                     GetFormName = "1099-A"
-                Case "IrsFormData1099B"
+                Case "IrsFormData1099b"
                     GetFormName = "1099-B"
-                Case "IrsFormData1099C"
+                Case "IrsFormData1099c"
                     GetFormName = "1099-C"
-                Case "IrsFormData1099CAP"
+                Case "IrsFormData1099Cap"
                     GetFormName = "1099-CAP"
-                Case "IrsFormData1099DIV"
+                Case "IrsFormData1099Div"
                     GetFormName = "1099-DIV"
                 Case "IrsFormData1099G"
                     GetFormName = "1099-G"
-                Case "IrsFormData1099INT"
+                Case "IrsFormData1099Int"
                     GetFormName = "1099-INT"
-                Case "IrsFormData1099LTC"
+                Case "IrsFormData1099Ltc"
                     GetFormName = "1099-LTC"
                 Case "IrsFormData1099Misc"
                     GetFormName = "1099-MISC"
-                Case "IrsFormData1099OID"
+                Case "IrsFormData1099Oid"
                     GetFormName = "1099-OID"
-                Case "IrsFormData1099PATR"
+                Case "IrsFormData1099Patr"
                     GetFormName = "1099-PATR"
                 Case "IrsFormData1099Q"
                     GetFormName = "1099-Q"
@@ -272,7 +272,7 @@ Partial Public Class IrsForm1096Uc
                     GetFormName = "1099-R"
                 Case "IrsFormData1099S"
                     GetFormName = "1099-S"
-                Case "IrsFormData1099SA"
+                Case "IrsFormData1099Sa"
                     GetFormName = "1099-SA"
                 Case "IrsFormData3921"
                     GetFormName = "3921"
@@ -280,11 +280,11 @@ Partial Public Class IrsForm1096Uc
                     GetFormName = "3922"
                 Case "IrsFormData5498"
                     GetFormName = "5498"
-                Case "IrsFormData5498ESA"
+                Case "IrsFormData5498Esa"
                     GetFormName = "5498-ESA"
-                Case "IrsFormData5498SA"
+                Case "IrsFormData5498Sa"
                     GetFormName = "5498-SA"
-                Case "IrsFormDataW2G"
+                Case "IrsFormDataW2g"
                     GetFormName = "W-2G"
             End Select
         ElseIf sender.CheckState = CheckState.Unchecked AndAlso sender.name = GetFormType Then

@@ -67,7 +67,6 @@ Partial Public Class IrsForm1098Tuc
 
             txtFilerPhone.Text = Vm.CurrRecipientVm.ParentFilerVm.Phone.Number.ToString
 
-            chkIsSsnRecipient.Text = Vm.CurrRecipientVm.ParentFilerVm.IsTaxIdSsn
             ' This replaces the Id set from the "Id" column above, so the parent filer ends up
             ' with the "filerId" value. CInt throws if that column is empty or not numeric.
             Vm.CurrRecipientVm.ParentFilerVm.Id = CInt(BaseIrsFormVm.DtFiler.Rows(0).Item("filerId").ToString) 'Set parent filer id to child recipient entity

@@ -311,9 +311,6 @@ Partial Public Class IrsForm1098Tuc
             txtFilerAddressCityStateZip.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.City + ", " + Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.StateOrProvince + " " + strCountry + Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.PostalCode
             txtFilerPhone.Text = Vm.CurrRecipientVm.ParentFilerVm.Phone.Number.ToString()
 
-            ' Writes "1" or "0" to the caption. The check state comes from IsSolicitedTIN in
-            ' FillTaxData.
-            chkIsSsnRecipient.Text = CStr(If(Vm.CurrRecipientVm.ParentFilerVm.IsTaxIdSsn, 1, 0))
             Vm.CurrRecipientVm.ParentFilerVm.Id = CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString)
         End If
 

@@ -166,9 +166,11 @@ Partial Public Class IrsForm1099Buc
                 txtStateIdNo1.Text = dtState.Rows(0)("StateID").ToString().Trim()
             End If
 
-            ' Overwrites the account number with the stored ControlId on every fill, replacing
-            ' anything typed earlier.
-            txtAccountNumber.Text = BaseIrsFormVm.DtTax.Rows(0)("ControlId").ToString()
+            ' ControlId fills the account number only when it is blank, so a value already typed
+            ' stays.
+            If String.IsNullOrEmpty(txtAccountNumber.Text) Then
+                txtAccountNumber.Text = BaseIrsFormVm.DtTax.Rows(0)("ControlId").ToString()
+            End If
 
         End If
     End Sub

@@ -192,8 +192,9 @@ Partial Public Class IrsForm1099GUc
         recip = CInt(recip)
 
         FillData()
-        dataListForm.dgvRecipFormsNotReadyForFiling.Rows(_fillNum).Selected = True
+        Exit Sub
       End If
+      dataListForm.dgvRecipFormsNotReadyForFiling.Rows(_fillNum).Selected = True
 
     End If
   End Sub
@@ -267,7 +268,7 @@ Partial Public Class IrsForm1099GUc
       Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString))
       Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString
       Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString
-      txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
+      txtFederalNum.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
       txtFilerName.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityName1 + " " +
                           Vm.CurrRecipientVm.ParentFilerVm.EntityName2
 
