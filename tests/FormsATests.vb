@@ -6,9 +6,9 @@ Public Class FormsATests
 
     ''' <summary>A payer ("Payer Inc") and one recipient (Ann Adams); returns the payer's and the recipient's ids.</summary>
     Friend Shared Function AddPayerAndRecipient(ByVal db As TestDatabase) As Tuple(Of Integer, Integer)
-        db.Execute("INSERT INTO BusinessEntity (TaxId, EntityName1, AddressCountryCode) VALUES ('" & DataEncryption.Encrypt("12-3456789") & "', 'Payer Inc', 'US');
+        db.Execute("INSERT INTO BusinessEntity (TaxId, EntityName1, AddressCountryCode, IsTaxIdSsn) VALUES ('" & DataEncryption.Encrypt("12-3456789") & "', 'Payer Inc', 'US', 0);
                     INSERT INTO Filer (FilerEntityId) VALUES ((SELECT MAX(Id) FROM BusinessEntity));
-                    INSERT INTO BusinessEntity (TaxId, PersNameFirst, PersNameLast, AddressCountryCode, AddressCity, AddressStateOrProvince) VALUES ('" & DataEncryption.Encrypt("111-22-3333") & "', 'Ann', 'Adams', 'US', 'Albany', 'NY');
+                    INSERT INTO BusinessEntity (TaxId, PersNameFirst, PersNameLast, AddressCountryCode, AddressCity, AddressStateOrProvince, IsTaxIdSsn) VALUES ('" & DataEncryption.Encrypt("111-22-3333") & "', 'Ann', 'Adams', 'US', 'Albany', 'NY', 1);
                     INSERT INTO Recipient (FilerId, RecipientEntityId) VALUES ((SELECT MAX(Id) FROM Filer), (SELECT MAX(Id) FROM BusinessEntity));")
         Return Tuple.Create(CInt(db.Query("SELECT MAX(Id) AS n FROM Filer").Rows(0)("n")), CInt(db.Query("SELECT MAX(Id) AS n FROM Recipient").Rows(0)("n")))
     End Function

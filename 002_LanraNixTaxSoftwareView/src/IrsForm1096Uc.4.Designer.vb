@@ -310,7 +310,7 @@ Partial Class IrsForm1096Uc
         Me.Panel42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel42.Location = New System.Drawing.Point(0, 44)
         Me.Panel42.Name = "Panel42"
-        Me.Panel42.Size = New System.Drawing.Size(380, 112)
+        Me.Panel42.Size = New System.Drawing.Size(380, 124)
         Me.Panel42.TabIndex = 6
         '
         'Label36
@@ -337,7 +337,7 @@ Partial Class IrsForm1096Uc
         Me.txtFilerAddressLine1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine1.ReadOnly = True
         Me.txtFilerAddressLine1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 38)
+        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 39)
         Me.txtFilerAddressLine1.Name = "txtFilerAddressLine1"
         Me.txtFilerAddressLine1.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine1.TabIndex = 9
@@ -347,7 +347,7 @@ Partial Class IrsForm1096Uc
         Me.txtFilerAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine2.ReadOnly = True
         Me.txtFilerAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 58)
+        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 60)
         Me.txtFilerAddressLine2.Name = "txtFilerAddressLine2"
         Me.txtFilerAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine2.TabIndex = 10
@@ -357,7 +357,7 @@ Partial Class IrsForm1096Uc
         Me.txtFilerAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressCityStateZip.ReadOnly = True
         Me.txtFilerAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 78)
+        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 81)
         Me.txtFilerAddressCityStateZip.Name = "txtFilerAddressCityStateZip"
         Me.txtFilerAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressCityStateZip.TabIndex = 11
@@ -367,7 +367,7 @@ Partial Class IrsForm1096Uc
         Me.txtFilerPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerPhone.ReadOnly = True
         Me.txtFilerPhone.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 98)
+        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 102)
         Me.txtFilerPhone.Name = "txtFilerPhone"
         Me.txtFilerPhone.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerPhone.TabIndex = 12
@@ -486,7 +486,7 @@ Partial Class IrsForm1096Uc
         Me.Panel34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel34.Location = New System.Drawing.Point(380, 124)
         Me.Panel34.Name = "Panel34"
-        Me.Panel34.Size = New System.Drawing.Size(380, 32)
+        Me.Panel34.Size = New System.Drawing.Size(380, 44)
         Me.Panel34.TabIndex = 25
         '
         'Label23
@@ -504,7 +504,7 @@ Partial Class IrsForm1096Uc
         Me.Panel33.Controls.Add(Me.Label41)
         Me.Panel33.Controls.Add(Me.txtTaxpayerNo)
         Me.Panel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel33.Location = New System.Drawing.Point(0, 156)
+        Me.Panel33.Location = New System.Drawing.Point(0, 168)
         Me.Panel33.Name = "Panel33"
         Me.Panel33.Size = New System.Drawing.Size(152, 40)
         Me.Panel33.TabIndex = 27
@@ -543,7 +543,7 @@ Partial Class IrsForm1096Uc
         Me.Panel32.Controls.Add(Me.Label40)
         Me.Panel32.Controls.Add(Me.txtSSN)
         Me.Panel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel32.Location = New System.Drawing.Point(152, 156)
+        Me.Panel32.Location = New System.Drawing.Point(152, 168)
         Me.Panel32.Name = "Panel32"
         Me.Panel32.Size = New System.Drawing.Size(152, 40)
         Me.Panel32.TabIndex = 31
@@ -582,7 +582,7 @@ Partial Class IrsForm1096Uc
         Me.Panel51.Controls.Add(Me.Label29)
         Me.Panel51.Controls.Add(Me.txtTotalForm)
         Me.Panel51.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel51.Location = New System.Drawing.Point(304, 156)
+        Me.Panel51.Location = New System.Drawing.Point(304, 168)
         Me.Panel51.Name = "Panel51"
         Me.Panel51.Size = New System.Drawing.Size(152, 40)
         Me.Panel51.TabIndex = 35
@@ -619,7 +619,7 @@ Partial Class IrsForm1096Uc
         Me.Panel49.Controls.Add(Me.Label31)
         Me.Panel49.Controls.Add(Me.txtFederal)
         Me.Panel49.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel49.Location = New System.Drawing.Point(456, 156)
+        Me.Panel49.Location = New System.Drawing.Point(456, 168)
         Me.Panel49.Name = "Panel49"
         Me.Panel49.Size = New System.Drawing.Size(152, 40)
         Me.Panel49.TabIndex = 39
@@ -656,7 +656,7 @@ Partial Class IrsForm1096Uc
         Me.Panel50.Controls.Add(Me.Label39)
         Me.Panel50.Controls.Add(Me.txtTotalAmout)
         Me.Panel50.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel50.Location = New System.Drawing.Point(608, 156)
+        Me.Panel50.Location = New System.Drawing.Point(608, 168)
         Me.Panel50.Name = "Panel50"
         Me.Panel50.Size = New System.Drawing.Size(152, 40)
         Me.Panel50.TabIndex = 43
@@ -692,7 +692,7 @@ Partial Class IrsForm1096Uc
         Me.Panel48.Controls.Add(Me.Label44)
         Me.Panel48.Controls.Add(Me.Label45)
         Me.Panel48.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel48.Location = New System.Drawing.Point(0, 196)
+        Me.Panel48.Location = New System.Drawing.Point(0, 208)
         Me.Panel48.Name = "Panel48"
         Me.Panel48.Size = New System.Drawing.Size(560, 24)
         Me.Panel48.TabIndex = 47
@@ -720,7 +720,7 @@ Partial Class IrsForm1096Uc
         Me.Panel36.Controls.Add(Me.Label46)
         Me.Panel36.Controls.Add(Me.chkNEC)
         Me.Panel36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel36.Location = New System.Drawing.Point(560, 196)
+        Me.Panel36.Location = New System.Drawing.Point(560, 208)
         Me.Panel36.Name = "Panel36"
         Me.Panel36.Size = New System.Drawing.Size(200, 24)
         Me.Panel36.TabIndex = 50
@@ -747,7 +747,7 @@ Partial Class IrsForm1096Uc
         Me.Panel37.Controls.Add(Me.Label47)
         Me.Panel37.Controls.Add(Me.IrsFormDataW2g)
         Me.Panel37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel37.Location = New System.Drawing.Point(0, 220)
+        Me.Panel37.Location = New System.Drawing.Point(0, 232)
         Me.Panel37.Name = "Panel37"
         Me.Panel37.Size = New System.Drawing.Size(69, 40)
         Me.Panel37.TabIndex = 53
@@ -774,7 +774,7 @@ Partial Class IrsForm1096Uc
         Me.Panel38.Controls.Add(Me.Label48)
         Me.Panel38.Controls.Add(Me.IrsFormData1097BTC)
         Me.Panel38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel38.Location = New System.Drawing.Point(69, 220)
+        Me.Panel38.Location = New System.Drawing.Point(69, 232)
         Me.Panel38.Name = "Panel38"
         Me.Panel38.Size = New System.Drawing.Size(69, 40)
         Me.Panel38.TabIndex = 56
@@ -801,7 +801,7 @@ Partial Class IrsForm1096Uc
         Me.Panel39.Controls.Add(Me.Label49)
         Me.Panel39.Controls.Add(Me.IrsFormData1098)
         Me.Panel39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel39.Location = New System.Drawing.Point(138, 220)
+        Me.Panel39.Location = New System.Drawing.Point(138, 232)
         Me.Panel39.Name = "Panel39"
         Me.Panel39.Size = New System.Drawing.Size(69, 40)
         Me.Panel39.TabIndex = 59
@@ -828,7 +828,7 @@ Partial Class IrsForm1096Uc
         Me.Panel46.Controls.Add(Me.Label50)
         Me.Panel46.Controls.Add(Me.IrsFormData1098C)
         Me.Panel46.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel46.Location = New System.Drawing.Point(207, 220)
+        Me.Panel46.Location = New System.Drawing.Point(207, 232)
         Me.Panel46.Name = "Panel46"
         Me.Panel46.Size = New System.Drawing.Size(69, 40)
         Me.Panel46.TabIndex = 62
@@ -855,7 +855,7 @@ Partial Class IrsForm1096Uc
         Me.Panel47.Controls.Add(Me.Label51)
         Me.Panel47.Controls.Add(Me.IrsFormData1098E)
         Me.Panel47.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel47.Location = New System.Drawing.Point(276, 220)
+        Me.Panel47.Location = New System.Drawing.Point(276, 232)
         Me.Panel47.Name = "Panel47"
         Me.Panel47.Size = New System.Drawing.Size(69, 40)
         Me.Panel47.TabIndex = 65
@@ -882,7 +882,7 @@ Partial Class IrsForm1096Uc
         Me.Panel52.Controls.Add(Me.Label52)
         Me.Panel52.Controls.Add(Me.IrsFormData1098F)
         Me.Panel52.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel52.Location = New System.Drawing.Point(345, 220)
+        Me.Panel52.Location = New System.Drawing.Point(345, 232)
         Me.Panel52.Name = "Panel52"
         Me.Panel52.Size = New System.Drawing.Size(69, 40)
         Me.Panel52.TabIndex = 68
@@ -909,7 +909,7 @@ Partial Class IrsForm1096Uc
         Me.Panel2.Controls.Add(Me.Label27)
         Me.Panel2.Controls.Add(Me.IrsFormData1098Q)
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Location = New System.Drawing.Point(414, 220)
+        Me.Panel2.Location = New System.Drawing.Point(414, 232)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(69, 40)
         Me.Panel2.TabIndex = 71
@@ -936,7 +936,7 @@ Partial Class IrsForm1096Uc
         Me.Panel1.Controls.Add(Me.Label56)
         Me.Panel1.Controls.Add(Me.IrsFormData1098t)
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Location = New System.Drawing.Point(483, 220)
+        Me.Panel1.Location = New System.Drawing.Point(483, 232)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(69, 40)
         Me.Panel1.TabIndex = 74
@@ -963,7 +963,7 @@ Partial Class IrsForm1096Uc
         Me.Panel3.Controls.Add(Me.Label7)
         Me.Panel3.Controls.Add(Me.IrsFormData1099A)
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Location = New System.Drawing.Point(552, 220)
+        Me.Panel3.Location = New System.Drawing.Point(552, 232)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(69, 40)
         Me.Panel3.TabIndex = 77
@@ -990,7 +990,7 @@ Partial Class IrsForm1096Uc
         Me.Panel4.Controls.Add(Me.Label54)
         Me.Panel4.Controls.Add(Me.IrsFormData1099b)
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Location = New System.Drawing.Point(621, 220)
+        Me.Panel4.Location = New System.Drawing.Point(621, 232)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(69, 40)
         Me.Panel4.TabIndex = 80
@@ -1017,7 +1017,7 @@ Partial Class IrsForm1096Uc
         Me.Panel6.Controls.Add(Me.Label55)
         Me.Panel6.Controls.Add(Me.IrsFormData1099c)
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Location = New System.Drawing.Point(690, 220)
+        Me.Panel6.Location = New System.Drawing.Point(690, 232)
         Me.Panel6.Name = "Panel6"
         Me.Panel6.Size = New System.Drawing.Size(69, 40)
         Me.Panel6.TabIndex = 83
@@ -1044,7 +1044,7 @@ Partial Class IrsForm1096Uc
         Me.Panel5.Controls.Add(Me.Label57)
         Me.Panel5.Controls.Add(Me.IrsFormData1099Cap)
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Location = New System.Drawing.Point(0, 260)
+        Me.Panel5.Location = New System.Drawing.Point(0, 272)
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New System.Drawing.Size(69, 40)
         Me.Panel5.TabIndex = 86
@@ -1071,7 +1071,7 @@ Partial Class IrsForm1096Uc
         Me.Panel7.Controls.Add(Me.Label2)
         Me.Panel7.Controls.Add(Me.IrsFormData1099Div)
         Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Location = New System.Drawing.Point(69, 260)
+        Me.Panel7.Location = New System.Drawing.Point(69, 272)
         Me.Panel7.Name = "Panel7"
         Me.Panel7.Size = New System.Drawing.Size(69, 40)
         Me.Panel7.TabIndex = 89
@@ -1098,7 +1098,7 @@ Partial Class IrsForm1096Uc
         Me.Panel17.Controls.Add(Me.Label8)
         Me.Panel17.Controls.Add(Me.IrsFormData1099G)
         Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Location = New System.Drawing.Point(138, 260)
+        Me.Panel17.Location = New System.Drawing.Point(138, 272)
         Me.Panel17.Name = "Panel17"
         Me.Panel17.Size = New System.Drawing.Size(69, 40)
         Me.Panel17.TabIndex = 92
@@ -1125,7 +1125,7 @@ Partial Class IrsForm1096Uc
         Me.Panel15.Controls.Add(Me.Label3)
         Me.Panel15.Controls.Add(Me.IrsFormData1099Int)
         Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Location = New System.Drawing.Point(207, 260)
+        Me.Panel15.Location = New System.Drawing.Point(207, 272)
         Me.Panel15.Name = "Panel15"
         Me.Panel15.Size = New System.Drawing.Size(69, 40)
         Me.Panel15.TabIndex = 95
@@ -1152,7 +1152,7 @@ Partial Class IrsForm1096Uc
         Me.Panel13.Controls.Add(Me.Label6)
         Me.Panel13.Controls.Add(Me.IrsFormData1099K)
         Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Location = New System.Drawing.Point(276, 260)
+        Me.Panel13.Location = New System.Drawing.Point(276, 272)
         Me.Panel13.Name = "Panel13"
         Me.Panel13.Size = New System.Drawing.Size(69, 40)
         Me.Panel13.TabIndex = 98
@@ -1179,7 +1179,7 @@ Partial Class IrsForm1096Uc
         Me.Panel10.Controls.Add(Me.Label19)
         Me.Panel10.Controls.Add(Me.IrsFormData1099LS)
         Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Location = New System.Drawing.Point(345, 260)
+        Me.Panel10.Location = New System.Drawing.Point(345, 272)
         Me.Panel10.Name = "Panel10"
         Me.Panel10.Size = New System.Drawing.Size(69, 40)
         Me.Panel10.TabIndex = 101
@@ -1206,7 +1206,7 @@ Partial Class IrsForm1096Uc
         Me.Panel9.Controls.Add(Me.Label1)
         Me.Panel9.Controls.Add(Me.IrsFormData1099Ltc)
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Location = New System.Drawing.Point(414, 260)
+        Me.Panel9.Location = New System.Drawing.Point(414, 272)
         Me.Panel9.Name = "Panel9"
         Me.Panel9.Size = New System.Drawing.Size(69, 40)
         Me.Panel9.TabIndex = 104
@@ -1233,7 +1233,7 @@ Partial Class IrsForm1096Uc
         Me.Panel8.Controls.Add(Me.Label4)
         Me.Panel8.Controls.Add(Me.IrsFormData1099Misc)
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Location = New System.Drawing.Point(483, 260)
+        Me.Panel8.Location = New System.Drawing.Point(483, 272)
         Me.Panel8.Name = "Panel8"
         Me.Panel8.Size = New System.Drawing.Size(69, 40)
         Me.Panel8.TabIndex = 107
@@ -1260,7 +1260,7 @@ Partial Class IrsForm1096Uc
         Me.Panel16.Controls.Add(Me.Label5)
         Me.Panel16.Controls.Add(Me.IrsFormData1099Oid)
         Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Location = New System.Drawing.Point(552, 260)
+        Me.Panel16.Location = New System.Drawing.Point(552, 272)
         Me.Panel16.Name = "Panel16"
         Me.Panel16.Size = New System.Drawing.Size(69, 40)
         Me.Panel16.TabIndex = 110
@@ -1287,7 +1287,7 @@ Partial Class IrsForm1096Uc
         Me.Panel14.Controls.Add(Me.Label9)
         Me.Panel14.Controls.Add(Me.IrsFormData1099Patr)
         Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Location = New System.Drawing.Point(621, 260)
+        Me.Panel14.Location = New System.Drawing.Point(621, 272)
         Me.Panel14.Name = "Panel14"
         Me.Panel14.Size = New System.Drawing.Size(69, 40)
         Me.Panel14.TabIndex = 113
@@ -1314,7 +1314,7 @@ Partial Class IrsForm1096Uc
         Me.Panel12.Controls.Add(Me.Label13)
         Me.Panel12.Controls.Add(Me.IrsFormData1099Q)
         Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Location = New System.Drawing.Point(690, 260)
+        Me.Panel12.Location = New System.Drawing.Point(690, 272)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.Size = New System.Drawing.Size(69, 40)
         Me.Panel12.TabIndex = 116
@@ -1341,7 +1341,7 @@ Partial Class IrsForm1096Uc
         Me.Panel11.Controls.Add(Me.Label12)
         Me.Panel11.Controls.Add(Me.IrsFormData1099QA)
         Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Location = New System.Drawing.Point(0, 300)
+        Me.Panel11.Location = New System.Drawing.Point(0, 312)
         Me.Panel11.Name = "Panel11"
         Me.Panel11.Size = New System.Drawing.Size(69, 40)
         Me.Panel11.TabIndex = 119
@@ -1368,7 +1368,7 @@ Partial Class IrsForm1096Uc
         Me.Panel22.Controls.Add(Me.Label10)
         Me.Panel22.Controls.Add(Me.IrsFormData1099R)
         Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel22.Location = New System.Drawing.Point(69, 300)
+        Me.Panel22.Location = New System.Drawing.Point(69, 312)
         Me.Panel22.Name = "Panel22"
         Me.Panel22.Size = New System.Drawing.Size(69, 40)
         Me.Panel22.TabIndex = 122
@@ -1395,7 +1395,7 @@ Partial Class IrsForm1096Uc
         Me.Panel21.Controls.Add(Me.Label11)
         Me.Panel21.Controls.Add(Me.IrsFormData1099S)
         Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Location = New System.Drawing.Point(138, 300)
+        Me.Panel21.Location = New System.Drawing.Point(138, 312)
         Me.Panel21.Name = "Panel21"
         Me.Panel21.Size = New System.Drawing.Size(69, 40)
         Me.Panel21.TabIndex = 125
@@ -1422,7 +1422,7 @@ Partial Class IrsForm1096Uc
         Me.Panel18.Controls.Add(Me.Label26)
         Me.Panel18.Controls.Add(Me.IrsFormData1099Sa)
         Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Location = New System.Drawing.Point(207, 300)
+        Me.Panel18.Location = New System.Drawing.Point(207, 312)
         Me.Panel18.Name = "Panel18"
         Me.Panel18.Size = New System.Drawing.Size(69, 40)
         Me.Panel18.TabIndex = 128
@@ -1449,7 +1449,7 @@ Partial Class IrsForm1096Uc
         Me.Panel19.Controls.Add(Me.Label16)
         Me.Panel19.Controls.Add(Me.IrsFormData1099SB)
         Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Location = New System.Drawing.Point(276, 300)
+        Me.Panel19.Location = New System.Drawing.Point(276, 312)
         Me.Panel19.Name = "Panel19"
         Me.Panel19.Size = New System.Drawing.Size(69, 40)
         Me.Panel19.TabIndex = 131
@@ -1476,7 +1476,7 @@ Partial Class IrsForm1096Uc
         Me.Panel20.Controls.Add(Me.Label15)
         Me.Panel20.Controls.Add(Me.IrsFormData3921)
         Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Location = New System.Drawing.Point(345, 300)
+        Me.Panel20.Location = New System.Drawing.Point(345, 312)
         Me.Panel20.Name = "Panel20"
         Me.Panel20.Size = New System.Drawing.Size(69, 40)
         Me.Panel20.TabIndex = 134
@@ -1503,7 +1503,7 @@ Partial Class IrsForm1096Uc
         Me.Panel23.Controls.Add(Me.Label14)
         Me.Panel23.Controls.Add(Me.IrsFormData3922)
         Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel23.Location = New System.Drawing.Point(414, 300)
+        Me.Panel23.Location = New System.Drawing.Point(414, 312)
         Me.Panel23.Name = "Panel23"
         Me.Panel23.Size = New System.Drawing.Size(69, 40)
         Me.Panel23.TabIndex = 137
@@ -1530,7 +1530,7 @@ Partial Class IrsForm1096Uc
         Me.Panel24.Controls.Add(Me.Label17)
         Me.Panel24.Controls.Add(Me.IrsFormData5498)
         Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Location = New System.Drawing.Point(483, 300)
+        Me.Panel24.Location = New System.Drawing.Point(483, 312)
         Me.Panel24.Name = "Panel24"
         Me.Panel24.Size = New System.Drawing.Size(69, 40)
         Me.Panel24.TabIndex = 140
@@ -1557,7 +1557,7 @@ Partial Class IrsForm1096Uc
         Me.Panel28.Controls.Add(Me.Label53)
         Me.Panel28.Controls.Add(Me.IrsFormData5498Esa)
         Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel28.Location = New System.Drawing.Point(552, 300)
+        Me.Panel28.Location = New System.Drawing.Point(552, 312)
         Me.Panel28.Name = "Panel28"
         Me.Panel28.Size = New System.Drawing.Size(69, 40)
         Me.Panel28.TabIndex = 143
@@ -1584,7 +1584,7 @@ Partial Class IrsForm1096Uc
         Me.Panel27.Controls.Add(Me.Label18)
         Me.Panel27.Controls.Add(Me.IrsFormData5498QA)
         Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel27.Location = New System.Drawing.Point(621, 300)
+        Me.Panel27.Location = New System.Drawing.Point(621, 312)
         Me.Panel27.Name = "Panel27"
         Me.Panel27.Size = New System.Drawing.Size(69, 40)
         Me.Panel27.TabIndex = 146
@@ -1611,7 +1611,7 @@ Partial Class IrsForm1096Uc
         Me.Panel26.Controls.Add(Me.Label20)
         Me.Panel26.Controls.Add(Me.IrsFormData5498Sa)
         Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Location = New System.Drawing.Point(690, 300)
+        Me.Panel26.Location = New System.Drawing.Point(690, 312)
         Me.Panel26.Name = "Panel26"
         Me.Panel26.Size = New System.Drawing.Size(69, 40)
         Me.Panel26.TabIndex = 149
@@ -1637,7 +1637,7 @@ Partial Class IrsForm1096Uc
         '
         Me.Panel25.Controls.Add(Me.Label22)
         Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Location = New System.Drawing.Point(0, 340)
+        Me.Panel25.Location = New System.Drawing.Point(0, 352)
         Me.Panel25.Name = "Panel25"
         Me.Panel25.Size = New System.Drawing.Size(760, 30)
         Me.Panel25.TabIndex = 152
@@ -1655,7 +1655,7 @@ Partial Class IrsForm1096Uc
         '
         Me.Panel29.Controls.Add(Me.Label21)
         Me.Panel29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel29.Location = New System.Drawing.Point(0, 370)
+        Me.Panel29.Location = New System.Drawing.Point(0, 382)
         Me.Panel29.Name = "Panel29"
         Me.Panel29.Size = New System.Drawing.Size(380, 30)
         Me.Panel29.TabIndex = 154
@@ -1672,7 +1672,7 @@ Partial Class IrsForm1096Uc
         'Panel30
         '
         Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel30.Location = New System.Drawing.Point(380, 370)
+        Me.Panel30.Location = New System.Drawing.Point(380, 382)
         Me.Panel30.Name = "Panel30"
         Me.Panel30.Size = New System.Drawing.Size(190, 30)
         Me.Panel30.TabIndex = 156
@@ -1680,46 +1680,46 @@ Partial Class IrsForm1096Uc
         'Panel31
         '
         Me.Panel31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel31.Location = New System.Drawing.Point(570, 370)
+        Me.Panel31.Location = New System.Drawing.Point(570, 382)
         Me.Panel31.Name = "Panel31"
         Me.Panel31.Size = New System.Drawing.Size(190, 30)
         Me.Panel31.TabIndex = 157
         '
         'Panel53
         '
-        Me.Panel53.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel53.Location = New System.Drawing.Point(0, 418)
+        Me.Panel53.Visible = False
+        Me.Panel53.Location = New System.Drawing.Point(0, 430)
         Me.Panel53.Name = "Panel53"
         Me.Panel53.Size = New System.Drawing.Size(760, 2)
         Me.Panel53.TabIndex = 158
         '
         'Panel54
         '
-        Me.Panel54.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel54.Location = New System.Drawing.Point(0, 421)
+        Me.Panel54.Visible = False
+        Me.Panel54.Location = New System.Drawing.Point(0, 430)
         Me.Panel54.Name = "Panel54"
         Me.Panel54.Size = New System.Drawing.Size(760, 2)
         Me.Panel54.TabIndex = 159
         '
         'Panel55
         '
-        Me.Panel55.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel55.Location = New System.Drawing.Point(0, 424)
+        Me.Panel55.Visible = False
+        Me.Panel55.Location = New System.Drawing.Point(0, 430)
         Me.Panel55.Name = "Panel55"
         Me.Panel55.Size = New System.Drawing.Size(760, 2)
         Me.Panel55.TabIndex = 160
         '
         'Panel56
         '
-        Me.Panel56.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel56.Location = New System.Drawing.Point(0, 427)
+        Me.Panel56.Visible = False
+        Me.Panel56.Location = New System.Drawing.Point(0, 430)
         Me.Panel56.Name = "Panel56"
         Me.Panel56.Size = New System.Drawing.Size(760, 2)
         Me.Panel56.TabIndex = 161
         '
         'Panel57
         '
-        Me.Panel57.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel57.Visible = False
         Me.Panel57.Location = New System.Drawing.Point(0, 430)
         Me.Panel57.Name = "Panel57"
         Me.Panel57.Size = New System.Drawing.Size(760, 2)
@@ -1727,64 +1727,64 @@ Partial Class IrsForm1096Uc
         '
         'Panel58
         '
-        Me.Panel58.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel58.Location = New System.Drawing.Point(0, 433)
+        Me.Panel58.Visible = False
+        Me.Panel58.Location = New System.Drawing.Point(0, 430)
         Me.Panel58.Name = "Panel58"
         Me.Panel58.Size = New System.Drawing.Size(760, 2)
         Me.Panel58.TabIndex = 163
         '
         'Panel59
         '
-        Me.Panel59.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel59.Location = New System.Drawing.Point(0, 436)
+        Me.Panel59.Visible = False
+        Me.Panel59.Location = New System.Drawing.Point(0, 430)
         Me.Panel59.Name = "Panel59"
         Me.Panel59.Size = New System.Drawing.Size(760, 2)
         Me.Panel59.TabIndex = 164
         '
         'Panel60
         '
-        Me.Panel60.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel60.Location = New System.Drawing.Point(0, 439)
+        Me.Panel60.Visible = False
+        Me.Panel60.Location = New System.Drawing.Point(0, 430)
         Me.Panel60.Name = "Panel60"
         Me.Panel60.Size = New System.Drawing.Size(760, 2)
         Me.Panel60.TabIndex = 165
         '
         'Panel35
         '
-        Me.Panel35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel35.Location = New System.Drawing.Point(0, 442)
+        Me.Panel35.Visible = False
+        Me.Panel35.Location = New System.Drawing.Point(0, 430)
         Me.Panel35.Name = "Panel35"
         Me.Panel35.Size = New System.Drawing.Size(760, 2)
         Me.Panel35.TabIndex = 166
         '
         'Panel63
         '
-        Me.Panel63.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel63.Location = New System.Drawing.Point(0, 445)
+        Me.Panel63.Visible = False
+        Me.Panel63.Location = New System.Drawing.Point(0, 430)
         Me.Panel63.Name = "Panel63"
         Me.Panel63.Size = New System.Drawing.Size(760, 2)
         Me.Panel63.TabIndex = 167
         '
         'Panel64
         '
-        Me.Panel64.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel64.Location = New System.Drawing.Point(0, 448)
+        Me.Panel64.Visible = False
+        Me.Panel64.Location = New System.Drawing.Point(0, 430)
         Me.Panel64.Name = "Panel64"
         Me.Panel64.Size = New System.Drawing.Size(760, 2)
         Me.Panel64.TabIndex = 168
         '
         'Panel61
         '
-        Me.Panel61.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel61.Location = New System.Drawing.Point(0, 451)
+        Me.Panel61.Visible = False
+        Me.Panel61.Location = New System.Drawing.Point(0, 430)
         Me.Panel61.Name = "Panel61"
         Me.Panel61.Size = New System.Drawing.Size(760, 2)
         Me.Panel61.TabIndex = 169
         '
         'Panel62
         '
-        Me.Panel62.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel62.Location = New System.Drawing.Point(0, 454)
+        Me.Panel62.Visible = False
+        Me.Panel62.Location = New System.Drawing.Point(0, 430)
         Me.Panel62.Name = "Panel62"
         Me.Panel62.Size = New System.Drawing.Size(760, 2)
         Me.Panel62.TabIndex = 170
@@ -1862,7 +1862,7 @@ Partial Class IrsForm1096Uc
         Me.Controls.Add(Me.Panel61)
         Me.Controls.Add(Me.Panel62)
         Me.Name = "IrsForm1096Uc"
-        Me.Size = New System.Drawing.Size(762, 475)
+        Me.Size = New System.Drawing.Size(762, 448)
         Me.Panel41.ResumeLayout(False)
         Me.Panel41.PerformLayout()
         Me.Panel42.ResumeLayout(False)

@@ -206,7 +206,7 @@ Partial Class IrsForm1098Tuc
         Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel21.Location = New System.Drawing.Point(0, 44)
         Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(380, 112)
+        Me.Panel21.Size = New System.Drawing.Size(380, 124)
         Me.Panel21.TabIndex = 8
         '
         'Label57
@@ -233,7 +233,7 @@ Partial Class IrsForm1098Tuc
         Me.txtFilerAddressLine1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine1.ReadOnly = True
         Me.txtFilerAddressLine1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 38)
+        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 39)
         Me.txtFilerAddressLine1.Name = "txtFilerAddressLine1"
         Me.txtFilerAddressLine1.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine1.TabIndex = 11
@@ -243,7 +243,7 @@ Partial Class IrsForm1098Tuc
         Me.txtFilerAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine2.ReadOnly = True
         Me.txtFilerAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 58)
+        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 60)
         Me.txtFilerAddressLine2.Name = "txtFilerAddressLine2"
         Me.txtFilerAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine2.TabIndex = 12
@@ -253,7 +253,7 @@ Partial Class IrsForm1098Tuc
         Me.txtFilerAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressCityStateZip.ReadOnly = True
         Me.txtFilerAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 78)
+        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 81)
         Me.txtFilerAddressCityStateZip.Name = "txtFilerAddressCityStateZip"
         Me.txtFilerAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressCityStateZip.TabIndex = 13
@@ -263,7 +263,7 @@ Partial Class IrsForm1098Tuc
         Me.txtFilerPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerPhone.ReadOnly = True
         Me.txtFilerPhone.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 98)
+        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 102)
         Me.txtFilerPhone.Name = "txtFilerPhone"
         Me.txtFilerPhone.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerPhone.TabIndex = 14
@@ -277,7 +277,7 @@ Partial Class IrsForm1098Tuc
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel2.Location = New System.Drawing.Point(380, 44)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(190, 112)
+        Me.Panel2.Size = New System.Drawing.Size(190, 124)
         Me.Panel2.TabIndex = 15
         '
         'Label24_17
@@ -324,7 +324,7 @@ Partial Class IrsForm1098Tuc
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel3.Location = New System.Drawing.Point(570, 44)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(190, 112)
+        Me.Panel3.Size = New System.Drawing.Size(190, 124)
         Me.Panel3.TabIndex = 20
         '
         'Label36
@@ -367,9 +367,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel10.Controls.Add(Me.Label22)
         Me.Panel10.Controls.Add(Me.txtFederalNum)
         Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Location = New System.Drawing.Point(0, 156)
+        Me.Panel10.Location = New System.Drawing.Point(0, 168)
         Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(190, 60)
+        Me.Panel10.Size = New System.Drawing.Size(190, 62)
         Me.Panel10.TabIndex = 25
         '
         'Label22
@@ -397,9 +397,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel11.Controls.Add(Me.txtTaxpayerNo)
         Me.Panel11.Controls.Add(Me.lblSSNMessage)
         Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Location = New System.Drawing.Point(190, 156)
+        Me.Panel11.Location = New System.Drawing.Point(190, 168)
         Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(190, 60)
+        Me.Panel11.Size = New System.Drawing.Size(190, 62)
         Me.Panel11.TabIndex = 28
         '
         'Label1
@@ -435,9 +435,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel12.Controls.Add(Me.Label2)
         Me.Panel12.Controls.Add(Me.chkMethod)
         Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Location = New System.Drawing.Point(380, 156)
+        Me.Panel12.Location = New System.Drawing.Point(380, 168)
         Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(380, 60)
+        Me.Panel12.Size = New System.Drawing.Size(380, 62)
         Me.Panel12.TabIndex = 32
         '
         'Label2
@@ -465,9 +465,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel13.Controls.Add(Me.txtRecipientNameLast)
         Me.Panel13.Controls.Add(Me.txtRecipientNameSuffix)
         Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Location = New System.Drawing.Point(0, 216)
+        Me.Panel13.Location = New System.Drawing.Point(0, 230)
         Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(380, 100)
+        Me.Panel13.Size = New System.Drawing.Size(380, 104)
         Me.Panel13.TabIndex = 35
         '
         'Label4
@@ -494,7 +494,7 @@ Partial Class IrsForm1098Tuc
         Me.txtRecipientNameMiddleInitial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameMiddleInitial.ReadOnly = True
         Me.txtRecipientNameMiddleInitial.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientNameMiddleInitial.Name = "txtRecipientNameMiddleInitial"
         Me.txtRecipientNameMiddleInitial.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameMiddleInitial.TabIndex = 38
@@ -504,7 +504,7 @@ Partial Class IrsForm1098Tuc
         Me.txtRecipientNameLast.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameLast.ReadOnly = True
         Me.txtRecipientNameLast.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientNameLast.Name = "txtRecipientNameLast"
         Me.txtRecipientNameLast.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameLast.TabIndex = 39
@@ -514,7 +514,7 @@ Partial Class IrsForm1098Tuc
         Me.txtRecipientNameSuffix.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameSuffix.ReadOnly = True
         Me.txtRecipientNameSuffix.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 78)
+        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 81)
         Me.txtRecipientNameSuffix.Name = "txtRecipientNameSuffix"
         Me.txtRecipientNameSuffix.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameSuffix.TabIndex = 40
@@ -526,9 +526,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel8.Controls.Add(Me.Label23)
         Me.Panel8.Controls.Add(Me.txtAdjustmentsYear)
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Location = New System.Drawing.Point(380, 216)
+        Me.Panel8.Location = New System.Drawing.Point(380, 230)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(190, 100)
+        Me.Panel8.Size = New System.Drawing.Size(190, 104)
         Me.Panel8.TabIndex = 41
         '
         'Label8
@@ -573,9 +573,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel18.Controls.Add(Me.Label18)
         Me.Panel18.Controls.Add(Me.txtScholarships)
         Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Location = New System.Drawing.Point(570, 216)
+        Me.Panel18.Location = New System.Drawing.Point(570, 230)
         Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(190, 100)
+        Me.Panel18.Size = New System.Drawing.Size(190, 104)
         Me.Panel18.TabIndex = 46
         '
         'Label21
@@ -620,9 +620,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel19.Controls.Add(Me.txtRecipientAddressLine2)
         Me.Panel19.Controls.Add(Me.txtRecipientAddressCityStateZip)
         Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Location = New System.Drawing.Point(0, 316)
+        Me.Panel19.Location = New System.Drawing.Point(0, 334)
         Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(380, 80)
+        Me.Panel19.Size = New System.Drawing.Size(380, 84)
         Me.Panel19.TabIndex = 51
         '
         'Label17
@@ -649,7 +649,7 @@ Partial Class IrsForm1098Tuc
         Me.txtRecipientAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressLine2.ReadOnly = True
         Me.txtRecipientAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientAddressLine2.Name = "txtRecipientAddressLine2"
         Me.txtRecipientAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressLine2.TabIndex = 54
@@ -659,7 +659,7 @@ Partial Class IrsForm1098Tuc
         Me.txtRecipientAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressCityStateZip.ReadOnly = True
         Me.txtRecipientAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientAddressCityStateZip.Name = "txtRecipientAddressCityStateZip"
         Me.txtRecipientAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressCityStateZip.TabIndex = 55
@@ -671,9 +671,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel20.Controls.Add(Me.Label33)
         Me.Panel20.Controls.Add(Me.txtAdjustCsholarships)
         Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Location = New System.Drawing.Point(380, 316)
+        Me.Panel20.Location = New System.Drawing.Point(380, 334)
         Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(190, 80)
+        Me.Panel20.Size = New System.Drawing.Size(190, 84)
         Me.Panel20.TabIndex = 56
         '
         'Label14
@@ -716,9 +716,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel5.Controls.Add(Me.Label24_8)
         Me.Panel5.Controls.Add(Me.chkBegininJanuary)
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Location = New System.Drawing.Point(570, 316)
+        Me.Panel5.Location = New System.Drawing.Point(570, 334)
         Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(190, 80)
+        Me.Panel5.Size = New System.Drawing.Size(190, 84)
         Me.Panel5.TabIndex = 61
         '
         'Label24_8
@@ -743,9 +743,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel24.Controls.Add(Me.Label45)
         Me.Panel24.Controls.Add(Me.txtAccountNumber)
         Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Location = New System.Drawing.Point(0, 396)
+        Me.Panel24.Location = New System.Drawing.Point(0, 418)
         Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(190, 60)
+        Me.Panel24.Size = New System.Drawing.Size(190, 62)
         Me.Panel24.TabIndex = 64
         '
         'Label45
@@ -770,9 +770,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel4.Controls.Add(Me.Label46)
         Me.Panel4.Controls.Add(Me.chkHalfTime)
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Location = New System.Drawing.Point(190, 396)
+        Me.Panel4.Location = New System.Drawing.Point(190, 418)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(190, 60)
+        Me.Panel4.Size = New System.Drawing.Size(190, 62)
         Me.Panel4.TabIndex = 67
         '
         'Label46
@@ -797,9 +797,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel14.Controls.Add(Me.Label5)
         Me.Panel14.Controls.Add(Me.chkGraduate)
         Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Location = New System.Drawing.Point(380, 396)
+        Me.Panel14.Location = New System.Drawing.Point(380, 418)
         Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(190, 60)
+        Me.Panel14.Size = New System.Drawing.Size(190, 62)
         Me.Panel14.TabIndex = 70
         '
         'Label5
@@ -827,9 +827,9 @@ Partial Class IrsForm1098Tuc
         Me.Panel6.Controls.Add(Me.txtInsrefund)
         Me.Panel6.Controls.Add(Me.chkIsSsnRecipient)
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Location = New System.Drawing.Point(570, 396)
+        Me.Panel6.Location = New System.Drawing.Point(570, 418)
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(190, 60)
+        Me.Panel6.Size = New System.Drawing.Size(190, 62)
         Me.Panel6.TabIndex = 73
         '
         'Label24_12
@@ -869,7 +869,7 @@ Partial Class IrsForm1098Tuc
         '
         'chkIsSsnRecipient
         '
-        Me.chkIsSsnRecipient.Location = New System.Drawing.Point(4, 38)
+        Me.chkIsSsnRecipient.Location = New System.Drawing.Point(4, 39)
         Me.chkIsSsnRecipient.Name = "chkIsSsnRecipient"
         Me.chkIsSsnRecipient.Size = New System.Drawing.Size(180, 18)
         Me.chkIsSsnRecipient.TabIndex = 78
@@ -878,7 +878,7 @@ Partial Class IrsForm1098Tuc
         'lblEfileMsg
         '
         Me.lblEfileMsg.ForeColor = System.Drawing.Color.Red
-        Me.lblEfileMsg.Location = New System.Drawing.Point(4, 458)
+        Me.lblEfileMsg.Location = New System.Drawing.Point(4, 482)
         Me.lblEfileMsg.Name = "lblEfileMsg"
         Me.lblEfileMsg.Size = New System.Drawing.Size(500, 14)
         Me.lblEfileMsg.TabIndex = 79
@@ -887,7 +887,7 @@ Partial Class IrsForm1098Tuc
         'Label37
         '
         Me.Label37.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label37.Location = New System.Drawing.Point(4, 476)
+        Me.Label37.Location = New System.Drawing.Point(4, 500)
         Me.Label37.Name = "Label37"
         Me.Label37.Size = New System.Drawing.Size(120, 14)
         Me.Label37.TabIndex = 80
@@ -896,7 +896,7 @@ Partial Class IrsForm1098Tuc
         'Label7
         '
         Me.Label7.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label7.Location = New System.Drawing.Point(128, 476)
+        Me.Label7.Location = New System.Drawing.Point(128, 500)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(120, 14)
         Me.Label7.TabIndex = 81
@@ -905,7 +905,7 @@ Partial Class IrsForm1098Tuc
         'Label32
         '
         Me.Label32.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label32.Location = New System.Drawing.Point(252, 476)
+        Me.Label32.Location = New System.Drawing.Point(252, 500)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(120, 14)
         Me.Label32.TabIndex = 82
@@ -914,7 +914,7 @@ Partial Class IrsForm1098Tuc
         'Label43
         '
         Me.Label43.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label43.Location = New System.Drawing.Point(376, 476)
+        Me.Label43.Location = New System.Drawing.Point(376, 500)
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(250, 14)
         Me.Label43.TabIndex = 83
@@ -923,7 +923,7 @@ Partial Class IrsForm1098Tuc
         'Label59
         '
         Me.Label59.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label59.Location = New System.Drawing.Point(630, 476)
+        Me.Label59.Location = New System.Drawing.Point(630, 500)
         Me.Label59.Name = "Label59"
         Me.Label59.Size = New System.Drawing.Size(120, 14)
         Me.Label59.TabIndex = 84
@@ -932,7 +932,7 @@ Partial Class IrsForm1098Tuc
         'Label10
         '
         Me.Label10.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label10.Location = New System.Drawing.Point(4, 491)
+        Me.Label10.Location = New System.Drawing.Point(4, 515)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(250, 14)
         Me.Label10.TabIndex = 85
@@ -941,7 +941,7 @@ Partial Class IrsForm1098Tuc
         'Label11
         '
         Me.Label11.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label11.Location = New System.Drawing.Point(258, 491)
+        Me.Label11.Location = New System.Drawing.Point(258, 515)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(120, 14)
         Me.Label11.TabIndex = 86
@@ -950,7 +950,7 @@ Partial Class IrsForm1098Tuc
         'Label12
         '
         Me.Label12.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label12.Location = New System.Drawing.Point(382, 491)
+        Me.Label12.Location = New System.Drawing.Point(382, 515)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(250, 14)
         Me.Label12.TabIndex = 87
@@ -959,7 +959,7 @@ Partial Class IrsForm1098Tuc
         'Label13
         '
         Me.Label13.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label13.Location = New System.Drawing.Point(4, 506)
+        Me.Label13.Location = New System.Drawing.Point(4, 530)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(250, 14)
         Me.Label13.TabIndex = 88
@@ -968,7 +968,7 @@ Partial Class IrsForm1098Tuc
         'Label42
         '
         Me.Label42.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label42.Location = New System.Drawing.Point(258, 506)
+        Me.Label42.Location = New System.Drawing.Point(258, 530)
         Me.Label42.Name = "Label42"
         Me.Label42.Size = New System.Drawing.Size(120, 14)
         Me.Label42.TabIndex = 89
@@ -977,7 +977,7 @@ Partial Class IrsForm1098Tuc
         'Label41
         '
         Me.Label41.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label41.Location = New System.Drawing.Point(382, 506)
+        Me.Label41.Location = New System.Drawing.Point(382, 530)
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(120, 14)
         Me.Label41.TabIndex = 90
@@ -986,7 +986,7 @@ Partial Class IrsForm1098Tuc
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label3.Location = New System.Drawing.Point(506, 506)
+        Me.Label3.Location = New System.Drawing.Point(506, 530)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(120, 14)
         Me.Label3.TabIndex = 91
@@ -995,7 +995,7 @@ Partial Class IrsForm1098Tuc
         'Label6
         '
         Me.Label6.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label6.Location = New System.Drawing.Point(630, 506)
+        Me.Label6.Location = New System.Drawing.Point(630, 530)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(120, 14)
         Me.Label6.TabIndex = 92
@@ -1004,7 +1004,7 @@ Partial Class IrsForm1098Tuc
         'Label40
         '
         Me.Label40.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label40.Location = New System.Drawing.Point(4, 521)
+        Me.Label40.Location = New System.Drawing.Point(4, 545)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(120, 14)
         Me.Label40.TabIndex = 93
@@ -1047,7 +1047,7 @@ Partial Class IrsForm1098Tuc
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label40)
         Me.Name = "IrsForm1098Tuc"
-        Me.Size = New System.Drawing.Size(762, 537)
+        Me.Size = New System.Drawing.Size(762, 561)
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.Panel21.ResumeLayout(False)

@@ -316,7 +316,7 @@ Partial Class IrsForm1099Buc
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel3.Location = New System.Drawing.Point(0, 44)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(380, 112)
+        Me.Panel3.Size = New System.Drawing.Size(380, 124)
         Me.Panel3.TabIndex = 8
         '
         'Label10
@@ -343,7 +343,7 @@ Partial Class IrsForm1099Buc
         Me.txtFilerAddressLine1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine1.ReadOnly = True
         Me.txtFilerAddressLine1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 38)
+        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 39)
         Me.txtFilerAddressLine1.Name = "txtFilerAddressLine1"
         Me.txtFilerAddressLine1.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine1.TabIndex = 11
@@ -353,7 +353,7 @@ Partial Class IrsForm1099Buc
         Me.txtFilerAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine2.ReadOnly = True
         Me.txtFilerAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 58)
+        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 60)
         Me.txtFilerAddressLine2.Name = "txtFilerAddressLine2"
         Me.txtFilerAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine2.TabIndex = 12
@@ -363,7 +363,7 @@ Partial Class IrsForm1099Buc
         Me.txtFilerAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressCityStateZip.ReadOnly = True
         Me.txtFilerAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 78)
+        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 81)
         Me.txtFilerAddressCityStateZip.Name = "txtFilerAddressCityStateZip"
         Me.txtFilerAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressCityStateZip.TabIndex = 13
@@ -373,7 +373,7 @@ Partial Class IrsForm1099Buc
         Me.txtFilerPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerPhone.ReadOnly = True
         Me.txtFilerPhone.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 98)
+        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 102)
         Me.txtFilerPhone.Name = "txtFilerPhone"
         Me.txtFilerPhone.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerPhone.TabIndex = 14
@@ -386,7 +386,7 @@ Partial Class IrsForm1099Buc
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel4.Location = New System.Drawing.Point(380, 44)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(190, 112)
+        Me.Panel4.Size = New System.Drawing.Size(190, 124)
         Me.Panel4.TabIndex = 15
         '
         'Label20
@@ -409,7 +409,7 @@ Partial Class IrsForm1099Buc
         'txtFORM8949CodeDescription
         '
         Me.txtFORM8949CodeDescription.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtFORM8949CodeDescription.Location = New System.Drawing.Point(4, 38)
+        Me.txtFORM8949CodeDescription.Location = New System.Drawing.Point(4, 39)
         Me.txtFORM8949CodeDescription.Name = "txtFORM8949CodeDescription"
         Me.txtFORM8949CodeDescription.Size = New System.Drawing.Size(180, 18)
         Me.txtFORM8949CodeDescription.TabIndex = 18
@@ -423,7 +423,7 @@ Partial Class IrsForm1099Buc
         Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel12.Location = New System.Drawing.Point(570, 44)
         Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(190, 112)
+        Me.Panel12.Size = New System.Drawing.Size(190, 124)
         Me.Panel12.TabIndex = 19
         '
         'Label29
@@ -457,7 +457,7 @@ Partial Class IrsForm1099Buc
         Me.lblClientId.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lblClientId.ReadOnly = True
         Me.lblClientId.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.lblClientId.Location = New System.Drawing.Point(4, 38)
+        Me.lblClientId.Location = New System.Drawing.Point(4, 39)
         Me.lblClientId.Name = "lblClientId"
         Me.lblClientId.Size = New System.Drawing.Size(180, 18)
         Me.lblClientId.TabIndex = 23
@@ -467,7 +467,7 @@ Partial Class IrsForm1099Buc
         Me.Panel14.Controls.Add(Me.Label35)
         Me.Panel14.Controls.Add(Me.txtFederalNum)
         Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Location = New System.Drawing.Point(0, 156)
+        Me.Panel14.Location = New System.Drawing.Point(0, 168)
         Me.Panel14.Name = "Panel14"
         Me.Panel14.Size = New System.Drawing.Size(190, 40)
         Me.Panel14.TabIndex = 24
@@ -496,7 +496,7 @@ Partial Class IrsForm1099Buc
         Me.Panel15.Controls.Add(Me.Label39)
         Me.Panel15.Controls.Add(Me.txtTaxpayerNo)
         Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Location = New System.Drawing.Point(190, 156)
+        Me.Panel15.Location = New System.Drawing.Point(190, 168)
         Me.Panel15.Name = "Panel15"
         Me.Panel15.Size = New System.Drawing.Size(190, 40)
         Me.Panel15.TabIndex = 27
@@ -526,7 +526,7 @@ Partial Class IrsForm1099Buc
         Me.Panel13.Controls.Add(Me.Label47)
         Me.Panel13.Controls.Add(Me.txtDateAcquired)
         Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Location = New System.Drawing.Point(380, 156)
+        Me.Panel13.Location = New System.Drawing.Point(380, 168)
         Me.Panel13.Name = "Panel13"
         Me.Panel13.Size = New System.Drawing.Size(190, 40)
         Me.Panel13.TabIndex = 30
@@ -563,7 +563,7 @@ Partial Class IrsForm1099Buc
         Me.Panel19.Controls.Add(Me.Label7)
         Me.Panel19.Controls.Add(Me.txtDateSold)
         Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Location = New System.Drawing.Point(570, 156)
+        Me.Panel19.Location = New System.Drawing.Point(570, 168)
         Me.Panel19.Name = "Panel19"
         Me.Panel19.Size = New System.Drawing.Size(190, 40)
         Me.Panel19.TabIndex = 34
@@ -602,9 +602,9 @@ Partial Class IrsForm1099Buc
         Me.Panel7.Controls.Add(Me.txtRecipientNameLast)
         Me.Panel7.Controls.Add(Me.txtRecipientNameSuffix)
         Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Location = New System.Drawing.Point(0, 196)
+        Me.Panel7.Location = New System.Drawing.Point(0, 208)
         Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(380, 100)
+        Me.Panel7.Size = New System.Drawing.Size(380, 104)
         Me.Panel7.TabIndex = 38
         '
         'Label5
@@ -631,7 +631,7 @@ Partial Class IrsForm1099Buc
         Me.txtRecipientNameMiddleInitial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameMiddleInitial.ReadOnly = True
         Me.txtRecipientNameMiddleInitial.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientNameMiddleInitial.Name = "txtRecipientNameMiddleInitial"
         Me.txtRecipientNameMiddleInitial.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameMiddleInitial.TabIndex = 41
@@ -641,7 +641,7 @@ Partial Class IrsForm1099Buc
         Me.txtRecipientNameLast.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameLast.ReadOnly = True
         Me.txtRecipientNameLast.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientNameLast.Name = "txtRecipientNameLast"
         Me.txtRecipientNameLast.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameLast.TabIndex = 42
@@ -651,7 +651,7 @@ Partial Class IrsForm1099Buc
         Me.txtRecipientNameSuffix.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameSuffix.ReadOnly = True
         Me.txtRecipientNameSuffix.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 78)
+        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 81)
         Me.txtRecipientNameSuffix.Name = "txtRecipientNameSuffix"
         Me.txtRecipientNameSuffix.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameSuffix.TabIndex = 43
@@ -663,9 +663,9 @@ Partial Class IrsForm1099Buc
         Me.Panel8.Controls.Add(Me.Label46)
         Me.Panel8.Controls.Add(Me.txtAmtProceeds)
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Location = New System.Drawing.Point(380, 196)
+        Me.Panel8.Location = New System.Drawing.Point(380, 208)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(190, 100)
+        Me.Panel8.Size = New System.Drawing.Size(190, 104)
         Me.Panel8.TabIndex = 44
         '
         'Label23
@@ -710,9 +710,9 @@ Partial Class IrsForm1099Buc
         Me.Panel20.Controls.Add(Me.Label21)
         Me.Panel20.Controls.Add(Me.txtAmtCost)
         Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Location = New System.Drawing.Point(570, 196)
+        Me.Panel20.Location = New System.Drawing.Point(570, 208)
         Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(190, 100)
+        Me.Panel20.Size = New System.Drawing.Size(190, 104)
         Me.Panel20.TabIndex = 49
         '
         'Label50
@@ -755,7 +755,7 @@ Partial Class IrsForm1099Buc
         Me.Panel21.Controls.Add(Me.Label25)
         Me.Panel21.Controls.Add(Me.txtCompanyName)
         Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Location = New System.Drawing.Point(0, 296)
+        Me.Panel21.Location = New System.Drawing.Point(0, 312)
         Me.Panel21.Name = "Panel21"
         Me.Panel21.Size = New System.Drawing.Size(380, 40)
         Me.Panel21.TabIndex = 54
@@ -786,7 +786,7 @@ Partial Class IrsForm1099Buc
         Me.Panel22.Controls.Add(Me.Label48)
         Me.Panel22.Controls.Add(Me.txtAmtMarketDiscount)
         Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel22.Location = New System.Drawing.Point(380, 296)
+        Me.Panel22.Location = New System.Drawing.Point(380, 312)
         Me.Panel22.Name = "Panel22"
         Me.Panel22.Size = New System.Drawing.Size(190, 40)
         Me.Panel22.TabIndex = 57
@@ -833,7 +833,7 @@ Partial Class IrsForm1099Buc
         Me.Panel23.Controls.Add(Me.Label54)
         Me.Panel23.Controls.Add(Me.txtAmtWashSales)
         Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel23.Location = New System.Drawing.Point(570, 296)
+        Me.Panel23.Location = New System.Drawing.Point(570, 312)
         Me.Panel23.Name = "Panel23"
         Me.Panel23.Size = New System.Drawing.Size(190, 40)
         Me.Panel23.TabIndex = 62
@@ -880,9 +880,9 @@ Partial Class IrsForm1099Buc
         Me.Panel25.Controls.Add(Me.txtRecipientAddressLine2)
         Me.Panel25.Controls.Add(Me.txtRecipientAddressCityStateZip)
         Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Location = New System.Drawing.Point(0, 336)
+        Me.Panel25.Location = New System.Drawing.Point(0, 352)
         Me.Panel25.Name = "Panel25"
-        Me.Panel25.Size = New System.Drawing.Size(380, 80)
+        Me.Panel25.Size = New System.Drawing.Size(380, 84)
         Me.Panel25.TabIndex = 67
         '
         'Label55
@@ -909,7 +909,7 @@ Partial Class IrsForm1099Buc
         Me.txtRecipientAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressLine2.ReadOnly = True
         Me.txtRecipientAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientAddressLine2.Name = "txtRecipientAddressLine2"
         Me.txtRecipientAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressLine2.TabIndex = 70
@@ -919,7 +919,7 @@ Partial Class IrsForm1099Buc
         Me.txtRecipientAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressCityStateZip.ReadOnly = True
         Me.txtRecipientAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientAddressCityStateZip.Name = "txtRecipientAddressCityStateZip"
         Me.txtRecipientAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressCityStateZip.TabIndex = 71
@@ -932,9 +932,9 @@ Partial Class IrsForm1099Buc
         Me.Panel26.Controls.Add(Me.chkIsLongTerm)
         Me.Panel26.Controls.Add(Me.chkIsOrdinary)
         Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Location = New System.Drawing.Point(380, 336)
+        Me.Panel26.Location = New System.Drawing.Point(380, 352)
         Me.Panel26.Name = "Panel26"
-        Me.Panel26.Size = New System.Drawing.Size(190, 80)
+        Me.Panel26.Size = New System.Drawing.Size(190, 84)
         Me.Panel26.TabIndex = 72
         '
         'Label57
@@ -965,7 +965,7 @@ Partial Class IrsForm1099Buc
         '
         'chkIsLongTerm
         '
-        Me.chkIsLongTerm.Location = New System.Drawing.Point(4, 38)
+        Me.chkIsLongTerm.Location = New System.Drawing.Point(4, 39)
         Me.chkIsLongTerm.Name = "chkIsLongTerm"
         Me.chkIsLongTerm.Size = New System.Drawing.Size(180, 18)
         Me.chkIsLongTerm.TabIndex = 76
@@ -973,7 +973,7 @@ Partial Class IrsForm1099Buc
         '
         'chkIsOrdinary
         '
-        Me.chkIsOrdinary.Location = New System.Drawing.Point(4, 58)
+        Me.chkIsOrdinary.Location = New System.Drawing.Point(4, 60)
         Me.chkIsOrdinary.Name = "chkIsOrdinary"
         Me.chkIsOrdinary.Size = New System.Drawing.Size(180, 18)
         Me.chkIsOrdinary.TabIndex = 77
@@ -986,9 +986,9 @@ Partial Class IrsForm1099Buc
         Me.Panel24.Controls.Add(Me.chkIsCollectibles)
         Me.Panel24.Controls.Add(Me.chkIsQOF)
         Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Location = New System.Drawing.Point(570, 336)
+        Me.Panel24.Location = New System.Drawing.Point(570, 352)
         Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(190, 80)
+        Me.Panel24.Size = New System.Drawing.Size(190, 84)
         Me.Panel24.TabIndex = 78
         '
         'Label59
@@ -1019,7 +1019,7 @@ Partial Class IrsForm1099Buc
         '
         'chkIsQOF
         '
-        Me.chkIsQOF.Location = New System.Drawing.Point(4, 38)
+        Me.chkIsQOF.Location = New System.Drawing.Point(4, 39)
         Me.chkIsQOF.Name = "chkIsQOF"
         Me.chkIsQOF.Size = New System.Drawing.Size(180, 18)
         Me.chkIsQOF.TabIndex = 82
@@ -1030,9 +1030,9 @@ Partial Class IrsForm1099Buc
         Me.Panel5.Controls.Add(Me.Label61)
         Me.Panel5.Controls.Add(Me.txtAccountNumber)
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Location = New System.Drawing.Point(0, 416)
+        Me.Panel5.Location = New System.Drawing.Point(0, 436)
         Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(190, 60)
+        Me.Panel5.Size = New System.Drawing.Size(190, 62)
         Me.Panel5.TabIndex = 83
         '
         'Label61
@@ -1057,9 +1057,9 @@ Partial Class IrsForm1099Buc
         Me.Panel18.Controls.Add(Me.Label62)
         Me.Panel18.Controls.Add(Me.txtCUSIP)
         Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Location = New System.Drawing.Point(190, 416)
+        Me.Panel18.Location = New System.Drawing.Point(190, 436)
         Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(190, 60)
+        Me.Panel18.Size = New System.Drawing.Size(190, 62)
         Me.Panel18.TabIndex = 86
         '
         'Label62
@@ -1086,9 +1086,9 @@ Partial Class IrsForm1099Buc
         Me.Panel17.Controls.Add(Me.Label65)
         Me.Panel17.Controls.Add(Me.txtAmtFederalTax)
         Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Location = New System.Drawing.Point(380, 416)
+        Me.Panel17.Location = New System.Drawing.Point(380, 436)
         Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(190, 60)
+        Me.Panel17.Size = New System.Drawing.Size(190, 62)
         Me.Panel17.TabIndex = 89
         '
         'Label63
@@ -1131,9 +1131,9 @@ Partial Class IrsForm1099Buc
         Me.Panel6.Controls.Add(Me.Label67)
         Me.Panel6.Controls.Add(Me.chkIsNoncovered)
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Location = New System.Drawing.Point(570, 416)
+        Me.Panel6.Location = New System.Drawing.Point(570, 436)
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(190, 60)
+        Me.Panel6.Size = New System.Drawing.Size(190, 62)
         Me.Panel6.TabIndex = 94
         '
         'Label67
@@ -1158,9 +1158,9 @@ Partial Class IrsForm1099Buc
         Me.Panel16.Controls.Add(Me.chkIsFATCA)
         Me.Panel16.Controls.Add(Me.chkIsSecondTaxIdNoted)
         Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Location = New System.Drawing.Point(0, 476)
+        Me.Panel16.Location = New System.Drawing.Point(0, 498)
         Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(190, 60)
+        Me.Panel16.Size = New System.Drawing.Size(190, 62)
         Me.Panel16.TabIndex = 97
         '
         'chkIsFATCA
@@ -1173,7 +1173,7 @@ Partial Class IrsForm1099Buc
         '
         'chkIsSecondTaxIdNoted
         '
-        Me.chkIsSecondTaxIdNoted.Location = New System.Drawing.Point(4, 38)
+        Me.chkIsSecondTaxIdNoted.Location = New System.Drawing.Point(4, 39)
         Me.chkIsSecondTaxIdNoted.Name = "chkIsSecondTaxIdNoted"
         Me.chkIsSecondTaxIdNoted.Size = New System.Drawing.Size(180, 18)
         Me.chkIsSecondTaxIdNoted.TabIndex = 99
@@ -1186,9 +1186,9 @@ Partial Class IrsForm1099Buc
         Me.Panel10.Controls.Add(Me.chkIsGrossProceeds)
         Me.Panel10.Controls.Add(Me.chkIsNetProceeds)
         Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Location = New System.Drawing.Point(190, 476)
+        Me.Panel10.Location = New System.Drawing.Point(190, 498)
         Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(190, 60)
+        Me.Panel10.Size = New System.Drawing.Size(190, 62)
         Me.Panel10.TabIndex = 100
         '
         'Label68
@@ -1219,7 +1219,7 @@ Partial Class IrsForm1099Buc
         '
         'chkIsNetProceeds
         '
-        Me.chkIsNetProceeds.Location = New System.Drawing.Point(4, 38)
+        Me.chkIsNetProceeds.Location = New System.Drawing.Point(4, 39)
         Me.chkIsNetProceeds.Name = "chkIsNetProceeds"
         Me.chkIsNetProceeds.Size = New System.Drawing.Size(180, 18)
         Me.chkIsNetProceeds.TabIndex = 104
@@ -1230,9 +1230,9 @@ Partial Class IrsForm1099Buc
         Me.Panel9.Controls.Add(Me.Label70)
         Me.Panel9.Controls.Add(Me.chkIsLossNotAllowed)
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Location = New System.Drawing.Point(380, 476)
+        Me.Panel9.Location = New System.Drawing.Point(380, 498)
         Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(190, 60)
+        Me.Panel9.Size = New System.Drawing.Size(190, 62)
         Me.Panel9.TabIndex = 105
         '
         'Label70
@@ -1257,9 +1257,9 @@ Partial Class IrsForm1099Buc
         Me.Panel1.Controls.Add(Me.Label72)
         Me.Panel1.Controls.Add(Me.chkIsIrsReported)
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Location = New System.Drawing.Point(570, 476)
+        Me.Panel1.Location = New System.Drawing.Point(570, 498)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(190, 60)
+        Me.Panel1.Size = New System.Drawing.Size(190, 62)
         Me.Panel1.TabIndex = 108
         '
         'Label72
@@ -1286,7 +1286,7 @@ Partial Class IrsForm1099Buc
         Me.Panel11.Controls.Add(Me.Label76)
         Me.Panel11.Controls.Add(Me.txtAmtCurrentClosedContract)
         Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Location = New System.Drawing.Point(0, 536)
+        Me.Panel11.Location = New System.Drawing.Point(0, 560)
         Me.Panel11.Name = "Panel11"
         Me.Panel11.Size = New System.Drawing.Size(190, 40)
         Me.Panel11.TabIndex = 111
@@ -1333,7 +1333,7 @@ Partial Class IrsForm1099Buc
         Me.Panel28.Controls.Add(Me.Label78)
         Me.Panel28.Controls.Add(Me.txtAmtPriorOpenContract)
         Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel28.Location = New System.Drawing.Point(190, 536)
+        Me.Panel28.Location = New System.Drawing.Point(190, 560)
         Me.Panel28.Name = "Panel28"
         Me.Panel28.Size = New System.Drawing.Size(190, 40)
         Me.Panel28.TabIndex = 116
@@ -1380,7 +1380,7 @@ Partial Class IrsForm1099Buc
         Me.Panel29.Controls.Add(Me.Label80)
         Me.Panel29.Controls.Add(Me.txtAmtCurrentOpenContract)
         Me.Panel29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel29.Location = New System.Drawing.Point(380, 536)
+        Me.Panel29.Location = New System.Drawing.Point(380, 560)
         Me.Panel29.Name = "Panel29"
         Me.Panel29.Size = New System.Drawing.Size(190, 40)
         Me.Panel29.TabIndex = 121
@@ -1427,7 +1427,7 @@ Partial Class IrsForm1099Buc
         Me.Panel30.Controls.Add(Me.Label71)
         Me.Panel30.Controls.Add(Me.txtAmtAggregateProfit)
         Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel30.Location = New System.Drawing.Point(570, 536)
+        Me.Panel30.Location = New System.Drawing.Point(570, 560)
         Me.Panel30.Name = "Panel30"
         Me.Panel30.Size = New System.Drawing.Size(190, 40)
         Me.Panel30.TabIndex = 126
@@ -1475,9 +1475,9 @@ Partial Class IrsForm1099Buc
         Me.Panel31.Controls.Add(Me.txtAmtBartering)
         Me.Panel31.Controls.Add(Me.TextBox2)
         Me.Panel31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel31.Location = New System.Drawing.Point(0, 576)
+        Me.Panel31.Location = New System.Drawing.Point(0, 600)
         Me.Panel31.Name = "Panel31"
-        Me.Panel31.Size = New System.Drawing.Size(190, 60)
+        Me.Panel31.Size = New System.Drawing.Size(190, 62)
         Me.Panel31.TabIndex = 131
         '
         'Label66
@@ -1520,7 +1520,7 @@ Partial Class IrsForm1099Buc
         Me.TextBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TextBox2.ReadOnly = True
         Me.TextBox2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.TextBox2.Location = New System.Drawing.Point(4, 38)
+        Me.TextBox2.Location = New System.Drawing.Point(4, 39)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(180, 18)
         Me.TextBox2.TabIndex = 136
@@ -1532,9 +1532,9 @@ Partial Class IrsForm1099Buc
         Me.Panel32.Controls.Add(Me.txtState1)
         Me.Panel32.Controls.Add(Me.txtState2)
         Me.Panel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel32.Location = New System.Drawing.Point(190, 576)
+        Me.Panel32.Location = New System.Drawing.Point(190, 600)
         Me.Panel32.Name = "Panel32"
-        Me.Panel32.Size = New System.Drawing.Size(190, 60)
+        Me.Panel32.Size = New System.Drawing.Size(190, 62)
         Me.Panel32.TabIndex = 137
         '
         'Label83
@@ -1566,7 +1566,7 @@ Partial Class IrsForm1099Buc
         'txtState2
         '
         Me.txtState2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtState2.Location = New System.Drawing.Point(4, 38)
+        Me.txtState2.Location = New System.Drawing.Point(4, 39)
         Me.txtState2.Name = "txtState2"
         Me.txtState2.Size = New System.Drawing.Size(180, 18)
         Me.txtState2.TabIndex = 141
@@ -1578,9 +1578,9 @@ Partial Class IrsForm1099Buc
         Me.Panel33.Controls.Add(Me.txtStateIdNo1)
         Me.Panel33.Controls.Add(Me.txtStateIdNo2)
         Me.Panel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel33.Location = New System.Drawing.Point(380, 576)
+        Me.Panel33.Location = New System.Drawing.Point(380, 600)
         Me.Panel33.Name = "Panel33"
-        Me.Panel33.Size = New System.Drawing.Size(190, 60)
+        Me.Panel33.Size = New System.Drawing.Size(190, 62)
         Me.Panel33.TabIndex = 142
         '
         'Label38
@@ -1612,7 +1612,7 @@ Partial Class IrsForm1099Buc
         'txtStateIdNo2
         '
         Me.txtStateIdNo2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtStateIdNo2.Location = New System.Drawing.Point(4, 38)
+        Me.txtStateIdNo2.Location = New System.Drawing.Point(4, 39)
         Me.txtStateIdNo2.Name = "txtStateIdNo2"
         Me.txtStateIdNo2.Size = New System.Drawing.Size(180, 18)
         Me.txtStateIdNo2.TabIndex = 146
@@ -1626,9 +1626,9 @@ Partial Class IrsForm1099Buc
         Me.Panel27.Controls.Add(Me.Label24_8)
         Me.Panel27.Controls.Add(Me.txtStateTaxWithheld2)
         Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel27.Location = New System.Drawing.Point(570, 576)
+        Me.Panel27.Location = New System.Drawing.Point(570, 600)
         Me.Panel27.Name = "Panel27"
-        Me.Panel27.Size = New System.Drawing.Size(190, 60)
+        Me.Panel27.Size = New System.Drawing.Size(190, 62)
         Me.Panel27.TabIndex = 147
         '
         'Label1
@@ -1669,7 +1669,7 @@ Partial Class IrsForm1099Buc
         'Label24_8
         '
         Me.Label24_8.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label24_8.Location = New System.Drawing.Point(2, 40)
+        Me.Label24_8.Location = New System.Drawing.Point(2, 41)
         Me.Label24_8.Name = "Label24_8"
         Me.Label24_8.Size = New System.Drawing.Size(10, 14)
         Me.Label24_8.TabIndex = 152
@@ -1678,7 +1678,7 @@ Partial Class IrsForm1099Buc
         'txtStateTaxWithheld2
         '
         Me.txtStateTaxWithheld2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtStateTaxWithheld2.Location = New System.Drawing.Point(14, 38)
+        Me.txtStateTaxWithheld2.Location = New System.Drawing.Point(14, 39)
         Me.txtStateTaxWithheld2.Name = "txtStateTaxWithheld2"
         Me.txtStateTaxWithheld2.Size = New System.Drawing.Size(170, 18)
         Me.txtStateTaxWithheld2.TabIndex = 153
@@ -1686,7 +1686,7 @@ Partial Class IrsForm1099Buc
         'DateTimePicker1
         '
         Me.DateTimePicker1.Visible = False
-        Me.DateTimePicker1.Location = New System.Drawing.Point(0, 636)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(0, 662)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
         Me.DateTimePicker1.TabIndex = 154
@@ -1694,7 +1694,7 @@ Partial Class IrsForm1099Buc
         'lblEfileMsg
         '
         Me.lblEfileMsg.ForeColor = System.Drawing.Color.Red
-        Me.lblEfileMsg.Location = New System.Drawing.Point(4, 638)
+        Me.lblEfileMsg.Location = New System.Drawing.Point(4, 664)
         Me.lblEfileMsg.Name = "lblEfileMsg"
         Me.lblEfileMsg.Size = New System.Drawing.Size(500, 14)
         Me.lblEfileMsg.TabIndex = 155
@@ -1702,7 +1702,7 @@ Partial Class IrsForm1099Buc
         '
         'lblTaxCount
         '
-        Me.lblTaxCount.Location = New System.Drawing.Point(510, 638)
+        Me.lblTaxCount.Location = New System.Drawing.Point(510, 664)
         Me.lblTaxCount.Name = "lblTaxCount"
         Me.lblTaxCount.Size = New System.Drawing.Size(246, 14)
         Me.lblTaxCount.TabIndex = 156
@@ -1711,7 +1711,7 @@ Partial Class IrsForm1099Buc
         'Label27
         '
         Me.Label27.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label27.Location = New System.Drawing.Point(4, 656)
+        Me.Label27.Location = New System.Drawing.Point(4, 682)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(120, 14)
         Me.Label27.TabIndex = 157
@@ -1720,7 +1720,7 @@ Partial Class IrsForm1099Buc
         'Label11
         '
         Me.Label11.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label11.Location = New System.Drawing.Point(128, 656)
+        Me.Label11.Location = New System.Drawing.Point(128, 682)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(120, 14)
         Me.Label11.TabIndex = 158
@@ -1729,7 +1729,7 @@ Partial Class IrsForm1099Buc
         'Label41
         '
         Me.Label41.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label41.Location = New System.Drawing.Point(252, 656)
+        Me.Label41.Location = New System.Drawing.Point(252, 682)
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(120, 14)
         Me.Label41.TabIndex = 159
@@ -1738,7 +1738,7 @@ Partial Class IrsForm1099Buc
         'Label56
         '
         Me.Label56.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label56.Location = New System.Drawing.Point(376, 656)
+        Me.Label56.Location = New System.Drawing.Point(376, 682)
         Me.Label56.Name = "Label56"
         Me.Label56.Size = New System.Drawing.Size(250, 14)
         Me.Label56.TabIndex = 160
@@ -1747,7 +1747,7 @@ Partial Class IrsForm1099Buc
         'Label45
         '
         Me.Label45.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label45.Location = New System.Drawing.Point(630, 656)
+        Me.Label45.Location = New System.Drawing.Point(630, 682)
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(120, 14)
         Me.Label45.TabIndex = 161
@@ -1756,7 +1756,7 @@ Partial Class IrsForm1099Buc
         'Label33
         '
         Me.Label33.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label33.Location = New System.Drawing.Point(4, 671)
+        Me.Label33.Location = New System.Drawing.Point(4, 697)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(250, 14)
         Me.Label33.TabIndex = 162
@@ -1765,7 +1765,7 @@ Partial Class IrsForm1099Buc
         'Label26
         '
         Me.Label26.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label26.Location = New System.Drawing.Point(258, 671)
+        Me.Label26.Location = New System.Drawing.Point(258, 697)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(120, 14)
         Me.Label26.TabIndex = 163
@@ -1774,7 +1774,7 @@ Partial Class IrsForm1099Buc
         'Label9
         '
         Me.Label9.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label9.Location = New System.Drawing.Point(382, 671)
+        Me.Label9.Location = New System.Drawing.Point(382, 697)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(250, 14)
         Me.Label9.TabIndex = 164
@@ -1783,7 +1783,7 @@ Partial Class IrsForm1099Buc
         'Label30
         '
         Me.Label30.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label30.Location = New System.Drawing.Point(4, 686)
+        Me.Label30.Location = New System.Drawing.Point(4, 712)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(250, 14)
         Me.Label30.TabIndex = 165
@@ -1792,7 +1792,7 @@ Partial Class IrsForm1099Buc
         'Label17
         '
         Me.Label17.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label17.Location = New System.Drawing.Point(258, 686)
+        Me.Label17.Location = New System.Drawing.Point(258, 712)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(120, 14)
         Me.Label17.TabIndex = 166
@@ -1801,7 +1801,7 @@ Partial Class IrsForm1099Buc
         'Label2
         '
         Me.Label2.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label2.Location = New System.Drawing.Point(382, 686)
+        Me.Label2.Location = New System.Drawing.Point(382, 712)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(120, 14)
         Me.Label2.TabIndex = 167
@@ -1810,7 +1810,7 @@ Partial Class IrsForm1099Buc
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label3.Location = New System.Drawing.Point(506, 686)
+        Me.Label3.Location = New System.Drawing.Point(506, 712)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(120, 14)
         Me.Label3.TabIndex = 168
@@ -1819,7 +1819,7 @@ Partial Class IrsForm1099Buc
         'Label4
         '
         Me.Label4.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label4.Location = New System.Drawing.Point(630, 686)
+        Me.Label4.Location = New System.Drawing.Point(630, 712)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(120, 14)
         Me.Label4.TabIndex = 169
@@ -1828,7 +1828,7 @@ Partial Class IrsForm1099Buc
         'Label8
         '
         Me.Label8.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label8.Location = New System.Drawing.Point(4, 701)
+        Me.Label8.Location = New System.Drawing.Point(4, 727)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(120, 14)
         Me.Label8.TabIndex = 170
@@ -1837,7 +1837,7 @@ Partial Class IrsForm1099Buc
         'Label15
         '
         Me.Label15.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label15.Location = New System.Drawing.Point(128, 701)
+        Me.Label15.Location = New System.Drawing.Point(128, 727)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(250, 14)
         Me.Label15.TabIndex = 171
@@ -1846,7 +1846,7 @@ Partial Class IrsForm1099Buc
         'Label36
         '
         Me.Label36.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label36.Location = New System.Drawing.Point(382, 701)
+        Me.Label36.Location = New System.Drawing.Point(382, 727)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(120, 14)
         Me.Label36.TabIndex = 172
@@ -1855,7 +1855,7 @@ Partial Class IrsForm1099Buc
         'Label19
         '
         Me.Label19.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label19.Location = New System.Drawing.Point(506, 701)
+        Me.Label19.Location = New System.Drawing.Point(506, 727)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(120, 14)
         Me.Label19.TabIndex = 173
@@ -1864,7 +1864,7 @@ Partial Class IrsForm1099Buc
         'Label16
         '
         Me.Label16.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label16.Location = New System.Drawing.Point(4, 716)
+        Me.Label16.Location = New System.Drawing.Point(4, 742)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(250, 14)
         Me.Label16.TabIndex = 174
@@ -1873,7 +1873,7 @@ Partial Class IrsForm1099Buc
         'Label13
         '
         Me.Label13.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label13.Location = New System.Drawing.Point(258, 716)
+        Me.Label13.Location = New System.Drawing.Point(258, 742)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(120, 14)
         Me.Label13.TabIndex = 175
@@ -1939,7 +1939,7 @@ Partial Class IrsForm1099Buc
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label13)
         Me.Name = "IrsForm1099Buc"
-        Me.Size = New System.Drawing.Size(762, 732)
+        Me.Size = New System.Drawing.Size(762, 758)
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
         Me.Panel3.ResumeLayout(False)

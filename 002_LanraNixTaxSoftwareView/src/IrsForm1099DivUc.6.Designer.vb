@@ -274,7 +274,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel28.Location = New System.Drawing.Point(0, 44)
         Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(380, 112)
+        Me.Panel28.Size = New System.Drawing.Size(380, 124)
         Me.Panel28.TabIndex = 8
         '
         'Label1
@@ -301,7 +301,7 @@ Partial Class IrsForm1099DivUc
         Me.txtFilerAddressLine1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine1.ReadOnly = True
         Me.txtFilerAddressLine1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 38)
+        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 39)
         Me.txtFilerAddressLine1.Name = "txtFilerAddressLine1"
         Me.txtFilerAddressLine1.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine1.TabIndex = 11
@@ -311,7 +311,7 @@ Partial Class IrsForm1099DivUc
         Me.txtFilerAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine2.ReadOnly = True
         Me.txtFilerAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 58)
+        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 60)
         Me.txtFilerAddressLine2.Name = "txtFilerAddressLine2"
         Me.txtFilerAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine2.TabIndex = 12
@@ -321,7 +321,7 @@ Partial Class IrsForm1099DivUc
         Me.txtFilerAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressCityStateZip.ReadOnly = True
         Me.txtFilerAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 78)
+        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 81)
         Me.txtFilerAddressCityStateZip.Name = "txtFilerAddressCityStateZip"
         Me.txtFilerAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressCityStateZip.TabIndex = 13
@@ -331,7 +331,7 @@ Partial Class IrsForm1099DivUc
         Me.txtFilerPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerPhone.ReadOnly = True
         Me.txtFilerPhone.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 98)
+        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 102)
         Me.txtFilerPhone.Name = "txtFilerPhone"
         Me.txtFilerPhone.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerPhone.TabIndex = 14
@@ -345,7 +345,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel5.Location = New System.Drawing.Point(380, 44)
         Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(190, 112)
+        Me.Panel5.Size = New System.Drawing.Size(190, 124)
         Me.Panel5.TabIndex = 15
         '
         'Label26
@@ -392,7 +392,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel9.Location = New System.Drawing.Point(570, 44)
         Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(190, 112)
+        Me.Panel9.Size = New System.Drawing.Size(190, 124)
         Me.Panel9.TabIndex = 20
         '
         'Label45
@@ -435,7 +435,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel10.Controls.Add(Me.Label24_17)
         Me.Panel10.Controls.Add(Me.txtTaxpayerNo)
         Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Location = New System.Drawing.Point(0, 156)
+        Me.Panel10.Location = New System.Drawing.Point(0, 168)
         Me.Panel10.Name = "Panel10"
         Me.Panel10.Size = New System.Drawing.Size(190, 40)
         Me.Panel10.TabIndex = 25
@@ -464,7 +464,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel16.Controls.Add(Me.Label20)
         Me.Panel16.Controls.Add(Me.txtFederalNum)
         Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Location = New System.Drawing.Point(190, 156)
+        Me.Panel16.Location = New System.Drawing.Point(190, 168)
         Me.Panel16.Name = "Panel16"
         Me.Panel16.Size = New System.Drawing.Size(190, 40)
         Me.Panel16.TabIndex = 28
@@ -495,7 +495,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel24.Controls.Add(Me.Label27)
         Me.Panel24.Controls.Add(Me.txtAmtTotalCapital)
         Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Location = New System.Drawing.Point(380, 156)
+        Me.Panel24.Location = New System.Drawing.Point(380, 168)
         Me.Panel24.Name = "Panel24"
         Me.Panel24.Size = New System.Drawing.Size(190, 40)
         Me.Panel24.TabIndex = 31
@@ -542,7 +542,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel12.Controls.Add(Me.Label2)
         Me.Panel12.Controls.Add(Me.txtAmtSec1250Gain)
         Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Location = New System.Drawing.Point(570, 156)
+        Me.Panel12.Location = New System.Drawing.Point(570, 168)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.Size = New System.Drawing.Size(190, 40)
         Me.Panel12.TabIndex = 36
@@ -590,9 +590,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel1.Controls.Add(Me.txtRecipientNameLast)
         Me.Panel1.Controls.Add(Me.txtRecipientNameSuffix)
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Location = New System.Drawing.Point(0, 196)
+        Me.Panel1.Location = New System.Drawing.Point(0, 208)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(380, 100)
+        Me.Panel1.Size = New System.Drawing.Size(380, 104)
         Me.Panel1.TabIndex = 41
         '
         'Label3
@@ -619,7 +619,7 @@ Partial Class IrsForm1099DivUc
         Me.txtRecipientNameMiddleInitial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameMiddleInitial.ReadOnly = True
         Me.txtRecipientNameMiddleInitial.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientNameMiddleInitial.Name = "txtRecipientNameMiddleInitial"
         Me.txtRecipientNameMiddleInitial.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameMiddleInitial.TabIndex = 44
@@ -629,7 +629,7 @@ Partial Class IrsForm1099DivUc
         Me.txtRecipientNameLast.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameLast.ReadOnly = True
         Me.txtRecipientNameLast.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientNameLast.Name = "txtRecipientNameLast"
         Me.txtRecipientNameLast.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameLast.TabIndex = 45
@@ -639,7 +639,7 @@ Partial Class IrsForm1099DivUc
         Me.txtRecipientNameSuffix.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameSuffix.ReadOnly = True
         Me.txtRecipientNameSuffix.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 78)
+        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 81)
         Me.txtRecipientNameSuffix.Name = "txtRecipientNameSuffix"
         Me.txtRecipientNameSuffix.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameSuffix.TabIndex = 46
@@ -651,9 +651,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel11.Controls.Add(Me.Label16)
         Me.Panel11.Controls.Add(Me.txtAmtSec1202Gain)
         Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Location = New System.Drawing.Point(380, 196)
+        Me.Panel11.Location = New System.Drawing.Point(380, 208)
         Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(190, 100)
+        Me.Panel11.Size = New System.Drawing.Size(190, 104)
         Me.Panel11.TabIndex = 47
         '
         'Label4
@@ -698,9 +698,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel2.Controls.Add(Me.Label6)
         Me.Panel2.Controls.Add(Me.txtAmtCollectibles)
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Location = New System.Drawing.Point(570, 196)
+        Me.Panel2.Location = New System.Drawing.Point(570, 208)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(190, 100)
+        Me.Panel2.Size = New System.Drawing.Size(190, 104)
         Me.Panel2.TabIndex = 52
         '
         'Label13
@@ -743,7 +743,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel15.Controls.Add(Me.Label11)
         Me.Panel15.Controls.Add(Me.txtCompanyName)
         Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Location = New System.Drawing.Point(0, 296)
+        Me.Panel15.Location = New System.Drawing.Point(0, 312)
         Me.Panel15.Name = "Panel15"
         Me.Panel15.Size = New System.Drawing.Size(380, 40)
         Me.Panel15.TabIndex = 57
@@ -774,7 +774,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel29.Controls.Add(Me.Label41)
         Me.Panel29.Controls.Add(Me.txtAmtNonDividend)
         Me.Panel29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel29.Location = New System.Drawing.Point(380, 296)
+        Me.Panel29.Location = New System.Drawing.Point(380, 312)
         Me.Panel29.Name = "Panel29"
         Me.Panel29.Size = New System.Drawing.Size(190, 40)
         Me.Panel29.TabIndex = 60
@@ -821,7 +821,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel20.Controls.Add(Me.Label39)
         Me.Panel20.Controls.Add(Me.txtAmtFederalTax)
         Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Location = New System.Drawing.Point(570, 296)
+        Me.Panel20.Location = New System.Drawing.Point(570, 312)
         Me.Panel20.Name = "Panel20"
         Me.Panel20.Size = New System.Drawing.Size(190, 40)
         Me.Panel20.TabIndex = 65
@@ -868,9 +868,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel7.Controls.Add(Me.txtRecipientAddressLine2)
         Me.Panel7.Controls.Add(Me.txtRecipientAddressCityStateZip)
         Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Location = New System.Drawing.Point(0, 336)
+        Me.Panel7.Location = New System.Drawing.Point(0, 352)
         Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(380, 80)
+        Me.Panel7.Size = New System.Drawing.Size(380, 84)
         Me.Panel7.TabIndex = 70
         '
         'Label49
@@ -897,7 +897,7 @@ Partial Class IrsForm1099DivUc
         Me.txtRecipientAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressLine2.ReadOnly = True
         Me.txtRecipientAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientAddressLine2.Name = "txtRecipientAddressLine2"
         Me.txtRecipientAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressLine2.TabIndex = 73
@@ -907,7 +907,7 @@ Partial Class IrsForm1099DivUc
         Me.txtRecipientAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressCityStateZip.ReadOnly = True
         Me.txtRecipientAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientAddressCityStateZip.Name = "txtRecipientAddressCityStateZip"
         Me.txtRecipientAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressCityStateZip.TabIndex = 74
@@ -919,9 +919,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel8.Controls.Add(Me.Label52)
         Me.Panel8.Controls.Add(Me.txtSection199A)
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Location = New System.Drawing.Point(380, 336)
+        Me.Panel8.Location = New System.Drawing.Point(380, 352)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(190, 80)
+        Me.Panel8.Size = New System.Drawing.Size(190, 84)
         Me.Panel8.TabIndex = 75
         '
         'Label53
@@ -966,9 +966,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel13.Controls.Add(Me.Label47)
         Me.Panel13.Controls.Add(Me.txtAmtExpenses)
         Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Location = New System.Drawing.Point(570, 336)
+        Me.Panel13.Location = New System.Drawing.Point(570, 352)
         Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(190, 80)
+        Me.Panel13.Size = New System.Drawing.Size(190, 84)
         Me.Panel13.TabIndex = 80
         '
         'Label28
@@ -1011,7 +1011,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel17.Controls.Add(Me.Label12)
         Me.Panel17.Controls.Add(Me.txtAccountNumber)
         Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Location = New System.Drawing.Point(0, 416)
+        Me.Panel17.Location = New System.Drawing.Point(0, 436)
         Me.Panel17.Name = "Panel17"
         Me.Panel17.Size = New System.Drawing.Size(190, 40)
         Me.Panel17.TabIndex = 85
@@ -1037,7 +1037,7 @@ Partial Class IrsForm1099DivUc
         '
         Me.Panel19.Controls.Add(Me.chkIsFatcaFilingRequirement)
         Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Location = New System.Drawing.Point(190, 416)
+        Me.Panel19.Location = New System.Drawing.Point(190, 436)
         Me.Panel19.Name = "Panel19"
         Me.Panel19.Size = New System.Drawing.Size(190, 40)
         Me.Panel19.TabIndex = 88
@@ -1057,7 +1057,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel3.Controls.Add(Me.Label5)
         Me.Panel3.Controls.Add(Me.txtAmtForeignTax)
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Location = New System.Drawing.Point(380, 416)
+        Me.Panel3.Location = New System.Drawing.Point(380, 436)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(190, 40)
         Me.Panel3.TabIndex = 90
@@ -1103,7 +1103,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel27.Controls.Add(Me.Label42)
         Me.Panel27.Controls.Add(Me.txtCountryPossession)
         Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel27.Location = New System.Drawing.Point(570, 416)
+        Me.Panel27.Location = New System.Drawing.Point(570, 436)
         Me.Panel27.Name = "Panel27"
         Me.Panel27.Size = New System.Drawing.Size(190, 40)
         Me.Panel27.TabIndex = 95
@@ -1138,7 +1138,7 @@ Partial Class IrsForm1099DivUc
         '
         Me.Panel26.Controls.Add(Me.chkIsSecondTaxIdNotice)
         Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Location = New System.Drawing.Point(0, 456)
+        Me.Panel26.Location = New System.Drawing.Point(0, 476)
         Me.Panel26.Name = "Panel26"
         Me.Panel26.Size = New System.Drawing.Size(190, 40)
         Me.Panel26.TabIndex = 99
@@ -1158,7 +1158,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel25.Controls.Add(Me.Label10)
         Me.Panel25.Controls.Add(Me.txtAmtCashLiquidation)
         Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Location = New System.Drawing.Point(190, 456)
+        Me.Panel25.Location = New System.Drawing.Point(190, 476)
         Me.Panel25.Name = "Panel25"
         Me.Panel25.Size = New System.Drawing.Size(190, 40)
         Me.Panel25.TabIndex = 101
@@ -1205,7 +1205,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel21.Controls.Add(Me.Label70)
         Me.Panel21.Controls.Add(Me.txtAmtNonCashLiquidation)
         Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Location = New System.Drawing.Point(380, 456)
+        Me.Panel21.Location = New System.Drawing.Point(380, 476)
         Me.Panel21.Name = "Panel21"
         Me.Panel21.Size = New System.Drawing.Size(190, 40)
         Me.Panel21.TabIndex = 106
@@ -1252,7 +1252,7 @@ Partial Class IrsForm1099DivUc
         Me.Panel22.Controls.Add(Me.Label69)
         Me.Panel22.Controls.Add(Me.txtAmtExemptInterest)
         Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel22.Location = New System.Drawing.Point(570, 456)
+        Me.Panel22.Location = New System.Drawing.Point(570, 476)
         Me.Panel22.Name = "Panel22"
         Me.Panel22.Size = New System.Drawing.Size(190, 40)
         Me.Panel22.TabIndex = 111
@@ -1299,9 +1299,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel4.Controls.Add(Me.Label60)
         Me.Panel4.Controls.Add(Me.txtAmtBondInterest)
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Location = New System.Drawing.Point(0, 496)
+        Me.Panel4.Location = New System.Drawing.Point(0, 516)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(190, 60)
+        Me.Panel4.Size = New System.Drawing.Size(190, 62)
         Me.Panel4.TabIndex = 116
         '
         'Label67
@@ -1346,9 +1346,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel14.Controls.Add(Me.txtState1)
         Me.Panel14.Controls.Add(Me.txtState2)
         Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Location = New System.Drawing.Point(190, 496)
+        Me.Panel14.Location = New System.Drawing.Point(190, 516)
         Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(190, 60)
+        Me.Panel14.Size = New System.Drawing.Size(190, 62)
         Me.Panel14.TabIndex = 121
         '
         'Label58
@@ -1380,7 +1380,7 @@ Partial Class IrsForm1099DivUc
         'txtState2
         '
         Me.txtState2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtState2.Location = New System.Drawing.Point(4, 38)
+        Me.txtState2.Location = New System.Drawing.Point(4, 39)
         Me.txtState2.Name = "txtState2"
         Me.txtState2.Size = New System.Drawing.Size(180, 18)
         Me.txtState2.TabIndex = 125
@@ -1392,9 +1392,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel30.Controls.Add(Me.txtStateIDNo1)
         Me.Panel30.Controls.Add(Me.txtStateIDNo2)
         Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel30.Location = New System.Drawing.Point(380, 496)
+        Me.Panel30.Location = New System.Drawing.Point(380, 516)
         Me.Panel30.Name = "Panel30"
-        Me.Panel30.Size = New System.Drawing.Size(190, 60)
+        Me.Panel30.Size = New System.Drawing.Size(190, 62)
         Me.Panel30.TabIndex = 126
         '
         'Label63
@@ -1426,7 +1426,7 @@ Partial Class IrsForm1099DivUc
         'txtStateIDNo2
         '
         Me.txtStateIDNo2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtStateIDNo2.Location = New System.Drawing.Point(4, 38)
+        Me.txtStateIDNo2.Location = New System.Drawing.Point(4, 39)
         Me.txtStateIDNo2.Name = "txtStateIDNo2"
         Me.txtStateIDNo2.Size = New System.Drawing.Size(180, 18)
         Me.txtStateIDNo2.TabIndex = 130
@@ -1440,9 +1440,9 @@ Partial Class IrsForm1099DivUc
         Me.Panel18.Controls.Add(Me.Label40)
         Me.Panel18.Controls.Add(Me.txtStateTaxWithheld2)
         Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Location = New System.Drawing.Point(570, 496)
+        Me.Panel18.Location = New System.Drawing.Point(570, 516)
         Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(190, 60)
+        Me.Panel18.Size = New System.Drawing.Size(190, 62)
         Me.Panel18.TabIndex = 131
         '
         'Label62
@@ -1483,7 +1483,7 @@ Partial Class IrsForm1099DivUc
         'Label40
         '
         Me.Label40.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label40.Location = New System.Drawing.Point(2, 40)
+        Me.Label40.Location = New System.Drawing.Point(2, 41)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(10, 14)
         Me.Label40.TabIndex = 136
@@ -1492,7 +1492,7 @@ Partial Class IrsForm1099DivUc
         'txtStateTaxWithheld2
         '
         Me.txtStateTaxWithheld2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtStateTaxWithheld2.Location = New System.Drawing.Point(14, 38)
+        Me.txtStateTaxWithheld2.Location = New System.Drawing.Point(14, 39)
         Me.txtStateTaxWithheld2.Name = "txtStateTaxWithheld2"
         Me.txtStateTaxWithheld2.Size = New System.Drawing.Size(170, 18)
         Me.txtStateTaxWithheld2.TabIndex = 137
@@ -1500,7 +1500,7 @@ Partial Class IrsForm1099DivUc
         'lblEfileMsg
         '
         Me.lblEfileMsg.ForeColor = System.Drawing.Color.Red
-        Me.lblEfileMsg.Location = New System.Drawing.Point(4, 558)
+        Me.lblEfileMsg.Location = New System.Drawing.Point(4, 580)
         Me.lblEfileMsg.Name = "lblEfileMsg"
         Me.lblEfileMsg.Size = New System.Drawing.Size(500, 14)
         Me.lblEfileMsg.TabIndex = 138
@@ -1508,7 +1508,7 @@ Partial Class IrsForm1099DivUc
         '
         'lblTaxCount
         '
-        Me.lblTaxCount.Location = New System.Drawing.Point(510, 558)
+        Me.lblTaxCount.Location = New System.Drawing.Point(510, 580)
         Me.lblTaxCount.Name = "lblTaxCount"
         Me.lblTaxCount.Size = New System.Drawing.Size(246, 14)
         Me.lblTaxCount.TabIndex = 139
@@ -1517,7 +1517,7 @@ Partial Class IrsForm1099DivUc
         'Label74
         '
         Me.Label74.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label74.Location = New System.Drawing.Point(4, 576)
+        Me.Label74.Location = New System.Drawing.Point(4, 598)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(120, 14)
         Me.Label74.TabIndex = 140
@@ -1526,7 +1526,7 @@ Partial Class IrsForm1099DivUc
         'Label75
         '
         Me.Label75.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label75.Location = New System.Drawing.Point(128, 576)
+        Me.Label75.Location = New System.Drawing.Point(128, 598)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(120, 14)
         Me.Label75.TabIndex = 141
@@ -1535,7 +1535,7 @@ Partial Class IrsForm1099DivUc
         'Label76
         '
         Me.Label76.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label76.Location = New System.Drawing.Point(252, 576)
+        Me.Label76.Location = New System.Drawing.Point(252, 598)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(120, 14)
         Me.Label76.TabIndex = 142
@@ -1544,7 +1544,7 @@ Partial Class IrsForm1099DivUc
         'Label21
         '
         Me.Label21.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label21.Location = New System.Drawing.Point(376, 576)
+        Me.Label21.Location = New System.Drawing.Point(376, 598)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(250, 14)
         Me.Label21.TabIndex = 143
@@ -1553,7 +1553,7 @@ Partial Class IrsForm1099DivUc
         'Label34
         '
         Me.Label34.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label34.Location = New System.Drawing.Point(630, 576)
+        Me.Label34.Location = New System.Drawing.Point(630, 598)
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(120, 14)
         Me.Label34.TabIndex = 144
@@ -1562,7 +1562,7 @@ Partial Class IrsForm1099DivUc
         'Label44
         '
         Me.Label44.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label44.Location = New System.Drawing.Point(4, 591)
+        Me.Label44.Location = New System.Drawing.Point(4, 613)
         Me.Label44.Name = "Label44"
         Me.Label44.Size = New System.Drawing.Size(250, 14)
         Me.Label44.TabIndex = 145
@@ -1571,7 +1571,7 @@ Partial Class IrsForm1099DivUc
         'Label46
         '
         Me.Label46.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label46.Location = New System.Drawing.Point(258, 591)
+        Me.Label46.Location = New System.Drawing.Point(258, 613)
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(120, 14)
         Me.Label46.TabIndex = 146
@@ -1580,7 +1580,7 @@ Partial Class IrsForm1099DivUc
         'Label50
         '
         Me.Label50.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label50.Location = New System.Drawing.Point(382, 591)
+        Me.Label50.Location = New System.Drawing.Point(382, 613)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(250, 14)
         Me.Label50.TabIndex = 147
@@ -1589,7 +1589,7 @@ Partial Class IrsForm1099DivUc
         'Label57
         '
         Me.Label57.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label57.Location = New System.Drawing.Point(4, 606)
+        Me.Label57.Location = New System.Drawing.Point(4, 628)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(250, 14)
         Me.Label57.TabIndex = 148
@@ -1598,7 +1598,7 @@ Partial Class IrsForm1099DivUc
         'Label48
         '
         Me.Label48.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label48.Location = New System.Drawing.Point(258, 606)
+        Me.Label48.Location = New System.Drawing.Point(258, 628)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(120, 14)
         Me.Label48.TabIndex = 149
@@ -1650,7 +1650,7 @@ Partial Class IrsForm1099DivUc
         Me.Controls.Add(Me.Label57)
         Me.Controls.Add(Me.Label48)
         Me.Name = "IrsForm1099DivUc"
-        Me.Size = New System.Drawing.Size(762, 622)
+        Me.Size = New System.Drawing.Size(762, 644)
         Me.Panel6.ResumeLayout(False)
         Me.Panel6.PerformLayout()
         Me.Panel28.ResumeLayout(False)

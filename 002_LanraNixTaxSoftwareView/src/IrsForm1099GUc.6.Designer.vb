@@ -223,7 +223,7 @@ Partial Class IrsForm1099GUc
         Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel10.Location = New System.Drawing.Point(0, 44)
         Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(380, 112)
+        Me.Panel10.Size = New System.Drawing.Size(380, 124)
         Me.Panel10.TabIndex = 8
         '
         'Label15
@@ -250,7 +250,7 @@ Partial Class IrsForm1099GUc
         Me.txtFilerAddressLine1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine1.ReadOnly = True
         Me.txtFilerAddressLine1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 38)
+        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 39)
         Me.txtFilerAddressLine1.Name = "txtFilerAddressLine1"
         Me.txtFilerAddressLine1.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine1.TabIndex = 11
@@ -260,7 +260,7 @@ Partial Class IrsForm1099GUc
         Me.txtFilerAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressLine2.ReadOnly = True
         Me.txtFilerAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 58)
+        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 60)
         Me.txtFilerAddressLine2.Name = "txtFilerAddressLine2"
         Me.txtFilerAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressLine2.TabIndex = 12
@@ -270,7 +270,7 @@ Partial Class IrsForm1099GUc
         Me.txtFilerAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerAddressCityStateZip.ReadOnly = True
         Me.txtFilerAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 78)
+        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 81)
         Me.txtFilerAddressCityStateZip.Name = "txtFilerAddressCityStateZip"
         Me.txtFilerAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerAddressCityStateZip.TabIndex = 13
@@ -280,7 +280,7 @@ Partial Class IrsForm1099GUc
         Me.txtFilerPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtFilerPhone.ReadOnly = True
         Me.txtFilerPhone.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 98)
+        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 102)
         Me.txtFilerPhone.Name = "txtFilerPhone"
         Me.txtFilerPhone.Size = New System.Drawing.Size(370, 18)
         Me.txtFilerPhone.TabIndex = 14
@@ -294,7 +294,7 @@ Partial Class IrsForm1099GUc
         Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel11.Location = New System.Drawing.Point(380, 44)
         Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(190, 112)
+        Me.Panel11.Size = New System.Drawing.Size(190, 124)
         Me.Panel11.TabIndex = 15
         '
         'Label3
@@ -341,7 +341,7 @@ Partial Class IrsForm1099GUc
         Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel12.Location = New System.Drawing.Point(570, 44)
         Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(190, 112)
+        Me.Panel12.Size = New System.Drawing.Size(190, 124)
         Me.Panel12.TabIndex = 20
         '
         'Label8
@@ -384,9 +384,9 @@ Partial Class IrsForm1099GUc
         Me.Panel18.Controls.Add(Me.Label6)
         Me.Panel18.Controls.Add(Me.txtFederalNum)
         Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Location = New System.Drawing.Point(0, 156)
+        Me.Panel18.Location = New System.Drawing.Point(0, 168)
         Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(190, 60)
+        Me.Panel18.Size = New System.Drawing.Size(190, 62)
         Me.Panel18.TabIndex = 25
         '
         'Label6
@@ -414,9 +414,9 @@ Partial Class IrsForm1099GUc
         Me.Panel2.Controls.Add(Me.txtTaxpayerNo)
         Me.Panel2.Controls.Add(Me.chkIsSsnRecipient)
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Location = New System.Drawing.Point(190, 156)
+        Me.Panel2.Location = New System.Drawing.Point(190, 168)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(190, 60)
+        Me.Panel2.Size = New System.Drawing.Size(190, 62)
         Me.Panel2.TabIndex = 28
         '
         'Label16
@@ -440,7 +440,7 @@ Partial Class IrsForm1099GUc
         '
         'chkIsSsnRecipient
         '
-        Me.chkIsSsnRecipient.Location = New System.Drawing.Point(4, 38)
+        Me.chkIsSsnRecipient.Location = New System.Drawing.Point(4, 39)
         Me.chkIsSsnRecipient.Name = "chkIsSsnRecipient"
         Me.chkIsSsnRecipient.Size = New System.Drawing.Size(180, 18)
         Me.chkIsSsnRecipient.TabIndex = 31
@@ -452,9 +452,9 @@ Partial Class IrsForm1099GUc
         Me.Panel4.Controls.Add(Me.Label7)
         Me.Panel4.Controls.Add(Me.txtBox2TaxYear)
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Location = New System.Drawing.Point(380, 156)
+        Me.Panel4.Location = New System.Drawing.Point(380, 168)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(190, 60)
+        Me.Panel4.Size = New System.Drawing.Size(190, 62)
         Me.Panel4.TabIndex = 32
         '
         'Label24
@@ -490,9 +490,9 @@ Partial Class IrsForm1099GUc
         Me.Panel8.Controls.Add(Me.Label11)
         Me.Panel8.Controls.Add(Me.txtAmtFederalTax)
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Location = New System.Drawing.Point(570, 156)
+        Me.Panel8.Location = New System.Drawing.Point(570, 168)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(190, 60)
+        Me.Panel8.Size = New System.Drawing.Size(190, 62)
         Me.Panel8.TabIndex = 36
         '
         'Label21
@@ -539,9 +539,9 @@ Partial Class IrsForm1099GUc
         Me.Panel19.Controls.Add(Me.txtRecipientNameSuffix)
         Me.Panel19.Controls.Add(Me.txtCompanyName)
         Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Location = New System.Drawing.Point(0, 216)
+        Me.Panel19.Location = New System.Drawing.Point(0, 230)
         Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(380, 120)
+        Me.Panel19.Size = New System.Drawing.Size(380, 126)
         Me.Panel19.TabIndex = 41
         '
         'Label23
@@ -568,7 +568,7 @@ Partial Class IrsForm1099GUc
         Me.txtRecipientNameMiddleInitial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameMiddleInitial.ReadOnly = True
         Me.txtRecipientNameMiddleInitial.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientNameMiddleInitial.Name = "txtRecipientNameMiddleInitial"
         Me.txtRecipientNameMiddleInitial.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameMiddleInitial.TabIndex = 44
@@ -578,7 +578,7 @@ Partial Class IrsForm1099GUc
         Me.txtRecipientNameLast.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameLast.ReadOnly = True
         Me.txtRecipientNameLast.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientNameLast.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientNameLast.Name = "txtRecipientNameLast"
         Me.txtRecipientNameLast.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameLast.TabIndex = 45
@@ -588,7 +588,7 @@ Partial Class IrsForm1099GUc
         Me.txtRecipientNameSuffix.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientNameSuffix.ReadOnly = True
         Me.txtRecipientNameSuffix.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 78)
+        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(4, 81)
         Me.txtRecipientNameSuffix.Name = "txtRecipientNameSuffix"
         Me.txtRecipientNameSuffix.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientNameSuffix.TabIndex = 46
@@ -598,7 +598,7 @@ Partial Class IrsForm1099GUc
         Me.txtCompanyName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCompanyName.ReadOnly = True
         Me.txtCompanyName.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtCompanyName.Location = New System.Drawing.Point(4, 98)
+        Me.txtCompanyName.Location = New System.Drawing.Point(4, 102)
         Me.txtCompanyName.Name = "txtCompanyName"
         Me.txtCompanyName.Size = New System.Drawing.Size(370, 18)
         Me.txtCompanyName.TabIndex = 47
@@ -610,9 +610,9 @@ Partial Class IrsForm1099GUc
         Me.Panel5.Controls.Add(Me.Label70)
         Me.Panel5.Controls.Add(Me.txtAmtRTAA)
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Location = New System.Drawing.Point(380, 216)
+        Me.Panel5.Location = New System.Drawing.Point(380, 230)
         Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(190, 120)
+        Me.Panel5.Size = New System.Drawing.Size(190, 126)
         Me.Panel5.TabIndex = 48
         '
         'Label73
@@ -657,9 +657,9 @@ Partial Class IrsForm1099GUc
         Me.Panel24.Controls.Add(Me.Label69)
         Me.Panel24.Controls.Add(Me.txtAmtGrants)
         Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Location = New System.Drawing.Point(570, 216)
+        Me.Panel24.Location = New System.Drawing.Point(570, 230)
         Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(190, 120)
+        Me.Panel24.Size = New System.Drawing.Size(190, 126)
         Me.Panel24.TabIndex = 53
         '
         'Label71
@@ -704,9 +704,9 @@ Partial Class IrsForm1099GUc
         Me.Panel1.Controls.Add(Me.txtRecipientAddressLine2)
         Me.Panel1.Controls.Add(Me.txtRecipientAddressCityStateZip)
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Location = New System.Drawing.Point(0, 336)
+        Me.Panel1.Location = New System.Drawing.Point(0, 356)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(380, 80)
+        Me.Panel1.Size = New System.Drawing.Size(380, 84)
         Me.Panel1.TabIndex = 58
         '
         'Label67
@@ -733,7 +733,7 @@ Partial Class IrsForm1099GUc
         Me.txtRecipientAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressLine2.ReadOnly = True
         Me.txtRecipientAddressLine2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 38)
+        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 39)
         Me.txtRecipientAddressLine2.Name = "txtRecipientAddressLine2"
         Me.txtRecipientAddressLine2.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressLine2.TabIndex = 61
@@ -743,7 +743,7 @@ Partial Class IrsForm1099GUc
         Me.txtRecipientAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtRecipientAddressCityStateZip.ReadOnly = True
         Me.txtRecipientAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 58)
+        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 60)
         Me.txtRecipientAddressCityStateZip.Name = "txtRecipientAddressCityStateZip"
         Me.txtRecipientAddressCityStateZip.Size = New System.Drawing.Size(370, 18)
         Me.txtRecipientAddressCityStateZip.TabIndex = 62
@@ -755,9 +755,9 @@ Partial Class IrsForm1099GUc
         Me.Panel6.Controls.Add(Me.Label29)
         Me.Panel6.Controls.Add(Me.txtAmtAgriculture)
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Location = New System.Drawing.Point(380, 336)
+        Me.Panel6.Location = New System.Drawing.Point(380, 356)
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(190, 80)
+        Me.Panel6.Size = New System.Drawing.Size(190, 84)
         Me.Panel6.TabIndex = 63
         '
         'Label68
@@ -800,9 +800,9 @@ Partial Class IrsForm1099GUc
         Me.Panel7.Controls.Add(Me.Label43)
         Me.Panel7.Controls.Add(Me.chkIsTradeIncome)
         Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Location = New System.Drawing.Point(570, 336)
+        Me.Panel7.Location = New System.Drawing.Point(570, 356)
         Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(190, 80)
+        Me.Panel7.Size = New System.Drawing.Size(190, 84)
         Me.Panel7.TabIndex = 68
         '
         'Label43
@@ -828,9 +828,9 @@ Partial Class IrsForm1099GUc
         Me.Panel9.Controls.Add(Me.txtAccountNumber)
         Me.Panel9.Controls.Add(Me.chkIsSecondTaxIdNotice)
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Location = New System.Drawing.Point(0, 416)
+        Me.Panel9.Location = New System.Drawing.Point(0, 440)
         Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(190, 60)
+        Me.Panel9.Size = New System.Drawing.Size(190, 62)
         Me.Panel9.TabIndex = 71
         '
         'Label10
@@ -852,7 +852,7 @@ Partial Class IrsForm1099GUc
         '
         'chkIsSecondTaxIdNotice
         '
-        Me.chkIsSecondTaxIdNotice.Location = New System.Drawing.Point(4, 38)
+        Me.chkIsSecondTaxIdNotice.Location = New System.Drawing.Point(4, 39)
         Me.chkIsSecondTaxIdNotice.Name = "chkIsSecondTaxIdNotice"
         Me.chkIsSecondTaxIdNotice.Size = New System.Drawing.Size(180, 18)
         Me.chkIsSecondTaxIdNotice.TabIndex = 74
@@ -865,9 +865,9 @@ Partial Class IrsForm1099GUc
         Me.Panel27.Controls.Add(Me.Label45)
         Me.Panel27.Controls.Add(Me.txtAmtMarketGain)
         Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel27.Location = New System.Drawing.Point(190, 416)
+        Me.Panel27.Location = New System.Drawing.Point(190, 440)
         Me.Panel27.Name = "Panel27"
-        Me.Panel27.Size = New System.Drawing.Size(190, 60)
+        Me.Panel27.Size = New System.Drawing.Size(190, 62)
         Me.Panel27.TabIndex = 75
         '
         'Label32
@@ -912,9 +912,9 @@ Partial Class IrsForm1099GUc
         Me.Panel26.Controls.Add(Me.txtState1)
         Me.Panel26.Controls.Add(Me.txtState2)
         Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Location = New System.Drawing.Point(380, 416)
+        Me.Panel26.Location = New System.Drawing.Point(380, 440)
         Me.Panel26.Name = "Panel26"
-        Me.Panel26.Size = New System.Drawing.Size(126, 60)
+        Me.Panel26.Size = New System.Drawing.Size(126, 62)
         Me.Panel26.TabIndex = 80
         '
         'Label41
@@ -946,7 +946,7 @@ Partial Class IrsForm1099GUc
         'txtState2
         '
         Me.txtState2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtState2.Location = New System.Drawing.Point(4, 38)
+        Me.txtState2.Location = New System.Drawing.Point(4, 39)
         Me.txtState2.Name = "txtState2"
         Me.txtState2.Size = New System.Drawing.Size(116, 18)
         Me.txtState2.TabIndex = 84
@@ -958,9 +958,9 @@ Partial Class IrsForm1099GUc
         Me.Panel25.Controls.Add(Me.txtStateIDNo1)
         Me.Panel25.Controls.Add(Me.txtStateIDNo2)
         Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Location = New System.Drawing.Point(506, 416)
+        Me.Panel25.Location = New System.Drawing.Point(506, 440)
         Me.Panel25.Name = "Panel25"
-        Me.Panel25.Size = New System.Drawing.Size(127, 60)
+        Me.Panel25.Size = New System.Drawing.Size(127, 62)
         Me.Panel25.TabIndex = 85
         '
         'Label42
@@ -992,7 +992,7 @@ Partial Class IrsForm1099GUc
         'txtStateIDNo2
         '
         Me.txtStateIDNo2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtStateIDNo2.Location = New System.Drawing.Point(4, 38)
+        Me.txtStateIDNo2.Location = New System.Drawing.Point(4, 39)
         Me.txtStateIDNo2.Name = "txtStateIDNo2"
         Me.txtStateIDNo2.Size = New System.Drawing.Size(117, 18)
         Me.txtStateIDNo2.TabIndex = 89
@@ -1006,9 +1006,9 @@ Partial Class IrsForm1099GUc
         Me.Panel28.Controls.Add(Me.Label14)
         Me.Panel28.Controls.Add(Me.txtStateTaxWithheld2)
         Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel28.Location = New System.Drawing.Point(633, 416)
+        Me.Panel28.Location = New System.Drawing.Point(633, 440)
         Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(127, 60)
+        Me.Panel28.Size = New System.Drawing.Size(127, 62)
         Me.Panel28.TabIndex = 90
         '
         'Label37
@@ -1049,7 +1049,7 @@ Partial Class IrsForm1099GUc
         'Label14
         '
         Me.Label14.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label14.Location = New System.Drawing.Point(2, 40)
+        Me.Label14.Location = New System.Drawing.Point(2, 41)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(10, 14)
         Me.Label14.TabIndex = 95
@@ -1058,7 +1058,7 @@ Partial Class IrsForm1099GUc
         'txtStateTaxWithheld2
         '
         Me.txtStateTaxWithheld2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtStateTaxWithheld2.Location = New System.Drawing.Point(14, 38)
+        Me.txtStateTaxWithheld2.Location = New System.Drawing.Point(14, 39)
         Me.txtStateTaxWithheld2.Name = "txtStateTaxWithheld2"
         Me.txtStateTaxWithheld2.Size = New System.Drawing.Size(107, 18)
         Me.txtStateTaxWithheld2.TabIndex = 96
@@ -1066,7 +1066,7 @@ Partial Class IrsForm1099GUc
         'lblSSNMessage
         '
         Me.lblSSNMessage.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.lblSSNMessage.Location = New System.Drawing.Point(4, 478)
+        Me.lblSSNMessage.Location = New System.Drawing.Point(4, 504)
         Me.lblSSNMessage.Name = "lblSSNMessage"
         Me.lblSSNMessage.Size = New System.Drawing.Size(500, 14)
         Me.lblSSNMessage.TabIndex = 97
@@ -1075,7 +1075,7 @@ Partial Class IrsForm1099GUc
         'Label30
         '
         Me.Label30.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label30.Location = New System.Drawing.Point(4, 512)
+        Me.Label30.Location = New System.Drawing.Point(4, 538)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(120, 14)
         Me.Label30.TabIndex = 98
@@ -1084,7 +1084,7 @@ Partial Class IrsForm1099GUc
         'Label17
         '
         Me.Label17.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label17.Location = New System.Drawing.Point(128, 512)
+        Me.Label17.Location = New System.Drawing.Point(128, 538)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(120, 14)
         Me.Label17.TabIndex = 99
@@ -1093,7 +1093,7 @@ Partial Class IrsForm1099GUc
         'Label20
         '
         Me.Label20.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label20.Location = New System.Drawing.Point(252, 512)
+        Me.Label20.Location = New System.Drawing.Point(252, 538)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(120, 14)
         Me.Label20.TabIndex = 100
@@ -1102,7 +1102,7 @@ Partial Class IrsForm1099GUc
         'Label57
         '
         Me.Label57.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label57.Location = New System.Drawing.Point(376, 512)
+        Me.Label57.Location = New System.Drawing.Point(376, 538)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(250, 14)
         Me.Label57.TabIndex = 101
@@ -1111,7 +1111,7 @@ Partial Class IrsForm1099GUc
         'Label24_17
         '
         Me.Label24_17.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label24_17.Location = New System.Drawing.Point(630, 512)
+        Me.Label24_17.Location = New System.Drawing.Point(630, 538)
         Me.Label24_17.Name = "Label24_17"
         Me.Label24_17.Size = New System.Drawing.Size(120, 14)
         Me.Label24_17.TabIndex = 102
@@ -1120,7 +1120,7 @@ Partial Class IrsForm1099GUc
         'Label33
         '
         Me.Label33.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label33.Location = New System.Drawing.Point(4, 527)
+        Me.Label33.Location = New System.Drawing.Point(4, 553)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(250, 14)
         Me.Label33.TabIndex = 103
@@ -1129,7 +1129,7 @@ Partial Class IrsForm1099GUc
         'Label18
         '
         Me.Label18.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label18.Location = New System.Drawing.Point(258, 527)
+        Me.Label18.Location = New System.Drawing.Point(258, 553)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(120, 14)
         Me.Label18.TabIndex = 104
@@ -1138,7 +1138,7 @@ Partial Class IrsForm1099GUc
         'Label24_8
         '
         Me.Label24_8.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label24_8.Location = New System.Drawing.Point(382, 527)
+        Me.Label24_8.Location = New System.Drawing.Point(382, 553)
         Me.Label24_8.Name = "Label24_8"
         Me.Label24_8.Size = New System.Drawing.Size(250, 14)
         Me.Label24_8.TabIndex = 105
@@ -1147,7 +1147,7 @@ Partial Class IrsForm1099GUc
         'Label24_12
         '
         Me.Label24_12.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label24_12.Location = New System.Drawing.Point(4, 542)
+        Me.Label24_12.Location = New System.Drawing.Point(4, 568)
         Me.Label24_12.Name = "Label24_12"
         Me.Label24_12.Size = New System.Drawing.Size(250, 14)
         Me.Label24_12.TabIndex = 106
@@ -1156,7 +1156,7 @@ Partial Class IrsForm1099GUc
         'Label22
         '
         Me.Label22.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label22.Location = New System.Drawing.Point(258, 542)
+        Me.Label22.Location = New System.Drawing.Point(258, 568)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(120, 14)
         Me.Label22.TabIndex = 107
@@ -1165,7 +1165,7 @@ Partial Class IrsForm1099GUc
         'Label1
         '
         Me.Label1.Font = New System.Drawing.Font("Arial", 7.0!)
-        Me.Label1.Location = New System.Drawing.Point(382, 542)
+        Me.Label1.Location = New System.Drawing.Point(382, 568)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(120, 14)
         Me.Label1.TabIndex = 108
@@ -1207,7 +1207,7 @@ Partial Class IrsForm1099GUc
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Label1)
         Me.Name = "IrsForm1099GUc"
-        Me.Size = New System.Drawing.Size(762, 558)
+        Me.Size = New System.Drawing.Size(762, 584)
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
         Me.Panel10.ResumeLayout(False)
