@@ -57,21 +57,13 @@ Partial Public Class MdiHostVm
         Return If(registered IsNot Nothing AndAlso Not IsDBNull(registered) AndAlso CBool(registered), "True", "False")
     End Function
 
-    ''' <summary>
-    ''' True while the e-file offer has not been answered (OptionToEfile 'NotNow'); the column is
-    ''' added first where the database lacks it.
-    ''' </summary>
+    ''' <summary>True while the e-file offer has not been answered (OptionToEfile 'NotNow', as the update sets it).</summary>
     Public Function CheckOptionToEfile() As Boolean
-        Try
-            DbUtils.ExecuteSqLiteDataset(ConnectionString, QueryBuilder.IsExistedOptionToEfile)
-        Catch ex As SQLiteException
-            DbUtils.ExecuteSqLiteNonQuery(ConnectionString, QueryBuilder.CreateOptionToEfilePreparer)
-        End Try
         Dim answer = DbUtils.ExecuteSqLiteScalar(ConnectionString, "SELECT OptionToEfile FROM Preparer ORDER BY Id LIMIT 1;")
         Return answer IsNot Nothing AndAlso (IsDBNull(answer) OrElse CStr(answer) = "NotNow")
     End Function
 
-    ''' <summary>Saves the answer to the e-file offer ('Yes' or 'No'), so it is not asked again.</summary>
+    ''' <summary>Saves the answer to the e-file offer ('No': do not show it again).</summary>
     Public Sub SaveOptionToEfile(ByVal answer As String)
         DbUtils.ExecuteSqLiteNonQuery(ConnectionString, "UPDATE Preparer SET OptionToEfile = @OptionToEfile;",
                                       New SQLiteParameter() {New SQLiteParameter("@OptionToEfile", answer)})
