@@ -5,23 +5,26 @@ Imports System.IO
 Public Class BackupAndImportTests
 
     <Fact>
-    Public Sub BackupIsWrittenAndRestoredFromIt()
-        Using db As New TestDatabase(), dialogs As New Dialogs(DialogResult.OK, DialogResult.OK)
+    Public Sub UtilitiesBackupRestoreWritesABackupAndRestoresIt()
+        Using db As New TestDatabase(), started As New StartedHost(db)
             Dim folder = Directory.CreateDirectory(Path.Combine(db.Folder, "backups")).FullName
-            Dim form = New BackupRestore()
-            form.Show()
-            form.txtBackupFolder.Text = folder
-            form.cmdBackup.PerformClick()
-            Dim backup = Directory.GetFiles(folder).Single()
-            Assert.Equal(backup, form.txtRestoreFile.Text)
-
-            db.Execute("INSERT INTO BusinessEntity (EntityName1) VALUES ('made after the backup')")
-            form.cmdRestore.PerformClick()
-            form.Close()
-
+            ' Worked after the answering tick, so that the message boxes it opens are answered in turn.
+            Dim backUp = Sub(f As Form) f.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Dim form = CType(f, BackupRestore)
+                    form.txtBackupFolder.Text = folder
+                    form.cmdBackup.PerformClick()
+                    db.Execute("INSERT INTO BusinessEntity (EntityName1) VALUES ('made after the backup')")
+                    form.cmdRestore.PerformClick()
+                    form.Close()
+                End Sub))
+            Using dialogs As New Dialogs(CType(backUp, Action(Of Form)), DialogResult.OK, DialogResult.OK)
+                started.Host.mnuBakRes.PerformClick()
+                Assert.Contains("backed up to", dialogs.Texts(1))
+                Assert.Contains("restored from", dialogs.Texts(2))
+            End Using
+            Assert.Single(Directory.GetFiles(folder))
             Assert.Equal(0L, db.Query("SELECT COUNT(*) AS n FROM BusinessEntity").Rows(0)("n"))
-            Assert.Contains("backed up to", dialogs.Texts(0))
-            Assert.Contains("restored from", dialogs.Texts(1))
         End Using
     End Sub
 
@@ -46,23 +49,28 @@ Public Class BackupAndImportTests
     End Sub
 
     <Fact>
-    Public Sub PriorYearPayersAndRecipientsAreImported()
-        Using db As New TestDatabase(), dialogs As New Dialogs(DialogResult.OK)
+    Public Sub ImportPriorYearBringsLastYearsPayersAndRecipients()
+        Using db As New TestDatabase(), started As New StartedHost(db)
             Dim prior = MakePriorYear(db, "INSERT INTO BusinessEntity (Id, EntityName1) VALUES (1, 'Prior Payer'), (2, 'Prior Recipient');
                 INSERT INTO Filer (Id, FilerEntityId) VALUES (7, 1); INSERT INTO Recipient (FilerId, RecipientEntityId) VALUES (7, 2);")
-            Dim form = New RollOverData()
-            form.txtPath.Text = New RolloverDataVm().CheckLastYearDataImport()
-            Assert.Equal(prior, form.txtPath.Text)
-            form.Show()
-            form.cmdImport.PerformClick()
-            form.Close()
+            Dim path As String = Nothing
+            Dim import = Sub(f As Form) f.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Dim form = CType(f, RollOverData)
+                    path = form.txtPath.Text
+                    form.cmdImport.PerformClick()
+                End Sub))
+            Using dialogs As New Dialogs(CType(import, Action(Of Form)), DialogResult.OK)
+                started.Host.mnuImportLastYear.PerformClick()
+                Assert.Equal(prior, path)
+                Assert.Contains("1 payer(s)", dialogs.Texts(1))
+            End Using
 
             Dim imported = db.Query("SELECT p.EntityName1 AS payer, r.EntityName1 AS recipient FROM Recipient
                 INNER JOIN Filer ON Filer.Id = Recipient.FilerId INNER JOIN BusinessEntity p ON p.Id = Filer.FilerEntityId
                 INNER JOIN BusinessEntity r ON r.Id = Recipient.RecipientEntityId")
             Assert.Equal("Prior Payer", imported.Rows.Cast(Of DataRow)().Single()("payer"))
             Assert.Equal("Prior Recipient", imported.Rows(0)("recipient"))
-            Assert.Contains("1 payer(s)", dialogs.Texts.Single())
             Assert.Equal("NoAction", New RolloverDataVm().CheckLastYearDataImport())
         End Using
     End Sub
