@@ -47,4 +47,20 @@ Public Class StartTests
             Assert.Equal(0L, db.Query("PRAGMA freelist_count").Rows(0)(0))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EfileOfferAnsweredDoNotShowAgainIsNotMadeAgain()
+        Dim doNotShow = Sub(f As Form)
+                            CType(f, OptionToEfile).chkDoNotShow.Checked = True
+                            CType(f, OptionToEfile).cmdOK.PerformClick()
+                        End Sub
+        Using db As New TestDatabase()
+            Using started As New StartedHost(db, DialogResult.OK, CType(doNotShow, Action(Of Form)))
+                Assert.StartsWith("E-file Your Forms", started.StartDialogs(1))
+            End Using
+            Using started As New StartedHost(db)
+                Assert.DoesNotContain(started.StartDialogs, Function(t) t.StartsWith("E-file Your Forms"))
+            End Using
+        End Using
+    End Sub
 End Class
