@@ -38,10 +38,12 @@ Public Class PayersTests
 
     <Fact>
     Public Sub TwoPayersWithEinAndSsnAreListedAndTheirTaxIdsStoredEncrypted()
-        Using db As New TestDatabase(), screen As New ManagePayersAndRecipients(New MdiHostVm()), answers As New Dialogs(
+        Using db As New TestDatabase(), started As New StartedHost(db), answers As New Dialogs(
                 FillAndSave(False, "txtPayerName", "Acme Supply", "txtTaxId", "123456789", "txtCity", "Springfield"),
                 FillAndSave(True, "txtPayerName", "Jane Payer", "txtTaxId", "987-65-4321", "txtEmail", "jane@example.com"))
-            screen.Show()
+            ' Data > Manage Payers & Recipients opens the screen inside the main window.
+            started.Host.mnuManageFilersAndRecipients.PerformClick()
+            Dim screen = started.Host.MdiChildren.OfType(Of ManagePayersAndRecipients)().Single()
             Click(screen, "btnAddPayer")
             Click(screen, "btnAddPayer")
 
