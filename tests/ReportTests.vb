@@ -5,14 +5,16 @@ Public Class ReportTests
 
     <Fact>
     Public Sub MasterReportListsThePayersAndOnItsButtonTheirPayees()
-        Using db As New TestDatabase(), dialogs As New Dialogs()
+        Using db As New TestDatabase()
             Dim acme = AddPayer("Acme Corp", "12-3456789")
             Dim bolt = AddPayer("Bolt LLC", "98-7654321")
             AddPayee(acme, "Ann", "Avery", "111-22-3333")
             AddPayee(bolt, "Bob", "Brown", "444-55-6666")
             AddPayee(bolt, "Cy", "Cole", "777-88-9999")
 
-            Using viewer = ReportContainer.OpenReport("Master Database Report")
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                started.Host.mnuMaster.PerformClick()
+                Dim viewer = started.Host.MdiChildren.OfType(Of ReportContainer)().Single()
                 Assert.Equal("PayerList", Title(viewer))
                 Dim payers = Rows(viewer)
                 Assert.Equal({"Acme Corp", "Bolt LLC"}, payers.Select(Function(r) r("P_NAME")))
@@ -27,8 +29,8 @@ Public Class ReportTests
 
                 CType(viewer.Controls("btReport"), Button).PerformClick()
                 Assert.Equal(2, Rows(viewer).Count)
+                Assert.Empty(dialogs.Texts)
             End Using
-            Assert.Empty(dialogs.Texts)
         End Using
     End Sub
 
