@@ -110,7 +110,7 @@ Partial Public Class IrsFormW2GUc
         txtFirstId.Text = BaseIrsFormVm.DtTax.Rows(0).Item("FirstId").ToString.Trim
         txtSecondId.Text = BaseIrsFormVm.DtTax.Rows(0).Item("SecondId").ToString.Trim
         txtStateName.Text = BaseIrsFormVm.DtTax.Rows(0).Item("StateName").ToString.Trim.ToUpper
-        txtStateId.Text = BaseIrsFormVm.DtTax.Rows(0).Item("StateId1").ToString.Trim
+        txtStateId.Text = BaseIrsFormVm.DtTax.Rows(0).Item("StateId").ToString.Trim
         txtStateWinnings.Text = GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0).Item("StateWinnings").ToString)
         txtStateTaxWithheld.Text = GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0).Item("StateTaxWithheld").ToString)
         txtLocalWinnings.Text = GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0).Item("LocalWinnings").ToString)

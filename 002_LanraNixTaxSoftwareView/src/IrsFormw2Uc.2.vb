@@ -190,11 +190,11 @@ Partial Public Class IrsFormw2Uc
         Vm.IsRetirementPlan = cbIsRetirementPlan.CheckState
         Vm.IsThirdPartySickPay = cbIsThirdPartySickPay.CheckState
         Vm.OtherLine1 = txtOtherLine1.Text
-        Vm.OtherAmtLine1 = txtOtherAmt1.Text
+        Vm.OtherAmtLine1 = txtOtherAmt1.Text.Replace(",", String.Empty)
         Vm.OtherLine2 = txtOtherLine2.Text
-        Vm.OtherAmtLine2 = txtOtherAmt2.Text
+        Vm.OtherAmtLine2 = txtOtherAmt2.Text.Replace(",", String.Empty)
         Vm.OtherLine3 = txtOtherLine3.Text
-        Vm.OtherAmtLine3 = txtOtherAmt3.Text
+        Vm.OtherAmtLine3 = txtOtherAmt3.Text.Replace(",", String.Empty)
 
         Vm.StateCode1 = txtStateCode1.Text
         Vm.StateCode2 = txtStateCode2.Text

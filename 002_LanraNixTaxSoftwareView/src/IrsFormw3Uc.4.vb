@@ -135,7 +135,7 @@ Partial Public Class IrsFormw3Uc
         ' the warning in Save.
         If cbIsThirdPartySickPay.CheckState <> CheckState.Unchecked Then
             Vm.ThirdPartySickPay = txtThirdPartySickPay.Text
-            Vm.IncomeBySickPay = txtIncomeBySickPay.Text
+            Vm.IncomeBySickPay = txtIncomeBySickPay.Text.Replace(",", String.Empty)
         Else
             Vm.ThirdPartySickPay = String.Empty
             Vm.IncomeBySickPay = String.Empty
@@ -149,22 +149,22 @@ Partial Public Class IrsFormw3Uc
         Vm.Email = txtEmail.Text
         Vm.OfficeOnly = txtOfficeOnly.Text
 
-        Vm.Wages = txtWages.Text
-        Vm.FedTax = txtFedIncomeTWH.Text
-        Vm.SsWages = txtSSWages.Text
-        Vm.SsTax = txtSSTWH.Text
-        Vm.MedicareWagesTips = txtMedicareWagesTips.Text
-        Vm.MedicareTax = txtMedicareTWH.Text
-        Vm.SsTips = txtSSTips.Text
-        Vm.AllocatedTips = txtAllocatedTips.Text
-        Vm.DependentCareBenefits = txtDependentCareBenefits.Text
-        Vm.NonqualifiedPlans = txtNonqualifiedPlans.Text
-        Vm.DeferredCompensation = txtDeferredCompensation.Text
+        Vm.Wages = txtWages.Text.Replace(",", String.Empty)
+        Vm.FedTax = txtFedIncomeTWH.Text.Replace(",", String.Empty)
+        Vm.SsWages = txtSSWages.Text.Replace(",", String.Empty)
+        Vm.SsTax = txtSSTWH.Text.Replace(",", String.Empty)
+        Vm.MedicareWagesTips = txtMedicareWagesTips.Text.Replace(",", String.Empty)
+        Vm.MedicareTax = txtMedicareTWH.Text.Replace(",", String.Empty)
+        Vm.SsTips = txtSSTips.Text.Replace(",", String.Empty)
+        Vm.AllocatedTips = txtAllocatedTips.Text.Replace(",", String.Empty)
+        Vm.DependentCareBenefits = txtDependentCareBenefits.Text.Replace(",", String.Empty)
+        Vm.NonqualifiedPlans = txtNonqualifiedPlans.Text.Replace(",", String.Empty)
+        Vm.DeferredCompensation = txtDeferredCompensation.Text.Replace(",", String.Empty)
         Vm.StateCode = cbbState.SelectedText
-        Vm.StateWages = txtStateWages.Text
-        Vm.StateIncome = txtStateIncome.Text
-        Vm.LocalWages = txtLocalWages.Text
-        Vm.LocalIncome = txtLocalIncome.Text
+        Vm.StateWages = txtStateWages.Text.Replace(",", String.Empty)
+        Vm.StateIncome = txtStateIncome.Text.Replace(",", String.Empty)
+        Vm.LocalWages = txtLocalWages.Text.Replace(",", String.Empty)
+        Vm.LocalIncome = txtLocalIncome.Text.Replace(",", String.Empty)
         ' This later assignment is the one that sticks, so StateCode ends as the combo's displayed
         ' text.
         Vm.StateCode = cbbState.Text
