@@ -9,7 +9,7 @@ Public Class FormsCTests
         Dim p = {New SQLiteParameter("@Ein", DataEncryption.Encrypt("12-3456789")), New SQLiteParameter("@Ssn", DataEncryption.Encrypt(ssn)),
                  New SQLiteParameter("@First", first), New SQLiteParameter("@Last", last)}
         DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString,
-            "INSERT INTO BusinessEntity (TaxId, EntityName1, AddressCountryCode, CompKindOfPayer, CompKindOfEmployer) VALUES (@Ein, 'Employer Inc', 'US', '941 (Regular)', 'None Apply');
+            "INSERT INTO BusinessEntity (TaxId, IsTaxIdSsn, EntityName1, AddressCountryCode, CompKindOfPayer, CompKindOfEmployer) VALUES (@Ein, 0, 'Employer Inc', 'US', '941 (Regular)', 'None Apply');
              INSERT INTO Filer (FilerEntityId) VALUES (last_insert_rowid());
              INSERT INTO BusinessEntity (TaxId, IsTaxIdSsn, PersNameFirst, PersNameLast, AddressCountryCode, AddressCity, AddressStateOrProvince) VALUES (@Ssn, 1, @First, @Last, 'US', 'Albany', 'NY');
              INSERT INTO Recipient (FilerId, RecipientEntityId) VALUES ((SELECT MAX(Id) FROM Filer), last_insert_rowid());", p)
