@@ -528,3 +528,29 @@ CREATE VIEW viewForm1094BPerRecipientPerFiler AS SELECT 1 AS x;
 CREATE VIEW viewForm1094CPerRecipientPerFiler AS SELECT 1 AS x;
 CREATE VIEW viewForm1095BPerRecipientPerFiler AS SELECT 1 AS x;
 CREATE VIEW viewForm1095CPerRecipientPerFiler AS SELECT 1 AS x;
+-- ===== filing deadlines (Help > Important Filing Deadlines), one row a form for each edition (SoftwareVersion: LSL, TFP, ACA) =====
+CREATE TABLE IF NOT EXISTS FilingDeadlines (Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL, FormType VARCHAR(20), RecipientCopy VARCHAR(25), PaperFiling VARCHAR(25), ElectronicFiling VARCHAR(25), SoftwareVersion VARCHAR(25));
+INSERT INTO FilingDeadlines (FormType, RecipientCopy, PaperFiling, ElectronicFiling, SoftwareVersion) VALUES
+  ('1094-B', 'N/A', 'February 28', 'March 31', 'LSL'), ('1094-C', 'N/A', 'February 28', 'March 31', 'LSL'),
+  ('1095-B', 'March 2', 'February 28', 'March 31', 'LSL'), ('1095-C', 'March 2', 'February 28', 'March 31', 'LSL'),
+  ('1096', 'N/A', 'February 28', 'March 31', 'LSL'), ('1098', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1098-E', 'January 31', 'February 28', 'March 31', 'LSL'), ('1098-T', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-A', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-B', 'February 15**', 'February 28', 'March 31', 'LSL'),
+  ('1099-C', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-CAP', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-DIV', 'January 31**', 'February 28', 'March 31', 'LSL'), ('1099-G', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-INT', 'January 31**', 'February 28', 'March 31', 'LSL'), ('1099-LTC', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-MISC', 'January 31', 'February 28*', 'January 31**', 'LSL'), ('1099-OID', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-PATR', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-Q', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-R', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-S', 'February 15', 'February 28', 'March 31', 'LSL'),
+  ('1099-SA', 'January 31', 'February 28', 'March 31', 'LSL'), ('3921', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('3922', 'January 31', 'February 28', 'March 31', 'LSL'), ('5498', 'May 31', 'May 31', 'May 31', 'LSL'),
+  ('5498-ESA', 'April 30', 'May 31', 'May 31', 'LSL'), ('5498-SA', 'May 31', 'May 31', 'May 31', 'LSL'),
+  ('W-2', 'January 31', 'January 31', 'January 31', 'LSL'), ('W-2C', 'As soon as possible', 'As soon as possible', 'As soon as possible', 'LSL'),
+  ('W-2G', 'January 31', 'February 28', 'March 31', 'LSL'), ('W-3', 'N/A', 'January 31', 'January 31', 'LSL'),
+  ('W-3C', 'N/A', 'As soon as possible', 'As soon as possible', 'LSL');
+INSERT INTO FilingDeadlines (FormType, RecipientCopy, PaperFiling, ElectronicFiling, SoftwareVersion)
+  SELECT FormType, RecipientCopy, PaperFiling, ElectronicFiling, 'TFP' FROM FilingDeadlines WHERE SoftwareVersion = 'LSL'
+  AND FormType IN ('1096', '1098', '1098-T', '1099-B', '1099-C', '1099-DIV', '1099-INT', '1099-MISC', '1099-R', '1099-S', 'W-2', 'W-3') ORDER BY Id;
+INSERT INTO FilingDeadlines (FormType, RecipientCopy, PaperFiling, ElectronicFiling, SoftwareVersion)
+  SELECT FormType, RecipientCopy, PaperFiling, ElectronicFiling, 'ACA' FROM FilingDeadlines WHERE SoftwareVersion = 'LSL'
+  AND FormType IN ('1094-B', '1094-C', '1095-B', '1095-C') ORDER BY Id;
