@@ -6,6 +6,38 @@ Public Class HelpTests
     End Function
 
     <Fact>
+    Public Sub TutorialOpensOnTheAskedPageAndDoNotShowAgainHolds()
+        Using db As New TestDatabase()
+            BaseVm.SoftwareTitle = "TFP for 2019"
+            Assert.True(New TutorialOnScreenVm().CheckTutorial())
+            Using t As New TutorialOnScreen()
+                t.Show()
+                ' As the form-entry window's print button asks: the print page, where Next is hidden.
+                t.tabTutorial.SelectedIndex = 4
+                t.TabACAguide.SelectedIndex = 4
+                Assert.True(t.tabTutorial.Visible)
+                Assert.False(t.TabACAguide.Visible)
+                Assert.Same(t.tabTutorial_TabPage4, t.tabTutorial.SelectedTab)
+                Assert.False(t.cmdNext.Visible)
+                Assert.Contains("Print Forms", t.msgPrint_1.Text)
+                t.tabTutorial.SelectedIndex = 0
+                t.cmdNext.PerformClick()
+                Assert.Same(t.tabTutorial_TabPage1, t.tabTutorial.SelectedTab)
+                t.chkDoNotShow.CheckState = CheckState.Checked
+            End Using
+            Assert.False(New TutorialOnScreenVm().CheckTutorial())
+
+            BaseVm.SoftwareTitle = "2019 ACA Software by LanraNix"
+            Using t As New TutorialOnScreen()
+                t.Show()
+                Assert.True(t.TabACAguide.Visible)
+                Assert.True(t.chkDoNotShow.Checked)
+                Assert.Contains("Add New Company", t.msgACA1_2.Text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FteCalculatorCountsPartTimeHoursAndRefusesNegativeEntries()
         Using db As New TestDatabase(), f As New FteCalculator()
             f.Show()

@@ -231,34 +231,33 @@ Partial Friend Class TutorialOnScreen
         Me.Cursor = Cursors.Default
     End Sub
     ''' <summary>
-    ''' This handler and the ones below have no Handles clause. They run only when attached with
-    ''' AddHandler.
+    ''' The ACA guide's links: support site, video and the employee guide.
     ''' </summary>
-    Private Sub lbSupportACAstep4_Click(sender As Object, e As EventArgs)
+    Private Sub lbSupportACAstep4_Click(sender As Object, e As EventArgs) Handles lbSupportACAstep4.Click
         SupportWebSite()
     End Sub
 
-    Private Sub lbVideoACA_Click(sender As Object, e As EventArgs)
+    Private Sub lbVideoACA_Click(sender As Object, e As EventArgs) Handles lbVideoACA.Click
         HowToUse()
     End Sub
 
-    Private Sub lbSupportACA_Click(sender As Object, e As EventArgs)
+    Private Sub lbSupportACA_Click(sender As Object, e As EventArgs) Handles lbSupportACA.Click
         SupportWebSite()
     End Sub
 
-    Private Sub lbSupportACAstep1_Click(sender As Object, e As EventArgs)
+    Private Sub lbSupportACAstep1_Click(sender As Object, e As EventArgs) Handles lbSupportACAstep1.Click
         SupportWebSite()
     End Sub
 
-    Private Sub lbSupportACAstep2_Click(sender As Object, e As EventArgs)
+    Private Sub lbSupportACAstep2_Click(sender As Object, e As EventArgs) Handles lbSupportACAstep2.Click
         SupportWebSite()
     End Sub
 
-    Private Sub lbSupportACAstep3_Click(sender As Object, e As EventArgs)
+    Private Sub lbSupportACAstep3_Click(sender As Object, e As EventArgs) Handles lbSupportACAstep3.Click
         SupportWebSite()
     End Sub
 
-    Private Sub lbEmployeeACA_Click(sender As Object, e As EventArgs)
+    Private Sub lbEmployeeACA_Click(sender As Object, e As EventArgs) Handles lbEmployeeACA.Click
         HowToCreateForm()
     End Sub
 
@@ -506,7 +505,7 @@ Partial Friend Class TutorialOnScreen
     ''' Applies the same rule to the ACA tabs and shares the single cmdNext with tabTutorial. Index
     ''' 4 hides the button.
     ''' </summary>
-    Private Sub TabACAguide_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TabACAguide_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabACAguide.SelectedIndexChanged
         Static PrevTabIndex As Integer = TabACAguide.SelectedIndex
 
         If TabACAguide.SelectedIndex = 4 Then
