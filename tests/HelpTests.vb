@@ -72,3 +72,56 @@ Public Class HelpTests
         End Using
     End Sub
 End Class
+
+''' <summary>[Help]: Utilities > Import Current Year Tax Forms.</summary>
+Public Class ImportCurrentYearTests
+
+    ''' <summary>A workbook of one sheet of text cells (the smallest .xlsx a spreadsheet program writes).</summary>
+    Private Shared Sub WriteWorkbook(ByVal fileName As String, ByVal sheet As String, ByVal rows As String()())
+        Const Main = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"
+        Const Rel = "http://schemas.openxmlformats.org/officeDocument/2006/relationships"
+        Const PkgRel = "http://schemas.openxmlformats.org/package/2006/relationships"
+        Dim sheetData = String.Join("", rows.Select(Function(r, i) "<row r=""" & (i + 1) & """>" & String.Join("", r.Select(Function(v, j) _
+            "<c r=""" & ChrW(65 + j) & (i + 1) & """ t=""inlineStr""><is><t>" & Security.SecurityElement.Escape(v) & "</t></is></c>")) & "</row>"))
+        Dim parts As New Dictionary(Of String, String) From {
+            {"[Content_Types].xml", "<Types xmlns=""http://schemas.openxmlformats.org/package/2006/content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
+            {"_rels/.rels", "<Relationships xmlns=""" & PkgRel & """><Relationship Id=""rId1"" Type=""" & Rel & "/officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
+            {"xl/workbook.xml", "<workbook xmlns=""" & Main & """ xmlns:r=""" & Rel & """><sheets><sheet name=""" & sheet & """ sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
+            {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""" & PkgRel & """><Relationship Id=""rId1"" Type=""" & Rel & "/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
+            {"xl/worksheets/sheet1.xml", "<worksheet xmlns=""" & Main & """><sheetData>" & sheetData & "</sheetData></worksheet>"}}
+        Using zip = IO.Compression.ZipFile.Open(fileName, IO.Compression.ZipArchiveMode.Create)
+            For Each p In parts
+                Using w As New IO.StreamWriter(zip.CreateEntry(p.Key).Open())
+                    w.Write("<?xml version=""1.0"" encoding=""UTF-8"" standalone=""yes""?>" & p.Value)
+                End Using
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TwoGoodRowsAreImportedAndTheBadOneIsListed()
+        Using db As New TestDatabase()
+            db.Execute(QueryBuilder.UpdateForm1099DivTemplateRelation())
+            db.Execute("INSERT INTO BusinessEntity (Id, TaxId, EntityName1) VALUES (1, '" & DataEncryption.Encrypt("12-3456789") & "', 'Payer Inc'); INSERT INTO Filer (Id, FilerEntityId) VALUES (1, 1);")
+            Dim workbook = IO.Path.Combine(db.Folder, "forms.xlsx")
+            WriteWorkbook(workbook, "1099-DIV", {
+                ({"ptin", "rtin", "rname1", "rcity", "rstate", "rzip", "f1a", "f4"}),
+                ({"12-3456789", "123-45-6789", "Ann Smith", "Dallas", "TX", "75001", "150.25", "10"}),
+                ({"12-3456789", "987-65-4321", "Bob Jones", "Austin", "TX", "73301", "99", "0"}),
+                ({"12-3456789", "", "Carl Lee", "Waco", "TX", "76701", "12", "0"})})
+
+            Using dialogs As New Dialogs(DialogResult.OK), f As New ImportCurrentYear()
+                f.Show()
+                f.txtFile.Text = workbook
+                f.cmdImport.PerformClick()
+                Assert.Contains("2 forms imported", String.Join("|", dialogs.Texts))
+            End Using
+
+            Assert.Equal(150.25D, CDec(db.Query("SELECT d.AmtTotalDividends FROM IrsFormData1099Div d INNER JOIN Recipient r ON r.Id = d.RecipientId INNER JOIN BusinessEntity e ON e.Id = r.RecipientEntityId WHERE e.EntityName1 = 'Ann Smith'").Rows(0)(0)))
+            Assert.Equal(2L, db.Query("SELECT COUNT(*) FROM IrsFormData1099Div").Rows(0)(0))
+            Dim errors = db.Query("SELECT FormType, RowNumber, ColumnName FROM vwExcelErrors")
+            Assert.Equal(1, errors.Rows.Count)
+            Assert.Equal({"1099-DIV", "4", "rtin"}, errors.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+        End Using
+    End Sub
+End Class

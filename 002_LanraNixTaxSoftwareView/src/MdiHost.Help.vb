@@ -70,6 +70,14 @@ Partial Class MdiHost
         End Using
     End Sub
 
+    Private Sub mnuImportCurrentYear_Click(sender As Object, e As EventArgs) Handles mnuImportCurrentYear.Click
+        CloseForms()
+        If IsDataListOpen() Then Exit Sub
+        Using f As New ImportCurrentYear
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
     ''' <summary>Printer setup: the printer chosen becomes the one printing returns to.</summary>
     Private Sub mnuTaxPrinter_Click(sender As Object, e As EventArgs) Handles mnuTaxPrinter.Click
         Using dlg As New PrintDialog With {.Document = MainCommonDialogPrint, .UseEXDialog = True}
