@@ -52,13 +52,13 @@ Partial Class MdiHost
     ''' </summary>
     Private Sub CheckForUpdate()
         Try
-            Dim address = New Uri(New Uri(My.Application.Info.DirectoryPath & Path.DirectorySeparatorChar), ConfigurationManager.AppSettings("UpdateFeed"))
+            Dim address = New Uri(New Uri(AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & "/"), ConfigurationManager.AppSettings("UpdateFeed"))
             Dim feed As SyndicationFeed
             Using reader = XmlReader.Create(address.AbsoluteUri)
                 feed = SyndicationFeed.Load(reader)
             End Using
             Dim newest As SyndicationItem = Nothing
-            Dim newestVersion = My.Application.Info.Version
+            Dim newestVersion = GetType(MdiHost).Assembly.GetName().Version
             For Each item In feed.Items
                 Dim v As Version = Nothing
                 If Version.TryParse(item.Title.Text.Split(" "c).Last().TrimStart("v"c, "V"c), v) AndAlso v > newestVersion Then
