@@ -104,6 +104,7 @@ Partial Class FteCalculator
         '
         Me.grdMonths.AllowUserToAddRows = False
         Me.grdMonths.AllowUserToDeleteRows = False
+        Me.grdMonths.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.grdMonths.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.grdMonths.Location = New System.Drawing.Point(12, 118)
         Me.grdMonths.Name = "grdMonths"

@@ -13,6 +13,10 @@ Public Class FteCalculator
         Next
         cboMonth.SelectedIndex = 0
         grdMonths.DataSource = _vm.Months
+        grdMonths.Columns("FullTime").HeaderText = "Full-time"
+        grdMonths.Columns("PartTimeHours").HeaderText = "Part-time hours"
+        grdMonths.Columns("Fte").HeaderText = "FTEs"
+        grdMonths.Columns("Total").HeaderText = "Full-time incl. FTEs"
         ShowYear()
     End Sub
 
