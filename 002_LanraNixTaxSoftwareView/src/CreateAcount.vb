@@ -436,7 +436,7 @@ Public Class CreateAcount
             btnNextStep.Text = "Continue to Next Step"
             CreateAccountStep21.Visible = True
             CreateAccountStep31.Visible = False
-        ElseIf btnPreStep.Text = "Close" AndAlso btnNextStep.Text = "E-file My Forms" Then
+        ElseIf btnPreStep.Text = "Close" Then
             Close()
         End If
 

@@ -361,6 +361,8 @@ Public Class LoginIn
                     'We are creating a new account
                     'Let us open the CreateAccount form
                     Dim createAccountForm As New CreateAcount(_currMdiHostVm)
+                    ' From the export route the wizard ends on the export login.
+                    If MenuTitle = "ExportPayerList" Then createAccountForm.GetLoginin = "getexport"
                     ' The trimmed e-mail is copied to the new form before this form is disposed on
                     ' the next lines.
                     createAccountForm.CreateAccountStep11.txtEmail.Text = txtEmail.Text.Trim()
