@@ -1,7 +1,6 @@
 Imports System.IO
 
-' |DataDirectory| is one setting for the whole process, so the tests run one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+' The tests run one at a time (Serial.vb): |DataDirectory| is one setting for the whole process.
 
 ''' <summary>
 ''' Gives each test its own database: the program's connection string resolves |DataDirectory|
