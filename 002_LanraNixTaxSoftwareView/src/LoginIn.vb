@@ -363,14 +363,16 @@ Public Class LoginIn
                     Dim createAccountForm As New CreateAcount(_currMdiHostVm)
                     ' From the export route the wizard ends on the export login.
                     If MenuTitle = "ExportPayerList" Then createAccountForm.GetLoginin = "getexport"
-                    ' The trimmed e-mail is copied to the new form before this form is disposed on
-                    ' the next lines.
+                    ' The trimmed e-mail is copied to the new form, which this hidden form opens
+                    ' and outlives (disposing a modal form before opening the next ends both under
+                    ' Mono).
                     createAccountForm.CreateAccountStep11.txtEmail.Text = txtEmail.Text.Trim()
                     ' Open MDI child forms are closed before the account dialog is shown modally.
                     My.Forms.MdiHost.CloseForms()
-                    Dispose()
+                    Hide()
                     createAccountForm.StartPosition = FormStartPosition.CenterScreen
                     createAccountForm.ShowDialog()
+                    Dispose()
 
                 End If
             Catch ex As TimeoutException
