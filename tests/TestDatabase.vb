@@ -1,6 +1,7 @@
 Imports System.IO
 
-' The tests run one at a time (Serial.vb): |DataDirectory| is one setting for the whole process.
+' |DataDirectory| is one setting for the whole process, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Gives each test its own database: the program's connection string resolves |DataDirectory|
