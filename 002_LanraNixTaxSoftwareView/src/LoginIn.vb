@@ -349,8 +349,10 @@ Public Class LoginIn
                                 End Try
                         End Select
                         ' Runs after every branch, including those that ended in an error message,
-                        ' so this form never stays open after a correct password.
-                        Dispose()
+                        ' so this form never stays open after a correct password. Closed, not
+                        ' disposed: under Mono a modal form disposed in its own loop leaves the main
+                        ' window disabled; the opener disposes it.
+                        Close()
                     Else
                         ' The form stays open and the password is not cleared, so the user can
                         ' retry or use Forgot Password.
@@ -364,15 +366,15 @@ Public Class LoginIn
                     ' From the export route the wizard ends on the export login.
                     If MenuTitle = "ExportPayerList" Then createAccountForm.GetLoginin = "getexport"
                     ' The trimmed e-mail is copied to the new form, which this hidden form opens
-                    ' and outlives (disposing a modal form before opening the next ends both under
-                    ' Mono).
+                    ' and outlives: under Mono, disposing a modal form before its loop ends breaks
+                    ' the next dialog and leaves the main window disabled.
                     createAccountForm.CreateAccountStep11.txtEmail.Text = txtEmail.Text.Trim()
                     ' Open MDI child forms are closed before the account dialog is shown modally.
                     My.Forms.MdiHost.CloseForms()
                     Hide()
                     createAccountForm.StartPosition = FormStartPosition.CenterScreen
                     createAccountForm.ShowDialog()
-                    Dispose()
+                    Close()
 
                 End If
             Catch ex As TimeoutException

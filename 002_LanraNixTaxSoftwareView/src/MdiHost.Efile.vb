@@ -54,6 +54,7 @@ Partial Friend Class MdiHost
         If message IsNot Nothing Then loginForm.lblLogin.Text = message
         loginForm.StartPosition = FormStartPosition.CenterScreen
         loginForm.ShowDialog()
+        loginForm.Dispose()
     End Sub
 
     ''' <summary>The benefits of e-filing: the start's e-file offer (OptionToEfile), with its ACA text.</summary>
