@@ -3,8 +3,8 @@ Imports LanraNix.TaxSoftware.EfileService
 ''' <summary>[E-file]: the e-file account, the sign-in routes, e-filing forms and exporting payers, against the service stand-in.</summary>
 Public Class EfileTests
 
-    ''' <summary>A payer with two finished 1099-INT forms, each for its own recipient; returns the filer id.</summary>
-    Private Shared Function PayerWithTwoForms(ByVal db As TestDatabase) As Integer
+    ''' <summary>A payer (filer 1) with two finished 1099-INT forms, each for its own recipient.</summary>
+    Private Shared Sub PayerWithTwoForms()
         Dim add = Sub(sql As String, values As Object())
                       DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString, sql,
                           values.Select(Function(v, i) New System.Data.SQLite.SQLiteParameter("@p" & i, v)).ToArray())
@@ -17,63 +17,216 @@ Public Class EfileTests
             add("INSERT INTO Recipient (Id, FilerId, RecipientEntityId) VALUES (@p0, 1, @p1)", {i, 10 + i})
             add("INSERT INTO IrsFormData1099Int (RecipientId, InterestIncome, IsFinished) VALUES (@p0, 100, 1)", {i})
         Next
-        Return 1
+    End Sub
+
+    ''' <summary>
+    ''' The started main window (StartedHost) with its E-File menu opened; the copy's Preparer row
+    ''' holds a product key of the shipped data, as a registration leaves it, and with inUse an
+    ''' e-file account already in use on this copy (IsUsed).
+    ''' </summary>
+    Private Shared Function MainWindow(ByVal db As TestDatabase, ByVal started As StartedHost, Optional ByVal inUse As Boolean = True) As MdiHost
+        db.Execute("UPDATE Preparer SET ProductKey = '2233 2019 TEST', ProductName = 'LSL', IsUsed = " & If(inUse, 1, 0))
+        started.Host.mnuEfile.PerformClick()
+        Return started.Host
     End Function
 
-    ''' <summary>The control of a window by its name.</summary>
-    Private Shared Function Part(Of T As Control)(ByVal window As Control, ByVal name As String) As T
-        Return CType(window.Controls.Find(name, True).Single(), T)
+    ''' <summary>Works a dialog once it runs its own message loop, so the dialogs it opens are answered in turn.</summary>
+    Private Shared Function Later(ByVal work As Action(Of Form)) As Action(Of Form)
+        Return Sub(f) f.BeginInvoke(New Action(Sub() work(f)))
+    End Function
+
+    Private Shared Function NewAccount(ByVal email As String) As CreateOrGetAccountResponse
+        Return New EfileServiceClient("https://localhost/WS/EfileService.svc").GetCreateOrGetAccountResponse("2233 2019 TEST", "LL", "", email, "abc123!x", "Ann", "Lee", "", "1 Main St", "", "Town", "NY", "10001", "5551234567", "", "")
+    End Function
+
+    ''' <summary>The wizard's three steps, from e-mail and password to the created account.</summary>
+    Private Shared Sub CreateInThreeSteps(ByVal w As CreateAcount, ByVal email As String)
+        w.CreateAccountStep11.txtEmail.Text = email
+        w.CreateAccountStep11.txtPassword.Text = "abc123!x"
+        w.CreateAccountStep11.txtConfirmPass.Text = "abc123!x"
+        w.btnNextStep.PerformClick()
+        With w.CreateAccountStep21
+            .txtName1.Text = "Ann"
+            .txtName2.Text = "Lee"
+            .txtAddress1.Text = "1 Main St"
+            .txtCity.Text = "Town"
+            .txtZip.Text = "10001"
+            .txtPhone.Text = "5551234567"
+        End With
+        w.btnNextStep.PerformClick()
+        w.btnNextStep.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub AnAccountIsCreatedInThreeStepsAndTheEfileMenuFollowsIt()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started, inUse:=False)
+            Dim steps As New List(Of String)
+            Using dialogs As New Dialogs(Later(Sub(f)
+                                                   Dim w = CType(f, CreateAcount)
+                                                   CreateInThreeSteps(w, "ann@example.com")
+                                                   steps.Add(w.CreateAccountStep31.Label6.Text)
+                                                   w.btnPreStep.PerformClick()
+                                               End Sub), DialogResult.OK)
+                host.mnuEfileAccount.PerformClick()
+                Assert.Contains("Your account is successfully created.", dialogs.Texts(1))
+            End Using
+            Assert.Equal({"Account Successfully Created!"}, steps)
+            Dim preparer = db.Query("SELECT * FROM Preparer").Rows(0)
+            Assert.Equal("ann@example.com", preparer("PreparerEmail"))
+            Assert.True(CBool(preparer("IsAccountCreated")) AndAlso CBool(preparer("IsUsed")))
+            Assert.Equal(NewAccount("ann@example.com").UserId.ToString(), preparer("UserId"))
+            host.mnuEfile.PerformClick()
+            Assert.False(host.mnuEfileAccount.Enabled)
+            Assert.True(host.mnuElectronicFiling.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SigningInLinksTheAccountAndOpensTheEfileWindow()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started)
+            Dim account = NewAccount("ann@example.com")
+            Using dialogs As New Dialogs(Later(Sub(f)
+                                                   Dim login = CType(f, LoginIn)
+                                                   login.txtEmail.Text = "ann@example.com"
+                                                   login.txtPassword.Text = "abc123!x"
+                                                   login.btLogIn.PerformClick()
+                                               End Sub))
+                host.mnuElectronicFiling.PerformClick()
+            End Using
+            Assert.Single(host.MdiChildren.OfType(Of EfileForms)())
+            Assert.True(host.Enabled)
+            Dim preparer = db.Query("SELECT * FROM Preparer").Rows(0)
+            Assert.Equal(account.UserId.ToString(), preparer("UserId"))
+            Assert.True(CBool(preparer("IsAccountCreated")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AWrongPasswordIsRefusedWithItsMessage()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started)
+            NewAccount("ann@example.com")
+            Dim shown As String = Nothing
+            Using dialogs As New Dialogs(Later(Sub(f)
+                                                   Dim login = CType(f, LoginIn)
+                                                   login.txtEmail.Text = "ann@example.com"
+                                                   login.txtPassword.Text = "wrong123!x"
+                                                   login.btLogIn.PerformClick()
+                                                   shown = login.txtError.Text
+                                                   login.Close()
+                                               End Sub))
+                host.mnuElectronicFiling.PerformClick()
+            End Using
+            Assert.StartsWith("Invalid password entered.", shown)
+            Assert.Empty(host.MdiChildren)
+            Assert.True(IsDBNull(db.Query("SELECT UserId FROM Preparer").Rows(0)("UserId")))
+        End Using
+    End Sub
+
+    ''' <summary>From the export menu an unknown e-mail opens the wizard, which ends on the export route and closes.</summary>
+    <Fact>
+    Public Sub AnUnknownEmailLeadsToAccountCreation()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started)
+            Dim wizard As New List(Of String)
+            Using dialogs As New Dialogs(Later(Sub(f)
+                                                   Dim login = CType(f, LoginIn)
+                                                   login.txtEmail.Text = "new@example.com"
+                                                   login.txtPassword.Text = "abc123!x"
+                                                   login.btLogIn.PerformClick()
+                                               End Sub),
+                                         Later(Sub(f)
+                                                   Dim w = CType(f, CreateAcount)
+                                                   wizard.Add(w.CreateAccountStep11.txtEmail.Text)
+                                                   CreateInThreeSteps(w, "new@example.com")
+                                                   wizard.Add(w.btnNextStep.Text)
+                                                   w.btnPreStep.PerformClick()
+                                                   wizard.Add(w.Visible.ToString())
+                                                   If w.Visible Then w.Dispose()
+                                               End Sub), DialogResult.OK)
+                host.mnuExportPayerList.PerformClick()
+            End Using
+            Assert.Equal({"new@example.com", "Upload Payers/Recipients", "False"}, wizard)
+            Assert.True(host.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AMissingOrMalformedEmailIsRefused()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started)
+            Using dialogs As New Dialogs(Later(Sub(f)
+                                                   Dim login = CType(f, LoginIn)
+                                                   login.txtPassword.Text = "abc123!x"
+                                                   login.txtEmail.Text = ""
+                                                   login.btLogIn.PerformClick()
+                                                   login.txtEmail.Text = "ann@example"
+                                                   login.btLogIn.PerformClick()
+                                                   login.Close()
+                                               End Sub), DialogResult.OK, DialogResult.OK)
+                host.mnuElectronicFiling.PerformClick()
+                Assert.Equal(3, dialogs.Texts.Count)
+                Assert.Contains("Please enter a valid email address.", dialogs.Texts(1))
+            End Using
+            Assert.True(IsDBNull(db.Query("SELECT UserId FROM Preparer").Rows(0)("UserId")))
+            Assert.False(IO.File.Exists(IO.Path.Combine(db.Folder, "E-file", "EfileService.xml")))
+        End Using
+    End Sub
+
+    ''' <summary>Signs in through the menu item's LoginIn with the account of NewAccount.</summary>
+    Private Shared Function SignIn() As Action(Of Form)
+        Return Later(Sub(f)
+                         Dim login = CType(f, LoginIn)
+                         login.txtEmail.Text = "ann@example.com"
+                         login.txtPassword.Text = "abc123!x"
+                         login.btLogIn.PerformClick()
+                     End Sub)
     End Function
 
     <Fact>
     Public Sub TwoFinishedFormsOfAPayerAreEfiledAndThenListedAsEfiled()
-        Using db As New TestDatabase()
-            PayerWithTwoForms(db)
-            Dim account = New EfileServiceClient("https://localhost/WS/EfileService.svc").GetCreateOrGetAccountResponse("2233 2019 TEST", "LL", "g1", "ann@example.com", "abc123!x", "Ann", "Lee", "", "1 Main St", "", "Town", "NY", "10001", "5551234567", "", "")
-            db.Execute("UPDATE Preparer SET UserId = '" & account.UserId.ToString() & "', InstallGuid = 'g1', PartnerWebsite = 'https://localhost'")
-            Using dialogs As New Dialogs(DialogResult.OK)
-                Dim host As New Form With {.IsMdiContainer = True}
-                Dim f As New EfileForms(New MdiHostVm(), host) With {.MdiParent = host}
-                host.Show()
-                f.Show()
-                Part(Of ComboBox)(f, "cboForm").SelectedItem = "1099-INT"
-                Dim toEfile = Part(Of CheckedListBox)(f, "RecipientsToEfile")
-                Assert.Equal(2, toEfile.Items.Count)
-                toEfile.SetItemChecked(0, True)
-                toEfile.SetItemChecked(1, True)
-                Part(Of Button)(f, "btnEfile").PerformClick()
-                Assert.Equal(0, toEfile.Items.Count)
-                Assert.Equal(2, Part(Of ListBox)(f, "RecipientsEfiled").Items.Count)
-                Assert.Contains("2 of 2 received", dialogs.Texts.Single())
-                Assert.Equal(2, db.Query("SELECT COUNT(*) AS n FROM IrsFormData1099Int WHERE IsEFile = 1").Rows(0)("n"))
-                host.Dispose()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started)
+            PayerWithTwoForms()
+            NewAccount("ann@example.com")
+            Using dialogs As New Dialogs(SignIn(), DialogResult.OK)
+                host.mnuElectronicFiling.PerformClick()
+                Dim f = host.MdiChildren.OfType(Of EfileForms)().Single()
+                f.cboForm.SelectedItem = "1099-INT"
+                Assert.Equal(2, f.RecipientsToEfile.Items.Count)
+                f.RecipientsToEfile.SetItemChecked(0, True)
+                f.RecipientsToEfile.SetItemChecked(1, True)
+                f.btnEfile.PerformClick()
+                Assert.Equal(0, f.RecipientsToEfile.Items.Count)
+                Assert.Equal(2, f.RecipientsEfiled.Items.Count)
+                Assert.Contains("2 of 2 received", dialogs.Texts(1))
             End Using
+            Assert.Equal(2, db.Query("SELECT COUNT(*) AS n FROM IrsFormData1099Int WHERE IsEFile = 1").Rows(0)("n"))
         End Using
     End Sub
 
     <Fact>
     Public Sub PayersAndRecipientsAreExportedToTheEfileSite()
-        Using db As New TestDatabase()
-            PayerWithTwoForms(db)
-            Dim account = New EfileServiceClient("https://localhost/WS/EfileService.svc").GetCreateOrGetAccountResponse("2233 2019 TEST", "LL", "g1", "ann@example.com", "abc123!x", "Ann", "Lee", "", "1 Main St", "", "Town", "NY", "10001", "5551234567", "", "")
-            db.Execute("UPDATE Preparer SET UserId = '" & account.UserId.ToString() & "', InstallGuid = 'g1', PartnerWebsite = 'https://localhost'")
-            Using dialogs As New Dialogs(DialogResult.OK)
-                Dim host As New Form With {.IsMdiContainer = True}
-                Dim f As New EfileForms(New MdiHostVm(), host) With {.MdiParent = host}
-                Part(Of ComboBox)(f, "cboForm").Enabled = False
-                host.Show()
-                f.Show()
-                Dim toExport = Part(Of CheckedListBox)(f, "RecipientsToEfile")
-                Assert.Equal(2, toExport.Items.Count)
-                toExport.SetItemChecked(0, True)
-                toExport.SetItemChecked(1, True)
-                Part(Of Button)(f, "btnEfile").PerformClick()
-                Assert.Equal(0, toExport.Items.Count)
-                Assert.Equal(2, Part(Of ListBox)(f, "RecipientsEfiled").Items.Count)
-                Assert.Contains("2 of 2 received", dialogs.Texts.Single())
-                Assert.Equal("123-45-6781", db.Query("SELECT RFIN FROM TempExportPayer ORDER BY Id").Rows(0)("RFIN"))
-                host.Dispose()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started)
+            PayerWithTwoForms()
+            NewAccount("ann@example.com")
+            Using dialogs As New Dialogs(SignIn(), DialogResult.OK)
+                host.mnuExportPayerList.PerformClick()
+                Dim f = host.MdiChildren.OfType(Of EfileForms)().Single()
+                f.MultiplePayer.Checked = True
+                Assert.Equal(1, f.RecipientsToEfile.Items.Count)
+                f.RecipientsToEfile.SetItemChecked(0, True)
+                f.btnEfile.PerformClick()
+                Assert.Equal(0, f.RecipientsToEfile.Items.Count)
+                Assert.Equal(1, f.RecipientsEfiled.Items.Count)
+                Assert.Contains("2 of 2 received", dialogs.Texts(1))
+                f.SinglePayer.Checked = True
+                Assert.Equal(2, f.RecipientsEfiled.Items.Count)
             End Using
+            Assert.Equal({"123-45-6781", "123-45-6782"}, db.Query("SELECT RFIN FROM TempExportPayer ORDER BY Id").Rows.Cast(Of DataRow)().Select(Function(r) r("RFIN").ToString()))
         End Using
     End Sub
 End Class
