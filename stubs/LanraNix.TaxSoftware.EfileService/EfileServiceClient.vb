@@ -17,7 +17,7 @@ Imports System.Text
 ''' <summary>The client of the e-file service: account sign-in/creation and uploads.</summary>
 Public Class EfileServiceClient
     ''' <summary>Free e-filed forms a new account gets; each accepted form uses one.</summary>
-    Public Const FreeFilingsPerAccount As Integer = 10
+    Private Const FreeFilingsPerAccount As Integer = 10
     Private Shared ReadOnly FileLock As New Object()
     Private ReadOnly _url As String
 
@@ -129,7 +129,6 @@ Public Class EfileServiceClient
                 If kind = "Forms" Then account("FreeFilingCredits") = Math.Max(0, account.Field(Of Integer)("FreeFilingCredits") - response.AcceptedIds.Count)
                 store.Save()
             End If
-            response.Successful = refused.Count = 0
             response.Message = response.AcceptedIds.Count & " of " & rows.Rows.Count & " received" &
                 If(response.AcceptedIds.Count > 0, " (submission " & submissionId & ")", "") & "." &
                 String.Concat(refused.Select(Function(s) vbNewLine & "Refused: " & s))
@@ -243,7 +242,6 @@ End Class
 
 ''' <summary>The service's answer to an upload: the Ids of the rows it took, and what it says.</summary>
 Public Class UploadResponse
-    Public Property Successful As Boolean
     Public ReadOnly Property AcceptedIds As New List(Of Integer)
     Public Property Message As String = ""
 End Class
