@@ -60,7 +60,7 @@ Partial Class CreateAccountStep2
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(3, 35)
+        Me.Label2.Location = New System.Drawing.Point(3, 31)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(115, 17)
         Me.Label2.TabIndex = 1
@@ -68,14 +68,14 @@ Partial Class CreateAccountStep2
         '
         'txtEmail
         '
-        Me.txtEmail.Location = New System.Drawing.Point(120, 32)
+        Me.txtEmail.Location = New System.Drawing.Point(120, 28)
         Me.txtEmail.Name = "txtEmail"
         Me.txtEmail.Size = New System.Drawing.Size(240, 20)
         Me.txtEmail.TabIndex = 2
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(3, 59)
+        Me.Label3.Location = New System.Drawing.Point(3, 53)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(115, 17)
         Me.Label3.TabIndex = 3
@@ -83,14 +83,14 @@ Partial Class CreateAccountStep2
         '
         'txtName1
         '
-        Me.txtName1.Location = New System.Drawing.Point(120, 56)
+        Me.txtName1.Location = New System.Drawing.Point(120, 50)
         Me.txtName1.Name = "txtName1"
         Me.txtName1.Size = New System.Drawing.Size(240, 20)
         Me.txtName1.TabIndex = 4
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(3, 83)
+        Me.Label4.Location = New System.Drawing.Point(3, 75)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(115, 17)
         Me.Label4.TabIndex = 5
@@ -98,14 +98,14 @@ Partial Class CreateAccountStep2
         '
         'txtName2
         '
-        Me.txtName2.Location = New System.Drawing.Point(120, 80)
+        Me.txtName2.Location = New System.Drawing.Point(120, 72)
         Me.txtName2.Name = "txtName2"
         Me.txtName2.Size = New System.Drawing.Size(240, 20)
         Me.txtName2.TabIndex = 6
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(3, 107)
+        Me.Label5.Location = New System.Drawing.Point(3, 97)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(115, 17)
         Me.Label5.TabIndex = 7
@@ -113,14 +113,14 @@ Partial Class CreateAccountStep2
         '
         'txtCompany
         '
-        Me.txtCompany.Location = New System.Drawing.Point(120, 104)
+        Me.txtCompany.Location = New System.Drawing.Point(120, 94)
         Me.txtCompany.Name = "txtCompany"
         Me.txtCompany.Size = New System.Drawing.Size(240, 20)
         Me.txtCompany.TabIndex = 8
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(3, 131)
+        Me.Label6.Location = New System.Drawing.Point(3, 119)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(115, 17)
         Me.Label6.TabIndex = 9
@@ -128,14 +128,14 @@ Partial Class CreateAccountStep2
         '
         'txtAddress1
         '
-        Me.txtAddress1.Location = New System.Drawing.Point(120, 128)
+        Me.txtAddress1.Location = New System.Drawing.Point(120, 116)
         Me.txtAddress1.Name = "txtAddress1"
         Me.txtAddress1.Size = New System.Drawing.Size(240, 20)
         Me.txtAddress1.TabIndex = 10
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(3, 155)
+        Me.Label7.Location = New System.Drawing.Point(3, 141)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(115, 17)
         Me.Label7.TabIndex = 11
@@ -143,14 +143,14 @@ Partial Class CreateAccountStep2
         '
         'txtAddress2
         '
-        Me.txtAddress2.Location = New System.Drawing.Point(120, 152)
+        Me.txtAddress2.Location = New System.Drawing.Point(120, 138)
         Me.txtAddress2.Name = "txtAddress2"
         Me.txtAddress2.Size = New System.Drawing.Size(240, 20)
         Me.txtAddress2.TabIndex = 12
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(3, 179)
+        Me.Label8.Location = New System.Drawing.Point(3, 163)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(115, 17)
         Me.Label8.TabIndex = 13
@@ -158,14 +158,14 @@ Partial Class CreateAccountStep2
         '
         'txtCity
         '
-        Me.txtCity.Location = New System.Drawing.Point(120, 176)
+        Me.txtCity.Location = New System.Drawing.Point(120, 160)
         Me.txtCity.Name = "txtCity"
         Me.txtCity.Size = New System.Drawing.Size(240, 20)
         Me.txtCity.TabIndex = 14
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(3, 203)
+        Me.Label9.Location = New System.Drawing.Point(3, 185)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(115, 17)
         Me.Label9.TabIndex = 15
@@ -174,14 +174,14 @@ Partial Class CreateAccountStep2
         'cbbState
         '
         Me.cbbState.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cbbState.Location = New System.Drawing.Point(120, 200)
+        Me.cbbState.Location = New System.Drawing.Point(120, 182)
         Me.cbbState.Name = "cbbState"
         Me.cbbState.Size = New System.Drawing.Size(240, 21)
         Me.cbbState.TabIndex = 16
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(3, 227)
+        Me.Label10.Location = New System.Drawing.Point(3, 207)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(115, 17)
         Me.Label10.TabIndex = 17
@@ -189,14 +189,14 @@ Partial Class CreateAccountStep2
         '
         'txtZip
         '
-        Me.txtZip.Location = New System.Drawing.Point(120, 224)
+        Me.txtZip.Location = New System.Drawing.Point(120, 204)
         Me.txtZip.Name = "txtZip"
         Me.txtZip.Size = New System.Drawing.Size(240, 20)
         Me.txtZip.TabIndex = 18
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(3, 251)
+        Me.Label11.Location = New System.Drawing.Point(3, 229)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(115, 17)
         Me.Label11.TabIndex = 19
@@ -204,14 +204,14 @@ Partial Class CreateAccountStep2
         '
         'txtPhone
         '
-        Me.txtPhone.Location = New System.Drawing.Point(120, 248)
+        Me.txtPhone.Location = New System.Drawing.Point(120, 226)
         Me.txtPhone.Name = "txtPhone"
         Me.txtPhone.Size = New System.Drawing.Size(240, 20)
         Me.txtPhone.TabIndex = 20
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(3, 275)
+        Me.Label12.Location = New System.Drawing.Point(3, 251)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(115, 17)
         Me.Label12.TabIndex = 21
@@ -219,14 +219,14 @@ Partial Class CreateAccountStep2
         '
         'txtPhoneExt
         '
-        Me.txtPhoneExt.Location = New System.Drawing.Point(120, 272)
+        Me.txtPhoneExt.Location = New System.Drawing.Point(120, 248)
         Me.txtPhoneExt.Name = "txtPhoneExt"
         Me.txtPhoneExt.Size = New System.Drawing.Size(240, 20)
         Me.txtPhoneExt.TabIndex = 22
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(3, 299)
+        Me.Label13.Location = New System.Drawing.Point(3, 273)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(115, 17)
         Me.Label13.TabIndex = 23
@@ -234,7 +234,7 @@ Partial Class CreateAccountStep2
         '
         'txtFax
         '
-        Me.txtFax.Location = New System.Drawing.Point(120, 296)
+        Me.txtFax.Location = New System.Drawing.Point(120, 270)
         Me.txtFax.Name = "txtFax"
         Me.txtFax.Size = New System.Drawing.Size(240, 20)
         Me.txtFax.TabIndex = 24
