@@ -204,6 +204,8 @@ Public Class EfileTests
                 Assert.Contains("2 of 2 received", dialogs.Texts(1))
             End Using
             Assert.Equal(2, db.Query("SELECT COUNT(*) AS n FROM IrsFormData1099Int WHERE IsEFile = 1").Rows(0)("n"))
+            Assert.Equal({"123-45-6781", "123-45-6782"}, ReportContainerVm.Dt.Rows.Cast(Of DataRow)().Select(Function(r) r("TIN").ToString()))
+            Assert.Single(host.MdiChildren.OfType(Of ReportContainer)())
         End Using
     End Sub
 
@@ -227,6 +229,7 @@ Public Class EfileTests
                 Assert.Equal(2, f.RecipientsEfiled.Items.Count)
             End Using
             Assert.Equal({"123-45-6781", "123-45-6782"}, db.Query("SELECT RFIN FROM TempExportPayer ORDER BY Id").Rows.Cast(Of DataRow)().Select(Function(r) r("RFIN").ToString()))
+            Assert.Equal(2, ReportContainerVm.Dt.Rows.Count)
         End Using
     End Sub
 End Class

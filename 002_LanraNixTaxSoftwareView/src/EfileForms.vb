@@ -6,8 +6,9 @@ Imports LanraNix.TaxSoftware.ViewModel
 ''' E-files finished forms, opened by LoginIn after a sign-in. With a single payer, the left list holds
 ''' that payer's forms of the chosen type still to e-file and the right list those e-filed; with
 ''' multiple payers, the lists hold the payers. E-file sends the checked ones to the e-file service and
-''' marks the forms it took as e-filed. LoginIn's ExportPayerList route turns the form picker off: the
-''' window then exports payers and recipients to the e-file site instead.
+''' marks the forms it took as e-filed, then lists the payers' e-filed forms (report "Efile"). LoginIn's
+''' ExportPayerList route turns the form picker off: the window then exports payers and recipients to
+''' the e-file site instead, and lists the exported ones (report "Export").
 ''' </summary>
 Public Class EfileForms
     Private ReadOnly _currMdiHostVm As MdiHostVm
@@ -113,6 +114,7 @@ Public Class EfileForms
             End If
             MsgBox(response.Message, MsgBoxStyle.Information, Text)
             LoadLists()
+            If response.AcceptedIds.Count > 0 Then ShowList(If(SinglePayer.Checked, {CInt(cboPayer.SelectedValue)}.ToList(), chosen))
         Catch ex As TimeoutException
             MsgBox("Your forms are in import queue. Visit " & account("PartnerWebsite").ToString() & " to check their status.", MsgBoxStyle.OkOnly, "Time Out")
         Catch ex As EndpointNotFoundException
@@ -120,5 +122,13 @@ Public Class EfileForms
         Catch ex As CommunicationException
             MsgBox("Cannot connect to E-file site. Please check your network connection.", MsgBoxStyle.OkOnly, "Connection Error")
         End Try
+    End Sub
+
+    ''' <summary>The list of what the payers have e-filed (report "Efile") or exported (report "Export").</summary>
+    Private Sub ShowList(ByVal filerIds As List(Of Integer))
+        ReportContainerVm.Dt = If(ExportMode, _vm.ExportedList(filerIds), _vm.EfiledList(cboForm.Text, filerIds))
+        ReportContainerVm.Dt2 = Nothing
+        Dim viewer As New ReportContainer With {.Report = If(ExportMode, "Export", "Efile"), .MdiParent = MdiParent}
+        viewer.Show()
     End Sub
 End Class

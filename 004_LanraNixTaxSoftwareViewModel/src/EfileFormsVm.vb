@@ -49,9 +49,7 @@ Public Class EfileFormsVm
     ''' <summary>A payer's exported recipients, with a TaxIdAndEntityName column to list them by.</summary>
     Public Function ExportedRecipients(ByVal filerId As Integer) As DataTable
         DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString, QueryBuilder.CreateExportPayer())
-        Dim entityId = CInt(DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, "SELECT FilerEntityId FROM Filer WHERE Id = @Id",
-                                                       New SQLiteParameter() {New SQLiteParameter("@Id", filerId)}))
-        Dim table = Query(QueryBuilder.GetExportedRecipientList(entityId))
+        Dim table = Query(QueryBuilder.GetExportedRecipientList(EntityOf(filerId)))
         table.Columns.Add("TaxIdAndEntityName", GetType(String), "TIN + '-' + [Full Name] + ' ' + [Alternate Name]")
         Return table
     End Function
@@ -100,6 +98,38 @@ Public Class EfileFormsVm
                 {"PId", "Id", "PFIN", "PName", "RFIN", "RName1", "RName2"}.Select(Function(c) New SQLiteParameter("@" & c, row(c))).ToArray())
         Next
     End Sub
+
+    ''' <summary>
+    ''' The "Efile" report's rows: the e-filed forms of the payers (TIN, names, payer, FormType), the
+    ''' TIN decrypted as the report shows it.
+    ''' </summary>
+    Public Function EfiledList(ByVal formType As String, ByVal filerIds As IEnumerable(Of Integer)) As DataTable
+        Return ReportTable(filerIds.Select(Function(id) QueryBuilder.GetEmployeeEfileByFilter(formType, id)), "TIN")
+    End Function
+
+    ''' <summary>The "Export" report's rows: the payers' exported recipients (TIN, Full Name, Alternate Name).</summary>
+    Public Function ExportedList(ByVal filerIds As IEnumerable(Of Integer)) As DataTable
+        Return ReportTable(filerIds.Select(Function(id) QueryBuilder.GetExportedRecipientList(EntityOf(id))), Nothing)
+    End Function
+
+    Private Shared Function EntityOf(ByVal filerId As Integer) As Integer
+        Return CInt(DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, "SELECT FilerEntityId FROM Filer WHERE Id = @Id",
+                                                New SQLiteParameter() {New SQLiteParameter("@Id", filerId)}))
+    End Function
+
+    ''' <summary>The rows of the statements as the report's Table1, the encrypted column (if any) decrypted.</summary>
+    Private Shared Function ReportTable(ByVal statements As IEnumerable(Of String), ByVal encrypted As String) As DataTable
+        Dim result As New DataTable("Table1")
+        For Each statement As String In statements
+            result.Merge(Query(statement))
+        Next
+        If encrypted IsNot Nothing Then
+            For Each row As DataRow In result.Rows
+                row(encrypted) = DataEncryption.Decrypt(row(encrypted).ToString())
+            Next
+        End If
+        Return result
+    End Function
 
     Private Shared Function Combined(ByVal sqls As IEnumerable(Of String)) As DataTable
         Dim result As DataTable = Nothing
