@@ -59,10 +59,4 @@ Partial Public Class MdiHostVm
         DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString, QueryBuilder.CreateTempEfileList())
         DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString, QueryBuilder.CreateExportPayer())
     End Sub
-
-    ''' <summary>Whether the preparer has the e-file pop-up set (Preparer.IsEfilePopUp).</summary>
-    Public Function CheckEfilePopUp() As Boolean
-        Dim value = DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, "SELECT IsEfilePopUp FROM Preparer ORDER BY Id LIMIT 1")
-        Return value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso Convert.ToBoolean(value)
-    End Function
 End Class
