@@ -68,6 +68,11 @@ Partial Public Class QueryBuilder
         Return "SELECT Name FROM lkupCountry WHERE Code = @Code"
     End Function
 
+    ''' <summary>The US states' and territories' two-letter codes (column StateOrProvinceCode), in order.</summary>
+    Public Shared Function GetUsStateCodeList() As String
+        Return "SELECT StateOrProvinceCode FROM lkupStateOrProvince ORDER BY StateOrProvinceCode"
+    End Function
+
     ''' <summary>The payer's recipients that have no form in the table (the data-entry window's upper list).</summary>
     Public Shared Function GetNotFilledRecipients(ByVal table As String) As String
         Return "SELECT r.Id AS Id, be.TaxId AS RecipientTIN, be.PersNameFirst AS RecipientFirstName,

@@ -212,6 +212,7 @@ CREATE TABLE IrsFormData1099Patr (
   IsSecondTaxIdNoticed BIT,                     -- 'Noticed' here, 'Noted' in every other form table
   AmtPatronage DECIMAL(13,2), AmtNonPatronage DECIMAL(13,2), AmtPerUnit DECIMAL(13,2), AmtFederalTax DECIMAL(13,2),
   AmtRedemption DECIMAL(13,2), AmtDomestic DECIMAL(13,2),
+  AmtQualifiedPayment DECIMAL(13,2),           -- also added by CreateTable1099Patr to an older database
   AmtInvestment DECIMAL(13,2), AmtWorkCredit DECIMAL(13,2), AmtAdjustment DECIMAL(13,2), AmtOtherCredits DECIMAL(13,2),
   OtherCredits NCHAR(40),                       -- description text of the other-credits box
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
@@ -278,6 +279,9 @@ CREATE TABLE IrsFormData5498 (
   AmtIraContributions DECIMAL(13,2), AmtRollover DECIMAL(13,2), AmtRothIraConversion DECIMAL(13,2), AmtRecharacterized DECIMAL(13,2),
   AmtFairMarket DECIMAL(13,2), AmtSEP DECIMAL(13,2), AmtSIMPLE DECIMAL(13,2), AmtRothIRA DECIMAL(13,2), AmtRMD DECIMAL(13,2),
   AmtPostponed DECIMAL(13,2), AmtRepayments DECIMAL(13,2),
+  AmtLifeInsurance DECIMAL(13,2), IsIRA BIT NOT NULL DEFAULT 0, IsSEP BIT NOT NULL DEFAULT 0, IsSIMPLE BIT NOT NULL DEFAULT 0,
+  IsRothIRA BIT NOT NULL DEFAULT 0, IsRMD BIT NOT NULL DEFAULT 0, DateRMD DATE, YearPostponed INT, CodePostponed NCHAR(20),
+  CodeRepayments NCHAR(1), AmtAssetFairMarket DECIMAL(13,2), CodeAsset NCHAR(2),
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
