@@ -157,8 +157,9 @@ Partial Public Class IrsForm1099LtcUc
 
     End Sub
     ''' <summary>
-    ''' This handler has no Handles clause, so it must be attached at runtime to both chkIsPerDiem
-    ''' and chkIsReimbursed for the two boxes to stay mutually exclusive. It matches on the
+    ''' This handler has no Handles clause, so it must be attached at runtime to chkIsPerDiem and
+    ''' chkIsReimbursed (box 3) and to chkIsChronically and chkIsTerminally (box 5), for the boxes of
+    ''' each pair to stay mutually exclusive. It matches on the
     ''' controls' Name strings, so renaming either control silently breaks it.
     ''' </summary>
     Private Sub CheckBox3And5_Checked(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -174,6 +175,15 @@ Partial Public Class IrsForm1099LtcUc
 
             If chkBoxClicked.Name = "chkIsReimbursed" And chkIsPerDiem.Checked = True Then
                 chkIsPerDiem.Checked = False
+            End If
+
+            ' Box 5: chronically or terminally ill, one of the two.
+            If chkBoxClicked.Name = "chkIsChronically" And chkIsTerminally.Checked = True Then
+                chkIsTerminally.Checked = False
+            End If
+
+            If chkBoxClicked.Name = "chkIsTerminally" And chkIsChronically.Checked = True Then
+                chkIsChronically.Checked = False
             End If
         End If
     End Sub

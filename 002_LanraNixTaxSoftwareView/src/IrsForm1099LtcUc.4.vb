@@ -207,7 +207,7 @@ Partial Public Class IrsForm1099LtcUc
             Vm.CurrRecipientVm.ParentFilerVm.TaxId = Utilities.DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString()
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString()
-            txtFederalNum.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
+            txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
             ' Joined with a space, so an empty EntityName2 leaves a trailing space.
             txtFilerName.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityName1 & " " & Vm.CurrRecipientVm.ParentFilerVm.EntityName2
             If Vm.CurrRecipientVm.ParentFilerVm.EntityAddress Is Nothing Then

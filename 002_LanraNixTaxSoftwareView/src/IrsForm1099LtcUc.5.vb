@@ -112,18 +112,16 @@ Partial Public Class IrsForm1099LtcUc
     End Sub
 
     Private Sub txtInsuredZip_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtInsuredZip.KeyPress
-        ' When _changeCode equals Keys.Back, no filtering or hyphen insertion takes place.
-        If _changeCode <> Keys.Back Then
-            If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "."c AndAlso e.KeyChar <> "."c Then
-                e.Handled = True
-            End If
-            ' After five characters with no hyphen yet, a hyphen is appended and the caret is
-            ' moved to the end, so the digit being typed lands after it: "12345" plus "6" becomes
-            ' "12345-6".
-            If (sender.text.length = 5 And (Len(sender.text) - Len(Replace(sender.text, "-", ""))) = 0) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "."c AndAlso e.KeyChar <> "."c Then
-                sender.text += "-"
-                sender.SelectionStart = Len(sender.Text)
-            End If
+        ' Digits, Backspace and the hyphen pass; every other key is suppressed.
+        If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "-"c Then
+            e.Handled = True
+        End If
+        ' After five characters with no hyphen yet, a hyphen is appended and the caret is
+        ' moved to the end, so the digit being typed lands after it: "12345" plus "6" becomes
+        ' "12345-6".
+        If (sender.text.length = 5 And (Len(sender.text) - Len(Replace(sender.text, "-", ""))) = 0) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "-"c Then
+            sender.text += "-"
+            sender.SelectionStart = Len(sender.Text)
         End If
     End Sub
 

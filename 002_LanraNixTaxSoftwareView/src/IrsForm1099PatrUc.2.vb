@@ -92,7 +92,9 @@ Partial Public Class IrsForm1099PatrUc
         ' skips the validator and saves directly. The check reads the text boxes, not the copied
         ' view-model values.
         If chkIsCorrected.Checked AndAlso ValidationList.CheckAmtZero(txtAmtPatronage.Text) AndAlso ValidationList.CheckAmtZero(txtAmtNonPatronage.Text) AndAlso ValidationList.CheckAmtZero(txtAmtPerUnit.Text) AndAlso ValidationList.CheckAmtZero(txtAmtRedemption.Text) Then
-            Return Vm.UpdateTaxData()
+            Dim saved = Vm.UpdateTaxData()
+            BChange = False
+            Return saved
         Else
             Dim errMessages As System.Collections.Generic.Dictionary(Of String, String) = validator.Valid(Vm)
             ' Any error entry blocks the save and leaves BChange set, so the screen still reports

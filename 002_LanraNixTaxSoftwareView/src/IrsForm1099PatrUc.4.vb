@@ -60,10 +60,9 @@ Partial Public Class IrsForm1099PatrUc
     End Sub
 
     ''' <summary>
-    ''' This handler and the numeric one both handle MyBase.KeyPress, and either one setting Handled
-    ''' suppresses the key.
+    ''' The other credits' description (box 11) takes letters, spaces and apostrophes.
     ''' </summary>
-    Private Sub IrsForm1099ptarUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub IrsForm1099ptarUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles txtOtherCredits.KeyPress
         If Not (Char.IsLetter(e.KeyChar)) AndAlso Not (e.KeyChar = ControlChars.Back) AndAlso Not (e.KeyChar = " "c) AndAlso Not (e.KeyChar = Chr(39)) Then  'Chr(39) = '
             e.Handled = True
         End If

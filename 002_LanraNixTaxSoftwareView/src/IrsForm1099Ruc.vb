@@ -47,6 +47,8 @@ Partial Public Class IrsForm1099Ruc
     Private _currentRecipientVm As RecipientVm
     Public BChange As Boolean = False
     Dim _payerId As Integer
+    Private _readyFillNum As Integer
+    Private _fillNum As Integer
     ''' <summary>
     ''' _currentRecipientVm has not been assigned when this field initializer runs, so the view
     ''' model is constructed with Nothing.
@@ -117,7 +119,7 @@ Partial Public Class IrsForm1099Ruc
 
         Dim dt As DateTime
         Dim sMin As DateTime = DateTime.Parse("1900-1-1")
-        Dim sMax As DateTime = DateTime.Parse("2019-12-31")
+        Dim sMax As DateTime = New DateTime(BaseVm.SoftwareTaxYear, 12, 31)
 
         ' An empty payment date is allowed. Only text that cannot be parsed is rejected.
         If Not String.IsNullOrEmpty(dtpPaymentDate.Text) AndAlso
@@ -126,11 +128,11 @@ Partial Public Class IrsForm1099Ruc
             MsgBox("Invalid date format in Date of payment.")
             Return Nothing
         Else
-            ' Both limits are inclusive, so 1/1/1900 and 12/31/2019 are both accepted. TryParse
+            ' Both limits are inclusive, so 1/1/1900 and 12/31 of the tax year are both accepted. TryParse
             ' reads the text with the current culture.
             If DateTime.TryParse(dtpPaymentDate.Text, dt) Then
                 If dt > sMax Then
-                    MsgBox("Date of payment has to be on or before 12/31/2019.")
+                    MsgBox("Date of payment has to be on or before 12/31/" & BaseVm.SoftwareTaxYear & ".")
                     Return Nothing
                 ElseIf dt < sMin Then
                     MsgBox("Date of payment must be after 01/01/1900.")
@@ -139,9 +141,9 @@ Partial Public Class IrsForm1099Ruc
             End If
         End If
         ' The Box 11 year must lie between 1900 and SoftwareTaxYear, with both ends allowed.
+        Dim rothYear As Integer
         If Not String.IsNullOrEmpty(txtFirstYearOfRoth.Text) AndAlso
-            (Integer.Parse(txtFirstYearOfRoth.Text) > BaseVm.SoftwareTaxYear Or
-             Integer.Parse(txtFirstYearOfRoth.Text) < 1900) Then
+            (Not Integer.TryParse(txtFirstYearOfRoth.Text, rothYear) OrElse rothYear > BaseVm.SoftwareTaxYear OrElse rothYear < 1900) Then
             MsgBox("The year in Box 11 is incorrect.", MsgBoxStyle.Critical, "1099-R")
             Return Nothing
         End If

@@ -238,10 +238,10 @@ Partial Public Class IrsForm5498Uc
     End Sub
 
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
-        ' The file at the application folder\StrFolder\F1099RInstruction is opened with its
+        ' The file at the application folder\StrFolder\F5498Instruction is opened with its
         ' associated program. The cursor goes back to default only after Start returns, and Start
         ' throws if the file cannot be opened.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099RInstruction)
+        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F5498Instruction)
         Cursor = Cursors.Default
     End Sub
 
