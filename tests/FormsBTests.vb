@@ -6,10 +6,10 @@ Public Class FormsBTests
 
     ''' <summary>A payer with one recipient; returns the payer's id and the recipient's id.</summary>
     Friend Shared Function AddPayerAndRecipient() As Tuple(Of Integer, Integer)
-        Dim sql = "INSERT INTO BusinessEntity (TaxId, EntityName1, AddressCountryCode) VALUES (@PayerTin, 'Payer Inc', 'US');
+        Dim sql = "INSERT INTO BusinessEntity (TaxId, IsTaxIdSsn, EntityName1, AddressCountryCode) VALUES (@PayerTin, 0, 'Payer Inc', 'US');
                    INSERT INTO Filer (FilerEntityId) VALUES (last_insert_rowid());
-                   INSERT INTO BusinessEntity (TaxId, PersNameFirst, PersNameLast, AddressCountryCode, AddressCity, AddressStateOrProvince)
-                       VALUES (@RecipientTin, 'Ann', 'Adams', 'US', 'Albany', 'NY');
+                   INSERT INTO BusinessEntity (TaxId, IsTaxIdSsn, PersNameFirst, PersNameLast, AddressCountryCode, AddressCity, AddressStateOrProvince)
+                       VALUES (@RecipientTin, 1, 'Ann', 'Adams', 'US', 'Albany', 'NY');
                    INSERT INTO Recipient (FilerId, RecipientEntityId) VALUES ((SELECT MAX(Id) FROM Filer), last_insert_rowid());
                    SELECT MAX(Id) FROM Filer;"
         Dim filerId = CInt(DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, sql,
