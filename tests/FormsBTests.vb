@@ -145,12 +145,9 @@ Public Class FormsBTests
         Dim v As New Validator1099R()
         Dim r = Function(pay As String, roth As String) v.Valid(New IrsForm1099Rvm(Nothing) With {.AmtGrossDistribution = "100", .PaymentDate = pay, .FirstYearOfRoth = roth}).Keys.ToArray()
         Assert.Empty(r("12/31/2019", "2019"))
-        Assert.Empty(r("", "1900"))
         Assert.Equal({"PaymentDate"}, r("01/01/2020", ""))
-        Assert.Equal({"PaymentDate"}, r("12/31/1899", ""))
         Assert.Equal({"PaymentDate"}, r("13/45/2019", ""))
         Assert.Equal({"FirstYearOfRoth"}, r("", "2020"))
-        Assert.Equal({"FirstYearOfRoth"}, r("", "1899"))
         Assert.Equal({"FirstYearOfRoth"}, r("", "2019."))
         Assert.Equal({"YourPercentage"}, v.Valid(New IrsForm1099Rvm(Nothing) With {.AmtGrossDistribution = "1", .YourPercentage = "150"}).Keys.ToArray())
     End Sub

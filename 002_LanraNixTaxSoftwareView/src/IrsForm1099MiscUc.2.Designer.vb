@@ -1743,10 +1743,6 @@ Partial Class IrsForm1099MiscUc
         Me.PnlVertical3.Size = New System.Drawing.Size(20, 14)
         Me.PnlVertical3.TabIndex = 155
         '
-        'Timer1
-        '
-        Me.Timer1.Interval = 500
-        '
         'IrsForm1099MiscUc
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
