@@ -85,7 +85,7 @@ Public Class FormsADataListTests
             Sub(uc)
                 uc.txtAmtProceeds.Text = "2000"
                 uc.txtDateSold.Text = "13/45/2019"
-            End Sub, "Box 1c: please enter the date sold as MM/DD/YYYY.",
+            End Sub, "Invalid date format in Box 1c.",
             Sub(uc)
                 uc.cbb8949.SelectedIndex = 2
                 uc.txtPropertyDescription.Text = "100 sh XYZ"
@@ -110,7 +110,7 @@ Public Class FormsADataListTests
                 uc.txtAmtTotalDividends.Text = "800"
                 uc.txtStateTaxWithheld1.Text = "5"
                 uc.txtState1.Text = ""
-            End Sub, "Box 14: please enter the state of the state tax withheld.",
+            End Sub, "Please enter the state of the state tax withheld.",
             Sub(uc)
                 uc.txtStateTaxWithheld1.Text = ""
                 uc.txtSection199A.Text = "5"
@@ -128,7 +128,7 @@ Public Class FormsADataListTests
             Sub(uc)
                 uc.txtAmtUnemployment.Text = "1000"
                 uc.txtBox2TaxYear.Text = "18"
-            End Sub, "Box 3: please enter the tax year of the refund as four digits.",
+            End Sub, "The year in Box 3 is incorrect.",
             Sub(uc)
                 uc.txtBox2TaxYear.Text = "2018"
                 uc.txtAmtStateRefunds.Text = "140"

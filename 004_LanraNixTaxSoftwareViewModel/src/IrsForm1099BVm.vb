@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 ''' <summary>1099-B (proceeds from broker and barter exchange transactions): the boxes of the form, saved to IrsFormData1099b.</summary>
 Public Class IrsForm1099BVm
     Inherits BaseIrsFormVm
@@ -33,21 +31,11 @@ Public Class IrsForm1099BVm
     Public Property IsQof As Boolean
     Public Property IsFatca As Boolean
 
-    ''' <summary>The ways a date box may be written (the boxes show MM/DD/YYYY).</summary>
-    Friend Shared ReadOnly DateFormats As String() = {"MM/dd/yyyy", "M/d/yyyy"}
-
     Public Sub New(ByVal recipient As RecipientVm)
         MyBase.New(recipient)
     End Sub
 
     Protected Overrides ReadOnly Property TableName As String = "IrsFormData1099b"
-
-    ''' <summary>A date box's value for its column: Nothing (NULL) when blank or not a date.</summary>
-    Friend Shared Function DateOf(ByVal text As String) As Object
-        Dim value As Date
-        If Date.TryParseExact(If(text, "").Trim(), DateFormats, CultureInfo.InvariantCulture, DateTimeStyles.None, value) Then Return value
-        Return Nothing
-    End Function
 
     ''' <summary>
     ''' The table as CreateTable1099B rebuilds it gives IsPrinted and IsEFile no default, so a new
@@ -58,7 +46,7 @@ Public Class IrsForm1099BVm
             {"AccountNumber", AccountNumber}, {"IsVoid", IsVoid}, {"IsCorrected", IsCorrected},
             {"IsFATCA", IsFatca}, {"IsSecondTaxIdNoted", IsSecondTaxIdNoted}, {"CUSIP", Cusip},
             {"FORM8949Code", Form8949Code}, {"FORM8949CodeDescription", Form8949CodeDescription},
-            {"PropertyDescription", PropertyDescription}, {"DateAcquired", DateOf(DateAcquired)}, {"DateSold", DateOf(DateSold)},
+            {"PropertyDescription", PropertyDescription}, {"DateAcquired", DateOrNull(DateAcquired)}, {"DateSold", DateOrNull(DateSold)},
             {"AmtProceeds", Amount(AmtProceeds)}, {"AmtCost", Amount(AmtCost)}, {"AmtMarketDiscount", Amount(AmtMarketDiscount)},
             {"AmtWashSales", Amount(AmtWashSales)}, {"AmtFederalTax", Amount(AmtFederalTax)},
             {"IsShortTerm", IsShortTerm}, {"IsLongTerm", IsLongTerm}, {"IsOrdinary", IsOrdinary}, {"IsIrsReported", IsIrsReported},

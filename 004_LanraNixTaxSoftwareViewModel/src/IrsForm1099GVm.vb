@@ -24,7 +24,7 @@ Public Class IrsForm1099GVm
             {"AccountNumber", AccountNumber}, {"IsVoid", IsVoid}, {"IsCorrected", IsCorrected},
             {"IsTradeIncome", IsTradeIncome}, {"IsSecondTaxIdNoted", IsSecondTaxIdNotice},
             {"AmtUnemployment", Amount(AmtUnemployment)}, {"AmtStateRefunds", Amount(AmtStateRefunds)},
-            {"Box2TaxYear", If(String.IsNullOrWhiteSpace(Box2TaxYear), Nothing, CObj(Box2TaxYear.Trim()))},
+            {"Box2TaxYear", WholeOrNull(Box2TaxYear)},
             {"AmtFederalTax", Amount(AmtFederalTax)}, {"AmtRTAA", Amount(AmtRtaa)}, {"AmtGrants", Amount(AmtGrants)},
             {"AmtAgriculture", Amount(AmtAgriculture)}, {"AmtMarketGain", Amount(AmtMarketGain)},
             {"State1", State1}, {"State2", State2}, {"StateIDNo1", StateIdNo1}, {"StateIDNo2", StateIdNo2},

@@ -212,6 +212,7 @@ CREATE TABLE IrsFormData1099Patr (
   IsSecondTaxIdNoticed BIT,                     -- 'Noticed' here, 'Noted' in every other form table
   AmtPatronage DECIMAL(13,2), AmtNonPatronage DECIMAL(13,2), AmtPerUnit DECIMAL(13,2), AmtFederalTax DECIMAL(13,2),
   AmtRedemption DECIMAL(13,2), AmtDomestic DECIMAL(13,2),
+  AmtQualifiedPayment DECIMAL(13,2),           -- also added by CreateTable1099Patr to an older database
   AmtInvestment DECIMAL(13,2), AmtWorkCredit DECIMAL(13,2), AmtAdjustment DECIMAL(13,2), AmtOtherCredits DECIMAL(13,2),
   OtherCredits NCHAR(40),                       -- description text of the other-credits box
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
@@ -278,6 +279,9 @@ CREATE TABLE IrsFormData5498 (
   AmtIraContributions DECIMAL(13,2), AmtRollover DECIMAL(13,2), AmtRothIraConversion DECIMAL(13,2), AmtRecharacterized DECIMAL(13,2),
   AmtFairMarket DECIMAL(13,2), AmtSEP DECIMAL(13,2), AmtSIMPLE DECIMAL(13,2), AmtRothIRA DECIMAL(13,2), AmtRMD DECIMAL(13,2),
   AmtPostponed DECIMAL(13,2), AmtRepayments DECIMAL(13,2),
+  AmtLifeInsurance DECIMAL(13,2), IsIRA BIT NOT NULL DEFAULT 0, IsSEP BIT NOT NULL DEFAULT 0, IsSIMPLE BIT NOT NULL DEFAULT 0,
+  IsRothIRA BIT NOT NULL DEFAULT 0, IsRMD BIT NOT NULL DEFAULT 0, DateRMD DATE, YearPostponed INT, CodePostponed NCHAR(20),
+  CodeRepayments NCHAR(1), AmtAssetFairMarket DECIMAL(13,2), CodeAsset NCHAR(2),
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -329,7 +333,23 @@ CREATE TABLE IrsFormDataW2 (                   -- no IsCorrected: every W-2 quer
 
 CREATE TABLE IrsFormDataW2c (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL, RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
-  YearCorrected VARCHAR(4),
+  YearCorrected VARCHAR(4),                     -- box c; boxes d-i are the recipient's and the payer's
+  IsCorrectedSsnName BIT, PreviousSSN VARCHAR(100), PreviousName VARCHAR(80) COLLATE NOCASE,
+  AmtWagesReported DECIMAL(13,2), AmtFedIncomeTWHReported DECIMAL(13,2), AmtSSWagesReported DECIMAL(13,2), AmtSSTWHReported DECIMAL(13,2),
+  AmtMedicareWagesTipsReported DECIMAL(13,2), AmtMedicareTWHReported DECIMAL(13,2), AmtSSTipsReported DECIMAL(13,2),
+  AmtAllocatedTipsReported DECIMAL(13,2), AmtDependentCareBenefitsReported DECIMAL(13,2), AmtNonqualifiedPlansReported DECIMAL(13,2),
+  AmtAReported DECIMAL(13,2), AmtBReported DECIMAL(13,2), AmtCReported DECIMAL(13,2), AmtDReported DECIMAL(13,2),
+  OtherAmtLine1Reported DECIMAL(13,2), OtherAmtLine2Reported DECIMAL(13,2), OtherAmtLine3Reported DECIMAL(13,2), CodeAReported VARCHAR(20),
+  CodeBReported VARCHAR(20), CodeCReported VARCHAR(20), CodeDReported VARCHAR(20), OtherLine1Reported VARCHAR(20), OtherLine2Reported VARCHAR(20),
+  OtherLine3Reported VARCHAR(20), LocalityName1Reported VARCHAR(20), LocalityName2Reported VARCHAR(20), IsStatutoryEmployeeReported BIT,
+  IsRetirementPlanReported BIT, IsThirdPartySickPayReported BIT, AmtWagesCorrect DECIMAL(13,2), AmtFedIncomeTWHCorrect DECIMAL(13,2),
+  AmtSSWagesCorrect DECIMAL(13,2), AmtSSTWHCorrect DECIMAL(13,2), AmtMedicareWagesTipsCorrect DECIMAL(13,2), AmtMedicareTWHCorrect DECIMAL(13,2),
+  AmtSSTipsCorrect DECIMAL(13,2), AmtAllocatedTipsCorrect DECIMAL(13,2), AmtDependentCareBenefitsCorrect DECIMAL(13,2),
+  AmtNonqualifiedPlansCorrect DECIMAL(13,2), AmtACorrect DECIMAL(13,2), AmtBCorrect DECIMAL(13,2), AmtCCorrect DECIMAL(13,2),
+  AmtDCorrect DECIMAL(13,2), OtherAmtLine1Correct DECIMAL(13,2), OtherAmtLine2Correct DECIMAL(13,2), OtherAmtLine3Correct DECIMAL(13,2),
+  CodeACorrect VARCHAR(20), CodeBCorrect VARCHAR(20), CodeCCorrect VARCHAR(20), CodeDCorrect VARCHAR(20), OtherLine1Correct VARCHAR(20),
+  OtherLine2Correct VARCHAR(20), OtherLine3Correct VARCHAR(20), LocalityName1Correct VARCHAR(20), LocalityName2Correct VARCHAR(20),
+  IsStatutoryEmployeeCorrect BIT, IsRetirementPlanCorrect BIT, IsThirdPartySickPayCorrect BIT,
   StateCode1Reported NCHAR(2), StateId1Reported NCHAR(20), AmtStateWages1Reported DECIMAL(13,2), AmtStateTax1Reported DECIMAL(13,2), AmtLocalWages1Reported DECIMAL(13,2), AmtLocalTax1Reported DECIMAL(13,2),
   StateCode1Correct NCHAR(2), StateId1Correct NCHAR(20), AmtStateWages1Correct DECIMAL(13,2), AmtStateTax1Correct DECIMAL(13,2), AmtLocalWages1Correct DECIMAL(13,2), AmtLocalTax1Correct DECIMAL(13,2),
   StateCode2Reported NCHAR(2), StateId2Reported NCHAR(20), AmtStateWages2Reported DECIMAL(13,2), AmtStateTax2Reported DECIMAL(13,2), AmtLocalWages2Reported DECIMAL(13,2), AmtLocalTax2Reported DECIMAL(13,2),
@@ -551,3 +571,30 @@ INSERT INTO lkupStateOrProvince (StateOrProvinceCode, Name) VALUES
   ('PA', 'Pennsylvania'), ('PR', 'Puerto Rico'), ('RI', 'Rhode Island'), ('SC', 'South Carolina'), ('SD', 'South Dakota'),
   ('TN', 'Tennessee'), ('TX', 'Texas'), ('UT', 'Utah'), ('VT', 'Vermont'), ('VI', 'Virgin Islands'), ('VA', 'Virginia'),
   ('WA', 'Washington'), ('WV', 'West Virginia'), ('WI', 'Wisconsin'), ('WY', 'Wyoming');
+
+-- ===== filing deadlines (Help > Important Filing Deadlines), one row a form for each edition (SoftwareVersion: LSL, TFP, ACA) =====
+CREATE TABLE IF NOT EXISTS FilingDeadlines (Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL, FormType VARCHAR(20), RecipientCopy VARCHAR(25), PaperFiling VARCHAR(25), ElectronicFiling VARCHAR(25), SoftwareVersion VARCHAR(25));
+INSERT INTO FilingDeadlines (FormType, RecipientCopy, PaperFiling, ElectronicFiling, SoftwareVersion) VALUES
+  ('1094-B', 'N/A', 'February 28', 'March 31', 'LSL'), ('1094-C', 'N/A', 'February 28', 'March 31', 'LSL'),
+  ('1095-B', 'March 2', 'February 28', 'March 31', 'LSL'), ('1095-C', 'March 2', 'February 28', 'March 31', 'LSL'),
+  ('1096', 'N/A', 'February 28', 'March 31', 'LSL'), ('1098', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1098-E', 'January 31', 'February 28', 'March 31', 'LSL'), ('1098-T', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-A', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-B', 'February 15**', 'February 28', 'March 31', 'LSL'),
+  ('1099-C', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-CAP', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-DIV', 'January 31**', 'February 28', 'March 31', 'LSL'), ('1099-G', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-INT', 'January 31**', 'February 28', 'March 31', 'LSL'), ('1099-LTC', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-MISC', 'January 31', 'February 28*', 'January 31**', 'LSL'), ('1099-OID', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-PATR', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-Q', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('1099-R', 'January 31', 'February 28', 'March 31', 'LSL'), ('1099-S', 'February 15', 'February 28', 'March 31', 'LSL'),
+  ('1099-SA', 'January 31', 'February 28', 'March 31', 'LSL'), ('3921', 'January 31', 'February 28', 'March 31', 'LSL'),
+  ('3922', 'January 31', 'February 28', 'March 31', 'LSL'), ('5498', 'May 31', 'May 31', 'May 31', 'LSL'),
+  ('5498-ESA', 'April 30', 'May 31', 'May 31', 'LSL'), ('5498-SA', 'May 31', 'May 31', 'May 31', 'LSL'),
+  ('W-2', 'January 31', 'January 31', 'January 31', 'LSL'), ('W-2C', 'As soon as possible', 'As soon as possible', 'As soon as possible', 'LSL'),
+  ('W-2G', 'January 31', 'February 28', 'March 31', 'LSL'), ('W-3', 'N/A', 'January 31', 'January 31', 'LSL'),
+  ('W-3C', 'N/A', 'As soon as possible', 'As soon as possible', 'LSL');
+INSERT INTO FilingDeadlines (FormType, RecipientCopy, PaperFiling, ElectronicFiling, SoftwareVersion)
+  SELECT FormType, RecipientCopy, PaperFiling, ElectronicFiling, 'TFP' FROM FilingDeadlines WHERE SoftwareVersion = 'LSL'
+  AND FormType IN ('1096', '1098', '1098-T', '1099-B', '1099-C', '1099-DIV', '1099-INT', '1099-MISC', '1099-R', '1099-S', 'W-2', 'W-3') ORDER BY Id;
+INSERT INTO FilingDeadlines (FormType, RecipientCopy, PaperFiling, ElectronicFiling, SoftwareVersion)
+  SELECT FormType, RecipientCopy, PaperFiling, ElectronicFiling, 'ACA' FROM FilingDeadlines WHERE SoftwareVersion = 'LSL'
+  AND FormType IN ('1094-B', '1094-C', '1095-B', '1095-C') ORDER BY Id;

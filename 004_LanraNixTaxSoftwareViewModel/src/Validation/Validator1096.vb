@@ -7,8 +7,10 @@ Namespace Validation
             If IrsForm1096Vm.TotalsQuery(vm.FormType, vm.FilingMethod) Is Nothing Then
                 result.Add("FormType", "Please choose the form type of the 1096.")
             End If
-            FormRules.CheckAmounts(result, New Dictionary(Of String, String) From {
-                {"TotalAmout", vm.TotalAmout}, {"Federal", vm.Federal}}, False)
+            Dim value As Decimal
+            For Each a In {New KeyValuePair(Of String, String)("TotalAmout", vm.TotalAmout), New KeyValuePair(Of String, String)("Federal", vm.Federal)}
+                If Not String.IsNullOrWhiteSpace(a.Value) AndAlso Not ValidationList.TryAmount(a.Value, value) Then result.Add(a.Key, a.Key & ": please enter a valid amount.")
+            Next
             If Not String.IsNullOrWhiteSpace(vm.ContactEmail) AndAlso
                 Not Text.RegularExpressions.Regex.IsMatch(vm.ContactEmail.Trim(), "^[^@\s]+@[^@\s]+\.[^@\s]+$") Then
                 result.Add("ContactEmail", "Email address: please enter a valid e-mail address.")

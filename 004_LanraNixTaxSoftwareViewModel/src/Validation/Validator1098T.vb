@@ -4,10 +4,10 @@ Namespace Validation
 
         Public Function Valid(ByVal vm As IrsForm1098Tvm) As Dictionary(Of String, String)
             Dim result As New Dictionary(Of String, String)
-            FormRules.CheckAmounts(result, New Dictionary(Of String, String) From {
+            CheckAmounts(result, New Dictionary(Of String, String) From {
                 {"AmtQualifiledReceived", vm.AmtQualifiledReceived}, {"AmtAdjustmentsYear", vm.AmtAdjustmentsYear},
                 {"AmtScholarships", vm.AmtScholarships}, {"AmtInsrefund", vm.AmtInsrefund},
-                {"AmtAdjustCsholarships", vm.AmtAdjustCsholarships}}, True)
+                {"AmtAdjustCsholarships", vm.AmtAdjustCsholarships}})
             Return result
         End Function
     End Class
