@@ -79,7 +79,7 @@ CREATE TABLE IrsFormData1098E (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtLoanInterest DECIMAL(13,2),
+  AmtLoanInterest DECIMAL(13,2), IsLoanOrigination BIT,
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -97,7 +97,8 @@ CREATE TABLE IrsFormData1099A (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtPrincipal DECIMAL(13,2),               -- no column named by QueryBuilder; placeholder
+  AcquisitionDate DATE, AmtPrincipal DECIMAL(13,2), AmtFairMarket DECIMAL(13,2), IsLiable BIT,
+  Description1 NCHAR(40), Description2 NCHAR(40),
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -129,7 +130,7 @@ CREATE TABLE IrsFormData1099CAP (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtAggregate DECIMAL(13,2),
+  SaleDate DATE, AmtAggregate DECIMAL(13,2), NumberOfShares INT, StockClasses NCHAR(40),
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -201,6 +202,8 @@ CREATE TABLE IrsFormData1099OID (
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
   AmtOriginalIssue DECIMAL(13,2), AmtPeriodicInterest DECIMAL(13,2), AmtMaketDiscount DECIMAL(13,2), AmtAcquisition DECIMAL(13,2),
   AmtFederalTax DECIMAL(13,2), AmtUsTreasury DECIMAL(13,2),
+  AmtEarlyWithdrawal DECIMAL(13,2), Description NCHAR(40), AmtInvestment DECIMAL(13,2), AmtBondPremium DECIMAL(13,2),
+  AmtTaxExemptOid DECIMAL(13,2), IsFATCA BIT, IsSecondTaxIdNoted BIT,
   State1 NCHAR(2), State2 NCHAR(2), StateIdNo1 NCHAR(20), StateIdNo2 NCHAR(20), StateTaxWithheld1 DECIMAL(13,2), StateTaxWithheld2 DECIMAL(13,2),
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
@@ -221,7 +224,8 @@ CREATE TABLE IrsFormData1099Q (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtGrossDistribution DECIMAL(13,2),
+  AmtGrossDistribution DECIMAL(13,2), AmtEarnings DECIMAL(13,2), AmtBasis DECIMAL(13,2), IsTrusteeTransfer BIT,
+  IsPrivateProgram BIT, IsStateProgram BIT, IsCoverdellEsa BIT, IsNotBeneficiary BIT,
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -251,7 +255,8 @@ CREATE TABLE IrsFormData1099SA (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtGrossDistribution DECIMAL(13,2),
+  AmtGrossDistribution DECIMAL(13,2), AmtEarnings DECIMAL(13,2), DistributionCode NCHAR(1), AmtFairMarket DECIMAL(13,2),
+  IsHsa BIT, IsArcherMsa BIT, IsMaMsa BIT,
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -259,7 +264,8 @@ CREATE TABLE IrsFormData3921 (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtExercisePrice DECIMAL(13,2), AmtFairMarket DECIMAL(13,2),
+  GrantDate DATE, ExerciseDate DATE, AmtExercisePrice DECIMAL(13,2), AmtFairMarket DECIMAL(13,2), NumberOfShares INT,
+  OtherCorporation NCHAR(80),
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -267,7 +273,8 @@ CREATE TABLE IrsFormData3922 (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtFMVGrant DECIMAL(13,2), AmtFMVExercise DECIMAL(13,2), AmtExercisePrice DECIMAL(13,2),
+  GrantDate DATE, ExerciseDate DATE, AmtFMVGrant DECIMAL(13,2), AmtFMVExercise DECIMAL(13,2), AmtExercisePrice DECIMAL(13,2),
+  NumberOfShares INT, TransferDate DATE, AmtExercisePriceGrant DECIMAL(13,2),
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
@@ -293,7 +300,8 @@ CREATE TABLE IrsFormData5498SA (
   Id INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
   RecipientId INTEGER NOT NULL REFERENCES Recipient (Id),
   IrsForm1096Id INT, RecipientIrsFormDataId INT, AccountNumber NCHAR(20) COLLATE NOCASE,
-  AmtTotalContributions DECIMAL(13,2),
+  AmtMsaContributions DECIMAL(13,2), AmtTotalContributions DECIMAL(13,2), AmtNextYearContributions DECIMAL(13,2),
+  AmtRollover DECIMAL(13,2), AmtFairMarket DECIMAL(13,2), IsHsa BIT, IsArcherMsa BIT, IsMaMsa BIT,
   IsVoid BIT NOT NULL DEFAULT 0, IsCorrected BIT NOT NULL DEFAULT 0, TaxYear INT, IsPrinted BIT NOT NULL DEFAULT 0,
   ClientId NCHAR(2) COLLATE NOCASE, IsEFile BIT NOT NULL DEFAULT 0, IsFinished BIT NOT NULL DEFAULT 0);
 
