@@ -110,31 +110,33 @@ Public Class FormsETests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("IrsForm1098Vm", "IsSameAddress", True, "PropertyAddress1")>
-    <InlineData("IrsForm1098EVm", "AmtLoanInterest", "", "Amounts")>
-    <InlineData("IrsForm1099AVm", "AcquisitionDate", "", "AcquisitionDate")>
-    <InlineData("IrsForm1099CVm", "EventCode", "Z", "EventCode")>
-    <InlineData("IrsForm1099CapVm", "NumberOfShares", "2.5", "NumberOfShares")>
-    <InlineData("IrsForm1099OidVm", "State1", "", "State1")>
-    <InlineData("IrsForm1099QVm", "IsStateProgram", True, "IsPrivateProgram")>
-    <InlineData("IrsForm1099SVm", "ClosingDate", "13/45/2019", "ClosingDate")>
-    <InlineData("IrsForm1099SaVm", "DistributionCode", "9", "DistributionCode")>
-    <InlineData("IrsForm3921Vm", "ExerciseDate", "01/01/2000", "ExerciseDate")>
-    <InlineData("IrsForm3922Vm", "TransferDate", "01/01/2000", "TransferDate")>
-    <InlineData("IrsForm5498EsaVm", "AmtESA", "12.3.4", "AmtESA")>
-    <InlineData("IrsForm5498SaVm", "IsArcherMsa", True, "IsHsa")>
+    ''' <summary>Each form: a box and a value its validator refuses (in the form of Sample), and the key of the refusal.</summary>
+    Public Shared ReadOnly Property Refusals As IEnumerable(Of Object())
+        Get
+            Return {
+                New Object() {"IrsForm1098Vm", "IsSameAddress", True, "PropertyAddress1"},
+                New Object() {"IrsForm1098EVm", "AmtLoanInterest", "", "Amounts"},
+                New Object() {"IrsForm1099AVm", "AcquisitionDate", "", "AcquisitionDate"},
+                New Object() {"IrsForm1099CVm", "EventCode", "Z", "EventCode"},
+                New Object() {"IrsForm1099CapVm", "NumberOfShares", "2.5", "NumberOfShares"},
+                New Object() {"IrsForm1099OidVm", "State1", "", "State1"},
+                New Object() {"IrsForm1099QVm", "IsStateProgram", True, "IsPrivateProgram"},
+                New Object() {"IrsForm1099SVm", "ClosingDate", "13/45/2019", "ClosingDate"},
+                New Object() {"IrsForm1099SaVm", "DistributionCode", "9", "DistributionCode"},
+                New Object() {"IrsForm3921Vm", "ExerciseDate", "01/01/2000", "ExerciseDate"},
+                New Object() {"IrsForm3922Vm", "TransferDate", "01/01/2000", "TransferDate"},
+                New Object() {"IrsForm5498EsaVm", "AmtESA", "12.3.4", "AmtESA"},
+                New Object() {"IrsForm5498SaVm", "IsArcherMsa", True, "IsHsa"}}
+        End Get
+    End Property
+
+    <Theory, MemberData(NameOf(Refusals))>
     Public Sub ValidatorRefusesTheBoxItChecks(ByVal name As String, ByVal column As String, ByVal value As Object, ByVal refused As String)
         Dim vm = NewVm(name)
         For Each v In Sample(name)
             vm(v.Key) = v.Value
         Next
         vm(column) = value
-        If refused = "Amounts" Then
-            For Each box In vm.FormBoxes.Where(Function(b) b.Kind = RecipientFormVm.BoxKind.Amount)
-                vm(box.Column) = ""
-            Next
-        End If
         Assert.Equal({refused}, ValidatorOf(name).Valid(vm).Keys.ToArray())
     End Sub
 End Class
