@@ -78,5 +78,34 @@ Public Class DataListFormsETests
             dl.Close()
         End Using
     End Sub
+    <Fact>
+    Public Sub VoidOnASavedFormDeletesItOnceConfirmed()
+        Using db As New TestDatabase(), dialogs As New Dialogs(DialogResult.No, DialogResult.Yes)
+            FormsETests.AddPayerAndRecipient(db)
+            Dim vm As New IrsForm1099CVm(Nothing) With {.RecipientId = 1}
+            vm!AmtDebt = "700"
+            vm.UpdateTaxData()
+            Dim dl As New DataList(New MdiHostVm(), IrsFormType._1099c)
+            dl.Show()
+            dl.cboCompany.SelectedIndex = 1
+            Click(dl, "dgvRecipFormsReadyForFiling_CellClick", dl.dgvRecipFormsReadyForFiling, 0)
+            Dim uc = CType(dl.IrsForm1099Cuc1, IrsForm1099Cuc)
+            Assert.Equal("700.00", uc.txtAmtDebt.Text)
+
+            ' No keeps the form; Yes deletes it and the recipient goes back to the upper list.
+            uc.chkIsVoid.Checked = True
+            Assert.False(uc.chkIsVoid.Checked)
+            Assert.Equal(1, dl.dgvRecipFormsReadyForFiling.Rows.Count)
+            uc.chkIsVoid.Checked = True
+            Assert.Equal(2, dialogs.Texts.Count)
+            Assert.Contains("delete this 1099-C", dialogs.Texts(1))
+            Assert.Equal(0L, CLng(db.Query("SELECT COUNT(*) AS n FROM IrsFormData1099C").Rows(0)("n")))
+            Assert.Equal(0, dl.dgvRecipFormsReadyForFiling.Rows.Count)
+            Assert.Equal(1, dl.dgvRecipFormsNotReadyForFiling.Rows.Count)
+            Assert.False(uc.Enabled)
+            Assert.False(dl.btnSave.Enabled)
+            dl.Close()
+        End Using
+    End Sub
 End Class
 #End If
