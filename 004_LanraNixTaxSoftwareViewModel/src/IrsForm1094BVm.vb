@@ -7,6 +7,9 @@
 Public Class IrsForm1094BVm
     Inherits BaseIrsFormVm
 
+    ''' <summary>The IRS instructions of the 1094-B and 1095-B, in StrFolder.</summary>
+    Public ReadOnly Property F1094BInstruction As String = "i109495b.pdf"
+
     Public Property ContactName As String
     Public Property ContactPhone As String
     Public Property TotalFormCount As Integer

@@ -13,6 +13,9 @@ Public Class IrsForm1094CVm
     Public Const FirstMemberLine As Integer = 36
     Public Const LastMemberLine As Integer = 65
 
+    ''' <summary>The IRS instructions of the 1094-C and 1095-C, in StrFolder.</summary>
+    Public ReadOnly Property F1094CInstruction As String = "i109495c.pdf"
+
     Public Property ContactFirstName As String
     Public Property ContactMiddleInitial As String
     Public Property ContactLastName As String

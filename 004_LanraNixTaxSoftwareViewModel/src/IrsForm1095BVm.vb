@@ -12,6 +12,9 @@ Public Class IrsForm1095BVm
     Public Const FirstLine As Integer = 23
     Public Const LastLine As Integer = 40
 
+    ''' <summary>The IRS instructions of the 1094-B and 1095-B, in StrFolder.</summary>
+    Public ReadOnly Property F1095BInstruction As String = "i109495b.pdf"
+
     Public Property RecipientDob As String
     Public Property OriginCoverage As String
     Public Property IrsBox9 As String

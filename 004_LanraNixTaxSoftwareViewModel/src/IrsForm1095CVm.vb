@@ -14,6 +14,9 @@ Public Class IrsForm1095CVm
     Public Const FirstLine As Integer = 17
     Public Const LastLine As Integer = 34
 
+    ''' <summary>The IRS instructions of the 1094-C and 1095-C, in StrFolder.</summary>
+    Public ReadOnly Property F1095CInstruction As String = "i109495c.pdf"
+
     Public Property IsCoverage As Boolean
     Public Property StartMonth As String
     ''' <summary>Line 14 by month (CoveredIndividualVm.Months).</summary>
