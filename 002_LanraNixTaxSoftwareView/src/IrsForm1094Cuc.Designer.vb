@@ -611,9 +611,9 @@ Partial Class IrsForm1094Cuc
         '
         Me.Label5.Location = New System.Drawing.Point(350, 26)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(200, 14)
+        Me.Label5.Size = New System.Drawing.Size(145, 14)
         Me.Label5.TabIndex = 12
-        Me.Label5.Text = "2  Employer identification number (EIN)"
+        Me.Label5.Text = "2  EIN"
         '
         'txtTaxpayerNo
         '
@@ -659,7 +659,7 @@ Partial Class IrsForm1094Cuc
         '
         Me.Label8.Location = New System.Drawing.Point(220, 68)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(150, 14)
+        Me.Label8.Size = New System.Drawing.Size(125, 14)
         Me.Label8.TabIndex = 18
         Me.Label8.Text = "5  State or province"
         '
@@ -691,7 +691,7 @@ Partial Class IrsForm1094Cuc
         '
         Me.Label10.Location = New System.Drawing.Point(10, 110)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(400, 14)
+        Me.Label10.Size = New System.Drawing.Size(345, 14)
         Me.Label10.TabIndex = 22
         Me.Label10.Text = "7  Name of person to contact (first, middle initial, last, suffix)"
         '
@@ -763,9 +763,9 @@ Partial Class IrsForm1094Cuc
         '
         Me.Label13.Location = New System.Drawing.Point(350, 152)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(200, 14)
+        Me.Label13.Size = New System.Drawing.Size(145, 14)
         Me.Label13.TabIndex = 31
-        Me.Label13.Text = "10  Employer identification number (EIN)"
+        Me.Label13.Text = "10  EIN"
         '
         'txtProviderEin
         '
@@ -811,7 +811,7 @@ Partial Class IrsForm1094Cuc
         '
         Me.Label16.Location = New System.Drawing.Point(220, 194)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(150, 14)
+        Me.Label16.Size = New System.Drawing.Size(125, 14)
         Me.Label16.TabIndex = 37
         Me.Label16.Text = "13  State or province"
         '
@@ -843,7 +843,7 @@ Partial Class IrsForm1094Cuc
         '
         Me.Label18.Location = New System.Drawing.Point(10, 236)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(400, 14)
+        Me.Label18.Size = New System.Drawing.Size(345, 14)
         Me.Label18.TabIndex = 41
         Me.Label18.Text = "15  Name of person to contact (first, middle initial, last, suffix)"
         '

@@ -1297,7 +1297,7 @@ Partial Class IrsForm1095Buc
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(150, 14)
         Me.Label22.TabIndex = 48
-        Me.Label22.Text = "17  Employer identification number (EIN)"
+        Me.Label22.Text = "17  Employer's EIN"
         '
         'txtTaxpayerNo
         '
@@ -1400,7 +1400,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label29.Location = New System.Drawing.Point(40, 28)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(230, 28)
+        Me.Label29.Size = New System.Drawing.Size(230, 40)
         Me.Label29.TabIndex = 61
         Me.Label29.Text = "(a) Name (first, middle initial, last, suffix)"
         '
@@ -1408,7 +1408,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label30.Location = New System.Drawing.Point(275, 28)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(80, 28)
+        Me.Label30.Size = New System.Drawing.Size(80, 40)
         Me.Label30.TabIndex = 62
         Me.Label30.Text = "(b) SSN or other TIN"
         '
@@ -1416,7 +1416,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label31.Location = New System.Drawing.Point(360, 28)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(75, 28)
+        Me.Label31.Size = New System.Drawing.Size(75, 40)
         Me.Label31.TabIndex = 63
         Me.Label31.Text = "(c) DOB (if SSN or other TIN not available)"
         '
@@ -1424,15 +1424,15 @@ Partial Class IrsForm1095Buc
         '
         Me.Label32.Location = New System.Drawing.Point(440, 28)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(40, 28)
+        Me.Label32.Size = New System.Drawing.Size(40, 40)
         Me.Label32.TabIndex = 64
-        Me.Label32.Text = "(d) All 12"
+        Me.Label32.Text = "(d) All 12 months"
         '
         'Label33
         '
         Me.Label33.Location = New System.Drawing.Point(480, 28)
         Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(40, 28)
+        Me.Label33.Size = New System.Drawing.Size(40, 40)
         Me.Label33.TabIndex = 65
         Me.Label33.Text = "Jan"
         '
@@ -1440,7 +1440,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label34.Location = New System.Drawing.Point(520, 28)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(40, 28)
+        Me.Label34.Size = New System.Drawing.Size(40, 40)
         Me.Label34.TabIndex = 66
         Me.Label34.Text = "Feb"
         '
@@ -1448,7 +1448,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label35.Location = New System.Drawing.Point(560, 28)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(40, 28)
+        Me.Label35.Size = New System.Drawing.Size(40, 40)
         Me.Label35.TabIndex = 67
         Me.Label35.Text = "Mar"
         '
@@ -1456,7 +1456,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label36.Location = New System.Drawing.Point(600, 28)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(40, 28)
+        Me.Label36.Size = New System.Drawing.Size(40, 40)
         Me.Label36.TabIndex = 68
         Me.Label36.Text = "Apr"
         '
@@ -1464,7 +1464,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label37.Location = New System.Drawing.Point(640, 28)
         Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(40, 28)
+        Me.Label37.Size = New System.Drawing.Size(40, 40)
         Me.Label37.TabIndex = 69
         Me.Label37.Text = "May"
         '
@@ -1472,7 +1472,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label38.Location = New System.Drawing.Point(680, 28)
         Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(40, 28)
+        Me.Label38.Size = New System.Drawing.Size(40, 40)
         Me.Label38.TabIndex = 70
         Me.Label38.Text = "June"
         '
@@ -1480,7 +1480,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label39.Location = New System.Drawing.Point(720, 28)
         Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(40, 28)
+        Me.Label39.Size = New System.Drawing.Size(40, 40)
         Me.Label39.TabIndex = 71
         Me.Label39.Text = "July"
         '
@@ -1488,7 +1488,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label40.Location = New System.Drawing.Point(760, 28)
         Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(40, 28)
+        Me.Label40.Size = New System.Drawing.Size(40, 40)
         Me.Label40.TabIndex = 72
         Me.Label40.Text = "Aug"
         '
@@ -1496,7 +1496,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label41.Location = New System.Drawing.Point(800, 28)
         Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(40, 28)
+        Me.Label41.Size = New System.Drawing.Size(40, 40)
         Me.Label41.TabIndex = 73
         Me.Label41.Text = "Sept"
         '
@@ -1504,7 +1504,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label42.Location = New System.Drawing.Point(840, 28)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(40, 28)
+        Me.Label42.Size = New System.Drawing.Size(40, 40)
         Me.Label42.TabIndex = 74
         Me.Label42.Text = "Oct"
         '
@@ -1512,7 +1512,7 @@ Partial Class IrsForm1095Buc
         '
         Me.Label43.Location = New System.Drawing.Point(880, 28)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(40, 28)
+        Me.Label43.Size = New System.Drawing.Size(40, 40)
         Me.Label43.TabIndex = 75
         Me.Label43.Text = "Nov"
         '
@@ -1520,13 +1520,13 @@ Partial Class IrsForm1095Buc
         '
         Me.Label44.Location = New System.Drawing.Point(920, 28)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(40, 28)
+        Me.Label44.Size = New System.Drawing.Size(40, 40)
         Me.Label44.TabIndex = 76
         Me.Label44.Text = "Dec"
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(5, 63)
+        Me.Label45.Location = New System.Drawing.Point(5, 75)
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(30, 14)
         Me.Label45.TabIndex = 77
@@ -1534,7 +1534,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL23_FirstName
         '
-        Me.txtL23_FirstName.Location = New System.Drawing.Point(40, 60)
+        Me.txtL23_FirstName.Location = New System.Drawing.Point(40, 72)
         Me.txtL23_FirstName.MaxLength = 20
         Me.txtL23_FirstName.Name = "txtL23_FirstName"
         Me.txtL23_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -1542,7 +1542,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL23_MI
         '
-        Me.txtL23_MI.Location = New System.Drawing.Point(122, 60)
+        Me.txtL23_MI.Location = New System.Drawing.Point(122, 72)
         Me.txtL23_MI.MaxLength = 1
         Me.txtL23_MI.Name = "txtL23_MI"
         Me.txtL23_MI.Size = New System.Drawing.Size(20, 20)
@@ -1550,7 +1550,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL23_LastName
         '
-        Me.txtL23_LastName.Location = New System.Drawing.Point(144, 60)
+        Me.txtL23_LastName.Location = New System.Drawing.Point(144, 72)
         Me.txtL23_LastName.MaxLength = 20
         Me.txtL23_LastName.Name = "txtL23_LastName"
         Me.txtL23_LastName.Size = New System.Drawing.Size(90, 20)
@@ -1558,7 +1558,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL23_Suffix
         '
-        Me.txtL23_Suffix.Location = New System.Drawing.Point(236, 60)
+        Me.txtL23_Suffix.Location = New System.Drawing.Point(236, 72)
         Me.txtL23_Suffix.MaxLength = 3
         Me.txtL23_Suffix.Name = "txtL23_Suffix"
         Me.txtL23_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -1566,7 +1566,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL23_TIN
         '
-        Me.txtL23_TIN.Location = New System.Drawing.Point(275, 60)
+        Me.txtL23_TIN.Location = New System.Drawing.Point(275, 72)
         Me.txtL23_TIN.MaxLength = 11
         Me.txtL23_TIN.Name = "txtL23_TIN"
         Me.txtL23_TIN.Size = New System.Drawing.Size(80, 20)
@@ -1574,7 +1574,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL23_Dob
         '
-        Me.txtL23_Dob.Location = New System.Drawing.Point(360, 60)
+        Me.txtL23_Dob.Location = New System.Drawing.Point(360, 72)
         Me.txtL23_Dob.MaxLength = 10
         Me.txtL23_Dob.Name = "txtL23_Dob"
         Me.txtL23_Dob.Size = New System.Drawing.Size(75, 20)
@@ -1582,98 +1582,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs23AllMonths
         '
-        Me.chkIs23AllMonths.Location = New System.Drawing.Point(452, 63)
+        Me.chkIs23AllMonths.Location = New System.Drawing.Point(452, 75)
         Me.chkIs23AllMonths.Name = "chkIs23AllMonths"
         Me.chkIs23AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23AllMonths.TabIndex = 84
         '
         'chkIs23Jan
         '
-        Me.chkIs23Jan.Location = New System.Drawing.Point(492, 63)
+        Me.chkIs23Jan.Location = New System.Drawing.Point(492, 75)
         Me.chkIs23Jan.Name = "chkIs23Jan"
         Me.chkIs23Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Jan.TabIndex = 85
         '
         'chkIs23Feb
         '
-        Me.chkIs23Feb.Location = New System.Drawing.Point(532, 63)
+        Me.chkIs23Feb.Location = New System.Drawing.Point(532, 75)
         Me.chkIs23Feb.Name = "chkIs23Feb"
         Me.chkIs23Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Feb.TabIndex = 86
         '
         'chkIs23Mar
         '
-        Me.chkIs23Mar.Location = New System.Drawing.Point(572, 63)
+        Me.chkIs23Mar.Location = New System.Drawing.Point(572, 75)
         Me.chkIs23Mar.Name = "chkIs23Mar"
         Me.chkIs23Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Mar.TabIndex = 87
         '
         'chkIs23April
         '
-        Me.chkIs23April.Location = New System.Drawing.Point(612, 63)
+        Me.chkIs23April.Location = New System.Drawing.Point(612, 75)
         Me.chkIs23April.Name = "chkIs23April"
         Me.chkIs23April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23April.TabIndex = 88
         '
         'chkIs23May
         '
-        Me.chkIs23May.Location = New System.Drawing.Point(652, 63)
+        Me.chkIs23May.Location = New System.Drawing.Point(652, 75)
         Me.chkIs23May.Name = "chkIs23May"
         Me.chkIs23May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23May.TabIndex = 89
         '
         'chkIs23June
         '
-        Me.chkIs23June.Location = New System.Drawing.Point(692, 63)
+        Me.chkIs23June.Location = New System.Drawing.Point(692, 75)
         Me.chkIs23June.Name = "chkIs23June"
         Me.chkIs23June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23June.TabIndex = 90
         '
         'chkIs23July
         '
-        Me.chkIs23July.Location = New System.Drawing.Point(732, 63)
+        Me.chkIs23July.Location = New System.Drawing.Point(732, 75)
         Me.chkIs23July.Name = "chkIs23July"
         Me.chkIs23July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23July.TabIndex = 91
         '
         'chkIs23Aug
         '
-        Me.chkIs23Aug.Location = New System.Drawing.Point(772, 63)
+        Me.chkIs23Aug.Location = New System.Drawing.Point(772, 75)
         Me.chkIs23Aug.Name = "chkIs23Aug"
         Me.chkIs23Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Aug.TabIndex = 92
         '
         'chkIs23Sep
         '
-        Me.chkIs23Sep.Location = New System.Drawing.Point(812, 63)
+        Me.chkIs23Sep.Location = New System.Drawing.Point(812, 75)
         Me.chkIs23Sep.Name = "chkIs23Sep"
         Me.chkIs23Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Sep.TabIndex = 93
         '
         'chkIs23Oct
         '
-        Me.chkIs23Oct.Location = New System.Drawing.Point(852, 63)
+        Me.chkIs23Oct.Location = New System.Drawing.Point(852, 75)
         Me.chkIs23Oct.Name = "chkIs23Oct"
         Me.chkIs23Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Oct.TabIndex = 94
         '
         'chkIs23Nov
         '
-        Me.chkIs23Nov.Location = New System.Drawing.Point(892, 63)
+        Me.chkIs23Nov.Location = New System.Drawing.Point(892, 75)
         Me.chkIs23Nov.Name = "chkIs23Nov"
         Me.chkIs23Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Nov.TabIndex = 95
         '
         'chkIs23Dec
         '
-        Me.chkIs23Dec.Location = New System.Drawing.Point(932, 63)
+        Me.chkIs23Dec.Location = New System.Drawing.Point(932, 75)
         Me.chkIs23Dec.Name = "chkIs23Dec"
         Me.chkIs23Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs23Dec.TabIndex = 96
         '
         'Label46
         '
-        Me.Label46.Location = New System.Drawing.Point(5, 87)
+        Me.Label46.Location = New System.Drawing.Point(5, 99)
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(30, 14)
         Me.Label46.TabIndex = 97
@@ -1681,7 +1681,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL24_FirstName
         '
-        Me.txtL24_FirstName.Location = New System.Drawing.Point(40, 84)
+        Me.txtL24_FirstName.Location = New System.Drawing.Point(40, 96)
         Me.txtL24_FirstName.MaxLength = 20
         Me.txtL24_FirstName.Name = "txtL24_FirstName"
         Me.txtL24_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -1689,7 +1689,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL24_MI
         '
-        Me.txtL24_MI.Location = New System.Drawing.Point(122, 84)
+        Me.txtL24_MI.Location = New System.Drawing.Point(122, 96)
         Me.txtL24_MI.MaxLength = 1
         Me.txtL24_MI.Name = "txtL24_MI"
         Me.txtL24_MI.Size = New System.Drawing.Size(20, 20)
@@ -1697,7 +1697,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL24_LastName
         '
-        Me.txtL24_LastName.Location = New System.Drawing.Point(144, 84)
+        Me.txtL24_LastName.Location = New System.Drawing.Point(144, 96)
         Me.txtL24_LastName.MaxLength = 20
         Me.txtL24_LastName.Name = "txtL24_LastName"
         Me.txtL24_LastName.Size = New System.Drawing.Size(90, 20)
@@ -1705,7 +1705,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL24_Suffix
         '
-        Me.txtL24_Suffix.Location = New System.Drawing.Point(236, 84)
+        Me.txtL24_Suffix.Location = New System.Drawing.Point(236, 96)
         Me.txtL24_Suffix.MaxLength = 3
         Me.txtL24_Suffix.Name = "txtL24_Suffix"
         Me.txtL24_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -1713,7 +1713,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL24_TIN
         '
-        Me.txtL24_TIN.Location = New System.Drawing.Point(275, 84)
+        Me.txtL24_TIN.Location = New System.Drawing.Point(275, 96)
         Me.txtL24_TIN.MaxLength = 11
         Me.txtL24_TIN.Name = "txtL24_TIN"
         Me.txtL24_TIN.Size = New System.Drawing.Size(80, 20)
@@ -1721,7 +1721,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL24_Dob
         '
-        Me.txtL24_Dob.Location = New System.Drawing.Point(360, 84)
+        Me.txtL24_Dob.Location = New System.Drawing.Point(360, 96)
         Me.txtL24_Dob.MaxLength = 10
         Me.txtL24_Dob.Name = "txtL24_Dob"
         Me.txtL24_Dob.Size = New System.Drawing.Size(75, 20)
@@ -1729,98 +1729,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs24AllMonths
         '
-        Me.chkIs24AllMonths.Location = New System.Drawing.Point(452, 87)
+        Me.chkIs24AllMonths.Location = New System.Drawing.Point(452, 99)
         Me.chkIs24AllMonths.Name = "chkIs24AllMonths"
         Me.chkIs24AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24AllMonths.TabIndex = 104
         '
         'chkIs24Jan
         '
-        Me.chkIs24Jan.Location = New System.Drawing.Point(492, 87)
+        Me.chkIs24Jan.Location = New System.Drawing.Point(492, 99)
         Me.chkIs24Jan.Name = "chkIs24Jan"
         Me.chkIs24Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Jan.TabIndex = 105
         '
         'chkIs24Feb
         '
-        Me.chkIs24Feb.Location = New System.Drawing.Point(532, 87)
+        Me.chkIs24Feb.Location = New System.Drawing.Point(532, 99)
         Me.chkIs24Feb.Name = "chkIs24Feb"
         Me.chkIs24Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Feb.TabIndex = 106
         '
         'chkIs24Mar
         '
-        Me.chkIs24Mar.Location = New System.Drawing.Point(572, 87)
+        Me.chkIs24Mar.Location = New System.Drawing.Point(572, 99)
         Me.chkIs24Mar.Name = "chkIs24Mar"
         Me.chkIs24Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Mar.TabIndex = 107
         '
         'chkIs24April
         '
-        Me.chkIs24April.Location = New System.Drawing.Point(612, 87)
+        Me.chkIs24April.Location = New System.Drawing.Point(612, 99)
         Me.chkIs24April.Name = "chkIs24April"
         Me.chkIs24April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24April.TabIndex = 108
         '
         'chkIs24May
         '
-        Me.chkIs24May.Location = New System.Drawing.Point(652, 87)
+        Me.chkIs24May.Location = New System.Drawing.Point(652, 99)
         Me.chkIs24May.Name = "chkIs24May"
         Me.chkIs24May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24May.TabIndex = 109
         '
         'chkIs24June
         '
-        Me.chkIs24June.Location = New System.Drawing.Point(692, 87)
+        Me.chkIs24June.Location = New System.Drawing.Point(692, 99)
         Me.chkIs24June.Name = "chkIs24June"
         Me.chkIs24June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24June.TabIndex = 110
         '
         'chkIs24July
         '
-        Me.chkIs24July.Location = New System.Drawing.Point(732, 87)
+        Me.chkIs24July.Location = New System.Drawing.Point(732, 99)
         Me.chkIs24July.Name = "chkIs24July"
         Me.chkIs24July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24July.TabIndex = 111
         '
         'chkIs24Aug
         '
-        Me.chkIs24Aug.Location = New System.Drawing.Point(772, 87)
+        Me.chkIs24Aug.Location = New System.Drawing.Point(772, 99)
         Me.chkIs24Aug.Name = "chkIs24Aug"
         Me.chkIs24Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Aug.TabIndex = 112
         '
         'chkIs24Sep
         '
-        Me.chkIs24Sep.Location = New System.Drawing.Point(812, 87)
+        Me.chkIs24Sep.Location = New System.Drawing.Point(812, 99)
         Me.chkIs24Sep.Name = "chkIs24Sep"
         Me.chkIs24Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Sep.TabIndex = 113
         '
         'chkIs24Oct
         '
-        Me.chkIs24Oct.Location = New System.Drawing.Point(852, 87)
+        Me.chkIs24Oct.Location = New System.Drawing.Point(852, 99)
         Me.chkIs24Oct.Name = "chkIs24Oct"
         Me.chkIs24Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Oct.TabIndex = 114
         '
         'chkIs24Nov
         '
-        Me.chkIs24Nov.Location = New System.Drawing.Point(892, 87)
+        Me.chkIs24Nov.Location = New System.Drawing.Point(892, 99)
         Me.chkIs24Nov.Name = "chkIs24Nov"
         Me.chkIs24Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Nov.TabIndex = 115
         '
         'chkIs24Dec
         '
-        Me.chkIs24Dec.Location = New System.Drawing.Point(932, 87)
+        Me.chkIs24Dec.Location = New System.Drawing.Point(932, 99)
         Me.chkIs24Dec.Name = "chkIs24Dec"
         Me.chkIs24Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs24Dec.TabIndex = 116
         '
         'Label47
         '
-        Me.Label47.Location = New System.Drawing.Point(5, 111)
+        Me.Label47.Location = New System.Drawing.Point(5, 123)
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(30, 14)
         Me.Label47.TabIndex = 117
@@ -1828,7 +1828,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL25_FirstName
         '
-        Me.txtL25_FirstName.Location = New System.Drawing.Point(40, 108)
+        Me.txtL25_FirstName.Location = New System.Drawing.Point(40, 120)
         Me.txtL25_FirstName.MaxLength = 20
         Me.txtL25_FirstName.Name = "txtL25_FirstName"
         Me.txtL25_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -1836,7 +1836,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL25_MI
         '
-        Me.txtL25_MI.Location = New System.Drawing.Point(122, 108)
+        Me.txtL25_MI.Location = New System.Drawing.Point(122, 120)
         Me.txtL25_MI.MaxLength = 1
         Me.txtL25_MI.Name = "txtL25_MI"
         Me.txtL25_MI.Size = New System.Drawing.Size(20, 20)
@@ -1844,7 +1844,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL25_LastName
         '
-        Me.txtL25_LastName.Location = New System.Drawing.Point(144, 108)
+        Me.txtL25_LastName.Location = New System.Drawing.Point(144, 120)
         Me.txtL25_LastName.MaxLength = 20
         Me.txtL25_LastName.Name = "txtL25_LastName"
         Me.txtL25_LastName.Size = New System.Drawing.Size(90, 20)
@@ -1852,7 +1852,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL25_Suffix
         '
-        Me.txtL25_Suffix.Location = New System.Drawing.Point(236, 108)
+        Me.txtL25_Suffix.Location = New System.Drawing.Point(236, 120)
         Me.txtL25_Suffix.MaxLength = 3
         Me.txtL25_Suffix.Name = "txtL25_Suffix"
         Me.txtL25_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -1860,7 +1860,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL25_TIN
         '
-        Me.txtL25_TIN.Location = New System.Drawing.Point(275, 108)
+        Me.txtL25_TIN.Location = New System.Drawing.Point(275, 120)
         Me.txtL25_TIN.MaxLength = 11
         Me.txtL25_TIN.Name = "txtL25_TIN"
         Me.txtL25_TIN.Size = New System.Drawing.Size(80, 20)
@@ -1868,7 +1868,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL25_Dob
         '
-        Me.txtL25_Dob.Location = New System.Drawing.Point(360, 108)
+        Me.txtL25_Dob.Location = New System.Drawing.Point(360, 120)
         Me.txtL25_Dob.MaxLength = 10
         Me.txtL25_Dob.Name = "txtL25_Dob"
         Me.txtL25_Dob.Size = New System.Drawing.Size(75, 20)
@@ -1876,98 +1876,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs25AllMonths
         '
-        Me.chkIs25AllMonths.Location = New System.Drawing.Point(452, 111)
+        Me.chkIs25AllMonths.Location = New System.Drawing.Point(452, 123)
         Me.chkIs25AllMonths.Name = "chkIs25AllMonths"
         Me.chkIs25AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25AllMonths.TabIndex = 124
         '
         'chkIs25Jan
         '
-        Me.chkIs25Jan.Location = New System.Drawing.Point(492, 111)
+        Me.chkIs25Jan.Location = New System.Drawing.Point(492, 123)
         Me.chkIs25Jan.Name = "chkIs25Jan"
         Me.chkIs25Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Jan.TabIndex = 125
         '
         'chkIs25Feb
         '
-        Me.chkIs25Feb.Location = New System.Drawing.Point(532, 111)
+        Me.chkIs25Feb.Location = New System.Drawing.Point(532, 123)
         Me.chkIs25Feb.Name = "chkIs25Feb"
         Me.chkIs25Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Feb.TabIndex = 126
         '
         'chkIs25Mar
         '
-        Me.chkIs25Mar.Location = New System.Drawing.Point(572, 111)
+        Me.chkIs25Mar.Location = New System.Drawing.Point(572, 123)
         Me.chkIs25Mar.Name = "chkIs25Mar"
         Me.chkIs25Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Mar.TabIndex = 127
         '
         'chkIs25April
         '
-        Me.chkIs25April.Location = New System.Drawing.Point(612, 111)
+        Me.chkIs25April.Location = New System.Drawing.Point(612, 123)
         Me.chkIs25April.Name = "chkIs25April"
         Me.chkIs25April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25April.TabIndex = 128
         '
         'chkIs25May
         '
-        Me.chkIs25May.Location = New System.Drawing.Point(652, 111)
+        Me.chkIs25May.Location = New System.Drawing.Point(652, 123)
         Me.chkIs25May.Name = "chkIs25May"
         Me.chkIs25May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25May.TabIndex = 129
         '
         'chkIs25June
         '
-        Me.chkIs25June.Location = New System.Drawing.Point(692, 111)
+        Me.chkIs25June.Location = New System.Drawing.Point(692, 123)
         Me.chkIs25June.Name = "chkIs25June"
         Me.chkIs25June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25June.TabIndex = 130
         '
         'chkIs25July
         '
-        Me.chkIs25July.Location = New System.Drawing.Point(732, 111)
+        Me.chkIs25July.Location = New System.Drawing.Point(732, 123)
         Me.chkIs25July.Name = "chkIs25July"
         Me.chkIs25July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25July.TabIndex = 131
         '
         'chkIs25Aug
         '
-        Me.chkIs25Aug.Location = New System.Drawing.Point(772, 111)
+        Me.chkIs25Aug.Location = New System.Drawing.Point(772, 123)
         Me.chkIs25Aug.Name = "chkIs25Aug"
         Me.chkIs25Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Aug.TabIndex = 132
         '
         'chkIs25Sep
         '
-        Me.chkIs25Sep.Location = New System.Drawing.Point(812, 111)
+        Me.chkIs25Sep.Location = New System.Drawing.Point(812, 123)
         Me.chkIs25Sep.Name = "chkIs25Sep"
         Me.chkIs25Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Sep.TabIndex = 133
         '
         'chkIs25Oct
         '
-        Me.chkIs25Oct.Location = New System.Drawing.Point(852, 111)
+        Me.chkIs25Oct.Location = New System.Drawing.Point(852, 123)
         Me.chkIs25Oct.Name = "chkIs25Oct"
         Me.chkIs25Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Oct.TabIndex = 134
         '
         'chkIs25Nov
         '
-        Me.chkIs25Nov.Location = New System.Drawing.Point(892, 111)
+        Me.chkIs25Nov.Location = New System.Drawing.Point(892, 123)
         Me.chkIs25Nov.Name = "chkIs25Nov"
         Me.chkIs25Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Nov.TabIndex = 135
         '
         'chkIs25Dec
         '
-        Me.chkIs25Dec.Location = New System.Drawing.Point(932, 111)
+        Me.chkIs25Dec.Location = New System.Drawing.Point(932, 123)
         Me.chkIs25Dec.Name = "chkIs25Dec"
         Me.chkIs25Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs25Dec.TabIndex = 136
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(5, 135)
+        Me.Label48.Location = New System.Drawing.Point(5, 147)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(30, 14)
         Me.Label48.TabIndex = 137
@@ -1975,7 +1975,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL26_FirstName
         '
-        Me.txtL26_FirstName.Location = New System.Drawing.Point(40, 132)
+        Me.txtL26_FirstName.Location = New System.Drawing.Point(40, 144)
         Me.txtL26_FirstName.MaxLength = 20
         Me.txtL26_FirstName.Name = "txtL26_FirstName"
         Me.txtL26_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -1983,7 +1983,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL26_MI
         '
-        Me.txtL26_MI.Location = New System.Drawing.Point(122, 132)
+        Me.txtL26_MI.Location = New System.Drawing.Point(122, 144)
         Me.txtL26_MI.MaxLength = 1
         Me.txtL26_MI.Name = "txtL26_MI"
         Me.txtL26_MI.Size = New System.Drawing.Size(20, 20)
@@ -1991,7 +1991,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL26_LastName
         '
-        Me.txtL26_LastName.Location = New System.Drawing.Point(144, 132)
+        Me.txtL26_LastName.Location = New System.Drawing.Point(144, 144)
         Me.txtL26_LastName.MaxLength = 20
         Me.txtL26_LastName.Name = "txtL26_LastName"
         Me.txtL26_LastName.Size = New System.Drawing.Size(90, 20)
@@ -1999,7 +1999,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL26_Suffix
         '
-        Me.txtL26_Suffix.Location = New System.Drawing.Point(236, 132)
+        Me.txtL26_Suffix.Location = New System.Drawing.Point(236, 144)
         Me.txtL26_Suffix.MaxLength = 3
         Me.txtL26_Suffix.Name = "txtL26_Suffix"
         Me.txtL26_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -2007,7 +2007,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL26_TIN
         '
-        Me.txtL26_TIN.Location = New System.Drawing.Point(275, 132)
+        Me.txtL26_TIN.Location = New System.Drawing.Point(275, 144)
         Me.txtL26_TIN.MaxLength = 11
         Me.txtL26_TIN.Name = "txtL26_TIN"
         Me.txtL26_TIN.Size = New System.Drawing.Size(80, 20)
@@ -2015,7 +2015,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL26_Dob
         '
-        Me.txtL26_Dob.Location = New System.Drawing.Point(360, 132)
+        Me.txtL26_Dob.Location = New System.Drawing.Point(360, 144)
         Me.txtL26_Dob.MaxLength = 10
         Me.txtL26_Dob.Name = "txtL26_Dob"
         Me.txtL26_Dob.Size = New System.Drawing.Size(75, 20)
@@ -2023,98 +2023,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs26AllMonths
         '
-        Me.chkIs26AllMonths.Location = New System.Drawing.Point(452, 135)
+        Me.chkIs26AllMonths.Location = New System.Drawing.Point(452, 147)
         Me.chkIs26AllMonths.Name = "chkIs26AllMonths"
         Me.chkIs26AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26AllMonths.TabIndex = 144
         '
         'chkIs26Jan
         '
-        Me.chkIs26Jan.Location = New System.Drawing.Point(492, 135)
+        Me.chkIs26Jan.Location = New System.Drawing.Point(492, 147)
         Me.chkIs26Jan.Name = "chkIs26Jan"
         Me.chkIs26Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Jan.TabIndex = 145
         '
         'chkIs26Feb
         '
-        Me.chkIs26Feb.Location = New System.Drawing.Point(532, 135)
+        Me.chkIs26Feb.Location = New System.Drawing.Point(532, 147)
         Me.chkIs26Feb.Name = "chkIs26Feb"
         Me.chkIs26Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Feb.TabIndex = 146
         '
         'chkIs26Mar
         '
-        Me.chkIs26Mar.Location = New System.Drawing.Point(572, 135)
+        Me.chkIs26Mar.Location = New System.Drawing.Point(572, 147)
         Me.chkIs26Mar.Name = "chkIs26Mar"
         Me.chkIs26Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Mar.TabIndex = 147
         '
         'chkIs26April
         '
-        Me.chkIs26April.Location = New System.Drawing.Point(612, 135)
+        Me.chkIs26April.Location = New System.Drawing.Point(612, 147)
         Me.chkIs26April.Name = "chkIs26April"
         Me.chkIs26April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26April.TabIndex = 148
         '
         'chkIs26May
         '
-        Me.chkIs26May.Location = New System.Drawing.Point(652, 135)
+        Me.chkIs26May.Location = New System.Drawing.Point(652, 147)
         Me.chkIs26May.Name = "chkIs26May"
         Me.chkIs26May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26May.TabIndex = 149
         '
         'chkIs26June
         '
-        Me.chkIs26June.Location = New System.Drawing.Point(692, 135)
+        Me.chkIs26June.Location = New System.Drawing.Point(692, 147)
         Me.chkIs26June.Name = "chkIs26June"
         Me.chkIs26June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26June.TabIndex = 150
         '
         'chkIs26July
         '
-        Me.chkIs26July.Location = New System.Drawing.Point(732, 135)
+        Me.chkIs26July.Location = New System.Drawing.Point(732, 147)
         Me.chkIs26July.Name = "chkIs26July"
         Me.chkIs26July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26July.TabIndex = 151
         '
         'chkIs26Aug
         '
-        Me.chkIs26Aug.Location = New System.Drawing.Point(772, 135)
+        Me.chkIs26Aug.Location = New System.Drawing.Point(772, 147)
         Me.chkIs26Aug.Name = "chkIs26Aug"
         Me.chkIs26Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Aug.TabIndex = 152
         '
         'chkIs26Sep
         '
-        Me.chkIs26Sep.Location = New System.Drawing.Point(812, 135)
+        Me.chkIs26Sep.Location = New System.Drawing.Point(812, 147)
         Me.chkIs26Sep.Name = "chkIs26Sep"
         Me.chkIs26Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Sep.TabIndex = 153
         '
         'chkIs26Oct
         '
-        Me.chkIs26Oct.Location = New System.Drawing.Point(852, 135)
+        Me.chkIs26Oct.Location = New System.Drawing.Point(852, 147)
         Me.chkIs26Oct.Name = "chkIs26Oct"
         Me.chkIs26Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Oct.TabIndex = 154
         '
         'chkIs26Nov
         '
-        Me.chkIs26Nov.Location = New System.Drawing.Point(892, 135)
+        Me.chkIs26Nov.Location = New System.Drawing.Point(892, 147)
         Me.chkIs26Nov.Name = "chkIs26Nov"
         Me.chkIs26Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Nov.TabIndex = 155
         '
         'chkIs26Dec
         '
-        Me.chkIs26Dec.Location = New System.Drawing.Point(932, 135)
+        Me.chkIs26Dec.Location = New System.Drawing.Point(932, 147)
         Me.chkIs26Dec.Name = "chkIs26Dec"
         Me.chkIs26Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs26Dec.TabIndex = 156
         '
         'Label49
         '
-        Me.Label49.Location = New System.Drawing.Point(5, 159)
+        Me.Label49.Location = New System.Drawing.Point(5, 171)
         Me.Label49.Name = "Label49"
         Me.Label49.Size = New System.Drawing.Size(30, 14)
         Me.Label49.TabIndex = 157
@@ -2122,7 +2122,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL27_FirstName
         '
-        Me.txtL27_FirstName.Location = New System.Drawing.Point(40, 156)
+        Me.txtL27_FirstName.Location = New System.Drawing.Point(40, 168)
         Me.txtL27_FirstName.MaxLength = 20
         Me.txtL27_FirstName.Name = "txtL27_FirstName"
         Me.txtL27_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -2130,7 +2130,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL27_MI
         '
-        Me.txtL27_MI.Location = New System.Drawing.Point(122, 156)
+        Me.txtL27_MI.Location = New System.Drawing.Point(122, 168)
         Me.txtL27_MI.MaxLength = 1
         Me.txtL27_MI.Name = "txtL27_MI"
         Me.txtL27_MI.Size = New System.Drawing.Size(20, 20)
@@ -2138,7 +2138,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL27_LastName
         '
-        Me.txtL27_LastName.Location = New System.Drawing.Point(144, 156)
+        Me.txtL27_LastName.Location = New System.Drawing.Point(144, 168)
         Me.txtL27_LastName.MaxLength = 20
         Me.txtL27_LastName.Name = "txtL27_LastName"
         Me.txtL27_LastName.Size = New System.Drawing.Size(90, 20)
@@ -2146,7 +2146,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL27_Suffix
         '
-        Me.txtL27_Suffix.Location = New System.Drawing.Point(236, 156)
+        Me.txtL27_Suffix.Location = New System.Drawing.Point(236, 168)
         Me.txtL27_Suffix.MaxLength = 3
         Me.txtL27_Suffix.Name = "txtL27_Suffix"
         Me.txtL27_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -2154,7 +2154,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL27_TIN
         '
-        Me.txtL27_TIN.Location = New System.Drawing.Point(275, 156)
+        Me.txtL27_TIN.Location = New System.Drawing.Point(275, 168)
         Me.txtL27_TIN.MaxLength = 11
         Me.txtL27_TIN.Name = "txtL27_TIN"
         Me.txtL27_TIN.Size = New System.Drawing.Size(80, 20)
@@ -2162,7 +2162,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL27_Dob
         '
-        Me.txtL27_Dob.Location = New System.Drawing.Point(360, 156)
+        Me.txtL27_Dob.Location = New System.Drawing.Point(360, 168)
         Me.txtL27_Dob.MaxLength = 10
         Me.txtL27_Dob.Name = "txtL27_Dob"
         Me.txtL27_Dob.Size = New System.Drawing.Size(75, 20)
@@ -2170,98 +2170,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs27AllMonths
         '
-        Me.chkIs27AllMonths.Location = New System.Drawing.Point(452, 159)
+        Me.chkIs27AllMonths.Location = New System.Drawing.Point(452, 171)
         Me.chkIs27AllMonths.Name = "chkIs27AllMonths"
         Me.chkIs27AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27AllMonths.TabIndex = 164
         '
         'chkIs27Jan
         '
-        Me.chkIs27Jan.Location = New System.Drawing.Point(492, 159)
+        Me.chkIs27Jan.Location = New System.Drawing.Point(492, 171)
         Me.chkIs27Jan.Name = "chkIs27Jan"
         Me.chkIs27Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Jan.TabIndex = 165
         '
         'chkIs27Feb
         '
-        Me.chkIs27Feb.Location = New System.Drawing.Point(532, 159)
+        Me.chkIs27Feb.Location = New System.Drawing.Point(532, 171)
         Me.chkIs27Feb.Name = "chkIs27Feb"
         Me.chkIs27Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Feb.TabIndex = 166
         '
         'chkIs27Mar
         '
-        Me.chkIs27Mar.Location = New System.Drawing.Point(572, 159)
+        Me.chkIs27Mar.Location = New System.Drawing.Point(572, 171)
         Me.chkIs27Mar.Name = "chkIs27Mar"
         Me.chkIs27Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Mar.TabIndex = 167
         '
         'chkIs27April
         '
-        Me.chkIs27April.Location = New System.Drawing.Point(612, 159)
+        Me.chkIs27April.Location = New System.Drawing.Point(612, 171)
         Me.chkIs27April.Name = "chkIs27April"
         Me.chkIs27April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27April.TabIndex = 168
         '
         'chkIs27May
         '
-        Me.chkIs27May.Location = New System.Drawing.Point(652, 159)
+        Me.chkIs27May.Location = New System.Drawing.Point(652, 171)
         Me.chkIs27May.Name = "chkIs27May"
         Me.chkIs27May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27May.TabIndex = 169
         '
         'chkIs27June
         '
-        Me.chkIs27June.Location = New System.Drawing.Point(692, 159)
+        Me.chkIs27June.Location = New System.Drawing.Point(692, 171)
         Me.chkIs27June.Name = "chkIs27June"
         Me.chkIs27June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27June.TabIndex = 170
         '
         'chkIs27July
         '
-        Me.chkIs27July.Location = New System.Drawing.Point(732, 159)
+        Me.chkIs27July.Location = New System.Drawing.Point(732, 171)
         Me.chkIs27July.Name = "chkIs27July"
         Me.chkIs27July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27July.TabIndex = 171
         '
         'chkIs27Aug
         '
-        Me.chkIs27Aug.Location = New System.Drawing.Point(772, 159)
+        Me.chkIs27Aug.Location = New System.Drawing.Point(772, 171)
         Me.chkIs27Aug.Name = "chkIs27Aug"
         Me.chkIs27Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Aug.TabIndex = 172
         '
         'chkIs27Sep
         '
-        Me.chkIs27Sep.Location = New System.Drawing.Point(812, 159)
+        Me.chkIs27Sep.Location = New System.Drawing.Point(812, 171)
         Me.chkIs27Sep.Name = "chkIs27Sep"
         Me.chkIs27Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Sep.TabIndex = 173
         '
         'chkIs27Oct
         '
-        Me.chkIs27Oct.Location = New System.Drawing.Point(852, 159)
+        Me.chkIs27Oct.Location = New System.Drawing.Point(852, 171)
         Me.chkIs27Oct.Name = "chkIs27Oct"
         Me.chkIs27Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Oct.TabIndex = 174
         '
         'chkIs27Nov
         '
-        Me.chkIs27Nov.Location = New System.Drawing.Point(892, 159)
+        Me.chkIs27Nov.Location = New System.Drawing.Point(892, 171)
         Me.chkIs27Nov.Name = "chkIs27Nov"
         Me.chkIs27Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Nov.TabIndex = 175
         '
         'chkIs27Dec
         '
-        Me.chkIs27Dec.Location = New System.Drawing.Point(932, 159)
+        Me.chkIs27Dec.Location = New System.Drawing.Point(932, 171)
         Me.chkIs27Dec.Name = "chkIs27Dec"
         Me.chkIs27Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs27Dec.TabIndex = 176
         '
         'Label50
         '
-        Me.Label50.Location = New System.Drawing.Point(5, 183)
+        Me.Label50.Location = New System.Drawing.Point(5, 195)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(30, 14)
         Me.Label50.TabIndex = 177
@@ -2269,7 +2269,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL28_FirstName
         '
-        Me.txtL28_FirstName.Location = New System.Drawing.Point(40, 180)
+        Me.txtL28_FirstName.Location = New System.Drawing.Point(40, 192)
         Me.txtL28_FirstName.MaxLength = 20
         Me.txtL28_FirstName.Name = "txtL28_FirstName"
         Me.txtL28_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -2277,7 +2277,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL28_MI
         '
-        Me.txtL28_MI.Location = New System.Drawing.Point(122, 180)
+        Me.txtL28_MI.Location = New System.Drawing.Point(122, 192)
         Me.txtL28_MI.MaxLength = 1
         Me.txtL28_MI.Name = "txtL28_MI"
         Me.txtL28_MI.Size = New System.Drawing.Size(20, 20)
@@ -2285,7 +2285,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL28_LastName
         '
-        Me.txtL28_LastName.Location = New System.Drawing.Point(144, 180)
+        Me.txtL28_LastName.Location = New System.Drawing.Point(144, 192)
         Me.txtL28_LastName.MaxLength = 20
         Me.txtL28_LastName.Name = "txtL28_LastName"
         Me.txtL28_LastName.Size = New System.Drawing.Size(90, 20)
@@ -2293,7 +2293,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL28_Suffix
         '
-        Me.txtL28_Suffix.Location = New System.Drawing.Point(236, 180)
+        Me.txtL28_Suffix.Location = New System.Drawing.Point(236, 192)
         Me.txtL28_Suffix.MaxLength = 3
         Me.txtL28_Suffix.Name = "txtL28_Suffix"
         Me.txtL28_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -2301,7 +2301,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL28_TIN
         '
-        Me.txtL28_TIN.Location = New System.Drawing.Point(275, 180)
+        Me.txtL28_TIN.Location = New System.Drawing.Point(275, 192)
         Me.txtL28_TIN.MaxLength = 11
         Me.txtL28_TIN.Name = "txtL28_TIN"
         Me.txtL28_TIN.Size = New System.Drawing.Size(80, 20)
@@ -2309,7 +2309,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL28_Dob
         '
-        Me.txtL28_Dob.Location = New System.Drawing.Point(360, 180)
+        Me.txtL28_Dob.Location = New System.Drawing.Point(360, 192)
         Me.txtL28_Dob.MaxLength = 10
         Me.txtL28_Dob.Name = "txtL28_Dob"
         Me.txtL28_Dob.Size = New System.Drawing.Size(75, 20)
@@ -2317,98 +2317,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs28AllMonths
         '
-        Me.chkIs28AllMonths.Location = New System.Drawing.Point(452, 183)
+        Me.chkIs28AllMonths.Location = New System.Drawing.Point(452, 195)
         Me.chkIs28AllMonths.Name = "chkIs28AllMonths"
         Me.chkIs28AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28AllMonths.TabIndex = 184
         '
         'chkIs28Jan
         '
-        Me.chkIs28Jan.Location = New System.Drawing.Point(492, 183)
+        Me.chkIs28Jan.Location = New System.Drawing.Point(492, 195)
         Me.chkIs28Jan.Name = "chkIs28Jan"
         Me.chkIs28Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Jan.TabIndex = 185
         '
         'chkIs28Feb
         '
-        Me.chkIs28Feb.Location = New System.Drawing.Point(532, 183)
+        Me.chkIs28Feb.Location = New System.Drawing.Point(532, 195)
         Me.chkIs28Feb.Name = "chkIs28Feb"
         Me.chkIs28Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Feb.TabIndex = 186
         '
         'chkIs28Mar
         '
-        Me.chkIs28Mar.Location = New System.Drawing.Point(572, 183)
+        Me.chkIs28Mar.Location = New System.Drawing.Point(572, 195)
         Me.chkIs28Mar.Name = "chkIs28Mar"
         Me.chkIs28Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Mar.TabIndex = 187
         '
         'chkIs28April
         '
-        Me.chkIs28April.Location = New System.Drawing.Point(612, 183)
+        Me.chkIs28April.Location = New System.Drawing.Point(612, 195)
         Me.chkIs28April.Name = "chkIs28April"
         Me.chkIs28April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28April.TabIndex = 188
         '
         'chkIs28May
         '
-        Me.chkIs28May.Location = New System.Drawing.Point(652, 183)
+        Me.chkIs28May.Location = New System.Drawing.Point(652, 195)
         Me.chkIs28May.Name = "chkIs28May"
         Me.chkIs28May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28May.TabIndex = 189
         '
         'chkIs28June
         '
-        Me.chkIs28June.Location = New System.Drawing.Point(692, 183)
+        Me.chkIs28June.Location = New System.Drawing.Point(692, 195)
         Me.chkIs28June.Name = "chkIs28June"
         Me.chkIs28June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28June.TabIndex = 190
         '
         'chkIs28July
         '
-        Me.chkIs28July.Location = New System.Drawing.Point(732, 183)
+        Me.chkIs28July.Location = New System.Drawing.Point(732, 195)
         Me.chkIs28July.Name = "chkIs28July"
         Me.chkIs28July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28July.TabIndex = 191
         '
         'chkIs28Aug
         '
-        Me.chkIs28Aug.Location = New System.Drawing.Point(772, 183)
+        Me.chkIs28Aug.Location = New System.Drawing.Point(772, 195)
         Me.chkIs28Aug.Name = "chkIs28Aug"
         Me.chkIs28Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Aug.TabIndex = 192
         '
         'chkIs28Sep
         '
-        Me.chkIs28Sep.Location = New System.Drawing.Point(812, 183)
+        Me.chkIs28Sep.Location = New System.Drawing.Point(812, 195)
         Me.chkIs28Sep.Name = "chkIs28Sep"
         Me.chkIs28Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Sep.TabIndex = 193
         '
         'chkIs28Oct
         '
-        Me.chkIs28Oct.Location = New System.Drawing.Point(852, 183)
+        Me.chkIs28Oct.Location = New System.Drawing.Point(852, 195)
         Me.chkIs28Oct.Name = "chkIs28Oct"
         Me.chkIs28Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Oct.TabIndex = 194
         '
         'chkIs28Nov
         '
-        Me.chkIs28Nov.Location = New System.Drawing.Point(892, 183)
+        Me.chkIs28Nov.Location = New System.Drawing.Point(892, 195)
         Me.chkIs28Nov.Name = "chkIs28Nov"
         Me.chkIs28Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Nov.TabIndex = 195
         '
         'chkIs28Dec
         '
-        Me.chkIs28Dec.Location = New System.Drawing.Point(932, 183)
+        Me.chkIs28Dec.Location = New System.Drawing.Point(932, 195)
         Me.chkIs28Dec.Name = "chkIs28Dec"
         Me.chkIs28Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs28Dec.TabIndex = 196
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(5, 207)
+        Me.Label51.Location = New System.Drawing.Point(5, 219)
         Me.Label51.Name = "Label51"
         Me.Label51.Size = New System.Drawing.Size(30, 14)
         Me.Label51.TabIndex = 197
@@ -2416,7 +2416,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL29_FirstName
         '
-        Me.txtL29_FirstName.Location = New System.Drawing.Point(40, 204)
+        Me.txtL29_FirstName.Location = New System.Drawing.Point(40, 216)
         Me.txtL29_FirstName.MaxLength = 20
         Me.txtL29_FirstName.Name = "txtL29_FirstName"
         Me.txtL29_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -2424,7 +2424,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL29_MI
         '
-        Me.txtL29_MI.Location = New System.Drawing.Point(122, 204)
+        Me.txtL29_MI.Location = New System.Drawing.Point(122, 216)
         Me.txtL29_MI.MaxLength = 1
         Me.txtL29_MI.Name = "txtL29_MI"
         Me.txtL29_MI.Size = New System.Drawing.Size(20, 20)
@@ -2432,7 +2432,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL29_LastName
         '
-        Me.txtL29_LastName.Location = New System.Drawing.Point(144, 204)
+        Me.txtL29_LastName.Location = New System.Drawing.Point(144, 216)
         Me.txtL29_LastName.MaxLength = 20
         Me.txtL29_LastName.Name = "txtL29_LastName"
         Me.txtL29_LastName.Size = New System.Drawing.Size(90, 20)
@@ -2440,7 +2440,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL29_Suffix
         '
-        Me.txtL29_Suffix.Location = New System.Drawing.Point(236, 204)
+        Me.txtL29_Suffix.Location = New System.Drawing.Point(236, 216)
         Me.txtL29_Suffix.MaxLength = 3
         Me.txtL29_Suffix.Name = "txtL29_Suffix"
         Me.txtL29_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -2448,7 +2448,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL29_TIN
         '
-        Me.txtL29_TIN.Location = New System.Drawing.Point(275, 204)
+        Me.txtL29_TIN.Location = New System.Drawing.Point(275, 216)
         Me.txtL29_TIN.MaxLength = 11
         Me.txtL29_TIN.Name = "txtL29_TIN"
         Me.txtL29_TIN.Size = New System.Drawing.Size(80, 20)
@@ -2456,7 +2456,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL29_Dob
         '
-        Me.txtL29_Dob.Location = New System.Drawing.Point(360, 204)
+        Me.txtL29_Dob.Location = New System.Drawing.Point(360, 216)
         Me.txtL29_Dob.MaxLength = 10
         Me.txtL29_Dob.Name = "txtL29_Dob"
         Me.txtL29_Dob.Size = New System.Drawing.Size(75, 20)
@@ -2464,98 +2464,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs29AllMonths
         '
-        Me.chkIs29AllMonths.Location = New System.Drawing.Point(452, 207)
+        Me.chkIs29AllMonths.Location = New System.Drawing.Point(452, 219)
         Me.chkIs29AllMonths.Name = "chkIs29AllMonths"
         Me.chkIs29AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29AllMonths.TabIndex = 204
         '
         'chkIs29Jan
         '
-        Me.chkIs29Jan.Location = New System.Drawing.Point(492, 207)
+        Me.chkIs29Jan.Location = New System.Drawing.Point(492, 219)
         Me.chkIs29Jan.Name = "chkIs29Jan"
         Me.chkIs29Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Jan.TabIndex = 205
         '
         'chkIs29Feb
         '
-        Me.chkIs29Feb.Location = New System.Drawing.Point(532, 207)
+        Me.chkIs29Feb.Location = New System.Drawing.Point(532, 219)
         Me.chkIs29Feb.Name = "chkIs29Feb"
         Me.chkIs29Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Feb.TabIndex = 206
         '
         'chkIs29Mar
         '
-        Me.chkIs29Mar.Location = New System.Drawing.Point(572, 207)
+        Me.chkIs29Mar.Location = New System.Drawing.Point(572, 219)
         Me.chkIs29Mar.Name = "chkIs29Mar"
         Me.chkIs29Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Mar.TabIndex = 207
         '
         'chkIs29April
         '
-        Me.chkIs29April.Location = New System.Drawing.Point(612, 207)
+        Me.chkIs29April.Location = New System.Drawing.Point(612, 219)
         Me.chkIs29April.Name = "chkIs29April"
         Me.chkIs29April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29April.TabIndex = 208
         '
         'chkIs29May
         '
-        Me.chkIs29May.Location = New System.Drawing.Point(652, 207)
+        Me.chkIs29May.Location = New System.Drawing.Point(652, 219)
         Me.chkIs29May.Name = "chkIs29May"
         Me.chkIs29May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29May.TabIndex = 209
         '
         'chkIs29June
         '
-        Me.chkIs29June.Location = New System.Drawing.Point(692, 207)
+        Me.chkIs29June.Location = New System.Drawing.Point(692, 219)
         Me.chkIs29June.Name = "chkIs29June"
         Me.chkIs29June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29June.TabIndex = 210
         '
         'chkIs29July
         '
-        Me.chkIs29July.Location = New System.Drawing.Point(732, 207)
+        Me.chkIs29July.Location = New System.Drawing.Point(732, 219)
         Me.chkIs29July.Name = "chkIs29July"
         Me.chkIs29July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29July.TabIndex = 211
         '
         'chkIs29Aug
         '
-        Me.chkIs29Aug.Location = New System.Drawing.Point(772, 207)
+        Me.chkIs29Aug.Location = New System.Drawing.Point(772, 219)
         Me.chkIs29Aug.Name = "chkIs29Aug"
         Me.chkIs29Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Aug.TabIndex = 212
         '
         'chkIs29Sep
         '
-        Me.chkIs29Sep.Location = New System.Drawing.Point(812, 207)
+        Me.chkIs29Sep.Location = New System.Drawing.Point(812, 219)
         Me.chkIs29Sep.Name = "chkIs29Sep"
         Me.chkIs29Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Sep.TabIndex = 213
         '
         'chkIs29Oct
         '
-        Me.chkIs29Oct.Location = New System.Drawing.Point(852, 207)
+        Me.chkIs29Oct.Location = New System.Drawing.Point(852, 219)
         Me.chkIs29Oct.Name = "chkIs29Oct"
         Me.chkIs29Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Oct.TabIndex = 214
         '
         'chkIs29Nov
         '
-        Me.chkIs29Nov.Location = New System.Drawing.Point(892, 207)
+        Me.chkIs29Nov.Location = New System.Drawing.Point(892, 219)
         Me.chkIs29Nov.Name = "chkIs29Nov"
         Me.chkIs29Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Nov.TabIndex = 215
         '
         'chkIs29Dec
         '
-        Me.chkIs29Dec.Location = New System.Drawing.Point(932, 207)
+        Me.chkIs29Dec.Location = New System.Drawing.Point(932, 219)
         Me.chkIs29Dec.Name = "chkIs29Dec"
         Me.chkIs29Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs29Dec.TabIndex = 216
         '
         'Label52
         '
-        Me.Label52.Location = New System.Drawing.Point(5, 231)
+        Me.Label52.Location = New System.Drawing.Point(5, 243)
         Me.Label52.Name = "Label52"
         Me.Label52.Size = New System.Drawing.Size(30, 14)
         Me.Label52.TabIndex = 217
@@ -2563,7 +2563,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL30_FirstName
         '
-        Me.txtL30_FirstName.Location = New System.Drawing.Point(40, 228)
+        Me.txtL30_FirstName.Location = New System.Drawing.Point(40, 240)
         Me.txtL30_FirstName.MaxLength = 20
         Me.txtL30_FirstName.Name = "txtL30_FirstName"
         Me.txtL30_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -2571,7 +2571,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL30_MI
         '
-        Me.txtL30_MI.Location = New System.Drawing.Point(122, 228)
+        Me.txtL30_MI.Location = New System.Drawing.Point(122, 240)
         Me.txtL30_MI.MaxLength = 1
         Me.txtL30_MI.Name = "txtL30_MI"
         Me.txtL30_MI.Size = New System.Drawing.Size(20, 20)
@@ -2579,7 +2579,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL30_LastName
         '
-        Me.txtL30_LastName.Location = New System.Drawing.Point(144, 228)
+        Me.txtL30_LastName.Location = New System.Drawing.Point(144, 240)
         Me.txtL30_LastName.MaxLength = 20
         Me.txtL30_LastName.Name = "txtL30_LastName"
         Me.txtL30_LastName.Size = New System.Drawing.Size(90, 20)
@@ -2587,7 +2587,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL30_Suffix
         '
-        Me.txtL30_Suffix.Location = New System.Drawing.Point(236, 228)
+        Me.txtL30_Suffix.Location = New System.Drawing.Point(236, 240)
         Me.txtL30_Suffix.MaxLength = 3
         Me.txtL30_Suffix.Name = "txtL30_Suffix"
         Me.txtL30_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -2595,7 +2595,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL30_TIN
         '
-        Me.txtL30_TIN.Location = New System.Drawing.Point(275, 228)
+        Me.txtL30_TIN.Location = New System.Drawing.Point(275, 240)
         Me.txtL30_TIN.MaxLength = 11
         Me.txtL30_TIN.Name = "txtL30_TIN"
         Me.txtL30_TIN.Size = New System.Drawing.Size(80, 20)
@@ -2603,7 +2603,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL30_Dob
         '
-        Me.txtL30_Dob.Location = New System.Drawing.Point(360, 228)
+        Me.txtL30_Dob.Location = New System.Drawing.Point(360, 240)
         Me.txtL30_Dob.MaxLength = 10
         Me.txtL30_Dob.Name = "txtL30_Dob"
         Me.txtL30_Dob.Size = New System.Drawing.Size(75, 20)
@@ -2611,98 +2611,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs30AllMonths
         '
-        Me.chkIs30AllMonths.Location = New System.Drawing.Point(452, 231)
+        Me.chkIs30AllMonths.Location = New System.Drawing.Point(452, 243)
         Me.chkIs30AllMonths.Name = "chkIs30AllMonths"
         Me.chkIs30AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30AllMonths.TabIndex = 224
         '
         'chkIs30Jan
         '
-        Me.chkIs30Jan.Location = New System.Drawing.Point(492, 231)
+        Me.chkIs30Jan.Location = New System.Drawing.Point(492, 243)
         Me.chkIs30Jan.Name = "chkIs30Jan"
         Me.chkIs30Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Jan.TabIndex = 225
         '
         'chkIs30Feb
         '
-        Me.chkIs30Feb.Location = New System.Drawing.Point(532, 231)
+        Me.chkIs30Feb.Location = New System.Drawing.Point(532, 243)
         Me.chkIs30Feb.Name = "chkIs30Feb"
         Me.chkIs30Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Feb.TabIndex = 226
         '
         'chkIs30Mar
         '
-        Me.chkIs30Mar.Location = New System.Drawing.Point(572, 231)
+        Me.chkIs30Mar.Location = New System.Drawing.Point(572, 243)
         Me.chkIs30Mar.Name = "chkIs30Mar"
         Me.chkIs30Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Mar.TabIndex = 227
         '
         'chkIs30April
         '
-        Me.chkIs30April.Location = New System.Drawing.Point(612, 231)
+        Me.chkIs30April.Location = New System.Drawing.Point(612, 243)
         Me.chkIs30April.Name = "chkIs30April"
         Me.chkIs30April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30April.TabIndex = 228
         '
         'chkIs30May
         '
-        Me.chkIs30May.Location = New System.Drawing.Point(652, 231)
+        Me.chkIs30May.Location = New System.Drawing.Point(652, 243)
         Me.chkIs30May.Name = "chkIs30May"
         Me.chkIs30May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30May.TabIndex = 229
         '
         'chkIs30June
         '
-        Me.chkIs30June.Location = New System.Drawing.Point(692, 231)
+        Me.chkIs30June.Location = New System.Drawing.Point(692, 243)
         Me.chkIs30June.Name = "chkIs30June"
         Me.chkIs30June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30June.TabIndex = 230
         '
         'chkIs30July
         '
-        Me.chkIs30July.Location = New System.Drawing.Point(732, 231)
+        Me.chkIs30July.Location = New System.Drawing.Point(732, 243)
         Me.chkIs30July.Name = "chkIs30July"
         Me.chkIs30July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30July.TabIndex = 231
         '
         'chkIs30Aug
         '
-        Me.chkIs30Aug.Location = New System.Drawing.Point(772, 231)
+        Me.chkIs30Aug.Location = New System.Drawing.Point(772, 243)
         Me.chkIs30Aug.Name = "chkIs30Aug"
         Me.chkIs30Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Aug.TabIndex = 232
         '
         'chkIs30Sep
         '
-        Me.chkIs30Sep.Location = New System.Drawing.Point(812, 231)
+        Me.chkIs30Sep.Location = New System.Drawing.Point(812, 243)
         Me.chkIs30Sep.Name = "chkIs30Sep"
         Me.chkIs30Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Sep.TabIndex = 233
         '
         'chkIs30Oct
         '
-        Me.chkIs30Oct.Location = New System.Drawing.Point(852, 231)
+        Me.chkIs30Oct.Location = New System.Drawing.Point(852, 243)
         Me.chkIs30Oct.Name = "chkIs30Oct"
         Me.chkIs30Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Oct.TabIndex = 234
         '
         'chkIs30Nov
         '
-        Me.chkIs30Nov.Location = New System.Drawing.Point(892, 231)
+        Me.chkIs30Nov.Location = New System.Drawing.Point(892, 243)
         Me.chkIs30Nov.Name = "chkIs30Nov"
         Me.chkIs30Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Nov.TabIndex = 235
         '
         'chkIs30Dec
         '
-        Me.chkIs30Dec.Location = New System.Drawing.Point(932, 231)
+        Me.chkIs30Dec.Location = New System.Drawing.Point(932, 243)
         Me.chkIs30Dec.Name = "chkIs30Dec"
         Me.chkIs30Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs30Dec.TabIndex = 236
         '
         'Label53
         '
-        Me.Label53.Location = New System.Drawing.Point(5, 255)
+        Me.Label53.Location = New System.Drawing.Point(5, 267)
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(30, 14)
         Me.Label53.TabIndex = 237
@@ -2710,7 +2710,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL31_FirstName
         '
-        Me.txtL31_FirstName.Location = New System.Drawing.Point(40, 252)
+        Me.txtL31_FirstName.Location = New System.Drawing.Point(40, 264)
         Me.txtL31_FirstName.MaxLength = 20
         Me.txtL31_FirstName.Name = "txtL31_FirstName"
         Me.txtL31_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -2718,7 +2718,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL31_MI
         '
-        Me.txtL31_MI.Location = New System.Drawing.Point(122, 252)
+        Me.txtL31_MI.Location = New System.Drawing.Point(122, 264)
         Me.txtL31_MI.MaxLength = 1
         Me.txtL31_MI.Name = "txtL31_MI"
         Me.txtL31_MI.Size = New System.Drawing.Size(20, 20)
@@ -2726,7 +2726,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL31_LastName
         '
-        Me.txtL31_LastName.Location = New System.Drawing.Point(144, 252)
+        Me.txtL31_LastName.Location = New System.Drawing.Point(144, 264)
         Me.txtL31_LastName.MaxLength = 20
         Me.txtL31_LastName.Name = "txtL31_LastName"
         Me.txtL31_LastName.Size = New System.Drawing.Size(90, 20)
@@ -2734,7 +2734,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL31_Suffix
         '
-        Me.txtL31_Suffix.Location = New System.Drawing.Point(236, 252)
+        Me.txtL31_Suffix.Location = New System.Drawing.Point(236, 264)
         Me.txtL31_Suffix.MaxLength = 3
         Me.txtL31_Suffix.Name = "txtL31_Suffix"
         Me.txtL31_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -2742,7 +2742,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL31_TIN
         '
-        Me.txtL31_TIN.Location = New System.Drawing.Point(275, 252)
+        Me.txtL31_TIN.Location = New System.Drawing.Point(275, 264)
         Me.txtL31_TIN.MaxLength = 11
         Me.txtL31_TIN.Name = "txtL31_TIN"
         Me.txtL31_TIN.Size = New System.Drawing.Size(80, 20)
@@ -2750,7 +2750,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL31_Dob
         '
-        Me.txtL31_Dob.Location = New System.Drawing.Point(360, 252)
+        Me.txtL31_Dob.Location = New System.Drawing.Point(360, 264)
         Me.txtL31_Dob.MaxLength = 10
         Me.txtL31_Dob.Name = "txtL31_Dob"
         Me.txtL31_Dob.Size = New System.Drawing.Size(75, 20)
@@ -2758,98 +2758,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs31AllMonths
         '
-        Me.chkIs31AllMonths.Location = New System.Drawing.Point(452, 255)
+        Me.chkIs31AllMonths.Location = New System.Drawing.Point(452, 267)
         Me.chkIs31AllMonths.Name = "chkIs31AllMonths"
         Me.chkIs31AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31AllMonths.TabIndex = 244
         '
         'chkIs31Jan
         '
-        Me.chkIs31Jan.Location = New System.Drawing.Point(492, 255)
+        Me.chkIs31Jan.Location = New System.Drawing.Point(492, 267)
         Me.chkIs31Jan.Name = "chkIs31Jan"
         Me.chkIs31Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Jan.TabIndex = 245
         '
         'chkIs31Feb
         '
-        Me.chkIs31Feb.Location = New System.Drawing.Point(532, 255)
+        Me.chkIs31Feb.Location = New System.Drawing.Point(532, 267)
         Me.chkIs31Feb.Name = "chkIs31Feb"
         Me.chkIs31Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Feb.TabIndex = 246
         '
         'chkIs31Mar
         '
-        Me.chkIs31Mar.Location = New System.Drawing.Point(572, 255)
+        Me.chkIs31Mar.Location = New System.Drawing.Point(572, 267)
         Me.chkIs31Mar.Name = "chkIs31Mar"
         Me.chkIs31Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Mar.TabIndex = 247
         '
         'chkIs31April
         '
-        Me.chkIs31April.Location = New System.Drawing.Point(612, 255)
+        Me.chkIs31April.Location = New System.Drawing.Point(612, 267)
         Me.chkIs31April.Name = "chkIs31April"
         Me.chkIs31April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31April.TabIndex = 248
         '
         'chkIs31May
         '
-        Me.chkIs31May.Location = New System.Drawing.Point(652, 255)
+        Me.chkIs31May.Location = New System.Drawing.Point(652, 267)
         Me.chkIs31May.Name = "chkIs31May"
         Me.chkIs31May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31May.TabIndex = 249
         '
         'chkIs31June
         '
-        Me.chkIs31June.Location = New System.Drawing.Point(692, 255)
+        Me.chkIs31June.Location = New System.Drawing.Point(692, 267)
         Me.chkIs31June.Name = "chkIs31June"
         Me.chkIs31June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31June.TabIndex = 250
         '
         'chkIs31July
         '
-        Me.chkIs31July.Location = New System.Drawing.Point(732, 255)
+        Me.chkIs31July.Location = New System.Drawing.Point(732, 267)
         Me.chkIs31July.Name = "chkIs31July"
         Me.chkIs31July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31July.TabIndex = 251
         '
         'chkIs31Aug
         '
-        Me.chkIs31Aug.Location = New System.Drawing.Point(772, 255)
+        Me.chkIs31Aug.Location = New System.Drawing.Point(772, 267)
         Me.chkIs31Aug.Name = "chkIs31Aug"
         Me.chkIs31Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Aug.TabIndex = 252
         '
         'chkIs31Sep
         '
-        Me.chkIs31Sep.Location = New System.Drawing.Point(812, 255)
+        Me.chkIs31Sep.Location = New System.Drawing.Point(812, 267)
         Me.chkIs31Sep.Name = "chkIs31Sep"
         Me.chkIs31Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Sep.TabIndex = 253
         '
         'chkIs31Oct
         '
-        Me.chkIs31Oct.Location = New System.Drawing.Point(852, 255)
+        Me.chkIs31Oct.Location = New System.Drawing.Point(852, 267)
         Me.chkIs31Oct.Name = "chkIs31Oct"
         Me.chkIs31Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Oct.TabIndex = 254
         '
         'chkIs31Nov
         '
-        Me.chkIs31Nov.Location = New System.Drawing.Point(892, 255)
+        Me.chkIs31Nov.Location = New System.Drawing.Point(892, 267)
         Me.chkIs31Nov.Name = "chkIs31Nov"
         Me.chkIs31Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Nov.TabIndex = 255
         '
         'chkIs31Dec
         '
-        Me.chkIs31Dec.Location = New System.Drawing.Point(932, 255)
+        Me.chkIs31Dec.Location = New System.Drawing.Point(932, 267)
         Me.chkIs31Dec.Name = "chkIs31Dec"
         Me.chkIs31Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs31Dec.TabIndex = 256
         '
         'Label54
         '
-        Me.Label54.Location = New System.Drawing.Point(5, 279)
+        Me.Label54.Location = New System.Drawing.Point(5, 291)
         Me.Label54.Name = "Label54"
         Me.Label54.Size = New System.Drawing.Size(30, 14)
         Me.Label54.TabIndex = 257
@@ -2857,7 +2857,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL32_FirstName
         '
-        Me.txtL32_FirstName.Location = New System.Drawing.Point(40, 276)
+        Me.txtL32_FirstName.Location = New System.Drawing.Point(40, 288)
         Me.txtL32_FirstName.MaxLength = 20
         Me.txtL32_FirstName.Name = "txtL32_FirstName"
         Me.txtL32_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -2865,7 +2865,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL32_MI
         '
-        Me.txtL32_MI.Location = New System.Drawing.Point(122, 276)
+        Me.txtL32_MI.Location = New System.Drawing.Point(122, 288)
         Me.txtL32_MI.MaxLength = 1
         Me.txtL32_MI.Name = "txtL32_MI"
         Me.txtL32_MI.Size = New System.Drawing.Size(20, 20)
@@ -2873,7 +2873,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL32_LastName
         '
-        Me.txtL32_LastName.Location = New System.Drawing.Point(144, 276)
+        Me.txtL32_LastName.Location = New System.Drawing.Point(144, 288)
         Me.txtL32_LastName.MaxLength = 20
         Me.txtL32_LastName.Name = "txtL32_LastName"
         Me.txtL32_LastName.Size = New System.Drawing.Size(90, 20)
@@ -2881,7 +2881,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL32_Suffix
         '
-        Me.txtL32_Suffix.Location = New System.Drawing.Point(236, 276)
+        Me.txtL32_Suffix.Location = New System.Drawing.Point(236, 288)
         Me.txtL32_Suffix.MaxLength = 3
         Me.txtL32_Suffix.Name = "txtL32_Suffix"
         Me.txtL32_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -2889,7 +2889,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL32_TIN
         '
-        Me.txtL32_TIN.Location = New System.Drawing.Point(275, 276)
+        Me.txtL32_TIN.Location = New System.Drawing.Point(275, 288)
         Me.txtL32_TIN.MaxLength = 11
         Me.txtL32_TIN.Name = "txtL32_TIN"
         Me.txtL32_TIN.Size = New System.Drawing.Size(80, 20)
@@ -2897,7 +2897,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL32_Dob
         '
-        Me.txtL32_Dob.Location = New System.Drawing.Point(360, 276)
+        Me.txtL32_Dob.Location = New System.Drawing.Point(360, 288)
         Me.txtL32_Dob.MaxLength = 10
         Me.txtL32_Dob.Name = "txtL32_Dob"
         Me.txtL32_Dob.Size = New System.Drawing.Size(75, 20)
@@ -2905,98 +2905,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs32AllMonths
         '
-        Me.chkIs32AllMonths.Location = New System.Drawing.Point(452, 279)
+        Me.chkIs32AllMonths.Location = New System.Drawing.Point(452, 291)
         Me.chkIs32AllMonths.Name = "chkIs32AllMonths"
         Me.chkIs32AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32AllMonths.TabIndex = 264
         '
         'chkIs32Jan
         '
-        Me.chkIs32Jan.Location = New System.Drawing.Point(492, 279)
+        Me.chkIs32Jan.Location = New System.Drawing.Point(492, 291)
         Me.chkIs32Jan.Name = "chkIs32Jan"
         Me.chkIs32Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Jan.TabIndex = 265
         '
         'chkIs32Feb
         '
-        Me.chkIs32Feb.Location = New System.Drawing.Point(532, 279)
+        Me.chkIs32Feb.Location = New System.Drawing.Point(532, 291)
         Me.chkIs32Feb.Name = "chkIs32Feb"
         Me.chkIs32Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Feb.TabIndex = 266
         '
         'chkIs32Mar
         '
-        Me.chkIs32Mar.Location = New System.Drawing.Point(572, 279)
+        Me.chkIs32Mar.Location = New System.Drawing.Point(572, 291)
         Me.chkIs32Mar.Name = "chkIs32Mar"
         Me.chkIs32Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Mar.TabIndex = 267
         '
         'chkIs32April
         '
-        Me.chkIs32April.Location = New System.Drawing.Point(612, 279)
+        Me.chkIs32April.Location = New System.Drawing.Point(612, 291)
         Me.chkIs32April.Name = "chkIs32April"
         Me.chkIs32April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32April.TabIndex = 268
         '
         'chkIs32May
         '
-        Me.chkIs32May.Location = New System.Drawing.Point(652, 279)
+        Me.chkIs32May.Location = New System.Drawing.Point(652, 291)
         Me.chkIs32May.Name = "chkIs32May"
         Me.chkIs32May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32May.TabIndex = 269
         '
         'chkIs32June
         '
-        Me.chkIs32June.Location = New System.Drawing.Point(692, 279)
+        Me.chkIs32June.Location = New System.Drawing.Point(692, 291)
         Me.chkIs32June.Name = "chkIs32June"
         Me.chkIs32June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32June.TabIndex = 270
         '
         'chkIs32July
         '
-        Me.chkIs32July.Location = New System.Drawing.Point(732, 279)
+        Me.chkIs32July.Location = New System.Drawing.Point(732, 291)
         Me.chkIs32July.Name = "chkIs32July"
         Me.chkIs32July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32July.TabIndex = 271
         '
         'chkIs32Aug
         '
-        Me.chkIs32Aug.Location = New System.Drawing.Point(772, 279)
+        Me.chkIs32Aug.Location = New System.Drawing.Point(772, 291)
         Me.chkIs32Aug.Name = "chkIs32Aug"
         Me.chkIs32Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Aug.TabIndex = 272
         '
         'chkIs32Sep
         '
-        Me.chkIs32Sep.Location = New System.Drawing.Point(812, 279)
+        Me.chkIs32Sep.Location = New System.Drawing.Point(812, 291)
         Me.chkIs32Sep.Name = "chkIs32Sep"
         Me.chkIs32Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Sep.TabIndex = 273
         '
         'chkIs32Oct
         '
-        Me.chkIs32Oct.Location = New System.Drawing.Point(852, 279)
+        Me.chkIs32Oct.Location = New System.Drawing.Point(852, 291)
         Me.chkIs32Oct.Name = "chkIs32Oct"
         Me.chkIs32Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Oct.TabIndex = 274
         '
         'chkIs32Nov
         '
-        Me.chkIs32Nov.Location = New System.Drawing.Point(892, 279)
+        Me.chkIs32Nov.Location = New System.Drawing.Point(892, 291)
         Me.chkIs32Nov.Name = "chkIs32Nov"
         Me.chkIs32Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Nov.TabIndex = 275
         '
         'chkIs32Dec
         '
-        Me.chkIs32Dec.Location = New System.Drawing.Point(932, 279)
+        Me.chkIs32Dec.Location = New System.Drawing.Point(932, 291)
         Me.chkIs32Dec.Name = "chkIs32Dec"
         Me.chkIs32Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs32Dec.TabIndex = 276
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(5, 303)
+        Me.Label55.Location = New System.Drawing.Point(5, 315)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(30, 14)
         Me.Label55.TabIndex = 277
@@ -3004,7 +3004,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL33_FirstName
         '
-        Me.txtL33_FirstName.Location = New System.Drawing.Point(40, 300)
+        Me.txtL33_FirstName.Location = New System.Drawing.Point(40, 312)
         Me.txtL33_FirstName.MaxLength = 20
         Me.txtL33_FirstName.Name = "txtL33_FirstName"
         Me.txtL33_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -3012,7 +3012,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL33_MI
         '
-        Me.txtL33_MI.Location = New System.Drawing.Point(122, 300)
+        Me.txtL33_MI.Location = New System.Drawing.Point(122, 312)
         Me.txtL33_MI.MaxLength = 1
         Me.txtL33_MI.Name = "txtL33_MI"
         Me.txtL33_MI.Size = New System.Drawing.Size(20, 20)
@@ -3020,7 +3020,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL33_LastName
         '
-        Me.txtL33_LastName.Location = New System.Drawing.Point(144, 300)
+        Me.txtL33_LastName.Location = New System.Drawing.Point(144, 312)
         Me.txtL33_LastName.MaxLength = 20
         Me.txtL33_LastName.Name = "txtL33_LastName"
         Me.txtL33_LastName.Size = New System.Drawing.Size(90, 20)
@@ -3028,7 +3028,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL33_Suffix
         '
-        Me.txtL33_Suffix.Location = New System.Drawing.Point(236, 300)
+        Me.txtL33_Suffix.Location = New System.Drawing.Point(236, 312)
         Me.txtL33_Suffix.MaxLength = 3
         Me.txtL33_Suffix.Name = "txtL33_Suffix"
         Me.txtL33_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -3036,7 +3036,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL33_TIN
         '
-        Me.txtL33_TIN.Location = New System.Drawing.Point(275, 300)
+        Me.txtL33_TIN.Location = New System.Drawing.Point(275, 312)
         Me.txtL33_TIN.MaxLength = 11
         Me.txtL33_TIN.Name = "txtL33_TIN"
         Me.txtL33_TIN.Size = New System.Drawing.Size(80, 20)
@@ -3044,7 +3044,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL33_Dob
         '
-        Me.txtL33_Dob.Location = New System.Drawing.Point(360, 300)
+        Me.txtL33_Dob.Location = New System.Drawing.Point(360, 312)
         Me.txtL33_Dob.MaxLength = 10
         Me.txtL33_Dob.Name = "txtL33_Dob"
         Me.txtL33_Dob.Size = New System.Drawing.Size(75, 20)
@@ -3052,98 +3052,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs33AllMonths
         '
-        Me.chkIs33AllMonths.Location = New System.Drawing.Point(452, 303)
+        Me.chkIs33AllMonths.Location = New System.Drawing.Point(452, 315)
         Me.chkIs33AllMonths.Name = "chkIs33AllMonths"
         Me.chkIs33AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33AllMonths.TabIndex = 284
         '
         'chkIs33Jan
         '
-        Me.chkIs33Jan.Location = New System.Drawing.Point(492, 303)
+        Me.chkIs33Jan.Location = New System.Drawing.Point(492, 315)
         Me.chkIs33Jan.Name = "chkIs33Jan"
         Me.chkIs33Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Jan.TabIndex = 285
         '
         'chkIs33Feb
         '
-        Me.chkIs33Feb.Location = New System.Drawing.Point(532, 303)
+        Me.chkIs33Feb.Location = New System.Drawing.Point(532, 315)
         Me.chkIs33Feb.Name = "chkIs33Feb"
         Me.chkIs33Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Feb.TabIndex = 286
         '
         'chkIs33Mar
         '
-        Me.chkIs33Mar.Location = New System.Drawing.Point(572, 303)
+        Me.chkIs33Mar.Location = New System.Drawing.Point(572, 315)
         Me.chkIs33Mar.Name = "chkIs33Mar"
         Me.chkIs33Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Mar.TabIndex = 287
         '
         'chkIs33April
         '
-        Me.chkIs33April.Location = New System.Drawing.Point(612, 303)
+        Me.chkIs33April.Location = New System.Drawing.Point(612, 315)
         Me.chkIs33April.Name = "chkIs33April"
         Me.chkIs33April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33April.TabIndex = 288
         '
         'chkIs33May
         '
-        Me.chkIs33May.Location = New System.Drawing.Point(652, 303)
+        Me.chkIs33May.Location = New System.Drawing.Point(652, 315)
         Me.chkIs33May.Name = "chkIs33May"
         Me.chkIs33May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33May.TabIndex = 289
         '
         'chkIs33June
         '
-        Me.chkIs33June.Location = New System.Drawing.Point(692, 303)
+        Me.chkIs33June.Location = New System.Drawing.Point(692, 315)
         Me.chkIs33June.Name = "chkIs33June"
         Me.chkIs33June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33June.TabIndex = 290
         '
         'chkIs33July
         '
-        Me.chkIs33July.Location = New System.Drawing.Point(732, 303)
+        Me.chkIs33July.Location = New System.Drawing.Point(732, 315)
         Me.chkIs33July.Name = "chkIs33July"
         Me.chkIs33July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33July.TabIndex = 291
         '
         'chkIs33Aug
         '
-        Me.chkIs33Aug.Location = New System.Drawing.Point(772, 303)
+        Me.chkIs33Aug.Location = New System.Drawing.Point(772, 315)
         Me.chkIs33Aug.Name = "chkIs33Aug"
         Me.chkIs33Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Aug.TabIndex = 292
         '
         'chkIs33Sep
         '
-        Me.chkIs33Sep.Location = New System.Drawing.Point(812, 303)
+        Me.chkIs33Sep.Location = New System.Drawing.Point(812, 315)
         Me.chkIs33Sep.Name = "chkIs33Sep"
         Me.chkIs33Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Sep.TabIndex = 293
         '
         'chkIs33Oct
         '
-        Me.chkIs33Oct.Location = New System.Drawing.Point(852, 303)
+        Me.chkIs33Oct.Location = New System.Drawing.Point(852, 315)
         Me.chkIs33Oct.Name = "chkIs33Oct"
         Me.chkIs33Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Oct.TabIndex = 294
         '
         'chkIs33Nov
         '
-        Me.chkIs33Nov.Location = New System.Drawing.Point(892, 303)
+        Me.chkIs33Nov.Location = New System.Drawing.Point(892, 315)
         Me.chkIs33Nov.Name = "chkIs33Nov"
         Me.chkIs33Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Nov.TabIndex = 295
         '
         'chkIs33Dec
         '
-        Me.chkIs33Dec.Location = New System.Drawing.Point(932, 303)
+        Me.chkIs33Dec.Location = New System.Drawing.Point(932, 315)
         Me.chkIs33Dec.Name = "chkIs33Dec"
         Me.chkIs33Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs33Dec.TabIndex = 296
         '
         'Label56
         '
-        Me.Label56.Location = New System.Drawing.Point(5, 327)
+        Me.Label56.Location = New System.Drawing.Point(5, 339)
         Me.Label56.Name = "Label56"
         Me.Label56.Size = New System.Drawing.Size(30, 14)
         Me.Label56.TabIndex = 297
@@ -3151,7 +3151,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL34_FirstName
         '
-        Me.txtL34_FirstName.Location = New System.Drawing.Point(40, 324)
+        Me.txtL34_FirstName.Location = New System.Drawing.Point(40, 336)
         Me.txtL34_FirstName.MaxLength = 20
         Me.txtL34_FirstName.Name = "txtL34_FirstName"
         Me.txtL34_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -3159,7 +3159,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL34_MI
         '
-        Me.txtL34_MI.Location = New System.Drawing.Point(122, 324)
+        Me.txtL34_MI.Location = New System.Drawing.Point(122, 336)
         Me.txtL34_MI.MaxLength = 1
         Me.txtL34_MI.Name = "txtL34_MI"
         Me.txtL34_MI.Size = New System.Drawing.Size(20, 20)
@@ -3167,7 +3167,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL34_LastName
         '
-        Me.txtL34_LastName.Location = New System.Drawing.Point(144, 324)
+        Me.txtL34_LastName.Location = New System.Drawing.Point(144, 336)
         Me.txtL34_LastName.MaxLength = 20
         Me.txtL34_LastName.Name = "txtL34_LastName"
         Me.txtL34_LastName.Size = New System.Drawing.Size(90, 20)
@@ -3175,7 +3175,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL34_Suffix
         '
-        Me.txtL34_Suffix.Location = New System.Drawing.Point(236, 324)
+        Me.txtL34_Suffix.Location = New System.Drawing.Point(236, 336)
         Me.txtL34_Suffix.MaxLength = 3
         Me.txtL34_Suffix.Name = "txtL34_Suffix"
         Me.txtL34_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -3183,7 +3183,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL34_TIN
         '
-        Me.txtL34_TIN.Location = New System.Drawing.Point(275, 324)
+        Me.txtL34_TIN.Location = New System.Drawing.Point(275, 336)
         Me.txtL34_TIN.MaxLength = 11
         Me.txtL34_TIN.Name = "txtL34_TIN"
         Me.txtL34_TIN.Size = New System.Drawing.Size(80, 20)
@@ -3191,7 +3191,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL34_Dob
         '
-        Me.txtL34_Dob.Location = New System.Drawing.Point(360, 324)
+        Me.txtL34_Dob.Location = New System.Drawing.Point(360, 336)
         Me.txtL34_Dob.MaxLength = 10
         Me.txtL34_Dob.Name = "txtL34_Dob"
         Me.txtL34_Dob.Size = New System.Drawing.Size(75, 20)
@@ -3199,98 +3199,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs34AllMonths
         '
-        Me.chkIs34AllMonths.Location = New System.Drawing.Point(452, 327)
+        Me.chkIs34AllMonths.Location = New System.Drawing.Point(452, 339)
         Me.chkIs34AllMonths.Name = "chkIs34AllMonths"
         Me.chkIs34AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34AllMonths.TabIndex = 304
         '
         'chkIs34Jan
         '
-        Me.chkIs34Jan.Location = New System.Drawing.Point(492, 327)
+        Me.chkIs34Jan.Location = New System.Drawing.Point(492, 339)
         Me.chkIs34Jan.Name = "chkIs34Jan"
         Me.chkIs34Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Jan.TabIndex = 305
         '
         'chkIs34Feb
         '
-        Me.chkIs34Feb.Location = New System.Drawing.Point(532, 327)
+        Me.chkIs34Feb.Location = New System.Drawing.Point(532, 339)
         Me.chkIs34Feb.Name = "chkIs34Feb"
         Me.chkIs34Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Feb.TabIndex = 306
         '
         'chkIs34Mar
         '
-        Me.chkIs34Mar.Location = New System.Drawing.Point(572, 327)
+        Me.chkIs34Mar.Location = New System.Drawing.Point(572, 339)
         Me.chkIs34Mar.Name = "chkIs34Mar"
         Me.chkIs34Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Mar.TabIndex = 307
         '
         'chkIs34April
         '
-        Me.chkIs34April.Location = New System.Drawing.Point(612, 327)
+        Me.chkIs34April.Location = New System.Drawing.Point(612, 339)
         Me.chkIs34April.Name = "chkIs34April"
         Me.chkIs34April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34April.TabIndex = 308
         '
         'chkIs34May
         '
-        Me.chkIs34May.Location = New System.Drawing.Point(652, 327)
+        Me.chkIs34May.Location = New System.Drawing.Point(652, 339)
         Me.chkIs34May.Name = "chkIs34May"
         Me.chkIs34May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34May.TabIndex = 309
         '
         'chkIs34June
         '
-        Me.chkIs34June.Location = New System.Drawing.Point(692, 327)
+        Me.chkIs34June.Location = New System.Drawing.Point(692, 339)
         Me.chkIs34June.Name = "chkIs34June"
         Me.chkIs34June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34June.TabIndex = 310
         '
         'chkIs34July
         '
-        Me.chkIs34July.Location = New System.Drawing.Point(732, 327)
+        Me.chkIs34July.Location = New System.Drawing.Point(732, 339)
         Me.chkIs34July.Name = "chkIs34July"
         Me.chkIs34July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34July.TabIndex = 311
         '
         'chkIs34Aug
         '
-        Me.chkIs34Aug.Location = New System.Drawing.Point(772, 327)
+        Me.chkIs34Aug.Location = New System.Drawing.Point(772, 339)
         Me.chkIs34Aug.Name = "chkIs34Aug"
         Me.chkIs34Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Aug.TabIndex = 312
         '
         'chkIs34Sep
         '
-        Me.chkIs34Sep.Location = New System.Drawing.Point(812, 327)
+        Me.chkIs34Sep.Location = New System.Drawing.Point(812, 339)
         Me.chkIs34Sep.Name = "chkIs34Sep"
         Me.chkIs34Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Sep.TabIndex = 313
         '
         'chkIs34Oct
         '
-        Me.chkIs34Oct.Location = New System.Drawing.Point(852, 327)
+        Me.chkIs34Oct.Location = New System.Drawing.Point(852, 339)
         Me.chkIs34Oct.Name = "chkIs34Oct"
         Me.chkIs34Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Oct.TabIndex = 314
         '
         'chkIs34Nov
         '
-        Me.chkIs34Nov.Location = New System.Drawing.Point(892, 327)
+        Me.chkIs34Nov.Location = New System.Drawing.Point(892, 339)
         Me.chkIs34Nov.Name = "chkIs34Nov"
         Me.chkIs34Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Nov.TabIndex = 315
         '
         'chkIs34Dec
         '
-        Me.chkIs34Dec.Location = New System.Drawing.Point(932, 327)
+        Me.chkIs34Dec.Location = New System.Drawing.Point(932, 339)
         Me.chkIs34Dec.Name = "chkIs34Dec"
         Me.chkIs34Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs34Dec.TabIndex = 316
         '
         'Label57
         '
-        Me.Label57.Location = New System.Drawing.Point(5, 351)
+        Me.Label57.Location = New System.Drawing.Point(5, 363)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(30, 14)
         Me.Label57.TabIndex = 317
@@ -3298,7 +3298,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL35_FirstName
         '
-        Me.txtL35_FirstName.Location = New System.Drawing.Point(40, 348)
+        Me.txtL35_FirstName.Location = New System.Drawing.Point(40, 360)
         Me.txtL35_FirstName.MaxLength = 20
         Me.txtL35_FirstName.Name = "txtL35_FirstName"
         Me.txtL35_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -3306,7 +3306,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL35_MI
         '
-        Me.txtL35_MI.Location = New System.Drawing.Point(122, 348)
+        Me.txtL35_MI.Location = New System.Drawing.Point(122, 360)
         Me.txtL35_MI.MaxLength = 1
         Me.txtL35_MI.Name = "txtL35_MI"
         Me.txtL35_MI.Size = New System.Drawing.Size(20, 20)
@@ -3314,7 +3314,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL35_LastName
         '
-        Me.txtL35_LastName.Location = New System.Drawing.Point(144, 348)
+        Me.txtL35_LastName.Location = New System.Drawing.Point(144, 360)
         Me.txtL35_LastName.MaxLength = 20
         Me.txtL35_LastName.Name = "txtL35_LastName"
         Me.txtL35_LastName.Size = New System.Drawing.Size(90, 20)
@@ -3322,7 +3322,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL35_Suffix
         '
-        Me.txtL35_Suffix.Location = New System.Drawing.Point(236, 348)
+        Me.txtL35_Suffix.Location = New System.Drawing.Point(236, 360)
         Me.txtL35_Suffix.MaxLength = 3
         Me.txtL35_Suffix.Name = "txtL35_Suffix"
         Me.txtL35_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -3330,7 +3330,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL35_TIN
         '
-        Me.txtL35_TIN.Location = New System.Drawing.Point(275, 348)
+        Me.txtL35_TIN.Location = New System.Drawing.Point(275, 360)
         Me.txtL35_TIN.MaxLength = 11
         Me.txtL35_TIN.Name = "txtL35_TIN"
         Me.txtL35_TIN.Size = New System.Drawing.Size(80, 20)
@@ -3338,7 +3338,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL35_Dob
         '
-        Me.txtL35_Dob.Location = New System.Drawing.Point(360, 348)
+        Me.txtL35_Dob.Location = New System.Drawing.Point(360, 360)
         Me.txtL35_Dob.MaxLength = 10
         Me.txtL35_Dob.Name = "txtL35_Dob"
         Me.txtL35_Dob.Size = New System.Drawing.Size(75, 20)
@@ -3346,98 +3346,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs35AllMonths
         '
-        Me.chkIs35AllMonths.Location = New System.Drawing.Point(452, 351)
+        Me.chkIs35AllMonths.Location = New System.Drawing.Point(452, 363)
         Me.chkIs35AllMonths.Name = "chkIs35AllMonths"
         Me.chkIs35AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35AllMonths.TabIndex = 324
         '
         'chkIs35Jan
         '
-        Me.chkIs35Jan.Location = New System.Drawing.Point(492, 351)
+        Me.chkIs35Jan.Location = New System.Drawing.Point(492, 363)
         Me.chkIs35Jan.Name = "chkIs35Jan"
         Me.chkIs35Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Jan.TabIndex = 325
         '
         'chkIs35Feb
         '
-        Me.chkIs35Feb.Location = New System.Drawing.Point(532, 351)
+        Me.chkIs35Feb.Location = New System.Drawing.Point(532, 363)
         Me.chkIs35Feb.Name = "chkIs35Feb"
         Me.chkIs35Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Feb.TabIndex = 326
         '
         'chkIs35Mar
         '
-        Me.chkIs35Mar.Location = New System.Drawing.Point(572, 351)
+        Me.chkIs35Mar.Location = New System.Drawing.Point(572, 363)
         Me.chkIs35Mar.Name = "chkIs35Mar"
         Me.chkIs35Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Mar.TabIndex = 327
         '
         'chkIs35April
         '
-        Me.chkIs35April.Location = New System.Drawing.Point(612, 351)
+        Me.chkIs35April.Location = New System.Drawing.Point(612, 363)
         Me.chkIs35April.Name = "chkIs35April"
         Me.chkIs35April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35April.TabIndex = 328
         '
         'chkIs35May
         '
-        Me.chkIs35May.Location = New System.Drawing.Point(652, 351)
+        Me.chkIs35May.Location = New System.Drawing.Point(652, 363)
         Me.chkIs35May.Name = "chkIs35May"
         Me.chkIs35May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35May.TabIndex = 329
         '
         'chkIs35June
         '
-        Me.chkIs35June.Location = New System.Drawing.Point(692, 351)
+        Me.chkIs35June.Location = New System.Drawing.Point(692, 363)
         Me.chkIs35June.Name = "chkIs35June"
         Me.chkIs35June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35June.TabIndex = 330
         '
         'chkIs35July
         '
-        Me.chkIs35July.Location = New System.Drawing.Point(732, 351)
+        Me.chkIs35July.Location = New System.Drawing.Point(732, 363)
         Me.chkIs35July.Name = "chkIs35July"
         Me.chkIs35July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35July.TabIndex = 331
         '
         'chkIs35Aug
         '
-        Me.chkIs35Aug.Location = New System.Drawing.Point(772, 351)
+        Me.chkIs35Aug.Location = New System.Drawing.Point(772, 363)
         Me.chkIs35Aug.Name = "chkIs35Aug"
         Me.chkIs35Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Aug.TabIndex = 332
         '
         'chkIs35Sep
         '
-        Me.chkIs35Sep.Location = New System.Drawing.Point(812, 351)
+        Me.chkIs35Sep.Location = New System.Drawing.Point(812, 363)
         Me.chkIs35Sep.Name = "chkIs35Sep"
         Me.chkIs35Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Sep.TabIndex = 333
         '
         'chkIs35Oct
         '
-        Me.chkIs35Oct.Location = New System.Drawing.Point(852, 351)
+        Me.chkIs35Oct.Location = New System.Drawing.Point(852, 363)
         Me.chkIs35Oct.Name = "chkIs35Oct"
         Me.chkIs35Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Oct.TabIndex = 334
         '
         'chkIs35Nov
         '
-        Me.chkIs35Nov.Location = New System.Drawing.Point(892, 351)
+        Me.chkIs35Nov.Location = New System.Drawing.Point(892, 363)
         Me.chkIs35Nov.Name = "chkIs35Nov"
         Me.chkIs35Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Nov.TabIndex = 335
         '
         'chkIs35Dec
         '
-        Me.chkIs35Dec.Location = New System.Drawing.Point(932, 351)
+        Me.chkIs35Dec.Location = New System.Drawing.Point(932, 363)
         Me.chkIs35Dec.Name = "chkIs35Dec"
         Me.chkIs35Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs35Dec.TabIndex = 336
         '
         'Label58
         '
-        Me.Label58.Location = New System.Drawing.Point(5, 375)
+        Me.Label58.Location = New System.Drawing.Point(5, 387)
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(30, 14)
         Me.Label58.TabIndex = 337
@@ -3445,7 +3445,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL36_FirstName
         '
-        Me.txtL36_FirstName.Location = New System.Drawing.Point(40, 372)
+        Me.txtL36_FirstName.Location = New System.Drawing.Point(40, 384)
         Me.txtL36_FirstName.MaxLength = 20
         Me.txtL36_FirstName.Name = "txtL36_FirstName"
         Me.txtL36_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -3453,7 +3453,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL36_MI
         '
-        Me.txtL36_MI.Location = New System.Drawing.Point(122, 372)
+        Me.txtL36_MI.Location = New System.Drawing.Point(122, 384)
         Me.txtL36_MI.MaxLength = 1
         Me.txtL36_MI.Name = "txtL36_MI"
         Me.txtL36_MI.Size = New System.Drawing.Size(20, 20)
@@ -3461,7 +3461,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL36_LastName
         '
-        Me.txtL36_LastName.Location = New System.Drawing.Point(144, 372)
+        Me.txtL36_LastName.Location = New System.Drawing.Point(144, 384)
         Me.txtL36_LastName.MaxLength = 20
         Me.txtL36_LastName.Name = "txtL36_LastName"
         Me.txtL36_LastName.Size = New System.Drawing.Size(90, 20)
@@ -3469,7 +3469,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL36_Suffix
         '
-        Me.txtL36_Suffix.Location = New System.Drawing.Point(236, 372)
+        Me.txtL36_Suffix.Location = New System.Drawing.Point(236, 384)
         Me.txtL36_Suffix.MaxLength = 3
         Me.txtL36_Suffix.Name = "txtL36_Suffix"
         Me.txtL36_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -3477,7 +3477,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL36_TIN
         '
-        Me.txtL36_TIN.Location = New System.Drawing.Point(275, 372)
+        Me.txtL36_TIN.Location = New System.Drawing.Point(275, 384)
         Me.txtL36_TIN.MaxLength = 11
         Me.txtL36_TIN.Name = "txtL36_TIN"
         Me.txtL36_TIN.Size = New System.Drawing.Size(80, 20)
@@ -3485,7 +3485,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL36_Dob
         '
-        Me.txtL36_Dob.Location = New System.Drawing.Point(360, 372)
+        Me.txtL36_Dob.Location = New System.Drawing.Point(360, 384)
         Me.txtL36_Dob.MaxLength = 10
         Me.txtL36_Dob.Name = "txtL36_Dob"
         Me.txtL36_Dob.Size = New System.Drawing.Size(75, 20)
@@ -3493,98 +3493,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs36AllMonths
         '
-        Me.chkIs36AllMonths.Location = New System.Drawing.Point(452, 375)
+        Me.chkIs36AllMonths.Location = New System.Drawing.Point(452, 387)
         Me.chkIs36AllMonths.Name = "chkIs36AllMonths"
         Me.chkIs36AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36AllMonths.TabIndex = 344
         '
         'chkIs36Jan
         '
-        Me.chkIs36Jan.Location = New System.Drawing.Point(492, 375)
+        Me.chkIs36Jan.Location = New System.Drawing.Point(492, 387)
         Me.chkIs36Jan.Name = "chkIs36Jan"
         Me.chkIs36Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Jan.TabIndex = 345
         '
         'chkIs36Feb
         '
-        Me.chkIs36Feb.Location = New System.Drawing.Point(532, 375)
+        Me.chkIs36Feb.Location = New System.Drawing.Point(532, 387)
         Me.chkIs36Feb.Name = "chkIs36Feb"
         Me.chkIs36Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Feb.TabIndex = 346
         '
         'chkIs36Mar
         '
-        Me.chkIs36Mar.Location = New System.Drawing.Point(572, 375)
+        Me.chkIs36Mar.Location = New System.Drawing.Point(572, 387)
         Me.chkIs36Mar.Name = "chkIs36Mar"
         Me.chkIs36Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Mar.TabIndex = 347
         '
         'chkIs36April
         '
-        Me.chkIs36April.Location = New System.Drawing.Point(612, 375)
+        Me.chkIs36April.Location = New System.Drawing.Point(612, 387)
         Me.chkIs36April.Name = "chkIs36April"
         Me.chkIs36April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36April.TabIndex = 348
         '
         'chkIs36May
         '
-        Me.chkIs36May.Location = New System.Drawing.Point(652, 375)
+        Me.chkIs36May.Location = New System.Drawing.Point(652, 387)
         Me.chkIs36May.Name = "chkIs36May"
         Me.chkIs36May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36May.TabIndex = 349
         '
         'chkIs36June
         '
-        Me.chkIs36June.Location = New System.Drawing.Point(692, 375)
+        Me.chkIs36June.Location = New System.Drawing.Point(692, 387)
         Me.chkIs36June.Name = "chkIs36June"
         Me.chkIs36June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36June.TabIndex = 350
         '
         'chkIs36July
         '
-        Me.chkIs36July.Location = New System.Drawing.Point(732, 375)
+        Me.chkIs36July.Location = New System.Drawing.Point(732, 387)
         Me.chkIs36July.Name = "chkIs36July"
         Me.chkIs36July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36July.TabIndex = 351
         '
         'chkIs36Aug
         '
-        Me.chkIs36Aug.Location = New System.Drawing.Point(772, 375)
+        Me.chkIs36Aug.Location = New System.Drawing.Point(772, 387)
         Me.chkIs36Aug.Name = "chkIs36Aug"
         Me.chkIs36Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Aug.TabIndex = 352
         '
         'chkIs36Sep
         '
-        Me.chkIs36Sep.Location = New System.Drawing.Point(812, 375)
+        Me.chkIs36Sep.Location = New System.Drawing.Point(812, 387)
         Me.chkIs36Sep.Name = "chkIs36Sep"
         Me.chkIs36Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Sep.TabIndex = 353
         '
         'chkIs36Oct
         '
-        Me.chkIs36Oct.Location = New System.Drawing.Point(852, 375)
+        Me.chkIs36Oct.Location = New System.Drawing.Point(852, 387)
         Me.chkIs36Oct.Name = "chkIs36Oct"
         Me.chkIs36Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Oct.TabIndex = 354
         '
         'chkIs36Nov
         '
-        Me.chkIs36Nov.Location = New System.Drawing.Point(892, 375)
+        Me.chkIs36Nov.Location = New System.Drawing.Point(892, 387)
         Me.chkIs36Nov.Name = "chkIs36Nov"
         Me.chkIs36Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Nov.TabIndex = 355
         '
         'chkIs36Dec
         '
-        Me.chkIs36Dec.Location = New System.Drawing.Point(932, 375)
+        Me.chkIs36Dec.Location = New System.Drawing.Point(932, 387)
         Me.chkIs36Dec.Name = "chkIs36Dec"
         Me.chkIs36Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs36Dec.TabIndex = 356
         '
         'Label59
         '
-        Me.Label59.Location = New System.Drawing.Point(5, 399)
+        Me.Label59.Location = New System.Drawing.Point(5, 411)
         Me.Label59.Name = "Label59"
         Me.Label59.Size = New System.Drawing.Size(30, 14)
         Me.Label59.TabIndex = 357
@@ -3592,7 +3592,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL37_FirstName
         '
-        Me.txtL37_FirstName.Location = New System.Drawing.Point(40, 396)
+        Me.txtL37_FirstName.Location = New System.Drawing.Point(40, 408)
         Me.txtL37_FirstName.MaxLength = 20
         Me.txtL37_FirstName.Name = "txtL37_FirstName"
         Me.txtL37_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -3600,7 +3600,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL37_MI
         '
-        Me.txtL37_MI.Location = New System.Drawing.Point(122, 396)
+        Me.txtL37_MI.Location = New System.Drawing.Point(122, 408)
         Me.txtL37_MI.MaxLength = 1
         Me.txtL37_MI.Name = "txtL37_MI"
         Me.txtL37_MI.Size = New System.Drawing.Size(20, 20)
@@ -3608,7 +3608,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL37_LastName
         '
-        Me.txtL37_LastName.Location = New System.Drawing.Point(144, 396)
+        Me.txtL37_LastName.Location = New System.Drawing.Point(144, 408)
         Me.txtL37_LastName.MaxLength = 20
         Me.txtL37_LastName.Name = "txtL37_LastName"
         Me.txtL37_LastName.Size = New System.Drawing.Size(90, 20)
@@ -3616,7 +3616,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL37_Suffix
         '
-        Me.txtL37_Suffix.Location = New System.Drawing.Point(236, 396)
+        Me.txtL37_Suffix.Location = New System.Drawing.Point(236, 408)
         Me.txtL37_Suffix.MaxLength = 3
         Me.txtL37_Suffix.Name = "txtL37_Suffix"
         Me.txtL37_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -3624,7 +3624,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL37_TIN
         '
-        Me.txtL37_TIN.Location = New System.Drawing.Point(275, 396)
+        Me.txtL37_TIN.Location = New System.Drawing.Point(275, 408)
         Me.txtL37_TIN.MaxLength = 11
         Me.txtL37_TIN.Name = "txtL37_TIN"
         Me.txtL37_TIN.Size = New System.Drawing.Size(80, 20)
@@ -3632,7 +3632,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL37_Dob
         '
-        Me.txtL37_Dob.Location = New System.Drawing.Point(360, 396)
+        Me.txtL37_Dob.Location = New System.Drawing.Point(360, 408)
         Me.txtL37_Dob.MaxLength = 10
         Me.txtL37_Dob.Name = "txtL37_Dob"
         Me.txtL37_Dob.Size = New System.Drawing.Size(75, 20)
@@ -3640,98 +3640,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs37AllMonths
         '
-        Me.chkIs37AllMonths.Location = New System.Drawing.Point(452, 399)
+        Me.chkIs37AllMonths.Location = New System.Drawing.Point(452, 411)
         Me.chkIs37AllMonths.Name = "chkIs37AllMonths"
         Me.chkIs37AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37AllMonths.TabIndex = 364
         '
         'chkIs37Jan
         '
-        Me.chkIs37Jan.Location = New System.Drawing.Point(492, 399)
+        Me.chkIs37Jan.Location = New System.Drawing.Point(492, 411)
         Me.chkIs37Jan.Name = "chkIs37Jan"
         Me.chkIs37Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Jan.TabIndex = 365
         '
         'chkIs37Feb
         '
-        Me.chkIs37Feb.Location = New System.Drawing.Point(532, 399)
+        Me.chkIs37Feb.Location = New System.Drawing.Point(532, 411)
         Me.chkIs37Feb.Name = "chkIs37Feb"
         Me.chkIs37Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Feb.TabIndex = 366
         '
         'chkIs37Mar
         '
-        Me.chkIs37Mar.Location = New System.Drawing.Point(572, 399)
+        Me.chkIs37Mar.Location = New System.Drawing.Point(572, 411)
         Me.chkIs37Mar.Name = "chkIs37Mar"
         Me.chkIs37Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Mar.TabIndex = 367
         '
         'chkIs37April
         '
-        Me.chkIs37April.Location = New System.Drawing.Point(612, 399)
+        Me.chkIs37April.Location = New System.Drawing.Point(612, 411)
         Me.chkIs37April.Name = "chkIs37April"
         Me.chkIs37April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37April.TabIndex = 368
         '
         'chkIs37May
         '
-        Me.chkIs37May.Location = New System.Drawing.Point(652, 399)
+        Me.chkIs37May.Location = New System.Drawing.Point(652, 411)
         Me.chkIs37May.Name = "chkIs37May"
         Me.chkIs37May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37May.TabIndex = 369
         '
         'chkIs37June
         '
-        Me.chkIs37June.Location = New System.Drawing.Point(692, 399)
+        Me.chkIs37June.Location = New System.Drawing.Point(692, 411)
         Me.chkIs37June.Name = "chkIs37June"
         Me.chkIs37June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37June.TabIndex = 370
         '
         'chkIs37July
         '
-        Me.chkIs37July.Location = New System.Drawing.Point(732, 399)
+        Me.chkIs37July.Location = New System.Drawing.Point(732, 411)
         Me.chkIs37July.Name = "chkIs37July"
         Me.chkIs37July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37July.TabIndex = 371
         '
         'chkIs37Aug
         '
-        Me.chkIs37Aug.Location = New System.Drawing.Point(772, 399)
+        Me.chkIs37Aug.Location = New System.Drawing.Point(772, 411)
         Me.chkIs37Aug.Name = "chkIs37Aug"
         Me.chkIs37Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Aug.TabIndex = 372
         '
         'chkIs37Sep
         '
-        Me.chkIs37Sep.Location = New System.Drawing.Point(812, 399)
+        Me.chkIs37Sep.Location = New System.Drawing.Point(812, 411)
         Me.chkIs37Sep.Name = "chkIs37Sep"
         Me.chkIs37Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Sep.TabIndex = 373
         '
         'chkIs37Oct
         '
-        Me.chkIs37Oct.Location = New System.Drawing.Point(852, 399)
+        Me.chkIs37Oct.Location = New System.Drawing.Point(852, 411)
         Me.chkIs37Oct.Name = "chkIs37Oct"
         Me.chkIs37Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Oct.TabIndex = 374
         '
         'chkIs37Nov
         '
-        Me.chkIs37Nov.Location = New System.Drawing.Point(892, 399)
+        Me.chkIs37Nov.Location = New System.Drawing.Point(892, 411)
         Me.chkIs37Nov.Name = "chkIs37Nov"
         Me.chkIs37Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Nov.TabIndex = 375
         '
         'chkIs37Dec
         '
-        Me.chkIs37Dec.Location = New System.Drawing.Point(932, 399)
+        Me.chkIs37Dec.Location = New System.Drawing.Point(932, 411)
         Me.chkIs37Dec.Name = "chkIs37Dec"
         Me.chkIs37Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs37Dec.TabIndex = 376
         '
         'Label60
         '
-        Me.Label60.Location = New System.Drawing.Point(5, 423)
+        Me.Label60.Location = New System.Drawing.Point(5, 435)
         Me.Label60.Name = "Label60"
         Me.Label60.Size = New System.Drawing.Size(30, 14)
         Me.Label60.TabIndex = 377
@@ -3739,7 +3739,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL38_FirstName
         '
-        Me.txtL38_FirstName.Location = New System.Drawing.Point(40, 420)
+        Me.txtL38_FirstName.Location = New System.Drawing.Point(40, 432)
         Me.txtL38_FirstName.MaxLength = 20
         Me.txtL38_FirstName.Name = "txtL38_FirstName"
         Me.txtL38_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -3747,7 +3747,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL38_MI
         '
-        Me.txtL38_MI.Location = New System.Drawing.Point(122, 420)
+        Me.txtL38_MI.Location = New System.Drawing.Point(122, 432)
         Me.txtL38_MI.MaxLength = 1
         Me.txtL38_MI.Name = "txtL38_MI"
         Me.txtL38_MI.Size = New System.Drawing.Size(20, 20)
@@ -3755,7 +3755,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL38_LastName
         '
-        Me.txtL38_LastName.Location = New System.Drawing.Point(144, 420)
+        Me.txtL38_LastName.Location = New System.Drawing.Point(144, 432)
         Me.txtL38_LastName.MaxLength = 20
         Me.txtL38_LastName.Name = "txtL38_LastName"
         Me.txtL38_LastName.Size = New System.Drawing.Size(90, 20)
@@ -3763,7 +3763,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL38_Suffix
         '
-        Me.txtL38_Suffix.Location = New System.Drawing.Point(236, 420)
+        Me.txtL38_Suffix.Location = New System.Drawing.Point(236, 432)
         Me.txtL38_Suffix.MaxLength = 3
         Me.txtL38_Suffix.Name = "txtL38_Suffix"
         Me.txtL38_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -3771,7 +3771,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL38_TIN
         '
-        Me.txtL38_TIN.Location = New System.Drawing.Point(275, 420)
+        Me.txtL38_TIN.Location = New System.Drawing.Point(275, 432)
         Me.txtL38_TIN.MaxLength = 11
         Me.txtL38_TIN.Name = "txtL38_TIN"
         Me.txtL38_TIN.Size = New System.Drawing.Size(80, 20)
@@ -3779,7 +3779,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL38_Dob
         '
-        Me.txtL38_Dob.Location = New System.Drawing.Point(360, 420)
+        Me.txtL38_Dob.Location = New System.Drawing.Point(360, 432)
         Me.txtL38_Dob.MaxLength = 10
         Me.txtL38_Dob.Name = "txtL38_Dob"
         Me.txtL38_Dob.Size = New System.Drawing.Size(75, 20)
@@ -3787,98 +3787,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs38AllMonths
         '
-        Me.chkIs38AllMonths.Location = New System.Drawing.Point(452, 423)
+        Me.chkIs38AllMonths.Location = New System.Drawing.Point(452, 435)
         Me.chkIs38AllMonths.Name = "chkIs38AllMonths"
         Me.chkIs38AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38AllMonths.TabIndex = 384
         '
         'chkIs38Jan
         '
-        Me.chkIs38Jan.Location = New System.Drawing.Point(492, 423)
+        Me.chkIs38Jan.Location = New System.Drawing.Point(492, 435)
         Me.chkIs38Jan.Name = "chkIs38Jan"
         Me.chkIs38Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Jan.TabIndex = 385
         '
         'chkIs38Feb
         '
-        Me.chkIs38Feb.Location = New System.Drawing.Point(532, 423)
+        Me.chkIs38Feb.Location = New System.Drawing.Point(532, 435)
         Me.chkIs38Feb.Name = "chkIs38Feb"
         Me.chkIs38Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Feb.TabIndex = 386
         '
         'chkIs38Mar
         '
-        Me.chkIs38Mar.Location = New System.Drawing.Point(572, 423)
+        Me.chkIs38Mar.Location = New System.Drawing.Point(572, 435)
         Me.chkIs38Mar.Name = "chkIs38Mar"
         Me.chkIs38Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Mar.TabIndex = 387
         '
         'chkIs38April
         '
-        Me.chkIs38April.Location = New System.Drawing.Point(612, 423)
+        Me.chkIs38April.Location = New System.Drawing.Point(612, 435)
         Me.chkIs38April.Name = "chkIs38April"
         Me.chkIs38April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38April.TabIndex = 388
         '
         'chkIs38May
         '
-        Me.chkIs38May.Location = New System.Drawing.Point(652, 423)
+        Me.chkIs38May.Location = New System.Drawing.Point(652, 435)
         Me.chkIs38May.Name = "chkIs38May"
         Me.chkIs38May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38May.TabIndex = 389
         '
         'chkIs38June
         '
-        Me.chkIs38June.Location = New System.Drawing.Point(692, 423)
+        Me.chkIs38June.Location = New System.Drawing.Point(692, 435)
         Me.chkIs38June.Name = "chkIs38June"
         Me.chkIs38June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38June.TabIndex = 390
         '
         'chkIs38July
         '
-        Me.chkIs38July.Location = New System.Drawing.Point(732, 423)
+        Me.chkIs38July.Location = New System.Drawing.Point(732, 435)
         Me.chkIs38July.Name = "chkIs38July"
         Me.chkIs38July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38July.TabIndex = 391
         '
         'chkIs38Aug
         '
-        Me.chkIs38Aug.Location = New System.Drawing.Point(772, 423)
+        Me.chkIs38Aug.Location = New System.Drawing.Point(772, 435)
         Me.chkIs38Aug.Name = "chkIs38Aug"
         Me.chkIs38Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Aug.TabIndex = 392
         '
         'chkIs38Sep
         '
-        Me.chkIs38Sep.Location = New System.Drawing.Point(812, 423)
+        Me.chkIs38Sep.Location = New System.Drawing.Point(812, 435)
         Me.chkIs38Sep.Name = "chkIs38Sep"
         Me.chkIs38Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Sep.TabIndex = 393
         '
         'chkIs38Oct
         '
-        Me.chkIs38Oct.Location = New System.Drawing.Point(852, 423)
+        Me.chkIs38Oct.Location = New System.Drawing.Point(852, 435)
         Me.chkIs38Oct.Name = "chkIs38Oct"
         Me.chkIs38Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Oct.TabIndex = 394
         '
         'chkIs38Nov
         '
-        Me.chkIs38Nov.Location = New System.Drawing.Point(892, 423)
+        Me.chkIs38Nov.Location = New System.Drawing.Point(892, 435)
         Me.chkIs38Nov.Name = "chkIs38Nov"
         Me.chkIs38Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Nov.TabIndex = 395
         '
         'chkIs38Dec
         '
-        Me.chkIs38Dec.Location = New System.Drawing.Point(932, 423)
+        Me.chkIs38Dec.Location = New System.Drawing.Point(932, 435)
         Me.chkIs38Dec.Name = "chkIs38Dec"
         Me.chkIs38Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs38Dec.TabIndex = 396
         '
         'Label61
         '
-        Me.Label61.Location = New System.Drawing.Point(5, 447)
+        Me.Label61.Location = New System.Drawing.Point(5, 459)
         Me.Label61.Name = "Label61"
         Me.Label61.Size = New System.Drawing.Size(30, 14)
         Me.Label61.TabIndex = 397
@@ -3886,7 +3886,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL39_FirstName
         '
-        Me.txtL39_FirstName.Location = New System.Drawing.Point(40, 444)
+        Me.txtL39_FirstName.Location = New System.Drawing.Point(40, 456)
         Me.txtL39_FirstName.MaxLength = 20
         Me.txtL39_FirstName.Name = "txtL39_FirstName"
         Me.txtL39_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -3894,7 +3894,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL39_MI
         '
-        Me.txtL39_MI.Location = New System.Drawing.Point(122, 444)
+        Me.txtL39_MI.Location = New System.Drawing.Point(122, 456)
         Me.txtL39_MI.MaxLength = 1
         Me.txtL39_MI.Name = "txtL39_MI"
         Me.txtL39_MI.Size = New System.Drawing.Size(20, 20)
@@ -3902,7 +3902,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL39_LastName
         '
-        Me.txtL39_LastName.Location = New System.Drawing.Point(144, 444)
+        Me.txtL39_LastName.Location = New System.Drawing.Point(144, 456)
         Me.txtL39_LastName.MaxLength = 20
         Me.txtL39_LastName.Name = "txtL39_LastName"
         Me.txtL39_LastName.Size = New System.Drawing.Size(90, 20)
@@ -3910,7 +3910,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL39_Suffix
         '
-        Me.txtL39_Suffix.Location = New System.Drawing.Point(236, 444)
+        Me.txtL39_Suffix.Location = New System.Drawing.Point(236, 456)
         Me.txtL39_Suffix.MaxLength = 3
         Me.txtL39_Suffix.Name = "txtL39_Suffix"
         Me.txtL39_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -3918,7 +3918,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL39_TIN
         '
-        Me.txtL39_TIN.Location = New System.Drawing.Point(275, 444)
+        Me.txtL39_TIN.Location = New System.Drawing.Point(275, 456)
         Me.txtL39_TIN.MaxLength = 11
         Me.txtL39_TIN.Name = "txtL39_TIN"
         Me.txtL39_TIN.Size = New System.Drawing.Size(80, 20)
@@ -3926,7 +3926,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL39_Dob
         '
-        Me.txtL39_Dob.Location = New System.Drawing.Point(360, 444)
+        Me.txtL39_Dob.Location = New System.Drawing.Point(360, 456)
         Me.txtL39_Dob.MaxLength = 10
         Me.txtL39_Dob.Name = "txtL39_Dob"
         Me.txtL39_Dob.Size = New System.Drawing.Size(75, 20)
@@ -3934,98 +3934,98 @@ Partial Class IrsForm1095Buc
         '
         'chkIs39AllMonths
         '
-        Me.chkIs39AllMonths.Location = New System.Drawing.Point(452, 447)
+        Me.chkIs39AllMonths.Location = New System.Drawing.Point(452, 459)
         Me.chkIs39AllMonths.Name = "chkIs39AllMonths"
         Me.chkIs39AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39AllMonths.TabIndex = 404
         '
         'chkIs39Jan
         '
-        Me.chkIs39Jan.Location = New System.Drawing.Point(492, 447)
+        Me.chkIs39Jan.Location = New System.Drawing.Point(492, 459)
         Me.chkIs39Jan.Name = "chkIs39Jan"
         Me.chkIs39Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Jan.TabIndex = 405
         '
         'chkIs39Feb
         '
-        Me.chkIs39Feb.Location = New System.Drawing.Point(532, 447)
+        Me.chkIs39Feb.Location = New System.Drawing.Point(532, 459)
         Me.chkIs39Feb.Name = "chkIs39Feb"
         Me.chkIs39Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Feb.TabIndex = 406
         '
         'chkIs39Mar
         '
-        Me.chkIs39Mar.Location = New System.Drawing.Point(572, 447)
+        Me.chkIs39Mar.Location = New System.Drawing.Point(572, 459)
         Me.chkIs39Mar.Name = "chkIs39Mar"
         Me.chkIs39Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Mar.TabIndex = 407
         '
         'chkIs39April
         '
-        Me.chkIs39April.Location = New System.Drawing.Point(612, 447)
+        Me.chkIs39April.Location = New System.Drawing.Point(612, 459)
         Me.chkIs39April.Name = "chkIs39April"
         Me.chkIs39April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39April.TabIndex = 408
         '
         'chkIs39May
         '
-        Me.chkIs39May.Location = New System.Drawing.Point(652, 447)
+        Me.chkIs39May.Location = New System.Drawing.Point(652, 459)
         Me.chkIs39May.Name = "chkIs39May"
         Me.chkIs39May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39May.TabIndex = 409
         '
         'chkIs39June
         '
-        Me.chkIs39June.Location = New System.Drawing.Point(692, 447)
+        Me.chkIs39June.Location = New System.Drawing.Point(692, 459)
         Me.chkIs39June.Name = "chkIs39June"
         Me.chkIs39June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39June.TabIndex = 410
         '
         'chkIs39July
         '
-        Me.chkIs39July.Location = New System.Drawing.Point(732, 447)
+        Me.chkIs39July.Location = New System.Drawing.Point(732, 459)
         Me.chkIs39July.Name = "chkIs39July"
         Me.chkIs39July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39July.TabIndex = 411
         '
         'chkIs39Aug
         '
-        Me.chkIs39Aug.Location = New System.Drawing.Point(772, 447)
+        Me.chkIs39Aug.Location = New System.Drawing.Point(772, 459)
         Me.chkIs39Aug.Name = "chkIs39Aug"
         Me.chkIs39Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Aug.TabIndex = 412
         '
         'chkIs39Sep
         '
-        Me.chkIs39Sep.Location = New System.Drawing.Point(812, 447)
+        Me.chkIs39Sep.Location = New System.Drawing.Point(812, 459)
         Me.chkIs39Sep.Name = "chkIs39Sep"
         Me.chkIs39Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Sep.TabIndex = 413
         '
         'chkIs39Oct
         '
-        Me.chkIs39Oct.Location = New System.Drawing.Point(852, 447)
+        Me.chkIs39Oct.Location = New System.Drawing.Point(852, 459)
         Me.chkIs39Oct.Name = "chkIs39Oct"
         Me.chkIs39Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Oct.TabIndex = 414
         '
         'chkIs39Nov
         '
-        Me.chkIs39Nov.Location = New System.Drawing.Point(892, 447)
+        Me.chkIs39Nov.Location = New System.Drawing.Point(892, 459)
         Me.chkIs39Nov.Name = "chkIs39Nov"
         Me.chkIs39Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Nov.TabIndex = 415
         '
         'chkIs39Dec
         '
-        Me.chkIs39Dec.Location = New System.Drawing.Point(932, 447)
+        Me.chkIs39Dec.Location = New System.Drawing.Point(932, 459)
         Me.chkIs39Dec.Name = "chkIs39Dec"
         Me.chkIs39Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs39Dec.TabIndex = 416
         '
         'Label62
         '
-        Me.Label62.Location = New System.Drawing.Point(5, 471)
+        Me.Label62.Location = New System.Drawing.Point(5, 483)
         Me.Label62.Name = "Label62"
         Me.Label62.Size = New System.Drawing.Size(30, 14)
         Me.Label62.TabIndex = 417
@@ -4033,7 +4033,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL40_FirstName
         '
-        Me.txtL40_FirstName.Location = New System.Drawing.Point(40, 468)
+        Me.txtL40_FirstName.Location = New System.Drawing.Point(40, 480)
         Me.txtL40_FirstName.MaxLength = 20
         Me.txtL40_FirstName.Name = "txtL40_FirstName"
         Me.txtL40_FirstName.Size = New System.Drawing.Size(80, 20)
@@ -4041,7 +4041,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL40_MI
         '
-        Me.txtL40_MI.Location = New System.Drawing.Point(122, 468)
+        Me.txtL40_MI.Location = New System.Drawing.Point(122, 480)
         Me.txtL40_MI.MaxLength = 1
         Me.txtL40_MI.Name = "txtL40_MI"
         Me.txtL40_MI.Size = New System.Drawing.Size(20, 20)
@@ -4049,7 +4049,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL40_LastName
         '
-        Me.txtL40_LastName.Location = New System.Drawing.Point(144, 468)
+        Me.txtL40_LastName.Location = New System.Drawing.Point(144, 480)
         Me.txtL40_LastName.MaxLength = 20
         Me.txtL40_LastName.Name = "txtL40_LastName"
         Me.txtL40_LastName.Size = New System.Drawing.Size(90, 20)
@@ -4057,7 +4057,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL40_Suffix
         '
-        Me.txtL40_Suffix.Location = New System.Drawing.Point(236, 468)
+        Me.txtL40_Suffix.Location = New System.Drawing.Point(236, 480)
         Me.txtL40_Suffix.MaxLength = 3
         Me.txtL40_Suffix.Name = "txtL40_Suffix"
         Me.txtL40_Suffix.Size = New System.Drawing.Size(34, 20)
@@ -4065,7 +4065,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL40_TIN
         '
-        Me.txtL40_TIN.Location = New System.Drawing.Point(275, 468)
+        Me.txtL40_TIN.Location = New System.Drawing.Point(275, 480)
         Me.txtL40_TIN.MaxLength = 11
         Me.txtL40_TIN.Name = "txtL40_TIN"
         Me.txtL40_TIN.Size = New System.Drawing.Size(80, 20)
@@ -4073,7 +4073,7 @@ Partial Class IrsForm1095Buc
         '
         'txtL40_Dob
         '
-        Me.txtL40_Dob.Location = New System.Drawing.Point(360, 468)
+        Me.txtL40_Dob.Location = New System.Drawing.Point(360, 480)
         Me.txtL40_Dob.MaxLength = 10
         Me.txtL40_Dob.Name = "txtL40_Dob"
         Me.txtL40_Dob.Size = New System.Drawing.Size(75, 20)
@@ -4081,91 +4081,91 @@ Partial Class IrsForm1095Buc
         '
         'chkIs40AllMonths
         '
-        Me.chkIs40AllMonths.Location = New System.Drawing.Point(452, 471)
+        Me.chkIs40AllMonths.Location = New System.Drawing.Point(452, 483)
         Me.chkIs40AllMonths.Name = "chkIs40AllMonths"
         Me.chkIs40AllMonths.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40AllMonths.TabIndex = 424
         '
         'chkIs40Jan
         '
-        Me.chkIs40Jan.Location = New System.Drawing.Point(492, 471)
+        Me.chkIs40Jan.Location = New System.Drawing.Point(492, 483)
         Me.chkIs40Jan.Name = "chkIs40Jan"
         Me.chkIs40Jan.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Jan.TabIndex = 425
         '
         'chkIs40Feb
         '
-        Me.chkIs40Feb.Location = New System.Drawing.Point(532, 471)
+        Me.chkIs40Feb.Location = New System.Drawing.Point(532, 483)
         Me.chkIs40Feb.Name = "chkIs40Feb"
         Me.chkIs40Feb.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Feb.TabIndex = 426
         '
         'chkIs40Mar
         '
-        Me.chkIs40Mar.Location = New System.Drawing.Point(572, 471)
+        Me.chkIs40Mar.Location = New System.Drawing.Point(572, 483)
         Me.chkIs40Mar.Name = "chkIs40Mar"
         Me.chkIs40Mar.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Mar.TabIndex = 427
         '
         'chkIs40April
         '
-        Me.chkIs40April.Location = New System.Drawing.Point(612, 471)
+        Me.chkIs40April.Location = New System.Drawing.Point(612, 483)
         Me.chkIs40April.Name = "chkIs40April"
         Me.chkIs40April.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40April.TabIndex = 428
         '
         'chkIs40May
         '
-        Me.chkIs40May.Location = New System.Drawing.Point(652, 471)
+        Me.chkIs40May.Location = New System.Drawing.Point(652, 483)
         Me.chkIs40May.Name = "chkIs40May"
         Me.chkIs40May.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40May.TabIndex = 429
         '
         'chkIs40June
         '
-        Me.chkIs40June.Location = New System.Drawing.Point(692, 471)
+        Me.chkIs40June.Location = New System.Drawing.Point(692, 483)
         Me.chkIs40June.Name = "chkIs40June"
         Me.chkIs40June.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40June.TabIndex = 430
         '
         'chkIs40July
         '
-        Me.chkIs40July.Location = New System.Drawing.Point(732, 471)
+        Me.chkIs40July.Location = New System.Drawing.Point(732, 483)
         Me.chkIs40July.Name = "chkIs40July"
         Me.chkIs40July.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40July.TabIndex = 431
         '
         'chkIs40Aug
         '
-        Me.chkIs40Aug.Location = New System.Drawing.Point(772, 471)
+        Me.chkIs40Aug.Location = New System.Drawing.Point(772, 483)
         Me.chkIs40Aug.Name = "chkIs40Aug"
         Me.chkIs40Aug.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Aug.TabIndex = 432
         '
         'chkIs40Sep
         '
-        Me.chkIs40Sep.Location = New System.Drawing.Point(812, 471)
+        Me.chkIs40Sep.Location = New System.Drawing.Point(812, 483)
         Me.chkIs40Sep.Name = "chkIs40Sep"
         Me.chkIs40Sep.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Sep.TabIndex = 433
         '
         'chkIs40Oct
         '
-        Me.chkIs40Oct.Location = New System.Drawing.Point(852, 471)
+        Me.chkIs40Oct.Location = New System.Drawing.Point(852, 483)
         Me.chkIs40Oct.Name = "chkIs40Oct"
         Me.chkIs40Oct.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Oct.TabIndex = 434
         '
         'chkIs40Nov
         '
-        Me.chkIs40Nov.Location = New System.Drawing.Point(892, 471)
+        Me.chkIs40Nov.Location = New System.Drawing.Point(892, 483)
         Me.chkIs40Nov.Name = "chkIs40Nov"
         Me.chkIs40Nov.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Nov.TabIndex = 435
         '
         'chkIs40Dec
         '
-        Me.chkIs40Dec.Location = New System.Drawing.Point(932, 471)
+        Me.chkIs40Dec.Location = New System.Drawing.Point(932, 483)
         Me.chkIs40Dec.Name = "chkIs40Dec"
         Me.chkIs40Dec.Size = New System.Drawing.Size(15, 14)
         Me.chkIs40Dec.TabIndex = 436

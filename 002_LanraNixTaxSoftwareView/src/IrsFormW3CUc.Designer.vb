@@ -221,7 +221,7 @@ Partial Class IrsFormW3CUc
         '
         Me.Label3.Location = New System.Drawing.Point(10, 8)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(200, 14)
+        Me.Label3.Size = New System.Drawing.Size(185, 14)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "a  Tax year/Form corrected"
         '
@@ -358,7 +358,7 @@ Partial Class IrsFormW3CUc
         '
         Me.Label11.Location = New System.Drawing.Point(270, 100)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(180, 14)
+        Me.Label11.Size = New System.Drawing.Size(155, 14)
         Me.Label11.TabIndex = 22
         Me.Label11.Text = "Employer's telephone number"
         '
@@ -374,7 +374,7 @@ Partial Class IrsFormW3CUc
         '
         Me.Label12.Location = New System.Drawing.Point(430, 100)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(180, 14)
+        Me.Label12.Size = New System.Drawing.Size(155, 14)
         Me.Label12.TabIndex = 24
         Me.Label12.Text = "Employer's fax number"
         '
