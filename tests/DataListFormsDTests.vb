@@ -29,7 +29,7 @@ Public Class DataListFormsDTests
     <Fact>
     Public Sub DataListEntersSavesAndReopensA1095CWithTwoMonthsOfCodes()
         Using db As New TestDatabase(), dialogs As New Dialogs()
-            FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            FormsDTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim dl = Open(IrsFormType._1095C)
             Click(dl, "dgvRecipFormsNotReadyForFiling_CellClick", dl.dgvRecipFormsNotReadyForFiling, 0)
             Dim uc = CType(dl.IrsForm1095Cuc1, IrsForm1095Cuc)
@@ -53,7 +53,7 @@ Public Class DataListFormsDTests
     <Fact>
     Public Sub DataListEntersSavesAndReopensA1095B()
         Using db As New TestDatabase(), dialogs As New Dialogs()
-            FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            FormsDTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim dl = Open(IrsFormType._1095B)
             Click(dl, "dgvRecipFormsNotReadyForFiling_CellClick", dl.dgvRecipFormsNotReadyForFiling, 0)
             Dim uc = CType(dl.IrsForm1095Buc1, IrsForm1095Buc)
@@ -77,7 +77,7 @@ Public Class DataListFormsDTests
     <Fact>
     Public Sub DataListShowsThe1094BAnd1094CTotalsOfAPayerOrThatThereIsNone()
         Using db As New TestDatabase(), dialogs As New Dialogs()
-            Dim ids = FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Dim ids = FormsDTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim b = Open(IrsFormType._1094B)
             Dim c = Open(IrsFormType._1094C)
             Assert.Equal(2, dialogs.Texts.Count)
@@ -107,7 +107,7 @@ Public Class DataListFormsDTests
     <Fact>
     Public Sub DataListShowsTheW3CTotalsOfAPayerOrThatThereIsNone()
         Using db As New TestDatabase(), dialogs As New Dialogs()
-            Dim ids = FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Dim ids = FormsDTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim dl = Open(IrsFormType._W3C)
             Assert.Equal(1, dialogs.Texts.Count)
             Assert.Contains("No W-3C information", dialogs.Texts(0))

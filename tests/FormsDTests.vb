@@ -4,6 +4,15 @@ Imports LanraNix.TaxSoftware.ViewModel.Validation
 ''' <summary>[Forms-D]: 1095-C and 1095-B saved and read back through their view models; the 1094-B, 1094-C and W-3C totals of a payer; their refusals.</summary>
 Public Class FormsDTests
 
+    ''' <summary>A payer (Employer Inc, EIN 12-3456789) and one recipient (SSN, first, last) of it; returns the payer's and the recipient's ids.</summary>
+    Friend Shared Function AddPayerAndRecipient(ByVal db As TestDatabase, ByVal ssn As String, ByVal first As String, ByVal last As String) As Tuple(Of Integer, Integer)
+        DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString,
+            "INSERT INTO BusinessEntity (TaxId, EntityName1, AddressCountryCode, AddressCity, AddressStateOrProvince) VALUES (@Ein, 'Employer Inc', 'US', 'Albany', 'NY');
+             INSERT INTO Filer (FilerEntityId) VALUES (last_insert_rowid());", {New SQLiteParameter("@Ein", DataEncryption.Encrypt("12-3456789"))})
+        Dim filerId = CInt(db.Query("SELECT MAX(Id) AS Id FROM Filer").Rows(0)("Id"))
+        Return Tuple.Create(filerId, AddRecipient(db, filerId, ssn, first, last))
+    End Function
+
     ''' <summary>Another recipient (SSN, first, last) of the payer; returns its id.</summary>
     Private Shared Function AddRecipient(ByVal db As TestDatabase, ByVal filerId As Integer, ByVal ssn As String, ByVal first As String, ByVal last As String) As Integer
         DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString,
@@ -25,7 +34,7 @@ Public Class FormsDTests
     <Fact>
     Public Sub Form1095CWithTwoMonthsOfCodesIsSavedAndReadBack()
         Using db As New TestDatabase()
-            Dim ids = FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Dim ids = AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim vm As New IrsForm1095CVm(Nothing) With {.RecipientId = ids.Item2, .StartMonth = "01", .IsCoverage = True}
             vm.Coverage("Jan") = "1e" : vm.Coverage("Feb") = "1A"
             vm.Contribution("Jan") = ValidationList.CheckAmtField("1,095.50")
@@ -67,7 +76,7 @@ Public Class FormsDTests
     <Fact>
     Public Sub Form1095BIsSavedAndReadBackAndRefusedWithoutOriginOrCoveredIndividual()
         Using db As New TestDatabase()
-            Dim ids = FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Dim ids = AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim vm As New IrsForm1095BVm(Nothing) With {.RecipientId = ids.Item2, .RecipientDob = "12/31/1980", .OriginCoverage = "b",
                 .EmployerName = "Works Co", .EmployerEin = "98-7654321", .EmployerCity = "Albany", .EmployerState = "NY"}
             vm.Covered(23) = Covered("Ann", "Adams", "111-22-3333", "", "AllMonths")
@@ -91,7 +100,7 @@ Public Class FormsDTests
     <Fact>
     Public Sub Transmittal1094BCountsThePayers1095BsOfAFilingMethodAndIsSaved()
         Using db As New TestDatabase()
-            Dim ids = FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Dim ids = AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim vm As New IrsForm1094BVm(Nothing)
             Assert.Equal(0, vm.RetrieveTotals(ids.Item1, 2))
             Assert.Equal({"TotalFormCount", "ContactName"}, New Validator1094B().Valid(vm).Keys.ToArray())
@@ -121,7 +130,7 @@ Public Class FormsDTests
     <Fact>
     Public Sub Transmittal1094CCountsThePayers1095CsAndIsSavedAndReadBack()
         Using db As New TestDatabase()
-            Dim ids = FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Dim ids = AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim vm As New IrsForm1094CVm(Nothing)
             Assert.Equal(0, vm.RetrieveTaxData(ids.Item1))
             Assert.True(IsDBNull(BaseIrsFormVm.DtTax.Rows(0)("Id")))
@@ -155,7 +164,7 @@ Public Class FormsDTests
     <Fact>
     Public Sub TransmittalW3CTotalsThePayersW2CsOfAFilingMethod()
         Using db As New TestDatabase()
-            Dim ids = FormsCTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Dim ids = AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
             Dim vm As New IrsFormW3CVm(Nothing)
             Assert.Equal(0, vm.RetrieveTotals(ids.Item1, 2))
             Assert.Equal({"W2cNum", "ContactPerson", "PhoneNum"}, New ValidatorW3C().Valid(vm).Keys.ToArray())
