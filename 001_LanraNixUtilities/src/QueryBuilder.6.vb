@@ -7,7 +7,7 @@ Partial Public Class QueryBuilder
     ''' Spliced verbatim as the first argument of SQLite printf in every code amount, so it must
     ''' hold a complete SQL expression such as a quoted format literal.
     ''' </summary>
-    Private Shared DecimalString As String
+    Private Shared DecimalString As String = "'%.2f'"
 
 
     ''' <summary>
