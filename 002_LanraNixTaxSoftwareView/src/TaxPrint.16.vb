@@ -316,8 +316,11 @@ Partial Friend Class TaxPrint
         Text = "ACA Form Printing"
         cmdSelectAll.Text = "Select All Employees"
         lbPayer.Text = "Company:"
-        cboPayer.Text = "Select Company"
-        txtCompList.Text = "Select Company"
+        ' Only while no company is chosen: the labels are set again on every form change.
+        If cboPayer.SelectedIndex < 1 Then
+            cboPayer.Text = "Select Company"
+            txtCompList.Text = "Select Company"
+        End If
         txtSearch.Text = "Search for Employee"
         lbSort.Text = "Sort Employees:"
         lblTopList.Text = "Employees available to print "
@@ -333,8 +336,11 @@ Partial Friend Class TaxPrint
     Private Sub LabelPrintTfp()
         Text = "Tax Form Printing"
         lbPayer.Text = "Payer/Company:"
-        cboPayer.Text = "Select Payer"
-        txtCompList.Text = "Select Payer"
+        ' Only while no payer is chosen: the labels are set again on every form change.
+        If cboPayer.SelectedIndex < 1 Then
+            cboPayer.Text = "Select Payer"
+            txtCompList.Text = "Select Payer"
+        End If
         txtSearch.Text = "Search for Recipient"
         lbSort.Text = "Sort Recipients:"
         lblTopList.Text = "Recipients/Payees without Forms Printed "

@@ -300,7 +300,7 @@ Partial Friend Class TaxPrint
     Private Sub btCallView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCallView.Click
         _vm.RemoveTempPdf()
         Dim dr As DialogResult
-        If _currMdiHostVm.CheckEfilePopUp() = False Then
+        If _currMdiHostVm.CheckEfilePopUp() Then
             If CheckEfileShow() Then
                 Dim frmEfileEncourage As EfileEncourage
                 frmEfileEncourage = New EfileEncourage

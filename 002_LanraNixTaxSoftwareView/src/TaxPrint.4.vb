@@ -301,6 +301,14 @@ Partial Friend Class TaxPrint
                     i = i + 1
                 Loop
             End If
+            If opt1094C.Checked = True Then
+                Do Until i = lstSSN.Items.Count
+                    txtRecipId.Text = Trim(StringUtil.GetLeft(lstSSN.Items(i).ToString, 9))
+                    txtTrans.Text = Trim(StringUtil.GetRight(lstSSN.Items(i).ToString, 3))
+                    _vm1094C.SetPrinted1094C(txtRecipId.Text, txtTrans.Text)
+                    i = i + 1
+                Loop
+            End If
 
 
             ' Runs whether or not any form type was checked, so the lists are reset even when no

@@ -197,7 +197,7 @@ Partial Friend Class TaxPrint
         ' The button caption holds the toggle state, so it must match one of the _vm caption
         ' strings for either case to run.
         Select Case cmdSelectAll.Text
-            Case _vm.SelectAllRecipients
+            Case _vm.SelectAllRecipients, "Select All Employees"
                 v = 0
                 'checking for the Boolean flags that represent the list box being viewed
                 If _bList1 = True Then

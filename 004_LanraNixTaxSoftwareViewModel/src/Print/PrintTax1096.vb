@@ -47,8 +47,8 @@ Public Class PrintTax1096
         AddBox("Fax number", t("Fax"))
         AddBox("1 Employer identification number", DataEncryption.Decrypt(t("TaxId").ToString()))
         AddBox("3 Total number of forms", t("TotalFormCount"))
-        AddBox("4 Federal income tax withheld", t("FederalTaxWithheld"))
-        AddBox("5 Total amount reported with this Form 1096", t("TotalReportedAmount"))
+        AddAmount("4 Federal income tax withheld", t("FederalTaxWithheld"))
+        AddAmount("5 Total amount reported with this Form 1096", t("TotalReportedAmount"))
         AddBox("6 Type of form", FormOfTable(taxFormTable))
         If corrected = 1 Then AddBox("CORRECTED", "X")
     End Sub

@@ -106,7 +106,7 @@ Public MustInherit Class PrintTaxBase
         Dim p = New List(Of SQLiteParameter)(more)
         p.Add(Param("@FilerId", filerId))
         Dim rows = Query(RecordSql & where & ";", p.ToArray())
-        If search = Texts.SearchRecipient Then search = ""
+        If search = Texts.SearchRecipient OrElse search = "Search for Employee" Then search = ""
         FillList(lstToPrint, rows.Select("IsPrinted = 0 OR IsPrinted IS NULL"), sortBy, If(isAddress, search, ""))
         FillList(lstPrinted, rows.Select("IsPrinted <> 0"), sortBy, If(isAddress, "", search))
     End Sub

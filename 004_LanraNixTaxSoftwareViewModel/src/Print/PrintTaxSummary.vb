@@ -26,6 +26,11 @@ Public MustInherit Class PrintTaxSummary
         Boxes.Add(New KeyValuePair(Of String, String)(caption, text))
     End Sub
 
+    ''' <summary>Adds a dollar amount, whatever numeric type the query gave it.</summary>
+    Protected Sub AddAmount(ByVal caption As String, ByVal value As Object)
+        AddBox(caption, If(value Is Nothing OrElse IsDBNull(value), value, CObj(CDec(value))))
+    End Sub
+
     ''' <summary>Adds the payer's name, address and tax id from a row with the Payer* columns.</summary>
     Protected Sub AddPayerBoxes(ByVal payer As DataRow)
         If payer Is Nothing Then Return
