@@ -62,17 +62,10 @@ Public Class PrintTaxForms
         File.WriteAllLines(AlignmentFile, Alignments.Values)
     End Sub
 
-    ''' <summary>The folder where a print to file leaves its PDFs.</summary>
-    Public Shared ReadOnly Property TempPdfFolder As String
-        Get
-            Return Path.Combine(Path.GetTempPath(), "LanraNixPrint")
-        End Get
-    End Property
-
-    ''' <summary>Deletes the PDFs an earlier print to file left.</summary>
+    ''' <summary>Deletes the PDFs left in the program's Temp folder (beside the database).</summary>
     Public Sub RemoveTempPdf()
-        If Not Directory.Exists(TempPdfFolder) Then Return
-        For Each f In Directory.GetFiles(TempPdfFolder, "*.pdf")
+        If Not Directory.Exists(MdiHostVm.TempFolder) Then Return
+        For Each f In Directory.GetFiles(MdiHostVm.TempFolder, "*.pdf")
             Try
                 File.Delete(f)
             Catch ex As IOException
