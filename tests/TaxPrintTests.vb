@@ -115,6 +115,59 @@ Public Class TaxPrintTests
     End Sub
 
     <Fact>
+    Public Sub MaskingShowsOnlyTheLastFourDigitsOfTheRecipientsTinOnCopyB()
+        Using db As New TestDatabase(), started As New StartedHost(db), dialogs As New Dialogs(DialogResult.OK, DialogResult.OK)
+            SaveInterest(db)
+            Dim screen = OpenPrintScreen(started, "1099-INT")
+            screen.lstPayees.SetSelected(0, True)
+            TickCopies(screen, screen.chkB)
+            screen.optYes.Checked = True
+            Dim since = DateTime.UtcNow
+            Click(screen.cmdPrint)
+
+            Dim text = PrintedText(since)
+            Assert.Contains("*******6789", text)
+            Assert.DoesNotContain("123-45-6789", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TotalsOnCopyCSumTheSelectedForms()
+        Using db As New TestDatabase(), started As New StartedHost(db), dialogs As New Dialogs(DialogResult.OK, DialogResult.OK)
+            SaveInterest(db)
+            Dim screen = OpenPrintScreen(started, "1099-INT")
+            SelectAll(screen.lstPayees)
+            TickCopies(screen, screen.chkC)
+            screen.chkTotal.CheckState = CheckState.Checked
+            Dim since = DateTime.UtcNow
+            Click(screen.cmdPrint)
+
+            Dim text = PrintedText(since)
+            Assert.Contains("TOTALS", text)
+            Assert.Contains("1,561.15", text)
+            Assert.Equal(2L, db.Query("SELECT COUNT(*) AS n FROM IrsFormData1099Int WHERE IsPrinted = 1").Rows(0)("n"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavedAlignmentIsShownWhenTheFormIsChosenAgain()
+        Using db As New TestDatabase(), started As New StartedHost(db), dialogs As New Dialogs()
+            SaveInterest(db)
+            Dim screen = OpenPrintScreen(started, "1099-INT")
+            screen.cboLineUpDown.SelectedItem = "0.50 Line Down"
+            screen.cboLeftRight.SelectedItem = "0.25 Column Right"
+            Click(screen.cmdAlign)
+            Assert.Equal("10", screen.txtTwipUpDown1.Text)
+            screen.Close()
+
+            screen = OpenPrintScreen(started, "1099-INT")
+            Assert.Equal("0.50 Line Down", screen.cboLineUpDown.Text)
+            Assert.Equal("0.25 Column Right", screen.cboLeftRight.Text)
+            Assert.Equal("3", screen.txtTwipLeftRight.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UpMovesOnePrintedFormBack()
         Using db As New TestDatabase(), started As New StartedHost(db), dialogs As New Dialogs()
             SaveInterest(db, printed:=1)
