@@ -12,10 +12,14 @@ Public Class TaxPrintTests
         Return "'" & DataEncryption.Encrypt(value) & "'"
     End Function
 
-    ''' <summary>Payer 7 (Acme Savings Bank) with John Smith (101) and Mary Jones (102).</summary>
+    ''' <summary>The payer's name, made unique per test so that the test knows its own printed job.</summary>
+    Private Shared PayerName As String
+
+    ''' <summary>Payer 7 (PayerName) with John Smith (101) and Mary Jones (102).</summary>
     Private Shared Sub SavePayer(ByVal db As TestDatabase)
+        PayerName = "Acme Savings Bank " & Guid.NewGuid().ToString("N").Substring(0, 8)
         db.Execute("INSERT INTO BusinessEntity (Id, EntityName1, TaxId, AddressCity, AddressStateOrProvince, AddressPostalCode, CompContactName)
-                VALUES (1, 'Acme Savings Bank', " & Tin("12-3456789") & ", 'Springfield', 'IL', '62701', 'Ann Lee');
+                VALUES (1, '" & PayerName & "', " & Tin("12-3456789") & ", 'Springfield', 'IL', '62701', 'Ann Lee');
             INSERT INTO BusinessEntity (Id, PersNameFirst, PersNameLast, TaxId, AddressCountryCode) VALUES (2, 'John', 'Smith', " & Tin("123-45-6789") & ", 'US');
             INSERT INTO BusinessEntity (Id, PersNameFirst, PersNameLast, TaxId, AddressCountryCode) VALUES (3, 'Mary', 'Jones', " & Tin("987-65-4321") & ", 'US');
             INSERT INTO Filer (Id, FilerEntityId) VALUES (7, 1);
@@ -64,22 +68,28 @@ Public Class TaxPrintTests
 
     Private Shared ReadOnly PdfFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
-    ''' <summary>The text of the PDFs the printer wrote since the given time.</summary>
-    Private Shared Function PrintedText(ByVal since As DateTime, Optional ByVal jobs As Integer = 1) As String
-        Dim files As FileInfo() = {}
+    ''' <summary>
+    ''' The text of the PDF the printer wrote since the given time for this test's payer (other
+    ''' programs may print to the same folder meanwhile); the file is then removed.
+    ''' </summary>
+    Private Shared Function PrintedText(ByVal since As DateTime) As String
         For i = 1 To 60
             If Directory.Exists(PdfFolder) Then
-                files = New DirectoryInfo(PdfFolder).GetFiles("*.pdf").Where(Function(f) f.LastWriteTimeUtc >= since).ToArray()
-                If files.Length >= jobs Then Exit For
+                For Each f In New DirectoryInfo(PdfFolder).GetFiles("*.pdf").Where(Function(p) p.LastWriteTimeUtc >= since.AddSeconds(-1))
+                    Thread.Sleep(300)
+                    Dim text As String
+                    Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & f.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                        text = p.StandardOutput.ReadToEnd()
+                    End Using
+                    If text.Contains(PayerName) Then
+                        f.Delete()
+                        Return text
+                    End If
+                Next
             End If
             Thread.Sleep(500)
         Next
-        Thread.Sleep(500)
-        Return String.Join(vbLf, files.Select(Function(f)
-                                                  Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & f.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                                                      Return p.StandardOutput.ReadToEnd()
-                                                  End Using
-                                              End Function))
+        Return ""
     End Function
 
     <Fact>
@@ -233,7 +243,7 @@ Public Class TaxPrintTests
             Dim text = PrintedText(since)
             Assert.Contains("65,000.50", text)
             Assert.Contains("6,500.00", text)
-            Assert.Contains("Acme Savings Bank", text)
+            Assert.Contains(PayerName, text)
         End Using
     End Sub
 
