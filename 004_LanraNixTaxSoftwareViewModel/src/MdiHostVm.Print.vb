@@ -1,8 +1,6 @@
 ''' <summary>[Print]: what the print screen asks of the main window's state.</summary>
 Partial Public Class MdiHostVm
-    Public ReadOnly Property HelpFileAca As String = "Help\Aca.chm"
-    Public ReadOnly Property Helpfile As String = "Help\TaxSoftware.chm"
-    Public ReadOnly Property HelpfileTfp As String = "Help\Tfp.chm"
+    ''' <summary>The user guide's topic the print screen's Help button opens.</summary>
     Public ReadOnly Property PrintHelpTopic As String = "PrintTaxForms.htm"
 
     ''' <summary>True while the preparer keeps the e-file reminder on (Preparer.IsEfilePopUp).</summary>
