@@ -1,6 +1,3 @@
-' DataList and the form controls join the build together ([Entry]); until then this test is kept
-' out of it. [Entry] drops the #If and its #End If.
-#If DATALIST_IN_BUILD Then
 Imports System.Reflection
 
 ''' <summary>[Forms-core] through DataList: a 1099-INT entered, saved, reopened and deleted on the data-entry window.</summary>
@@ -48,4 +45,3 @@ Public Class DataListFlowTests
         End Using
     End Sub
 End Class
-#End If

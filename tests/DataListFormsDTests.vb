@@ -1,6 +1,3 @@
-' DataList and the form controls join the build together ([Entry]); until then these tests are kept
-' out of it. [Entry] drops the #If and its #End If.
-#If DATALIST_IN_BUILD Then
 Imports System.Reflection
 
 ''' <summary>[Forms-D] through DataList: the 1095-C and 1095-B entered, saved and reopened; the 1094-B, 1094-C and W-3C totals of a payer and their "no data" answers.</summary>
@@ -122,4 +119,3 @@ Public Class DataListFormsDTests
         End Using
     End Sub
 End Class
-#End If

@@ -1,6 +1,3 @@
-' DataList and the form controls join the build together ([Entry]); until then this test is kept
-' out of it. [Entry] drops the #If and its #End If.
-#If DATALIST_IN_BUILD Then
 Imports System.Reflection
 
 ''' <summary>
@@ -178,4 +175,3 @@ Public Class FormsADataListTests
         End Using
     End Sub
 End Class
-#End If

@@ -1,6 +1,3 @@
-' DataList and the form controls join the build together ([Entry]); until then these tests are
-' kept out of it. [Entry] drops the #If and its #End If.
-#If DATALIST_IN_BUILD Then
 Imports System.Reflection
 
 ''' <summary>[Forms-B] through DataList: a 1099-LTC, 1099-MISC, 1099-PATR, 1099-R and 5498 entered, saved, reopened and deleted on the data-entry window.</summary>
@@ -158,4 +155,3 @@ Public Class FormsBDataListTests
             End Sub)
     End Sub
 End Class
-#End If

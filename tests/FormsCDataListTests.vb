@@ -1,6 +1,3 @@
-' DataList and the form controls join the build together ([Entry]); until then these tests are
-' kept out of it. [Entry] drops the #If and its #End If.
-#If DATALIST_IN_BUILD Then
 Imports System.Reflection
 
 ''' <summary>[Forms-C] through DataList: a W-2, a W-2G and a W-2C entered, saved, reopened, refused and deleted; the W-3 of a filing method.</summary>
@@ -146,4 +143,3 @@ Public Class FormsCDataListTests
         End Using
     End Sub
 End Class
-#End If
