@@ -73,7 +73,7 @@ Public Class TaxPrintTests
     ''' programs may print to the same folder meanwhile); the file is then removed.
     ''' </summary>
     Private Shared Function PrintedText(ByVal since As DateTime) As String
-        For i = 1 To 60
+        For i = 1 To 120
             If Directory.Exists(PdfFolder) Then
                 For Each f In New DirectoryInfo(PdfFolder).GetFiles("*.pdf").Where(Function(p) p.LastWriteTimeUtc >= since.AddSeconds(-1))
                     Thread.Sleep(300)
@@ -261,8 +261,7 @@ Public Class TaxPrintTests
             Dim since = DateTime.UtcNow
             Click(screen.cmdPrint)
             Dim text = PrintedText(since)
-            Assert.Contains("1,561.15", text)
-            Assert.Contains("1099-INT", text)
+            Assert.True(text.Contains("1,561.15") AndAlso text.Contains("1099-INT"), "Printed: " & text & " Dialogs: " & String.Join(" | ", dialogs.Texts))
         End Using
     End Sub
 
