@@ -30,6 +30,9 @@ Partial Friend Class DataList
                 ' Clearing the ready grid keeps only one recipient highlighted across the two
                 ' lists.
                 dgvRecipFormsReadyForFiling.ClearSelection()
+                ' Mono raises CellClick before it selects the clicked row: the row is selected here.
+                dgvRecipFormsNotReadyForFiling.ClearSelection()
+                If e.RowIndex >= 0 Then dgvRecipFormsNotReadyForFiling.Rows(e.RowIndex).Selected = True
                 ' This must run before the Select below, because each editor loads by this id.
                 _selectedRecipientId = Me.DgvGetRecipientVm(sender)
                 If SelectedFiler IsNot Nothing Then CurrentFilerId = SelectedFiler.Id

@@ -150,7 +150,10 @@ Partial Friend Class DataList
             Case SelectedIrsForm._1094B
                 ' A SetTaxForm result of "1" is treated as no 1094-B forms for this method. Both
                 ' grids are then cleared.
-                If IrsForm1094Bvb1.SetTaxForm(IrsForm1094Bvb1.GetFormType, SelectedFiler.Id, GetFillingMethod) = "1" Then
+                ' Print is offered once the payer has 1094-B totals for the method.
+                Dim taxForm As String = IrsForm1094Bvb1.SetTaxForm(IrsForm1094Bvb1.GetFormType, SelectedFiler.Id, GetFillingMethod)
+                cmdCompPrint.Enabled = taxForm = "0"
+                If taxForm = "1" Then
                     MsgBox("No 1094-B information for this Filing Method.", MsgBoxStyle.OkOnly)
                     dgvRecipFormsNotReadyForFiling.DataSource = Nothing
                     dgvRecipFormsReadyForFiling.DataSource = Nothing
@@ -186,7 +189,10 @@ Partial Friend Class DataList
                 End If
 
                 ' "1" is treated as no 1096 data for this method, as in the 1094-B case.
-                If IrsForm1096Uc1.SetTaxForm(IrsForm1096Uc1.GetFormType, SelectedFiler.Id, GetFillingMethod) = "1" Then
+                ' Print is offered once a form type with totals for the method is chosen.
+                Dim taxForm As String = IrsForm1096Uc1.SetTaxForm(IrsForm1096Uc1.GetFormType, SelectedFiler.Id, GetFillingMethod)
+                cmdCompPrint.Enabled = taxForm = "0"
+                If taxForm = "1" Then
 
                     MsgBox("No 1096 information for this Filing Method.", Microsoft.VisualBasic.MsgBoxStyle.Exclamation, "1096")
                     dgvRecipFormsNotReadyForFiling.DataSource = Nothing

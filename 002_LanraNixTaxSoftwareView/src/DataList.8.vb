@@ -124,6 +124,9 @@ Partial Friend Class DataList
             Return
         End If
         dgvRecipFormsNotReadyForFiling.ClearSelection()
+        ' Mono raises CellClick before it selects the clicked row: the row is selected here.
+        dgvRecipFormsReadyForFiling.ClearSelection()
+        dgvRecipFormsReadyForFiling.Rows(e.RowIndex).Selected = True
         _selectedRecipientId = DgvGetRecipientVm(sender)
         _selectedtransId = dgvClientIdVM(sender)
         CurrentFilerId = SelectedFiler.Id
