@@ -105,6 +105,9 @@ Partial Friend Class DataList
         SelectedFiler = CType(cboCompany.SelectedItem, FilerVm)
         CurrentFilerId = SelectedFiler.Id
         If IsTransmittal() Then
+            ' Every transmittal offers its filing method.
+            lbFilingMethod.Visible = True
+            cbGetEfile.Visible = True
             cbGetEfile_SelectedValueChanged(cbGetEfile, EventArgs.Empty)
         Else
             CollectingRecipients()

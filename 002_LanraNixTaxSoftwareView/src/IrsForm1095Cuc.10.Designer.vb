@@ -404,7 +404,7 @@ Partial Class IrsForm1095Cuc
         Me.txtFederalNum.BackColor = System.Drawing.Color.White
         Me.txtFederalNum.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtFederalNum.Font = New System.Drawing.Font("Courier New", 9.0!)
-        Me.txtFederalNum.Location = New System.Drawing.Point(528, 146)
+        Me.txtFederalNum.Location = New System.Drawing.Point(528, 30)
         Me.txtFederalNum.MaxLength = 11
         Me.txtFederalNum.Name = "txtFederalNum"
         Me.txtFederalNum.ReadOnly = True
@@ -444,7 +444,7 @@ Partial Class IrsForm1095Cuc
         Me.txtTaxpayerNo.BackColor = System.Drawing.Color.White
         Me.txtTaxpayerNo.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtTaxpayerNo.Font = New System.Drawing.Font("Courier New", 9.0!)
-        Me.txtTaxpayerNo.Location = New System.Drawing.Point(528, 30)
+        Me.txtTaxpayerNo.Location = New System.Drawing.Point(528, 146)
         Me.txtTaxpayerNo.MaxLength = 11
         Me.txtTaxpayerNo.Name = "txtTaxpayerNo"
         Me.txtTaxpayerNo.ReadOnly = True
