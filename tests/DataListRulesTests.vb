@@ -2,7 +2,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' [Entry]: DataList's own rules, on the window the Tax Forms menu of the started program opens: the
-''' unsaved-changes guard, New copying the selected recipient, the filing method of a transmittal.
+''' unsaved-changes guard, New copying the selected recipient, the filing method of a transmittal,
+''' Print opening the print window.
 ''' </summary>
 Public Class DataListRulesTests
 
@@ -94,6 +95,26 @@ Public Class DataListRulesTests
                 Assert.True(dl.cmdCompPrint.Enabled AndAlso dl.btnSave.Enabled)
                 Assert.False(uc.txtPersonName.ReadOnly)
                 dl.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintClosesTheWindowAndOpensThePrintWindowOnceForItsPayerAndForm()
+        Using db As New TestDatabase()
+            Dim ids = FormsATests.AddPayerAndRecipient(db)
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                Dim int As New IrsForm1099IntVm(Nothing) With {.RecipientId = ids.Item2, .InterestIncome = "500"}
+                int.UpdateTaxData()
+                Dim dl = OpenFromMenu(started, started.Host.mnu1099Int)
+                Click(dl, dl.dgvRecipFormsReadyForFiling, 0)
+                dl.cmdCompPrint.PerformClick()
+                Assert.True(dl.IsDisposed)
+                Dim print = started.Host.MdiChildren.OfType(Of TaxPrint)().Single()
+                Assert.Equal({"Payer Inc", "1099-INT"}, {print.cboPayer.Text, print.cboTaxForm.Text})
+                ' Loaded once: its sort choices are not there twice.
+                Assert.Equal(print.cboSort.Items.Cast(Of Object)().Distinct().Count(), print.cboSort.Items.Count)
+                print.Close()
             End Using
         End Using
     End Sub

@@ -232,6 +232,9 @@ Partial Class DataList
                 Case IrsFormType._1095C
                     FCompanyPrint = New TaxPrint(CurrentMdiHostVm, SelectedFiler, "1095-C")
             End Select
+            ' The parent is set before Show, as the Print menu does: under Mono, TaxPrint's Load setting
+            ' a new parent runs Load twice and leaves the window to fail when it is closed.
+            FCompanyPrint.MdiParent = MdiHost
             FCompanyPrint.Show()
         End If
 
