@@ -53,6 +53,7 @@ Public Class RolloverDataVm
                 tr.Commit()
             End Using
         End Using
+        BRollover = True
         Return payers
     End Function
 
