@@ -105,6 +105,9 @@ Partial Friend Class DataList
         SelectedFiler = CType(cboCompany.SelectedItem, FilerVm)
         CurrentFilerId = SelectedFiler.Id
         If IsTransmittal() Then
+            ' Every transmittal offers its filing method.
+            lbFilingMethod.Visible = True
+            cbGetEfile.Visible = True
             cbGetEfile_SelectedValueChanged(cbGetEfile, EventArgs.Empty)
         Else
             CollectingRecipients()
@@ -124,6 +127,9 @@ Partial Friend Class DataList
             Return
         End If
         dgvRecipFormsNotReadyForFiling.ClearSelection()
+        ' Mono raises CellClick before it selects the clicked row: the row is selected here.
+        dgvRecipFormsReadyForFiling.ClearSelection()
+        dgvRecipFormsReadyForFiling.Rows(e.RowIndex).Selected = True
         _selectedRecipientId = DgvGetRecipientVm(sender)
         _selectedtransId = dgvClientIdVM(sender)
         CurrentFilerId = SelectedFiler.Id
