@@ -15,9 +15,12 @@ Public Class TaxPrintTests
     ''' <summary>The payer's name, made unique per test so that the test knows its own printed job.</summary>
     Private Shared PayerName As String
 
-    ''' <summary>Payer 7 (PayerName) with John Smith (101) and Mary Jones (102).</summary>
+    ''' <summary>
+    ''' Payer 7 (PayerName) with John Smith (101) and Mary Jones (102). The name ends in digits: the
+    ''' PDF's text turns letter pairs such as ff and fi into ligatures.
+    ''' </summary>
     Private Shared Sub SavePayer(ByVal db As TestDatabase)
-        PayerName = "Acme Savings Bank " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        PayerName = "Acme Savings Bank " & (Guid.NewGuid().GetHashCode() And &H7FFFFFFF).ToString()
         db.Execute("INSERT INTO BusinessEntity (Id, EntityName1, TaxId, AddressCity, AddressStateOrProvince, AddressPostalCode, CompContactName)
                 VALUES (1, '" & PayerName & "', " & Tin("12-3456789") & ", 'Springfield', 'IL', '62701', 'Ann Lee');
             INSERT INTO BusinessEntity (Id, PersNameFirst, PersNameLast, TaxId, AddressCountryCode) VALUES (2, 'John', 'Smith', " & Tin("123-45-6789") & ", 'US');
