@@ -118,4 +118,100 @@ Public Class DataListRulesTests
             End Using
         End Using
     End Sub
+
+    ''' <summary>Types text into a box as the keyboard does: Enter, then KeyDown, KeyPress (a handled key is not entered) and KeyUp a key.</summary>
+    Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
+        Dim raise = Sub(name As String, args As EventArgs) GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {args})
+        raise("OnEnter", EventArgs.Empty)
+        For Each ch In text
+            Dim key = If(ch = "/"c, Keys.OemQuestion, CType(AscW(ch), Keys))
+            raise("OnKeyDown", New KeyEventArgs(key))
+            Dim press As New KeyPressEventArgs(ch)
+            raise("OnKeyPress", press)
+            If Not press.Handled Then box.AppendText(ch)
+            raise("OnKeyUp", New KeyEventArgs(key))
+        Next
+    End Sub
+
+    ''' <summary>[Save] A new 1099-R is saved on the database as the first start's update leaves it (its rebuilt table gives IsPrinted and IsEFile no default).</summary>
+    <Fact>
+    Public Sub ANew1099RIsSavedNotPrintedAndNotEfiledOnTheUpdatedDatabase()
+        Using db As New TestDatabase()
+            FormsATests.AddPayerAndRecipient(db)
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                Dim dl = OpenFromMenu(started, started.Host.mnu1099R)
+                Dim uc = CType(dl.IrsForm1099Ruc1, IrsForm1099Ruc)
+                Click(dl, dl.dgvRecipFormsNotReadyForFiling, 0)
+                uc.txtAmtGrossDistribution.Text = "5000"
+                uc.txtDistributionCode.Text = "7"
+                uc.dtpPaymentDate.Text = "06/15/2019"
+                dl.btnSave.PerformClick()
+                Assert.Empty(dialogs.Texts)
+                Assert.Equal("5000|0|0", db.Query("SELECT AmtGrossDistribution || '|' || IsPrinted || '|' || IsEFile FROM IrsFormData1099R").Rows(0)(0))
+                dl.Close()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>[Save] The 1099-B's date acquired (box 1b) takes typed digits and slashes as box 1c does.</summary>
+    <Fact>
+    Public Sub TheDateAcquiredOfA1099BIsTypedAndSaved()
+        Using db As New TestDatabase()
+            FormsATests.AddPayerAndRecipient(db)
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                Dim dl = OpenFromMenu(started, started.Host.mnu1099B)
+                Dim uc = CType(dl.IrsForm1099Buc1, IrsForm1099Buc)
+                Click(dl, dl.dgvRecipFormsNotReadyForFiling, 0)
+                uc.txtAmtProceeds.Text = "2000"
+                Type(uc.txtDateAcquired, "06/10/2019")
+                Assert.Equal("06/10/2019", uc.txtDateAcquired.Text)
+                dl.btnSave.PerformClick()
+                Assert.Empty(dialogs.Texts)
+                Assert.Equal(1L, db.Query("SELECT COUNT(*) FROM IrsFormData1099b WHERE DateAcquired IS NOT NULL").Rows(0)(0))
+                dl.Close()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>[Save] A 5498's RMD date (box 12a) in the year after the tax year is saved.</summary>
+    <Fact>
+    Public Sub A5498WithAnRmdDateInTheNextYearIsSaved()
+        Using db As New TestDatabase()
+            FormsATests.AddPayerAndRecipient(db)
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                Dim dl = OpenFromMenu(started, started.Host.mnu5498)
+                Dim uc = CType(dl.IrsForm5498Uc1, IrsForm5498Uc)
+                Click(dl, dl.dgvRecipFormsNotReadyForFiling, 0)
+                uc.txtAmtIraContributions.Text = "6000"
+                uc.chkIsRMD.Checked = True
+                uc.dptDateRMD.Text = "04/01/2020"
+                dl.btnSave.PerformClick()
+                Assert.Empty(dialogs.Texts)
+                Assert.Equal(1L, db.Query("SELECT COUNT(*) FROM IrsFormData5498").Rows(0)(0))
+                dl.Close()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>[Save] A saved form reopened, changed and saved again stays selected: Delete then deletes it.</summary>
+    <Fact>
+    Public Sub DeleteAfterSaveDeletesTheSavedForm()
+        Using db As New TestDatabase()
+            Dim ids = FormsATests.AddPayerAndRecipient(db)
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                Dim int As New IrsForm1099IntVm(Nothing) With {.RecipientId = ids.Item2, .InterestIncome = "500"}
+                int.UpdateTaxData()
+                Dim dl = OpenFromMenu(started, started.Host.mnu1099Int)
+                Dim uc = CType(dl.IrsForm1099IntUc1, IrsForm1099IntUc)
+                Click(dl, dl.dgvRecipFormsReadyForFiling, 0)
+                uc.txtInterestIncome.Text = "600"
+                dl.btnSave.PerformClick()
+                dl.cmdDelete.PerformClick()
+                Assert.Empty(dialogs.Texts)
+                Assert.Equal(0L, db.Query("SELECT COUNT(*) FROM IrsFormData1099Int").Rows(0)(0))
+                Assert.Equal(1, dl.dgvRecipFormsNotReadyForFiling.Rows.Count)
+                dl.Close()
+            End Using
+        End Using
+    End Sub
 End Class

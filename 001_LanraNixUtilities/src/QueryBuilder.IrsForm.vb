@@ -49,10 +49,13 @@ Partial Public Class QueryBuilder
         Return "SELECT printf('%02d', IFNULL(MAX(CAST(ClientId AS INTEGER)), 0) + 1) FROM " & table & " WHERE RecipientId = @RecipientId"
     End Function
 
-    ''' <summary>columns are the form's own columns; each value is the parameter of the same name.</summary>
+    ''' <summary>
+    ''' columns are the form's own columns; each value is the parameter of the same name. A new form
+    ''' is saved not printed and not e-filed (the tables the update rebuilds give these flags no default).
+    ''' </summary>
     Public Shared Function InsertIrsFormData(ByVal table As String, ByVal columns As IEnumerable(Of String)) As String
-        Return "INSERT INTO " & table & " (RecipientId, ClientId, TaxYear, IsFinished, " & String.Join(", ", columns) &
-            ") VALUES (@RecipientId, @ClientId, @TaxYear, 1, " & String.Join(", ", columns.Select(Function(c) "@" & c)) & ")"
+        Return "INSERT INTO " & table & " (RecipientId, ClientId, TaxYear, IsFinished, IsPrinted, IsEFile, " & String.Join(", ", columns) &
+            ") VALUES (@RecipientId, @ClientId, @TaxYear, 1, 0, 0, " & String.Join(", ", columns.Select(Function(c) "@" & c)) & ")"
     End Function
 
     Public Shared Function UpdateIrsFormData(ByVal table As String, ByVal columns As IEnumerable(Of String)) As String

@@ -153,5 +153,16 @@ Partial Friend Class DataList
             Return
         End If
         CollectingRecipients()
+        ' The saved form's row is selected again, so that Delete acts on it.
+        If IsTransmittal() Then Return
+        For Each row As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
+            If row.Cells(0).Value = uc.Vm.RecipientId AndAlso CStr(row.Cells(5).Value) = uc.Vm.TransId Then
+                dgvRecipFormsReadyForFiling.CurrentCell = row.Cells(1)
+                row.Selected = True
+                _selectedRecipientId = uc.Vm.RecipientId
+                _selectedtransId = uc.Vm.TransId
+                Exit For
+            End If
+        Next
     End Sub
 End Class

@@ -342,7 +342,7 @@ Partial Public Class IrsForm1099Buc
     Private Sub IrsForm1099BUC_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAmtAggregateProfit.KeyPress,
         txtAmtBartering.KeyPress, txtAmtCost.KeyPress, txtAmtCurrentClosedContract.KeyPress, txtAmtCurrentOpenContract.KeyPress,
         txtAmtFederalTax.KeyPress, txtAmtMarketDiscount.KeyPress, txtAmtPriorOpenContract.KeyPress, txtAmtProceeds.KeyPress,
-        txtAmtWashSales.KeyPress, txtDateSold.KeyPress
+        txtAmtWashSales.KeyPress, txtDateAcquired.KeyPress, txtDateSold.KeyPress
         If (Not Char.IsNumber(e.KeyChar)) AndAlso (e.KeyChar <> ChrW(Keys.Back)) AndAlso (e.KeyChar <> "."c) Then
             e.Handled = True
         End If

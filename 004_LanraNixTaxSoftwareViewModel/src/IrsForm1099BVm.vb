@@ -37,12 +37,8 @@ Public Class IrsForm1099BVm
 
     Protected Overrides ReadOnly Property TableName As String = "IrsFormData1099b"
 
-    ''' <summary>
-    ''' The table as CreateTable1099B rebuilds it gives IsPrinted and IsEFile no default, so a new
-    ''' form starts them at 0; saving it again leaves them as they are.
-    ''' </summary>
     Protected Overrides Function TaxColumns() As Dictionary(Of String, Object)
-        Dim columns = New Dictionary(Of String, Object) From {
+        Return New Dictionary(Of String, Object) From {
             {"AccountNumber", AccountNumber}, {"IsVoid", IsVoid}, {"IsCorrected", IsCorrected},
             {"IsFATCA", IsFatca}, {"IsSecondTaxIdNoted", IsSecondTaxIdNoted}, {"CUSIP", Cusip},
             {"FORM8949Code", Form8949Code}, {"FORM8949CodeDescription", Form8949CodeDescription},
@@ -57,10 +53,5 @@ Public Class IrsForm1099BVm
             {"AmtBartering", Amount(AmtBartering)},
             {"State1", State1}, {"State2", State2}, {"StateIdNo1", StateIdNo1}, {"StateIdNo2", StateIdNo2},
             {"StateTaxWithheld1", Amount(StateTaxWithheld1)}, {"StateTaxWithheld2", Amount(StateTaxWithheld2)}}
-        If String.IsNullOrEmpty(TransId) Then
-            columns.Add("IsPrinted", False)
-            columns.Add("IsEFile", False)
-        End If
-        Return columns
     End Function
 End Class

@@ -13,13 +13,14 @@ Namespace Validation
             End If
         End Sub
 
-        ''' <summary>A date box: blank, or a date from 01/01/1900 to 12/31 of the tax year.</summary>
-        Friend Sub CheckDate(ByVal result As Dictionary(Of String, String), ByVal key As String, ByVal text As String, ByVal box As String)
+        ''' <summary>A date box: blank, or a date from 01/01/1900 to 12/31 of the tax year (any date when not inTaxYear).</summary>
+        Friend Sub CheckDate(ByVal result As Dictionary(Of String, String), ByVal key As String, ByVal text As String, ByVal box As String,
+                             Optional ByVal inTaxYear As Boolean = True)
             If String.IsNullOrWhiteSpace(text) Then Return
             Dim value As Date
             If Not TryDate(text, value) Then
                 result.Add(key, "Invalid date format in " & box & ".")
-            ElseIf value < New Date(1900, 1, 1) OrElse value > New Date(BaseVm.SoftwareTaxYear, 12, 31) Then
+            ElseIf inTaxYear AndAlso (value < New Date(1900, 1, 1) OrElse value > New Date(BaseVm.SoftwareTaxYear, 12, 31)) Then
                 result.Add(key, box & " has to be between 01/01/1900 and 12/31/" & BaseVm.SoftwareTaxYear & ".")
             End If
         End Sub

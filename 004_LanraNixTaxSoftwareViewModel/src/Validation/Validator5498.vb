@@ -13,7 +13,8 @@ Namespace Validation
             If {vm.IsIra, vm.IsSep, vm.IsSimple, vm.IsRothIra}.Count(Function(x) x) > 1 Then
                 result.Add("IsIra", "Box 7: check only one of IRA, SEP, SIMPLE and Roth IRA.")
             End If
-            CheckDate(result, "DateRmd", vm.DateRmd, "Box 12a")
+            ' The RMD date falls in the year after the tax year.
+            CheckDate(result, "DateRmd", vm.DateRmd, "Box 12a", inTaxYear:=False)
             CheckYear(result, "YearPostponed", vm.YearPostponed, "Box 13b")
             If Not String.IsNullOrWhiteSpace(vm.CodeRepayments) AndAlso Not (vm.CodeRepayments.Trim().Length = 1 AndAlso "QRD".Contains(vm.CodeRepayments.Trim().ToUpper())) Then
                 result.Add("CodeRepayments", "Box 14b: the code is Q, R or D.")
