@@ -100,6 +100,24 @@ Public Class DataListRulesTests
     End Sub
 
     <Fact>
+    Public Sub A1094BWithTotalsIsSavedWithItsSaveButton()
+        Using db As New TestDatabase()
+            Dim ids = FormsDTests.AddPayerAndRecipient(db, "111-22-3333", "Ann", "Adams")
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                Dim b95 As New IrsForm1095BVm(Nothing) With {.RecipientId = ids.Item2, .OriginCoverage = "A"}
+                b95.UpdateTaxData()
+                Dim dl = OpenFromMenu(started, started.Host.mnu1094B)
+                Dim uc = CType(dl.IrsForm1094Bvb1, IrsForm1094Bvb)
+                uc.txtContactName.Text = "Cy Clark"
+                dl.btnSave.PerformClick()
+                Assert.Equal("1|Cy Clark", db.Query("SELECT b.TotalFormCount || '|' || e.CompContactName FROM IrsFormData1094B b INNER JOIN Filer f ON f.Id = b.FilerId INNER JOIN BusinessEntity e ON e.Id = f.FilerEntityId WHERE b.FILING = 'P'").Rows(0)(0))
+                Assert.Empty(dialogs.Texts)
+                dl.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PrintClosesTheWindowAndOpensThePrintWindowOnceForItsPayerAndForm()
         Using db As New TestDatabase()
             Dim ids = FormsATests.AddPayerAndRecipient(db)

@@ -150,9 +150,10 @@ Partial Friend Class DataList
             Case SelectedIrsForm._1094B
                 ' A SetTaxForm result of "1" is treated as no 1094-B forms for this method. Both
                 ' grids are then cleared.
-                ' Print is offered once the payer has 1094-B totals for the method.
+                ' Print and Save are offered once the payer has 1094-B totals for the method.
                 Dim taxForm As String = IrsForm1094Bvb1.SetTaxForm(IrsForm1094Bvb1.GetFormType, SelectedFiler.Id, GetFillingMethod)
                 cmdCompPrint.Enabled = taxForm = "0"
+                btnSave.Enabled = taxForm = "0"
                 If taxForm = "1" Then
                     MsgBox("No 1094-B information for this Filing Method.", MsgBoxStyle.OkOnly)
                     dgvRecipFormsNotReadyForFiling.DataSource = Nothing
