@@ -114,6 +114,26 @@ Public Class FormsCDataListTests
     End Sub
 
     <Fact>
+    Public Sub TheW3COfAW2CCorrectingBox1TotalsBox1Only()
+        Using db As New TestDatabase(), dialogs As New Dialogs()
+            Dim ids = FormsCTests.AddPayerAndRecipient(db, "333-44-5555", "Cy", "Clark")
+            FormsCTests.SaveW2(ids.Item2, "50000", "NY")
+            Dim w2c = Open(IrsFormType._W2c)
+            Click(w2c, "dgvRecipFormsNotReadyForFiling_CellClick", w2c.dgvRecipFormsNotReadyForFiling, 0)
+            CType(w2c.IrsFormW2Cuc1, IrsFormW2CUc).txtWagesCorrect.Text = "52,000.00"
+            w2c.btnSave.PerformClick()
+            w2c.Close()
+
+            Dim dl = Open(IrsFormType._W3C)
+            Dim uc = CType(dl.IrsFormW3Cuc1, IrsFormW3CUc)
+            Dim shown = IrsFormW3CVm.Boxes.SelectMany(Function(b) {"Reported", "Correct"}.Select(Function(k) uc.Controls.Find($"txt{b}{k}", True).Single().Text))
+            Assert.Equal({"50,000.00", "52,000.00"}.Concat(Enumerable.Repeat("0.00", 28)), shown)
+            Assert.Empty(dialogs.Texts)
+            dl.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DataListShowsTheW3TotalsOfAFilingMethodAndSavesItOnPaper()
         Using db As New TestDatabase(), dialogs As New Dialogs()
             Dim ids = FormsCTests.AddPayerAndRecipient(db, "444-55-6666", "Di", "Dunn")

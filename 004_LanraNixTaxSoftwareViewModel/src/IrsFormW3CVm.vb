@@ -30,15 +30,23 @@ Public Class IrsFormW3CVm
         Return New Dictionary(Of String, Object)
     End Function
 
-    ''' <summary>A box's sum over the W-2Cs; the state and local boxes add both state slots, 12a the deferred codes of box 12.</summary>
+    ''' <summary>
+    ''' A box's sum over the W-2Cs that correct it (a box whose correct value is blank adds to neither
+    ''' total); the state and local boxes add both state slots, 12a the deferred codes of box 12.
+    ''' </summary>
     Private Shared Function Sum(ByVal box As String, ByVal kind As String) As String
         Select Case box
             Case "AmtStateWages", "AmtStateTax", "AmtLocalWages", "AmtLocalTax"
-                Return $"ROUND(SUM(IFNULL({box}1{kind}, 0) + IFNULL({box}2{kind}, 0)), 2)"
+                Return $"ROUND(SUM({Corrected(box & "1", kind)} + {Corrected(box & "2", kind)}), 2)"
             Case "AmtDeferred"
-                Return "ROUND(SUM(" & String.Join(" + ", {"A", "B", "C", "D"}.Select(Function(s) $"CASE WHEN UPPER(TRIM(Code{s}{kind})) IN ('D','E','F','G','H','S','Y','AA','BB','EE') THEN IFNULL(Amt{s}{kind}, 0) ELSE 0 END")) & "), 2)"
+                Return "ROUND(SUM(" & String.Join(" + ", {"A", "B", "C", "D"}.Select(Function(s) $"CASE WHEN UPPER(TRIM(Code{s}{kind})) IN ('D','E','F','G','H','S','Y','AA','BB','EE') THEN {Corrected("Amt" & s, kind)} ELSE 0 END")) & "), 2)"
         End Select
-        Return $"ROUND(SUM(IFNULL({box}{kind}, 0)), 2)"
+        Return $"ROUND(SUM({Corrected(box, kind)}), 2)"
+    End Function
+
+    ''' <summary>A column's value on one W-2C; 0 when the W-2C leaves its correct value blank.</summary>
+    Private Shared Function Corrected(ByVal column As String, ByVal kind As String) As String
+        Return $"CASE WHEN {column}Correct IS NULL THEN 0 ELSE IFNULL({column}{kind}, 0) END"
     End Function
 
     ''' <summary>One row: W2cNum, YearCorrected and Sum{box}Reported / Sum{box}Correct of every box.</summary>
