@@ -35,7 +35,7 @@ Public Class TaxPrintTests
             VALUES (101, 1250.75, 125.5, '01', 1, " & printed & "), (102, 310.4, 0, '01', 1, " & printed & ");")
     End Sub
 
-    ''' <summary>Print > Print Tax Forms in the started main window, then the payer and the form chosen.</summary>
+    ''' <summary>Print Forms > Print Tax Forms in the started main window, then the payer and the form chosen.</summary>
     Private Shared Function OpenPrintScreen(ByVal started As StartedHost, ByVal formName As String) As TaxPrint
         started.Host.mnuTaxPrint.PerformClick()
         Application.DoEvents()

@@ -24,7 +24,7 @@ Public Class ImportCurrentYear
         End Try
         lblResult.Text = String.Format("{0} forms imported, {1} rows with errors.", vm.Imported, vm.Failed)
         If vm.Failed > 0 Then
-            MsgBox(String.Format("{0} forms imported. {1} rows were not imported: Reports > View Import Error List shows why.", vm.Imported, vm.Failed), MsgBoxStyle.Information, Text)
+            MsgBox(String.Format("{0} forms imported. {1} rows were not imported: Payers & Recipients > View Import Error List shows why.", vm.Imported, vm.Failed), MsgBoxStyle.Information, Text)
         Else
             MsgBox(String.Format("{0} forms imported.", vm.Imported), MsgBoxStyle.Information, Text)
         End If
