@@ -8,7 +8,7 @@ Imports System.Reflection
 Public Class DataListRulesTests
 
     ''' <summary>The data-entry window the menu item opens, its payer chosen.</summary>
-    Private Shared Function OpenFromMenu(ByVal started As StartedHost, ByVal item As ToolStripMenuItem) As DataList
+    Friend Shared Function OpenFromMenu(ByVal started As StartedHost, ByVal item As ToolStripMenuItem) As DataList
         item.PerformClick()
         Dim dl = started.Host.MdiChildren.OfType(Of DataList)().Single()
         dl.cboCompany.SelectedIndex = 1
@@ -16,7 +16,7 @@ Public Class DataListRulesTests
     End Function
 
     ''' <summary>A click on a row as Mono raises it: CellClick comes before the row is selected.</summary>
-    Private Shared Sub Click(ByVal dl As DataList, ByVal grid As DataGridView, ByVal row As Integer)
+    Friend Shared Sub Click(ByVal dl As DataList, ByVal grid As DataGridView, ByVal row As Integer)
         Dim handler = If(grid Is dl.dgvRecipFormsReadyForFiling, "dgvRecipFormsReadyForFiling_CellClick", "dgvRecipFormsNotReadyForFiling_CellClick")
         GetType(DataList).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dl, {grid, New DataGridViewCellEventArgs(1, row)})
     End Sub

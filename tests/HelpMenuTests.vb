@@ -157,11 +157,36 @@ Public Class HelpMenuTests
                 Assert.Contains("2 forms imported", d.Texts(1))
             End Using
 
-            Assert.Equal(150.25D, CDec(db.Query("SELECT d.AmtTotalDividends FROM IrsFormData1099Div d INNER JOIN Recipient r ON r.Id = d.RecipientId INNER JOIN BusinessEntity e ON e.Id = r.RecipientEntityId WHERE e.EntityName1 = 'Ann Smith'").Rows(0)(0)))
+            Assert.Equal(150.25D, CDec(db.Query("SELECT d.AmtTotalDividends FROM IrsFormData1099Div d INNER JOIN Recipient r ON r.Id = d.RecipientId INNER JOIN BusinessEntity e ON e.Id = r.RecipientEntityId WHERE e.PersNameLast = 'Smith'").Rows(0)(0)))
             Assert.Equal(2L, db.Query("SELECT COUNT(*) FROM IrsFormData1099Div").Rows(0)(0))
             Dim errors = db.Query("SELECT FormType, RowNumber, ColumnName FROM vwExcelErrors")
             Assert.Equal(1, errors.Rows.Count)
             Assert.Equal({"1099-DIV", "4", "rtin"}, errors.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnImportedFormOpensOnTheDataScreenWithItsBoxesAndItsRecipientsName()
+        Using db As New TestDatabase()
+            db.Execute(QueryBuilder.UpdateForm1099DivTemplateRelation())
+            FormsATests.AddPayerAndRecipient(db)
+            Dim workbook = IO.Path.Combine(db.Folder, "forms.xlsx")
+            WriteWorkbook(workbook, "1099-DIV", {
+                ({"ptin", "rtin", "rname1", "f1a", "f1b", "f4"}),
+                ({"12-3456789", "222-33-4444", "Nora Quinn", "812.40", "300", "25"})})
+            ' As the Import button of Utilities > Import Current Year Tax Forms calls it.
+            Dim vm As New ImportCurrentYearVm
+            vm.Import(workbook)
+            Using started As New StartedHost(db), dialogs As New Dialogs()
+                Dim dl = DataListRulesTests.OpenFromMenu(started, started.Host.mnu1099Div)
+                Assert.Equal("Quinn", dl.dgvRecipFormsReadyForFiling.Rows(0).Cells("RecipientLastName").Value)
+                DataListRulesTests.Click(dl, dl.dgvRecipFormsReadyForFiling, 0)
+                Dim uc = CType(dl.IrsForm1099DivUc1, IrsForm1099DivUc)
+                Assert.Equal({"Nora", "Quinn", "812.40", "300.00", "25.00"},
+                             {uc.txtRecipientNameFirst.Text, uc.txtRecipientNameLast.Text, uc.txtAmtTotalDividends.Text, uc.txtAmtQualifiedDividends.Text, uc.txtAmtFederalTax.Text})
+                dl.Close()
+                Assert.Empty(dialogs.Texts)
+            End Using
         End Using
     End Sub
 End Class

@@ -9,9 +9,12 @@ Imports ExcelDataReader
 ''' </summary>
 Public Class ImportCurrentYearVm
 
-    ''' <summary>The recipient columns and the BusinessEntity columns they fill.</summary>
+    ''' <summary>
+    ''' The recipient columns and the BusinessEntity columns they fill. rname1, the recipient's name,
+    ''' fills PersNameFirst and PersNameLast (its last word), the recipient's First and Last name.
+    ''' </summary>
     Private Shared ReadOnly RecipientColumns As New Dictionary(Of String, String) From {
-        {"rname1", "EntityName1"}, {"rname2", "EntityName2"}, {"raddress1", "AddressStreetLine1"},
+        {"rname2", "EntityName2"}, {"raddress1", "AddressStreetLine1"},
         {"raddress2", "AddressStreetLine2"}, {"rcity", "AddressCity"}, {"rstate", "AddressStateOrProvince"},
         {"rzip", "AddressPostalCode"}}
 
@@ -68,7 +71,8 @@ Public Class ImportCurrentYearVm
             Dim boxes As New Dictionary(Of String, Object)
             For Each map As DataRow In template.Rows
                 Dim excelName = map("ExcelName").ToString().ToLower(), column = map("FormBoxName").ToString(), text = cell(excelName)
-                If Not columnTypes.ContainsKey(column) OrElse text = "" Then Continue For
+                ' A blank check box is saved unchecked, as the data screen saves it; other blank boxes stay NULL.
+                If Not columnTypes.ContainsKey(column) OrElse text = "" AndAlso columnTypes(column) <> "BIT" AndAlso columnTypes(column) <> "BOOLEAN" Then Continue For
                 Dim type = columnTypes(column)
                 If type.StartsWith("DECIMAL") OrElse type.StartsWith("INT") Then
                     Dim amount As Decimal
@@ -87,11 +91,12 @@ Public Class ImportCurrentYearVm
                 Failed += 1
                 Continue For
             End If
-            boxes("RecipientId") = GetRecipient(filerId, cell)
-            If columnTypes.ContainsKey("TaxYear") Then boxes("TaxYear") = BaseVm.SoftwareTaxYear
-            DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString,
-                "INSERT INTO " & table & " (" & String.Join(", ", boxes.Keys) & ") VALUES (" & String.Join(", ", boxes.Keys.Select(Function(k) "@" & k)) & ");",
-                boxes.Select(Function(b) New SQLiteParameter("@" & b.Key, b.Value)).ToArray())
+            ' Saved as the data screen saves a new form (BaseIrsFormVm.UpdateTaxData): the recipient's next ClientId, finished.
+            Dim recipientId = GetRecipient(filerId, cell)
+            Dim clientId = CStr(DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, QueryBuilder.GetNextClientId(table), {New SQLiteParameter("@RecipientId", recipientId)}))
+            DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString, QueryBuilder.InsertIrsFormData(table, boxes.Keys),
+                boxes.Select(Function(b) New SQLiteParameter("@" & b.Key, b.Value)).Concat({New SQLiteParameter("@RecipientId", recipientId),
+                New SQLiteParameter("@ClientId", clientId), New SQLiteParameter("@TaxYear", BaseVm.SoftwareTaxYear)}).ToArray())
             Imported += 1
         Next
     End Sub
@@ -113,9 +118,11 @@ Public Class ImportCurrentYearVm
             If Digits(DataEncryption.Decrypt(r("TaxId").ToString())) = tin Then Return CLng(r("Id"))
         Next
         Dim p As New List(Of SQLiteParameter) From {New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin.Substring(0, 3) & "-" & tin.Substring(3, 2) & "-" & tin.Substring(5))), New SQLiteParameter("@IsTaxIdSsn", True)}
+        Dim name = cell("rname1"), k = name.LastIndexOf(" "c)
+        p.AddRange({New SQLiteParameter("@PersNameFirst", name.Substring(0, k + 1).Trim()), New SQLiteParameter("@PersNameLast", name.Substring(k + 1))})
         p.AddRange(RecipientColumns.Select(Function(c) New SQLiteParameter("@" & c.Value, cell(c.Key))))
         Dim entityId = CLng(DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString,
-            "INSERT INTO BusinessEntity (TaxId, IsTaxIdSsn, AddressCountryCode, " & String.Join(", ", RecipientColumns.Values) & ") VALUES (@TaxId, @IsTaxIdSsn, 'US', " &
+            "INSERT INTO BusinessEntity (TaxId, IsTaxIdSsn, AddressCountryCode, PersNameFirst, PersNameLast, " & String.Join(", ", RecipientColumns.Values) & ") VALUES (@TaxId, @IsTaxIdSsn, 'US', @PersNameFirst, @PersNameLast, " &
             String.Join(", ", RecipientColumns.Values.Select(Function(c) "@" & c)) & "); SELECT last_insert_rowid();", p.ToArray()))
         Return CLng(DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, "INSERT INTO Recipient (FilerId, RecipientEntityId) VALUES (@FilerId, @EntityId); SELECT last_insert_rowid();",
             {New SQLiteParameter("@FilerId", filerId), New SQLiteParameter("@EntityId", entityId)}))
