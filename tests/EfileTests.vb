@@ -83,6 +83,41 @@ Public Class EfileTests
     End Sub
 
     <Fact>
+    Public Sub EnterClosesTheInvalidPasswordBoxAsOk()
+        Using db As New TestDatabase(), started As New StartedHost(db)
+            Dim host = MainWindow(db, started, inUse:=False)
+            NewAccount("ann@example.com")
+            Dim closedWith As DialogResult
+            ' An exception in a handler ends the program (Mono's default); with this one the box stays open and is closed below.
+            Dim keepRunning As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+            AddHandler Application.ThreadException, keepRunning
+            Using dialogs As New Dialogs(Later(Sub(f)
+                                                   Dim w = CType(f, CreateAcount)
+                                                   w.CreateAccountStep11.txtEmail.Text = "ann@example.com"
+                                                   w.CreateAccountStep11.txtPassword.Text = "wrong123!x"
+                                                   w.CreateAccountStep11.txtConfirmPass.Text = "wrong123!x"
+                                                   w.btnNextStep.PerformClick()
+                                                   w.Close()
+                                               End Sub),
+                                         Later(Sub(f)
+                                                   ' Enter as the user presses it; a box still open a while later is closed, to fail below.
+                                                   AddHandler f.FormClosed, Sub() closedWith = f.DialogResult
+                                                   ProgramProcess.Xdotool("key Return")
+                                                   Dim wait As New Timer With {.Interval = 3000, .Enabled = True}
+                                                   AddHandler wait.Tick, Sub()
+                                                                             wait.Dispose()
+                                                                             If f.Visible Then f.DialogResult = DialogResult.Cancel
+                                                                         End Sub
+                                               End Sub))
+                host.mnuEfileAccount.PerformClick()
+                Assert.StartsWith("Invalid Password", dialogs.Texts(1))
+            End Using
+            RemoveHandler Application.ThreadException, keepRunning
+            Assert.Equal(DialogResult.OK, closedWith)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SigningInLinksTheAccountAndOpensTheEfileWindow()
         Using db As New TestDatabase(), started As New StartedHost(db)
             Dim host = MainWindow(db, started)

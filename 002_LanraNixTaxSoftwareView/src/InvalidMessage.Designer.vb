@@ -40,7 +40,7 @@ Partial Class InvalidMessage
         Me.lnkReset.Location = New System.Drawing.Point(12, 62)
         Me.lnkReset.Name = "lnkReset"
         Me.lnkReset.Size = New System.Drawing.Size(380, 35)
-        Me.lnkReset.TabIndex = 1
+        Me.lnkReset.TabIndex = 2
         Me.lnkReset.Text = "Reset your password"
         '
         'btnOk
@@ -49,12 +49,13 @@ Partial Class InvalidMessage
         Me.btnOk.Location = New System.Drawing.Point(302, 105)
         Me.btnOk.Name = "btnOk"
         Me.btnOk.Size = New System.Drawing.Size(90, 27)
-        Me.btnOk.TabIndex = 2
+        Me.btnOk.TabIndex = 1
         Me.btnOk.Text = "OK"
         Me.btnOk.UseVisualStyleBackColor = True
         '
         'InvalidMessage
         '
+        Me.AcceptButton = Me.btnOk
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.btnOk)

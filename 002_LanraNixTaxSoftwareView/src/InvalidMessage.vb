@@ -19,6 +19,10 @@ Public Class InvalidMessage
     End Sub
 
     Private Sub lnkReset_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkReset.LinkClicked
-        Process.Start(GetWebsite)
+        Try
+            Process.Start(GetWebsite)
+        Catch ex As Exception
+            MsgBox("Unable to open " & GetWebsite & vbCrLf & ex.Message, MsgBoxStyle.Information, BaseVm.SoftwareTitle)
+        End Try
     End Sub
 End Class
