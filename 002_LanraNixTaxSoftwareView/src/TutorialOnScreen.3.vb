@@ -64,13 +64,13 @@ Partial Friend Class TutorialOnScreen
     ''' <summary>The payer, recipient, form and print steps of the LaserLink and TFP editions.</summary>
     Private Sub DisplaySteps()
         ShowStep(msg1_1, "Select Payers & Recipients from the menu bar, then select Manage Payers & Recipients from the drop-down list.", "Payers & Recipients", "Manage Payers & Recipients")
-        ShowStep(msg1_2, "Click Add New Payer.", "Add New Payer")
-        ShowStep(msg1_3, "Enter your payer information then click Save to save your payer information or Save & Add Another to enter a new Payer.", "Save", "Save & Add Another")
+        ShowStep(msg1_2, "Under Payers, click Add.", "Payers", "Add")
+        ShowStep(msg1_3, "Enter your payer information then click Save to save your payer information. Click Add again to enter a new Payer.", "Save", "Add")
         ShowStep(msg1_4, "Once you have created all your payers, select which payer for which you need to create recipients from the Payer list.", "Payer ")
 
-        ShowStep(msg2_1, "To enter recipients manually, click Add Recipients Manually.", "Add Recipients Manually")
-        ShowStep(msg2_2, "Enter your recipient information and click Save to save your recipient information or Save & Add Another to create another recipient for this payer.", "Save", "Save & Add Another")
-        ShowStep(msg2_3, "Once you're finished adding all recipients, click Start Filing.", "Start Filing")
+        ShowStep(msg2_1, "To enter a recipient, click Add under Recipients of the selected payer.", "Add", "Recipients of the selected payer")
+        ShowStep(msg2_2, "Enter your recipient information and click Save to save your recipient information. Click Add again to create another recipient for this payer.", "Save", "Add")
+        ShowStep(msg2_3, "Once you're finished adding all recipients, click Close, then select Tax Forms from the menu bar.", "Close", "Tax Forms")
 
         ShowStep(msg3_1, "Select Tax Forms from the menu bar, then select the form you are filing.", "Tax Forms")
         ShowStep(msg3_2, "Select a Payer from the drop-down menu to auto-populate the payer's information onto the form.", "Payer")
