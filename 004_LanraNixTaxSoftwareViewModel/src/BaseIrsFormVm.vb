@@ -94,17 +94,25 @@ Public MustInherit Class BaseIrsFormVm
     ''' </summary>
     Public Overridable Function UpdateTaxData() As Dictionary(Of String, String)
         Dim columns = TaxColumns()
-        Dim values = columns.Select(Function(c) P(c.Key, c.Value)).ToList()
         If String.IsNullOrEmpty(TransId) Then
-            Dim clientId = CStr(DbUtils.ExecuteSqLiteScalar(ConnectionString, QueryBuilder.GetNextClientId(TableName), Parameters(P("RecipientId", RecipientId))))
-            values.AddRange({P("RecipientId", RecipientId), P("ClientId", clientId), P("TaxYear", SoftwareTaxYear)})
-            DbUtils.ExecuteSqLiteNonQuery(ConnectionString, QueryBuilder.InsertIrsFormData(TableName, columns.Keys), Parameters(values.ToArray()))
-            TransId = clientId
+            TransId = InsertNewForm(TableName, RecipientId, columns)
         Else
+            Dim values = columns.Select(Function(c) P(c.Key, c.Value)).ToList()
             values.AddRange({P("RecipientId", RecipientId), P("ClientId", TransId)})
             DbUtils.ExecuteSqLiteNonQuery(ConnectionString, QueryBuilder.UpdateIrsFormData(TableName, columns.Keys), Parameters(values.ToArray()))
         End If
         Return New Dictionary(Of String, String)
+    End Function
+
+    ''' <summary>
+    ''' Inserts a new form of the table (its own columns) for the recipient, finished, with the
+    ''' recipient's next transaction code, which is returned.
+    ''' </summary>
+    Public Shared Function InsertNewForm(ByVal table As String, ByVal recipientId As Long, ByVal columns As Dictionary(Of String, Object)) As String
+        Dim clientId = CStr(DbUtils.ExecuteSqLiteScalar(ConnectionString, QueryBuilder.GetNextClientId(table), Parameters(P("RecipientId", recipientId))))
+        Dim values = columns.Select(Function(c) P(c.Key, c.Value)).Concat({P("RecipientId", recipientId), P("ClientId", clientId), P("TaxYear", SoftwareTaxYear)})
+        DbUtils.ExecuteSqLiteNonQuery(ConnectionString, QueryBuilder.InsertIrsFormData(table, columns.Keys), Parameters(values.ToArray()))
+        Return clientId
     End Function
 
     ''' <summary>Deletes the form (RecipientId, TransId); TransId is "" afterwards.</summary>

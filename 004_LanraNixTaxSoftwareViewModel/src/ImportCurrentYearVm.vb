@@ -91,12 +91,8 @@ Public Class ImportCurrentYearVm
                 Failed += 1
                 Continue For
             End If
-            ' Saved as the data screen saves a new form (BaseIrsFormVm.UpdateTaxData): the recipient's next ClientId, finished.
-            Dim recipientId = GetRecipient(filerId, cell)
-            Dim clientId = CStr(DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, QueryBuilder.GetNextClientId(table), {New SQLiteParameter("@RecipientId", recipientId)}))
-            DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString, QueryBuilder.InsertIrsFormData(table, boxes.Keys),
-                boxes.Select(Function(b) New SQLiteParameter("@" & b.Key, b.Value)).Concat({New SQLiteParameter("@RecipientId", recipientId),
-                New SQLiteParameter("@ClientId", clientId), New SQLiteParameter("@TaxYear", BaseVm.SoftwareTaxYear)}).ToArray())
+            ' Saved as the data screen saves a new form (BaseIrsFormVm.UpdateTaxData).
+            BaseIrsFormVm.InsertNewForm(table, GetRecipient(filerId, cell), boxes)
             Imported += 1
         Next
     End Sub
