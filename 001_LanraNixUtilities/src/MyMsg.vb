@@ -72,7 +72,7 @@ Public Module MyMsg
         Dim hHook As Integer
     End Structure
 
-    Public Delegate Sub MsgBoxHookProcDelegate(ByVal uMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+    Public Delegate Function MsgBoxHookProcDelegate(ByVal uMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
     Private Const IDPROMPT As Integer = &HFFFF
     Private Const WH_CBT As Short = 5
@@ -87,6 +87,7 @@ Public Module MyMsg
     End Structure
 
     Private MSGHOOK As MSGBOX_HOOK_PARAMS
+    Private mHookProc As MsgBoxHookProcDelegate
     Private mLeft As Integer
     Private mTop As Integer
     Private sIcon As String
@@ -121,7 +122,7 @@ Public Module MyMsg
     Public Const IMG_DEFAULT_WIDTH As Short = 16
 
     Declare Function LoadImage Lib "user32" Alias "LoadImageA" (ByVal hInst As Integer, ByVal lpsz As String, ByVal un1 As Integer, ByVal n1 As Integer, ByVal n2 As Integer, ByVal un2 As Integer) As Integer
-    Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As Integer) As Integer
+    Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
 
     ''' <summary>
@@ -171,6 +172,10 @@ Public Module MyMsg
         Dim lThreadID, lMyDlgThreadID, hwndOwner As Integer
         Dim lFlags As Integer
 
+        strYes = String.Empty
+        strNo = String.Empty
+        strCancel = String.Empty
+
         ' Captions are treated as empty when omitted or Nothing. The branches are tested from
         ' three captions down, so a call with all three captions never reaches the two-caption
         ' branch.
@@ -195,7 +200,7 @@ Public Module MyMsg
 
             'strings for buttons other than OK are passed in, make local
             strYes = sText1
-            lFlags = 0 + 6 + lFlagType + lDefaultButton
+            lFlags = 0 + 4 + lFlagType + lDefaultButton
 
         ElseIf (sText1 = String.Empty) AndAlso (sText2 = String.Empty) Then
 
@@ -222,7 +227,8 @@ Public Module MyMsg
         With MSGHOOK
             .hwndOwner = hwndOwner
             'Deals with hooking and unhooking during the message processing
-            .hHook = SetWindowsHookEx(WH_CBT, AddressOf MsgBoxHookProc, lThreadID, lMyDlgThreadID)
+            mHookProc = AddressOf MsgBoxHookProc
+            .hHook = SetWindowsHookEx(WH_CBT, mHookProc, lThreadID, lMyDlgThreadID)
         End With
 
         ' MessageBox blocks until a button is pressed. Its result is the button ID (IDOK 1,
@@ -255,8 +261,8 @@ Public Module MyMsg
             'Sets the actual prompt text of the message box
             SetDlgItemText(wParam, IDPROMPT, strPrompt)
 
-            'Finds the window titled strTitle, whatever its class
-            MsgBoxParent = FindWindow(vbNullString, strTitle)
+            'The message box window is the one in wParam
+            MsgBoxParent = wParam
 
             'Move the window to the caller's coordinates, keeping its size.
             If mLeft + mTop > 0 Then
