@@ -207,9 +207,9 @@ Partial Public Class QueryBuilder
         ' The LEFT OUTER JOIN does not keep filers without forms. HAVING Patr.IsFinished = 1 drops
         ' every group whose form columns are null, so only filers with at least one finished form
         ' get a row. Because Patr.IsFinished and Filer.Id are both grouped, each such filer yields
-        ' exactly one row. CountOfCOMPFEDID is COUNT(FilerEntity.Phone), which counts only rows
-        ' with a non-null phone. For example, a filer with 3 finished forms gives 3 when Phone is
-        ' set and 0 when Phone is null.
+        ' exactly one row. CountOfCOMPFEDID is COUNT(Filer.Id), which counts every finished form
+        ' row in the group. For example, a filer with 3 finished forms gives 3 whether or not
+        ' Phone is set.
         Return "DROP VIEW IrsForm1099PatrTotals;
             CREATE VIEW IrsForm1099PatrTotals AS
             SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, Patr.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
@@ -217,7 +217,7 @@ Partial Public Class QueryBuilder
                     SUM(Patr.AmtNonPatronage) AS NonPatronage, SUM(Patr.AmtPerUnit) AS PerUnit, SUM(Patr.AmtFederalTax) AS FederalTax, 
                     SUM(Patr.AmtRedemption) AS Redemption, SUM(Patr.AmtDomestic) AS Domestic, SUM(Patr.AmtQualifiedPayment) AS QualifiedPayements, 
                     SUM(Patr.AmtInvestment) AS Investment, SUM(Patr.AmtWorkCredit) AS WorkCredit, SUM(Patr.AmtAdjustment) AS Adjustment, 
-                    SUM(Patr.AmtOtherCredits) AS OtherCredits, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                    SUM(Patr.AmtOtherCredits) AS OtherCredits, COUNT(Filer.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                      Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                      BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
