@@ -88,7 +88,7 @@ Partial Public Class QueryBuilder
                             SUM(IfNull(frm.AmtCropInsuranceProceeds, 0)) + 
                             SUM(IfNull(frm.AmtExcessGoldParachutePmt, 0)) + 
                             SUM(IfNull(frm.AmtGrossProceedsPaidAttorney, 0)) AS TotalReportedAmount,
-                            CASE SUM(IfNull(frm.AmtNONEeCompensatiON, 0))
+                            CASE IfNull(SUM(IfNull(frm.AmtNONEeCompensatiON, 0)), 0)
                                 WHEN 0 THEN
                                 0
                                 ELSE
