@@ -234,8 +234,8 @@ Public Class TaxPrintTests
         Using db As New TestDatabase(), started As New StartedHost(db), dialogs As New Dialogs(DialogResult.OK, DialogResult.OK)
             Call New DbUpdateVm().Update()
             SavePayer(db)
-            db.Execute("INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, AmtSSWages, ClientId, IsFinished, IsPrinted)
-                VALUES (101, 40000, 4000, 40000, '01', 1, 1), (102, 25000.5, 2500, 25000.5, '01', 1, 1);")
+            db.Execute("INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, AmtSSWages, AmtStateIncome1, ClientId, IsFinished, IsPrinted)
+                VALUES (101, 40000, 4000, 40000, 1200, '01', 1, 1), (102, 25000.5, 2500, 25000.5, 800, '01', 1, 1);")
             Dim screen = OpenPrintScreen(started, "W-3")
             Assert.Equal("2", screen.txtCount.Text)
             Assert.Equal("65,000.50", screen.txtAmt.Text)
@@ -246,6 +246,8 @@ Public Class TaxPrintTests
             Dim text = PrintedText(since)
             Assert.Contains("65,000.50", text)
             Assert.Contains("6,500.00", text)
+            ' Box 17 sums the first state's income tax; no W-2 has a second state.
+            Assert.Contains("2,000.00", text)
             Assert.Contains(PayerName, text)
         End Using
     End Sub

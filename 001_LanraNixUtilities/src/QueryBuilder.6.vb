@@ -32,8 +32,8 @@ Partial Public Class QueryBuilder
 
         ' filerId is an Integer, so it can only render as digits and needs no quoting. A W-2
         ' matched through either state slot adds both of its slot amounts to the state and local
-        ' totals. SUM of an all-NULL column is NULL, and NULL plus a number is NULL, so each
-        ' paired total needs a non-null value in both slots.
+        ' totals. SUM of an all-NULL column is NULL, so each slot sum counts as zero when the
+        ' slot is empty.
         sqlQuery &= "SUM(w2.Wages) as SumWages, 
                 SUM(w2.FEDTX_WH) as SumFedIncomeTWH, 
                 SUM(w2.SS_WAGES) as SumSSWages, 
@@ -44,10 +44,10 @@ Partial Public Class QueryBuilder
                 SUM(w2.ALLOC_TIPS) as SumAllocatedTips, 
                 SUM(w2.DEP_BENF) as SumDependentCareBenefits, 
                 SUM(w2.NON_PLAN) as SumNonqualifiedPlans, 
-                SUM(w2.AmtStateIncome1) + SUM(w2.AmtStateIncome2) as SumStateIncome, 
-                SUM(w2.AmtStateWages1) + SUM(w2.AmtStateWages2) as SumStateWages, 
-                SUM(w2.AmtLocalWages1) + SUM(w2.AmtLocalWages2) as SumLocalWages, 
-                SUM(w2.AmtLocalIncome1) + SUM(w2.AmtLocalIncome2) as SumLocalincome     
+                IFNULL(SUM(w2.AmtStateIncome1), 0) + IFNULL(SUM(w2.AmtStateIncome2), 0) as SumStateIncome, 
+                IFNULL(SUM(w2.AmtStateWages1), 0) + IFNULL(SUM(w2.AmtStateWages2), 0) as SumStateWages, 
+                IFNULL(SUM(w2.AmtLocalWages1), 0) + IFNULL(SUM(w2.AmtLocalWages2), 0) as SumLocalWages, 
+                IFNULL(SUM(w2.AmtLocalIncome1), 0) + IFNULL(SUM(w2.AmtLocalIncome2), 0) as SumLocalincome     
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 
                 inner join viewFormW2PerRecipientPerFiler w2 on r.Id = w2.PERSID where f.Id = " & filerId
 
