@@ -30,7 +30,7 @@ Partial Public Class QueryBuilder
         If formType <> "W-2" Then
             GetPayerByFormType = GetPayerByFormType & " and frm.IsCorrected = 0 "
         Else
-            GetPayerByFormType = GetPayerByFormType & " and (frm.AmtWages NOT NULL OR frm.AmtWages <> '') "
+            GetPayerByFormType = GetPayerByFormType & " and (frm.AmtWages NOT NULL AND frm.AmtWages <> '') "
         End If
 
         ' Any isEfile other than 0 or 1 adds no filter, so forms with either e-file status are
@@ -115,7 +115,7 @@ Partial Public Class QueryBuilder
         If formType <> "W-2" Then
             GetEmployeeByFormType = GetEmployeeByFormType & " and frm.IsCorrected = 0 "
         Else
-            GetEmployeeByFormType = GetEmployeeByFormType & " and (frm.AmtWages NOT NULL OR frm.AmtWages <> '') "
+            GetEmployeeByFormType = GetEmployeeByFormType & " and (frm.AmtWages NOT NULL AND frm.AmtWages <> '') "
         End If
 
         If isEfile = 0 Then GetEmployeeByFormType = GetEmployeeByFormType & " And IsEfile = 0 "
