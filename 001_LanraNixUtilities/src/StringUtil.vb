@@ -52,7 +52,7 @@ Public Module StringUtil
     Public Function GetRight(value As String, length As Integer) As String
         Dim valueMinusFirstChars As String = ""
 
-        If length > 1 Then
+        If length > 0 Then
             ' Value must be at least length characters long, or Substring throws.
             valueMinusFirstChars = value.Substring(value.Length - length)
 
@@ -173,11 +173,16 @@ Public Module StringUtil
 
         'this function made because csa may save social with /
         'the irs validation uses the dash format only
-        Dim strOut As String = String.Empty
+        Dim strOut As String = strIn
         Dim string2 As String = "-"
         Dim string1 As String = ""
         CorrectFormatSsn = strIn
         If Len(strIn) = 0 Then Exit Function
+        If InStr(strIn, "/") > 0 Then
+            string1 = "/"
+        ElseIf InStr(strIn, ".") > 0 Then
+            string1 = "."
+        End If
         If string1 = "/" Then
             strOut = Replace(strIn, string1, string2)
         ElseIf string1 = "." Then
