@@ -10,9 +10,16 @@ Public Class DbUpdate
         asyncUpdate.BeginInvoke(AddressOf AsyncCallback, asyncUpdate)
     End Sub
     Private Function AsyncCallback(ByVal ar As IAsyncResult) As AsyncCallback
-        CType(ar.AsyncState, System.Action).EndInvoke(ar)
+        Dim failure As Exception = Nothing
+        Try
+            CType(ar.AsyncState, System.Action).EndInvoke(ar)
+        Catch ex As Exception
+            ' A failed update is reported, and still ends the dialog below.
+            failure = ex
+        End Try
         
         Dim invoker As New MethodInvoker(Sub()
+                                             If failure IsNot Nothing Then MsgBox(failure.Message, MsgBoxStyle.Exclamation, Text)
                                              ' Must be set before Close, or FormClosing cancels
                                              ' the close.
                                              _finished = True
