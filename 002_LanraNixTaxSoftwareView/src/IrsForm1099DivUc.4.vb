@@ -126,7 +126,7 @@ Partial Public Class IrsForm1099DivUc
     ''' Amount boxes take only digits, backspace and the decimal point; Char.IsNumber also lets
     ''' through Unicode numeric characters other than 0-9.
     ''' </summary>
-    Private Sub IrsForm1099intUC_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAmtForeignTax.KeyPress, txtAmtNonCashLiquidation.KeyPress, txtAmtCashLiquidation.KeyPress, txtAmtExpenses.KeyPress, txtAmtFederalTax.KeyPress, txtAmtQualifiedDividends.KeyPress, txtAmtBondInterest.KeyPress, txtAmtExemptInterest.KeyPress, txtAmtTotalDividends.KeyPress, txtAmtTotalCapital.KeyPress, txtAmtSec1202Gain.KeyPress, txtAmtSec1250Gain.KeyPress, txtAmtCollectibles.KeyPress, Me.KeyPress
+    Private Sub IrsForm1099intUC_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAmtForeignTax.KeyPress, txtAmtNonCashLiquidation.KeyPress, txtAmtCashLiquidation.KeyPress, txtAmtExpenses.KeyPress, txtAmtFederalTax.KeyPress, txtAmtQualifiedDividends.KeyPress, txtAmtBondInterest.KeyPress, txtAmtExemptInterest.KeyPress, txtAmtTotalDividends.KeyPress, txtAmtTotalCapital.KeyPress, txtAmtSec1202Gain.KeyPress, txtAmtSec1250Gain.KeyPress, txtAmtCollectibles.KeyPress, txtSection199A.KeyPress, txtAmtNonDividend.KeyPress, txtStateTaxWithheld1.KeyPress, txtStateTaxWithheld2.KeyPress, Me.KeyPress
         ' In this event we will allow only the numeric input to the text box.
         If (Not Char.IsNumber(e.KeyChar)) AndAlso (e.KeyChar <> ChrW(Keys.Back)) AndAlso (e.KeyChar <> "."c) Then
             e.Handled = True
@@ -214,6 +214,7 @@ Partial Public Class IrsForm1099DivUc
 
             Dim objFiler = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, objRecip, Filer.EntityTypeEnum.F1099Recipient)
             objFiler.ShowDialog()
+            objFiler.Dispose()
 
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
