@@ -10,9 +10,10 @@ Partial Public Class IrsForm1099GUc
       If f.GetStateByStateCode(txtState1.Text, _payerId).Rows.Count = 0 Then
         MsgBox("Please create State Id list for this payer in the State ID form.", MsgBoxStyle.Information, "State ID List")
         txtState1.Text = ""
-        Dim sid As New StateId(_payerId)
-        ' The dialog is modal, so the lookup below runs only after it closes.
-        sid.ShowDialog(Me)
+        Using sid As New StateId(_payerId)
+          ' The dialog is modal, so the lookup below runs only after it closes.
+          sid.ShowDialog(Me)
+        End Using
       End If
       ' Looked up again instead of reusing the first result, because the State ID dialog may have
       ' changed the payer's list.
