@@ -184,8 +184,8 @@ Partial Public Class IrsForm1099MiscUc
             Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.StateOrProvince = BaseIrsFormVm.DtFiler.Rows(0)("AddressStateOrProvince").ToString
             Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.PostalCode = BaseIrsFormVm.DtFiler.Rows(0)("AddressPostalCode").ToString
             Dim strCountry As String
-            ' This comparison is case-sensitive, unlike the UCase check in FillData.
-            If Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode <> "US" Then
+            ' UCase lets a lower-case "us" count as domestic, as in FillData.
+            If UCase(Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) <> "US" Then
                 strCountry = ", " & Vm.GetCountry(Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) & ", "
             Else
                 strCountry = ""
