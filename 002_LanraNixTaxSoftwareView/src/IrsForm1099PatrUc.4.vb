@@ -81,7 +81,11 @@ Partial Public Class IrsForm1099PatrUc
                 _fillNum = dataListForm.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dataListForm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then
+                _readyFillNum = 0
+            Else
+                _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            End If
         End If
         ' An empty last name and an empty city/state/zip are taken to mean no recipient is loaded,
         ' so a blank recipient dialog is opened.
@@ -120,6 +124,7 @@ Partial Public Class IrsForm1099PatrUc
 
             Dim frmRecipientInfo = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientVm, Filer.EntityTypeEnum.F1099Recipient)
             frmRecipientInfo.ShowDialog()
+            frmRecipientInfo.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -157,6 +162,7 @@ Partial Public Class IrsForm1099PatrUc
         frmFiler.GetData()
         frmFiler.StartPosition = FormStartPosition.CenterParent
         frmFiler.ShowDialog(Me)
+        frmFiler.Dispose()
         ' With no recipient first name and no company name, only the payer is reloaded and the
         ' recipient and tax fields are cleared. Otherwise both are reloaded.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
