@@ -146,7 +146,12 @@ Public Class DataListRulesTests
             raise("OnKeyDown", New KeyEventArgs(key))
             Dim press As New KeyPressEventArgs(ch)
             raise("OnKeyPress", press)
-            If Not press.Handled Then box.AppendText(ch)
+            If press.Handled Then
+            ElseIf ch = ControlChars.Back Then
+                box.Text = box.Text.Remove(box.Text.Length - 1)
+            Else
+                box.AppendText(ch)
+            End If
             raise("OnKeyUp", New KeyEventArgs(key))
         Next
     End Sub
@@ -163,6 +168,8 @@ Public Class DataListRulesTests
                 uc.txtAmtGrossDistribution.Text = "5000"
                 uc.txtDistributionCode.Text = "7"
                 uc.dtpPaymentDate.Text = "06/15/2019"
+                Type(uc.txtState1, "NJ" & ControlChars.Back & "Y")
+                Assert.Equal("NY", uc.txtState1.Text)
                 dl.btnSave.PerformClick()
                 Assert.Empty(dialogs.Texts)
                 Assert.Equal("5000|0|0", db.Query("SELECT AmtGrossDistribution || '|' || IsPrinted || '|' || IsEFile FROM IrsFormData1099R").Rows(0)(0))

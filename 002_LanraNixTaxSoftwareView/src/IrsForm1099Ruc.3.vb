@@ -206,7 +206,7 @@ Partial Public Class IrsForm1099Ruc
     Private Sub IrsForm1099RUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles txtState2.KeyPress, txtState1.KeyPress
         ' Only characters for which Char.IsLetter is true pass, including non-ASCII letters. Case
         ' is fixed later by StateBox_Leave.
-        If Not Char.IsLetter(e.KeyChar) Then
+        If Not Char.IsLetter(e.KeyChar) AndAlso Not e.KeyChar = Chr(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
@@ -285,6 +285,7 @@ Partial Public Class IrsForm1099Ruc
                     FillData()
                 End If
             End If
+            frmFiler.Dispose()
         Else
             'Open existing Recipient Screen
             Dim existingRecipientVm As RecipientVm = New RecipientVm(
@@ -296,6 +297,7 @@ Partial Public Class IrsForm1099Ruc
             ' The dialog result is not checked, so payer and recipient are reloaded even after
             ' Cancel.
             frmFiler.ShowDialog()
+            frmFiler.Dispose()
             ' Fills employer data in case
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
 
@@ -346,6 +348,7 @@ Partial Public Class IrsForm1099Ruc
         frmFiler.GetData()
         frmFiler.StartPosition = FormStartPosition.CenterParent
         frmFiler.ShowDialog(Me)
+        frmFiler.Dispose()
 
         'We incorporate this line on the code beacause when we add a new payer after a payer is selected,
         'then the previosly saved data of the selected payer dissapears on the form. Also, the data int eh DB is set to NULL.
