@@ -166,7 +166,11 @@ Partial Public Class IrsForm5498Uc
             End If
         Else
             'Readywillnum
-            _readyFillNum = dataListTemp.DgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dataListTemp.DgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then
+                _readyFillNum = 0
+            Else
+                _readyFillNum = dataListTemp.DgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            End If
         End If
         ' An empty last name together with an empty city/state/zip is treated as having no
         ' recipient yet, so the Filer dialog opens with no recipient view model.
@@ -192,7 +196,9 @@ Partial Public Class IrsForm5498Uc
             newFilerForm.CheckSave = "return"
             ' When SaveData returns a zero count, the first not-ready row is selected and loaded,
             ' provided the grid has any rows.
-            If newFilerForm.SaveData().Count = 0 Then
+            Dim saveCount As Integer = newFilerForm.SaveData().Count
+            newFilerForm.Dispose()
+            If saveCount = 0 Then
 
                 dataListTemp.CollectingRecipients()
                 If dataListTemp.DgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -213,6 +219,7 @@ Partial Public Class IrsForm5498Uc
             Dim newRecipientForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm,
                                newRecipientVmTemp, Filer.EntityTypeEnum.F1099Recipient)
             newRecipientForm.ShowDialog()
+            newRecipientForm.Dispose()
 
             ' After editing an existing recipient, the payer and recipient are reloaded from the
             ' view model before the grids are rebuilt.
@@ -261,6 +268,7 @@ Partial Public Class IrsForm5498Uc
 
         newPayerForm.StartPosition = FormStartPosition.CenterParent
         newPayerForm.ShowDialog(Me)
+        newPayerForm.Dispose()
 
         ' An empty first name means no recipient is loaded, so the form is reset to a blank record
         ' for this payer instead of being reloaded.
