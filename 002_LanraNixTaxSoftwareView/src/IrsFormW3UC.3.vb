@@ -269,10 +269,15 @@ Partial Public Class IrsFormw3Uc
 
     Private Sub lblInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
         ' Opens the instruction file, found under the application folder, with the shell's default
-        ' handler. A missing file makes Process.Start throw, and the cursor reset below is then
-        ' skipped.
-        Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.Fw2Instruction)
-        Me.Cursor = Cursors.Default
+        ' handler. A missing file makes Process.Start throw, which is reported, and the cursor is
+        ' reset either way.
+        Try
+            Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.Fw2Instruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "W-3")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
 #Region "Control Change Handlers"
