@@ -66,7 +66,7 @@ Public Class MenuBuilder
         ' This runs after the IsUsed block and sets Progress, Site and Settings again, so the
         ' PartnerWebsite check, not IsUsed, decides the final state of those three items. Only
         ' the account and electronic filing items keep the state chosen above.
-        If (MyLocalDs.Tables(0).Rows(0).Item("PartnerWebsite").ToString() IsNot Nothing) Then
+        If (Not String.IsNullOrEmpty(MyLocalDs.Tables(0).Rows(0).Item("PartnerWebsite").ToString())) Then
             MdiHost.mnuEfileProgress.Enabled = True
             MdiHost.mnuEfileSite.Enabled = True
             MdiHost.mnuEfileSettings.Enabled = True
@@ -260,7 +260,7 @@ Public Class MenuBuilder
         End If
         ' This runs last and decides Progress, Site and Settings regardless of the IsUsed
         ' branch above.
-        If (MyLocalDs.Tables(0).Rows(0).Item("PartnerWebsite").ToString() IsNot Nothing) Then
+        If (Not String.IsNullOrEmpty(MyLocalDs.Tables(0).Rows(0).Item("PartnerWebsite").ToString())) Then
             MdiHost.mnuEfileProgress.Enabled = True
             MdiHost.mnuEfileSite.Enabled = True
             MdiHost.mnuEfileSettings.Enabled = True
@@ -502,7 +502,7 @@ Public Class MenuBuilder
         End If
         ' This runs last, so it decides Progress, Site and Settings after both the defaults
         ' and the IsUsed branch have set them.
-        If (MyLocalDs.Tables(0).Rows(0).Item("PartnerWebsite").ToString() IsNot Nothing) Then
+        If (Not String.IsNullOrEmpty(MyLocalDs.Tables(0).Rows(0).Item("PartnerWebsite").ToString())) Then
             MdiHost.mnuEfileProgress.Enabled = True
             MdiHost.mnuEfileSite.Enabled = True
             MdiHost.mnuEfileSettings.Enabled = True
