@@ -357,6 +357,7 @@ Partial Friend Class TaxPrint
 				opt3Up.Enabled = True
 				opt3Up.Checked = True
 			ElseIf opt1096.CheckState = System.Windows.Forms.CheckState.Checked Then
+				UnchkCopies()
 			End If
 			chkD.Enabled = False
 			optD.Enabled = False
