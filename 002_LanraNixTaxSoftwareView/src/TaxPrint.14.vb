@@ -604,6 +604,7 @@ Partial Friend Class TaxPrint
             optW2C.Checked = True
 
             optPreprinted.Enabled = True
+            optPreprinted.Checked = True
             ' Laser is disabled and cleared, leaving preprinted as the only print mode for W-2c.
             optLaser.Enabled = False
             chkA.CheckState = 1
