@@ -428,8 +428,8 @@ Partial Friend Class TaxPrint
                 Next
                 Dim searchLength As Integer = txtSearch.Text.Length
                 ' A selection is kept only if the item starts with the typed text, ignoring case.
-                ' The Substring call assumes the item is at least as long as that text.
-                If lstPayees.SelectedIndex <> -1 AndAlso lstPayees.SelectedItem.ToString().Substring(0, searchLength).ToLower() <> txtSearch.Text.Substring(0, searchLength).ToLower() Then
+                ' An item shorter than that text never matches.
+                If lstPayees.SelectedIndex <> -1 AndAlso (lstPayees.SelectedItem.ToString().Length < searchLength OrElse lstPayees.SelectedItem.ToString().Substring(0, searchLength).ToLower() <> txtSearch.Text.Substring(0, searchLength).ToLower()) Then
                     lstPayees.SelectedIndex = -1
                 End If
             ElseIf optBottom.Checked = True Then
@@ -440,7 +440,7 @@ Partial Friend Class TaxPrint
                     End If
                 Next
                 Dim searchLength As Integer = txtSearch.Text.Length
-                If lstPrinted.SelectedIndex <> -1 AndAlso lstPrinted.SelectedItem.ToString().Substring(0, searchLength).ToLower() <> txtSearch.Text.Substring(0, searchLength).ToLower() Then
+                If lstPrinted.SelectedIndex <> -1 AndAlso (lstPrinted.SelectedItem.ToString().Length < searchLength OrElse lstPrinted.SelectedItem.ToString().Substring(0, searchLength).ToLower() <> txtSearch.Text.Substring(0, searchLength).ToLower()) Then
                     lstPrinted.SelectedIndex = -1
                 End If
             End If
