@@ -517,6 +517,7 @@ Partial Class TaxPrint
             chkD.CheckState = System.Windows.Forms.CheckState.Unchecked
             If optW2.Checked OrElse opt99R.Checked OrElse opt99LTC.Checked OrElse opt3921.Checked OrElse optW2G.Checked Then
                 chkTotal.Visible = False
+                chkTotal.CheckState = System.Windows.Forms.CheckState.Unchecked
             End If
         End If
     End Sub
