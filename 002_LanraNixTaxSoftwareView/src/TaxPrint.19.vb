@@ -128,18 +128,22 @@ Partial Friend Class TaxPrint
         cboState3C.DataSource = Nothing
         cboState3C.Items.Clear()
     End Sub
+    Private Shared Function NullToZero(ByVal value As Object) As Object
+        If IsDBNull(value) Then Return 0
+        Return value
+    End Function
     Private Sub FillTaxData1096()
         Dim intTotalCount, intTotalPrinted As Integer
         Dim curTotalAmount, curTotalTax As Decimal
 
         If PrintTax1096.DtTax.Rows.Count > 0 Then
             ' With two or more rows, only rows 0 and 1 are summed, e.g. form counts 5 and 3 give
-            ' 8.
+            ' 8. A DBNull field counts as 0.
             If PrintTax1096.DtTax.Rows.Count > 1 Then
-                intTotalCount = PrintTax1096.DtTax.Rows(0)("TotalFormCount") + PrintTax1096.DtTax.Rows(1)("TotalFormCount")
-                intTotalPrinted = PrintTax1096.DtTax.Rows(0)("TotalPrinted") + PrintTax1096.DtTax.Rows(1)("TotalPrinted")
-                curTotalTax = PrintTax1096.DtTax.Rows(0)("FederalTaxWithheld") + PrintTax1096.DtTax.Rows(1)("FederalTaxWithheld")
-                curTotalAmount = PrintTax1096.DtTax.Rows(0)("TotalReportedAmount") + PrintTax1096.DtTax.Rows(1)("TotalReportedAmount")
+                intTotalCount = NullToZero(PrintTax1096.DtTax.Rows(0)("TotalFormCount")) + NullToZero(PrintTax1096.DtTax.Rows(1)("TotalFormCount"))
+                intTotalPrinted = NullToZero(PrintTax1096.DtTax.Rows(0)("TotalPrinted")) + NullToZero(PrintTax1096.DtTax.Rows(1)("TotalPrinted"))
+                curTotalTax = NullToZero(PrintTax1096.DtTax.Rows(0)("FederalTaxWithheld")) + NullToZero(PrintTax1096.DtTax.Rows(1)("FederalTaxWithheld"))
+                curTotalAmount = NullToZero(PrintTax1096.DtTax.Rows(0)("TotalReportedAmount")) + NullToZero(PrintTax1096.DtTax.Rows(1)("TotalReportedAmount"))
             End If
 
             If PrintTax1096.DtTax.Rows.Count = 1 Then
