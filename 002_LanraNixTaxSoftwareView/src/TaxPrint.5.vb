@@ -270,11 +270,12 @@ Partial Friend Class TaxPrint
             ' The value 1 marks a corrected 1096 and is passed to every Prepare1096ByMethod call
             ' below. Otherwise the value stays 0.
             Dim displayCorrectingTaxMessage As Integer = 0
-            If chkCorrected.CheckState = CheckState.Checked Then
+            If chkCorrected.CheckState = CheckState.Checked AndAlso lstSSN.Items.Count > 0 Then
                 displayCorrectingTaxMessage = 1
                 MsgBox("You are about to preview 1096 tax form correction.", MsgBoxStyle.Information, "Print Tax Form")
             ElseIf chkCorrected.CheckState = CheckState.Checked AndAlso lstSSN.Items.Count = 0 Then
                 MsgBox("Please select payee(s) to preview their 1096 correction.", MsgBoxStyle.Information, "Print Tax Form")
+                Exit Sub
             End If
             ' In this branch the list is already empty or not in use, and clearing it here
             ' discards any entries. The 1096 is then prepared for the whole payer.
