@@ -27,6 +27,7 @@ Partial Friend Class TaxPrint
         Dim strSSN As String
         Dim strID As String
         Dim strTag As String
+        Dim blnPrinterChanged As Boolean = False
 
         Try
             tmpFormTyp = String.Empty
@@ -227,11 +228,12 @@ Partial Friend Class TaxPrint
                     Dim printDialog As New PrintDialog
 
                     ' The chosen printer becomes the Windows default. It is set back to the host's
-                    ' default printer only at the end of this block. Any Exit Sub or exception
-                    ' after this point leaves the chosen printer as the default.
+                    ' default printer at the end of this block, and on any Exit Sub or exception
+                    ' after this point in the Finally below.
                     If printDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                         If Not printDialog.PrinterSettings.IsDefaultPrinter Then
                             SetDefaultPrinter(printDialog.PrinterSettings.PrinterName)
+                            blnPrinterChanged = True
                         End If
                     Else
                         Exit Sub
@@ -355,8 +357,8 @@ Partial Friend Class TaxPrint
                                 _vmw3.PrepareW3ByFilerByState(txtCompID.Text, cboState.Text, txtStateId.Text)
                             ElseIf intResponse = MsgBoxResult.Cancel Then
 
-                                ' Cancel exits before printing, so the default printer is not set
-                                ' back.
+                                ' Cancel exits before printing. The default printer is set back in
+                                ' the Finally below.
                                 lstSSN.Items.Clear()
                                 Exit Sub
                             End If
@@ -640,6 +642,10 @@ Partial Friend Class TaxPrint
                 MsgBox(exc.Message, MsgBoxStyle.Critical, "Printing Issue")
             End If
 
+        Finally
+            If blnPrinterChanged Then
+                SetDefaultPrinter(_currMdiHostVm.DefaultPrinter)
+            End If
         End Try
 
     End Sub
