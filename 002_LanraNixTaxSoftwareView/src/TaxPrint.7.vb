@@ -437,7 +437,7 @@ Partial Friend Class TaxPrint
                 Dim forms As String
                 Dim filter As Integer
                 Dim recipientCount As Integer
-                forms = "A"
+                forms = "1"
                 recipientCount = lstSSN.Items.Count
                 If recipientCount > 0 Then
                     lstTemp.Items.Clear()
@@ -463,7 +463,7 @@ Partial Friend Class TaxPrint
                 Dim forms As String
                 Dim filter As Integer
                 Dim recipientCount As Integer
-                forms = "A"
+                forms = "2"
                 recipientCount = lstSSN.Items.Count
                 If recipientCount > 0 Then
                     lstTemp.Items.Clear()
@@ -713,7 +713,7 @@ Partial Friend Class TaxPrint
                 Dim forms As String
                 Dim filter As Integer
                 Dim recipientCount As Integer
-                forms = "A"
+                forms = "1"
                 recipientCount = lstSSN.Items.Count
                 If recipientCount > 0 Then
                     lstTemp.Items.Clear()
@@ -739,7 +739,7 @@ Partial Friend Class TaxPrint
                 Dim forms As String
                 Dim filter As Integer
                 Dim recipientCount As Integer
-                forms = "A"
+                forms = "2"
                 recipientCount = lstSSN.Items.Count
                 If recipientCount > 0 Then
                     lstTemp.Items.Clear()
