@@ -85,13 +85,14 @@ Partial Friend Class TaxPrint
                 _vm1095B.Print1095B(output, sOrientation, sForm, sType, sContinuation, Me.txtTwipUpDown1.Text, Me.txtTwipLeftRight.Text)
 
             Catch ex As Exception
-
+                PrintTax1095B.BPrintError = True
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
             End Try
 
             ' A preview ("View") never marks forms as printed; any other output marks every listed
-            ' recipient once the print call returns.
-            If output <> "View" Then
+            ' recipient once the print call returns without an error.
+            If output <> "View" AndAlso Not PrintTax1095B.BPrintError Then
                 For i = 0 To Me.lstSSN.Items.Count - 1
 
                     Me.txtRecipId.Text = Trim(StringUtil.GetLeft(Me.lstSSN.Items(i).ToString, 9))
@@ -157,12 +158,13 @@ Partial Friend Class TaxPrint
                 _vm1095C.Print1095C(output, sOrientation, sForm, sType, sContinuation, Me.txtTwipUpDown1.Text, Me.txtTwipLeftRight.Text)
 
             Catch ex As Exception
-
+                PrintTax1095C.BPrintError = True
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
             End Try
 
             ' As with the 1095-B branch, a preview leaves the printed status unchanged.
-            If output <> "View" Then
+            If output <> "View" AndAlso Not PrintTax1095C.BPrintError Then
                 For i = 0 To Me.lstSSN.Items.Count - 1
 
                     Me.txtRecipId.Text = Trim(StringUtil.GetLeft(Me.lstSSN.Items(i).ToString, 9))
