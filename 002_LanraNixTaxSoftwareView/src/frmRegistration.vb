@@ -109,7 +109,7 @@ Friend Class FrmRegistration
         ' just this dialog.
         If picRegister_0.Visible = True And cmdNext.Enabled = False Then
             End
-        ElseIf picRegister_1.Visible = True And cmdNext.Enabled = True Then
+        ElseIf cmdNext.Enabled = True Then
             Dim newViewmodel = New RolloverDataVm()
             Dim varLastYearData = newViewmodel.CheckLastYearDataImport()
             If varLastYearData <> "NoAction" Then
@@ -144,7 +144,12 @@ Friend Class FrmRegistration
             Process.Start(_currMdiHostVm.RegisterSite)
             Threading.Thread.Sleep(500)
             Dim viewmodel = New RolloverDataVm()
-            viewmodel.CheckLastYearDataImport()
+            Dim varLastYearData = viewmodel.CheckLastYearDataImport()
+            If varLastYearData <> "NoAction" Then
+                Dim openReminderonFirsttime = New RollOverData()
+                openReminderonFirsttime.txtPath.Text = varLastYearData
+                openReminderonFirsttime.ShowDialog()
+            End If
             Me.Dispose()
         Catch ex As Exception
             MsgBox("Cannot open default browser. Please visit following link to finish the registration." & vbNewLine & _currMdiHostVm.RegisterSite)
