@@ -301,9 +301,9 @@ Partial Public Class IrsForm1098Tuc
             txtFilerAddressLine2.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine2.ToString()
 
             Dim strCountry As String
-            ' Any code other than "US", including an empty one, adds a country part. For example,
+            ' Any code but "US" in any case, including an empty one, adds a country part. For example,
             ' "City, ST , Country, 12345" instead of "City, ST 12345".
-            If Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode <> "US" Then
+            If UCase(Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) <> "US" Then
                 strCountry = ", " + Vm.GetCountry(Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) + ", "
             Else
                 strCountry = ""
