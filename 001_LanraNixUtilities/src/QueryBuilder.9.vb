@@ -228,7 +228,7 @@ Partial Public Class QueryBuilder
                SUM(t1098.AmtInsurance) AS INSURANCE,
                SUM(t1098.AmtPointPaid) AS POINTPAID,
                SUM(IfNull(t1098.NumberOfMortgage, 1)) AS NumberMortgage,
-               COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+               COUNT(Filer.Id) AS CountOfCOMPFEDID
             FROM Filer
                INNER JOIN
                Recipient ON Filer.Id = Recipient.FilerId
