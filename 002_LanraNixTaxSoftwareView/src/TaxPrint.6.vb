@@ -561,11 +561,12 @@ Partial Friend Class TaxPrint
                     If opt1096.CheckState = CheckState.Checked Then
                         ' 0 prints the normal 1096 and 1 prints the correction.
                         Dim strFormT As Integer = 0 ' 0 = normal form
-                        If chkCorrected.CheckState = CheckState.Checked Then
+                        If chkCorrected.CheckState = CheckState.Checked AndAlso lstSSN.Items.Count > 0 Then
                             strFormT = 1
                             MsgBox("You are about to print 1096 tax form correction.", MsgBoxStyle.Information, "Print Tax Form")
                         ElseIf chkCorrected.CheckState = CheckState.Checked AndAlso lstSSN.Items.Count = 0 Then
                             MsgBox("Please select payee(s) to print their 1096 correction.", MsgBoxStyle.Information, "Print Tax Form")
+                            Exit Sub
                         End If
 
                         ' The payer-wide 1096 clears lstSSN first, so no tags remain for the later
