@@ -158,6 +158,7 @@ Partial Public Class IrsForm1098Tuc
             End If
             openForm.CheckSave = "return"
             Dim NO_Info As List(Of String) = openForm.SaveData()
+            openForm.Dispose()
             'If recipients are present, the data is send
             If NO_Info.Count = 0 Then
                 form.CollectingRecipients()
@@ -179,6 +180,7 @@ Partial Public Class IrsForm1098Tuc
 
             Dim OpenForm = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, NewResp, Filer.EntityTypeEnum.F1099Recipient)
             OpenForm.ShowDialog()
+            OpenForm.Dispose()
             ' Refresh the data in the screen on return of window
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -220,6 +222,7 @@ Partial Public Class IrsForm1098Tuc
         form.GetData()
         form.StartPosition = FormStartPosition.CenterParent
         form.ShowDialog(Me)
+        form.Dispose()
         ' reenter payerid
 
         If (String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text)) Then

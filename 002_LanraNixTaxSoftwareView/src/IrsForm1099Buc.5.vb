@@ -236,7 +236,9 @@ Partial Public Class IrsForm1099Buc
                 Enabled = False
             End If
             objFiler.CheckSave = "return"
-            If objFiler.SaveData().Count = 0 Then
+            Dim saveCount As Integer = objFiler.SaveData().Count
+            objFiler.Dispose()
+            If saveCount = 0 Then
                 parentList.CollectingRecipients()
                 If parentList.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     parentList.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
@@ -252,6 +254,7 @@ Partial Public Class IrsForm1099Buc
             Dim objRecip = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim objFiler = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, objRecip, Filer.EntityTypeEnum.F1099Recipient)
             objFiler.ShowDialog()
+            objFiler.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -288,6 +291,7 @@ Partial Public Class IrsForm1099Buc
         filerForm.GetData()
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
             SetNewViewModelByBtn(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Exit Sub
@@ -394,6 +398,7 @@ Partial Public Class IrsForm1099Buc
             state.Text = ""
             Dim fState As New StateId(_payerId)
             fState.ShowDialog(Me)
+            fState.Dispose()
         End If
         Dim dt = oState.GetStateByStateCode(state.Text, _payerId)
         If dt.Rows.Count > 0 AndAlso stateId.Text.Trim = "" Then stateId.Text = dt.Rows(0)("StateID").ToString.Trim

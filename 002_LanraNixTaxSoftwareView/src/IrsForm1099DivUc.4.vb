@@ -190,7 +190,9 @@ Partial Public Class IrsForm1099DivUc
             ' The editor is switched to "return" mode before SaveData is called; an empty result
             ' reloads the lists and loads the first not-ready row.
             objFiler.CheckSave = "return"
-            If objFiler.SaveData().Count = 0 Then
+            Dim saveCount As Integer = objFiler.SaveData().Count
+            objFiler.Dispose()
+            If saveCount = 0 Then
                 parentList.CollectingRecipients()
                 If parentList.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     parentList.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
@@ -261,6 +263,7 @@ Partial Public Class IrsForm1099DivUc
 
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
 
         ' With neither a first name nor a company name shown, no recipient is loaded, so only the
         ' payer is filled again and the recipient and tax fields are reset.

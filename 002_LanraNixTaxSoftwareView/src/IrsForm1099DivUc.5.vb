@@ -179,6 +179,7 @@ Partial Public Class IrsForm1099DivUc
 
                 Dim fState As New StateId(_payerId)
                 fState.ShowDialog(Me)
+                fState.Dispose()
             End If
 
             If oState.GetStateByStateCode(txtState1.Text, _payerId).Rows.Count > 0 Then
@@ -201,6 +202,7 @@ Partial Public Class IrsForm1099DivUc
 
                 Dim fState As New StateId(_payerId)
                 fState.ShowDialog(Me)
+                fState.Dispose()
             End If
 
             If oState.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count > 0 Then

@@ -143,6 +143,7 @@ Partial Public Class IrsForm1099GUc
       ' "return"; an empty result is what counts as success below.
       f.CheckSave = "return"
       Dim saveResult = f.SaveData()
+      f.Dispose()
 
       If saveResult.Count = 0 Then
         dataListForm.CollectingRecipients()
@@ -173,6 +174,7 @@ Partial Public Class IrsForm1099GUc
 
       Dim parentFiler As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipVm, Filer.EntityTypeEnum.F1099Recipient)
       parentFiler.ShowDialog()
+      parentFiler.Dispose()
 
       Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
       Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -222,6 +224,7 @@ Partial Public Class IrsForm1099GUc
 
     payer.StartPosition = FormStartPosition.CenterParent
     payer.ShowDialog(Me)
+    payer.Dispose()
 
     ' With no recipient first name and no company name, only the payer is reloaded, and the
     ' recipient and tax boxes are cleared.

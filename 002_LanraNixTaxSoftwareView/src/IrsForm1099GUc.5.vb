@@ -42,8 +42,9 @@ Partial Public Class IrsForm1099GUc
       If f.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count = 0 Then
         MsgBox("Please create State Id list for this payer in the State ID form.", MsgBoxStyle.Information, "State ID List")
         txtState2.Text = ""
-        Dim sid As New StateId(_payerId)
-        sid.ShowDialog(Me)
+        Using sid As New StateId(_payerId)
+          sid.ShowDialog(Me)
+        End Using
       End If
       If f.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count > 0 Then
         If txtStateIDNo2.Text.Trim = "" Then

@@ -221,11 +221,13 @@ Partial Public Class IrsForm1099IntUc
                     FillData()
                 End If
             End If
+            filrec.Dispose()
         Else
             'click to edit recipient
             Dim recip As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim filrec As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recip, Filer.EntityTypeEnum.F1099Recipient)
             filrec.ShowDialog()
+            filrec.Dispose()
             ' The dialog result is ignored, so payer and recipient are always reloaded from
             ' storage after editing.
             Me.Vm.RetrievePayerData(Me.Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -276,6 +278,7 @@ Partial Public Class IrsForm1099IntUc
         filerForm.GetData()
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
 
         ' With no recipient first name and no company name, only the payer is refreshed and the
         ' recipient and tax boxes are cleared.

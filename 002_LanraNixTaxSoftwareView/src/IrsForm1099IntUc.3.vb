@@ -100,6 +100,7 @@ Partial Public Class IrsForm1099IntUc
                 txtState1.Text = ""
                 Dim frmstateid As New StateId(_payerId)
                 frmstateid.ShowDialog(Me)
+                frmstateid.Dispose()
             End If
             If stateVm.GetStateByStateCode(txtState1.Text, _payerId).Rows.Count > 0 Then
 
@@ -130,6 +131,7 @@ Partial Public Class IrsForm1099IntUc
                 txtState2.Text = ""
                 Dim frmstateid As New StateId(_payerId)
                 frmstateid.ShowDialog(Me)
+                frmstateid.Dispose()
             End If
             If stateVm.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count > 0 Then
                 If txtStateIDNo2.Text.Trim = "" Then txtStateIDNo2.Text = stateVm.GetStateByStateCode(txtState2.Text, _payerId).Rows(0)("StateID").ToString.Trim

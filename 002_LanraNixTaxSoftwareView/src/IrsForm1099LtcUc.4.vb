@@ -108,7 +108,9 @@ Partial Public Class IrsForm1099LtcUc
             ' After the dialog, CheckSave is switched to "return" and SaveData runs. An empty
             ' result leads to the grids being rebuilt and the first not-ready row being loaded.
             recip.CheckSave = "return"
-            If recip.SaveData().Count = 0 Then
+            Dim saveCount As Integer = recip.SaveData().Count
+            recip.Dispose()
+            If saveCount = 0 Then
                 dataListForm.CollectingRecipients()
 
                 If dataListForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -129,6 +131,7 @@ Partial Public Class IrsForm1099LtcUc
             ' The dialog result is not checked. Payer and recipient are reloaded whether or not
             ' anything changed.
             recipient.ShowDialog()
+            recipient.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -166,6 +169,7 @@ Partial Public Class IrsForm1099LtcUc
         payer.GetData()
         payer.StartPosition = FormStartPosition.CenterParent
         payer.ShowDialog(Me)
+        payer.Dispose()
         ' No first name and no company name is treated as an empty form, so recipient and tax
         ' fields are cleared instead of reloaded.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then

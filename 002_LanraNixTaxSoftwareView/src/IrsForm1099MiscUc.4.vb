@@ -358,6 +358,7 @@ Partial Public Class IrsForm1099MiscUc
                     FillData()
                 End If
             End If
+            recF.Dispose()
         Else
 
 
@@ -365,6 +366,7 @@ Partial Public Class IrsForm1099MiscUc
 
             Dim recipientF = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipVM, Filer.EntityTypeEnum.F1099Recipient)
             recipientF.ShowDialog()
+            recipientF.Dispose()
 
             'retrieve data
             'recipient can be change his name
@@ -421,6 +423,7 @@ Partial Public Class IrsForm1099MiscUc
         payerF.GetData()
         payerF.StartPosition = FormStartPosition.CenterParent
         payerF.ShowDialog(Me)
+        payerF.Dispose()
 
         ' An empty recipient name means no recipient is loaded. In that case a new view model
         ' is built for the payer instead of reloading a recipient.
@@ -525,6 +528,7 @@ Partial Public Class IrsForm1099MiscUc
                 txtStateCode1.Text = ""
                 Dim st As StateId = New StateId(_payerId)
                 st.ShowDialog(Me)
+                st.Dispose()
             End If
             If stateVm.GetStateByStateCode(txtStateCode1.Text, _payerId).Rows.Count > 0 Then
                 ' An existing state id is kept here. The KeyUp handler, in contrast,

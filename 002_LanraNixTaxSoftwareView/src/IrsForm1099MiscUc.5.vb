@@ -35,6 +35,7 @@ Partial Public Class IrsForm1099MiscUc
                 txtStateCode2.Text = ""
                 Dim frmState As New StateId(_payerId)
                 frmState.ShowDialog(Me)
+                frmState.Dispose()
             End If
 
             ' Fills the State ID only when it is blank. A typed ID is left alone here and checked

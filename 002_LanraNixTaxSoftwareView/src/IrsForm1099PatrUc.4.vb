@@ -104,7 +104,9 @@ Partial Public Class IrsForm1099PatrUc
             frmRecipientInfo.CheckSave = "return"
             ' When SaveData returns an empty collection, the first not-ready row is selected and
             ' its recipient loaded. Cells(0) holds the recipient id.
-            If frmRecipientInfo.SaveData().Count = 0 Then
+            Dim saveCount As Integer = frmRecipientInfo.SaveData().Count
+            frmRecipientInfo.Dispose()
+            If saveCount = 0 Then
                 dataListForm.CollectingRecipients()
                 If dataListForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     dataListForm.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True

@@ -166,6 +166,7 @@ Partial Public Class IrsForm1099Ruc
                 txtState1.Text = ""
                 Dim stateIdList As New StateId(Me._payerId)
                 stateIdList.ShowDialog(Me)
+                stateIdList.Dispose()
             End If
 
             ' The lookup runs again after the dialog closes. A typed State ID is kept; it is
@@ -192,6 +193,7 @@ Partial Public Class IrsForm1099Ruc
                 txtState2.Text = ""
                 Dim stateIdList As New StateId(Me._payerId)
                 stateIdList.ShowDialog(Me)
+                stateIdList.Dispose()
             End If
 
             If oState.GetStateByStateCode(txtState2.Text, Me._payerId).Rows.Count > 0 AndAlso txtStateIdNo2.Text.Trim = "" Then txtStateIdNo2.Text = oState.GetStateByStateCode(txtState2.Text, Me._payerId).Rows(0).Item("StateID").ToString.Trim

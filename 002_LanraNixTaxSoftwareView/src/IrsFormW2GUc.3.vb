@@ -241,7 +241,9 @@ Partial Public Class IrsFormW2GUc
             ' The dialog's save runs again in "return" mode. When SaveData reports no items, the
             ' first not-ready row is selected and loaded into the panel.
             recipientFrm.CheckSave = "return"
-            If recipientFrm.SaveData().Count = 0 Then
+            Dim saveCount As Integer = recipientFrm.SaveData().Count
+            recipientFrm.Dispose()
+            If saveCount = 0 Then
                 filerUc.CollectingRecipients()
                 If filerUc.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     filerUc.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
@@ -262,6 +264,7 @@ Partial Public Class IrsFormW2GUc
             Dim recipientDemoData = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim recipientFrm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientDemoData, Filer.EntityTypeEnum.F1099Recipient)
             recipientFrm.ShowDialog()
+            recipientFrm.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -301,6 +304,7 @@ Partial Public Class IrsFormW2GUc
         payerFrm.GetData()
         payerFrm.StartPosition = FormStartPosition.CenterParent
         payerFrm.ShowDialog(Me)
+        payerFrm.Dispose()
         ' A blank first name and city line make the panel start a new form for this payer.
         ' Otherwise only the payer and recipient data are reloaded, and the tax fields are kept.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then

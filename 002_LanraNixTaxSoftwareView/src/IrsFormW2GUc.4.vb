@@ -153,6 +153,7 @@ Partial Public Class IrsFormW2GUc
                 txtStateName.Text = ""
                 Dim FrmState As New StateId(_payerId)
                 FrmState.ShowDialog(Me)
+                FrmState.Dispose()
             End If
 
             ' The lookup runs again because the dialog may have added rows. A State ID the user

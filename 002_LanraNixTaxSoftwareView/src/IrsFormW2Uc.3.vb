@@ -178,6 +178,7 @@ Partial Public Class IrsFormw2Uc
             ' by filer Id and the payer fields refilled, so values saved on that screen reach this
             ' form.
             filerScreen.ShowDialog(Me)
+            filerScreen.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
 
             FillPayerData()

@@ -41,7 +41,9 @@ Partial Public Class IrsFormw2Uc
             ' A non-empty result from SaveData in "return" mode ends the handler before any grid
             ' row is picked.
             filerForm.CheckSave = "return"
-            If filerForm.SaveData().Count <> 0 Then Exit Sub
+            Dim saveCount As Integer = filerForm.SaveData().Count
+            filerForm.Dispose()
+            If saveCount <> 0 Then Exit Sub
 
             form.CollectingRecipients()
 
@@ -65,6 +67,7 @@ Partial Public Class IrsFormw2Uc
         Dim recFiler As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, vmRecipientVm, Filer.EntityTypeEnum.Fw2Recipient)
         recFiler.FormLink = True
         recFiler.ShowDialog()
+        recFiler.Dispose()
 
         Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
         Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -108,6 +111,7 @@ Partial Public Class IrsFormw2Uc
 
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
 
         ' With no recipient shown, only the payer is reloaded and the recipient and tax fields are
         ' cleared.
@@ -258,6 +262,7 @@ Partial Public Class IrsFormw2Uc
                 txtStateCode1.Text = ""
                 Dim StIdfrm = New StateId(_payerId)
                 StIdfrm.ShowDialog(Me)
+                StIdfrm.Dispose()
 
             End If
             If objVm.GetStateByStateCode(txtStateCode1.Text, _payerId).Rows.Count > 0 Then
@@ -297,6 +302,7 @@ Partial Public Class IrsFormw2Uc
                 txtStateCode2.Text = ""
                 Dim StIdfrm = New StateId(_payerId)
                 StIdfrm.ShowDialog(Me)
+                StIdfrm.Dispose()
             End If
             If objVm.GetStateByStateCode(txtStateCode2.Text, _payerId).Rows.Count > 0 Then
                 If txtStateId2.Text.Trim = "" Then
