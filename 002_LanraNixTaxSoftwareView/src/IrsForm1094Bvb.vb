@@ -82,8 +82,13 @@ Partial Public Class IrsForm1094Bvb
     End Sub
 
     Private Sub lblInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1094BInstruction)
-        Me.Cursor = Cursors.Default
+        Try
+            Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1094BInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1094-B")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub FillData()

@@ -84,8 +84,13 @@ Partial Public Class IrsForm1094Cuc
     End Sub
 
     Private Sub lblInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1094CInstruction)
-        Me.Cursor = Cursors.Default
+        Try
+            Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1094CInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1094-C")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>The employer (DtFiler) and its 1094-C (DtTax: FormCount, and the saved columns when there is a saved one).</summary>

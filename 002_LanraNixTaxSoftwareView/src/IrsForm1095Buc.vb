@@ -113,8 +113,13 @@ Partial Public Class IrsForm1095Buc
     End Sub
 
     Private Sub lblInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1095BInstruction)
-        Me.Cursor = Cursors.Default
+        Try
+            Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1095BInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1095-B")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>The provider (DtFiler, Part III) and the responsible individual (DtTax, Part I).</summary>

@@ -125,7 +125,12 @@ Partial Public Class IrsForm1095Cuc
     End Sub
 
     Private Sub lblInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1095CInstruction)
-        Me.Cursor = Cursors.Default
+        Try
+            Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1095CInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1095-C")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 End Class

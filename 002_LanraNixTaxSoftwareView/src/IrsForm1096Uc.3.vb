@@ -114,9 +114,13 @@ Partial Public Class IrsForm1096Uc
     Private Sub lblInstruction_Click(eventSender As System.Object, eventArgs As System.EventArgs) Handles lblInstruction.Click
         ' The instruction file path is built from the application folder, Vm.StrFolder and
         ' Vm.F1096Instruction.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1096Instruction)
-
-        Me.Cursor = Cursors.Default
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1096Instruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1096")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 

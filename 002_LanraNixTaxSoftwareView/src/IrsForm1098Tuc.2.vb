@@ -213,8 +213,13 @@ Partial Public Class IrsForm1098Tuc
         ' Opens the instruction file with its associated program. The path is the application
         ' folder, then Vm.StrFolder, then Vm.F1098TInstruction. Process.Start throws if the file
         ' cannot be found.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1098TInstruction)
-        Me.Cursor = Cursors.Default
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1098TInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1098-T")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs)
         ' Any text edit marks the form as changed.

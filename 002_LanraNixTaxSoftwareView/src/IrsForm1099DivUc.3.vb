@@ -261,8 +261,13 @@ Partial Public Class IrsForm1099DivUc
         ' The path is the application directory, then StrFolder, then the instruction file
         ' name, joined with backslashes (Chr(92)). Process.Start opens the file with its
         ' associated program and throws if it cannot.
-        Process.Start(My.Application.Info.DirectoryPath + Chr(92) + Vm.StrFolder + Chr(92) + Vm.F1099DivInstruction)
-        Me.Cursor = Cursors.Default
+        Try
+            Process.Start(My.Application.Info.DirectoryPath + Chr(92) + Vm.StrFolder + Chr(92) + Vm.F1099DivInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1099-DIV")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>

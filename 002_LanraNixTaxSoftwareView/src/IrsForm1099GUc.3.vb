@@ -238,8 +238,13 @@ Partial Class IrsForm1099GUc
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
         ' Opens the instruction file from a folder under the application directory with whatever
         ' program is associated with it.
-        Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099GInstruction)
-        Me.Cursor = Cursors.Default
+        Try
+            Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099GInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1099-G")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs)

@@ -284,10 +284,15 @@ Partial Public Class IrsForm1099IntUc
 
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
         ' The path is the application folder, then StrFolder, then the instruction file name.
-        ' Process.Start opens it with the associated program and throws if it cannot, in which
-        ' case the cursor line is not reached.
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099IntInstruction)
-        Me.Cursor = Cursors.Default
+        ' Process.Start opens it with the associated program and throws if it cannot, which is
+        ' reported, and the cursor is reset either way.
+        Try
+            Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099IntInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1099-INT")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs)

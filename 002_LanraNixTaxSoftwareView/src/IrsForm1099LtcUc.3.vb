@@ -344,9 +344,14 @@ Partial Public Class IrsForm1099LtcUc
     ''' opened.
     ''' </summary>
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099LtcInstruction)
-        ' Restores the normal cursor after the file is launched.
-        Cursor = Cursors.Default
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099LtcInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1099-LTC")
+        Finally
+            ' Restores the normal cursor after the file is launched.
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>

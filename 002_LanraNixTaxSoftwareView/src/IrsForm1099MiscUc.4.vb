@@ -82,8 +82,13 @@ Partial Public Class IrsForm1099MiscUc
     Private Sub lblInstruction_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblInstruction.Click
         ' Process.Start opens the file with its associated program and throws if the file is
         ' missing.
-        Process.Start($"{My.Application.Info.DirectoryPath}\{Vm.StrFolder}\{Vm.F1099MiscInstruction}")
-        Cursor = Cursors.Default
+        Try
+            Process.Start($"{My.Application.Info.DirectoryPath}\{Vm.StrFolder}\{Vm.F1099MiscInstruction}")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1099-MISC")
+        Finally
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
 #Region "SetDirty"

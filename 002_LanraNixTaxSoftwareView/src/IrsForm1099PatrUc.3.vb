@@ -225,11 +225,16 @@ Partial Public Class IrsForm1099PatrUc
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
 
         ' This opens the instruction file with its associated program, from a folder under the
-        ' application directory. If Process.Start throws, the cursor line below is not reached.
-        Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "\" + Vm.StrFolder + "\" +
-                                  Vm.F1099PatrInstruction)
-
-        Me.Cursor = Cursors.Default
+        ' application directory. If Process.Start throws, that is reported, and the cursor is reset
+        ' either way.
+        Try
+            Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "\" + Vm.StrFolder + "\" +
+                                      Vm.F1099PatrInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1099-PATR")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs)

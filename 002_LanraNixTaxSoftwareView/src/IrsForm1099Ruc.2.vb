@@ -302,10 +302,14 @@ Partial Public Class IrsForm1099Ruc
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
         ' Opens the instructions file from the application folder with its associated program.
         ' Process.Start throws if the file is missing or no program is associated with it.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099RInstruction)
-
-        ' Restores the normal cursor after the viewer is launched.
-        Me.Cursor = Cursors.Default
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099RInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1099-R")
+        Finally
+            ' Restores the normal cursor after the viewer is launched.
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
     ''' <summary>
     ''' Marks the form as having unsaved changes. It is cleared only by a reset.

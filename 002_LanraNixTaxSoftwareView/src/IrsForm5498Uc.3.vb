@@ -239,10 +239,15 @@ Partial Public Class IrsForm5498Uc
 
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
         ' The file at the application folder\StrFolder\F5498Instruction is opened with its
-        ' associated program. The cursor goes back to default only after Start returns, and Start
+        ' associated program. The cursor goes back to default either way, and Start
         ' throws if the file cannot be opened.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F5498Instruction)
-        Cursor = Cursors.Default
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F5498Instruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "5498")
+        Finally
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>

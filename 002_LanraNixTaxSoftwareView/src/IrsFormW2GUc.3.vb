@@ -41,8 +41,13 @@ Partial Public Class IrsFormW2GUc
 
         ' The instruction file is opened by path under the application folder, so whatever program
         ' the shell associates with its extension shows it.
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.Fw2GInstruction)
-        Cursor = Cursors.Default
+        Try
+            Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.Fw2GInstruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "W-2G")
+        Finally
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs)

@@ -266,8 +266,13 @@ Partial Public Class IrsFormw2Uc
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
         ' The instruction file path is built as application folder \ StrFolder \ Fw2Instruction.
         ' Process.Start opens it with the program associated with its file type.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "\" + CType(Vm, IrsFormW2Vm).StrFolder + "\" + CType(Vm, IrsFormW2Vm).Fw2Instruction)
-        Cursor = Cursors.Default
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "\" + CType(Vm, IrsFormW2Vm).StrFolder + "\" + CType(Vm, IrsFormW2Vm).Fw2Instruction)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "W-2")
+        Finally
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>
