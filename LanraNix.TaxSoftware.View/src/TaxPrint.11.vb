@@ -166,7 +166,6 @@ Partial Friend Class TaxPrint
 			txtCompList.Visible = True
 			txtCompID.Text = cboPayer.SelectedValue.ToString
 
-			'issue 01252
 			If cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1095B) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1095C) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1094B) AndAlso cboTaxForm.Text <> EnumUtil.GetEnumDescription(IrsFormType._1094C) Then
 				' EnableFrames(True) is skipped for 1094/1095 forms, so their frames keep whatever
 				' state they had before.
@@ -227,7 +226,7 @@ Partial Friend Class TaxPrint
 			chkC.Text = objPrintVm.CopyC
 		End If
 
-		'issue 00147 - disabling print button when message is displayed - no company and no payees
+		'disabling print button when message is displayed - no company and no payees
 		If lblMessage.Visible = True Then
 			' This must stay after every other step that enables Print, so that a visible message
 			' always wins.
@@ -245,7 +244,6 @@ Partial Friend Class TaxPrint
 			cboTaxForm.Text = objPrintVm.SelectTaxForm
 		End If
 
-		'issue 1077
 		'truncates the ssn
 		If cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType._1099misc) Then
 			TruncateSsn(True)
