@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 Imports System.IO
 
-''' <summary>[Start]: Utilities > Backup/Restore and Import Prior Year Payer &amp; Recipient Data.</summary>
+''' <summary>Utilities > Backup/Restore and Import Prior Year Payer &amp; Recipient Data.</summary>
 Public Class BackupAndImportTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>[Forms-core] through DataList: a 1099-INT entered, saved, reopened and deleted on the data-entry window.</summary>
+''' <summary>Through DataList: a 1099-INT entered, saved, reopened and deleted on the data-entry window.</summary>
 Public Class DataListFlowTests
 
     Private Shared Sub Click(ByVal dl As DataList, ByVal handler As String, ByVal grid As DataGridView, ByVal row As Integer)

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>[Forms-D] through DataList: the 1095-C and 1095-B entered, saved and reopened; the 1094-B, 1094-C and W-3C totals of a payer and their "no data" answers.</summary>
+''' <summary>Through DataList: the 1095-C and 1095-B entered, saved and reopened; the 1094-B, 1094-C and W-3C totals of a payer and their "no data" answers.</summary>
 Public Class DataListFormsDTests
 
     Private Shared Sub Click(ByVal dl As DataList, ByVal handler As String, ByVal grid As DataGridView, ByVal row As Integer)

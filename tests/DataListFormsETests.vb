@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' [Forms-E] through DataList: each of the 13 forms entered for a recipient, refused once by its
+''' Through DataList: each of the 13 forms entered for a recipient, refused once by its
 ''' validator, saved, reopened from the ready list and deleted on the data-entry window.
 ''' </summary>
 Public Class DataListFormsETests

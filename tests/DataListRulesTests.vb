@@ -156,7 +156,7 @@ Public Class DataListRulesTests
         Next
     End Sub
 
-    ''' <summary>[Save] A new 1099-R is saved on the database as the first start's update leaves it (its rebuilt table gives IsPrinted and IsEFile no default).</summary>
+    ''' <summary>A new 1099-R is saved on the database as the first start's update leaves it (its rebuilt table gives IsPrinted and IsEFile no default).</summary>
     <Fact>
     Public Sub ANew1099RIsSavedNotPrintedAndNotEfiledOnTheUpdatedDatabase()
         Using db As New TestDatabase()
@@ -178,7 +178,7 @@ Public Class DataListRulesTests
         End Using
     End Sub
 
-    ''' <summary>[Save] The 1099-B's date acquired (box 1b) takes typed digits and slashes as box 1c does.</summary>
+    ''' <summary>The 1099-B's date acquired (box 1b) takes typed digits and slashes as box 1c does.</summary>
     <Fact>
     Public Sub TheDateAcquiredOfA1099BIsTypedAndSaved()
         Using db As New TestDatabase()
@@ -198,7 +198,7 @@ Public Class DataListRulesTests
         End Using
     End Sub
 
-    ''' <summary>[Save] A 5498's RMD date (box 12a) in the year after the tax year is saved.</summary>
+    ''' <summary>A 5498's RMD date (box 12a) in the year after the tax year is saved.</summary>
     <Fact>
     Public Sub A5498WithAnRmdDateInTheNextYearIsSaved()
         Using db As New TestDatabase()
@@ -218,7 +218,7 @@ Public Class DataListRulesTests
         End Using
     End Sub
 
-    ''' <summary>[Save] A saved form reopened, changed and saved again stays selected: Delete then deletes it.</summary>
+    ''' <summary>A saved form reopened, changed and saved again stays selected: Delete then deletes it.</summary>
     <Fact>
     Public Sub DeleteAfterSaveDeletesTheSavedForm()
         Using db As New TestDatabase()

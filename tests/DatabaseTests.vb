@@ -1,6 +1,6 @@
 Imports System.Data.SQLite
 
-''' <summary>[Build]: the database made from the shipped script, and the tax ids stored in it.</summary>
+''' <summary>The database made from the shipped script, and the tax ids stored in it.</summary>
 Public Class DatabaseTests
 
     <Fact>

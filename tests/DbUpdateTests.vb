@@ -1,4 +1,4 @@
-''' <summary>[Build]: the database update at start, as the main window runs it.</summary>
+''' <summary>The database update at start, as the main window runs it.</summary>
 Public Class DbUpdateTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports LanraNix.TaxSoftware.EfileService
 
-''' <summary>[E-file]: the e-file account, the sign-in routes, e-filing forms and exporting payers, against the service stand-in.</summary>
+''' <summary>The e-file account, the sign-in routes, e-filing forms and exporting payers, against the service stand-in.</summary>
 Public Class EfileTests
 
     ''' <summary>A payer (filer 1) with two finished 1099-INT forms, each for its own recipient.</summary>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' [Forms-A] through DataList: a 1098-T, 1099-B, 1099-DIV and 1099-G refused, entered, saved,
+''' Through DataList: a 1098-T, 1099-B, 1099-DIV and 1099-G refused, entered, saved,
 ''' reopened and deleted on the data-entry window; the 1096's totals by form type and filing method, saved.
 ''' </summary>
 Public Class FormsADataListTests

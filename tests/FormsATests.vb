@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 Imports LanraNix.TaxSoftware.ViewModel.Validation
 
-''' <summary>[Forms-A]: 1098-T, 1099-B, 1099-DIV and 1099-G saved, read back and deleted through their view models; their refusals; the 1096 totals.</summary>
+''' <summary>1098-T, 1099-B, 1099-DIV and 1099-G saved, read back and deleted through their view models; their refusals; the 1096 totals.</summary>
 Public Class FormsATests
 
     ''' <summary>A payer ("Payer Inc") and one recipient (Ann Adams); returns the payer's and the recipient's ids.</summary>

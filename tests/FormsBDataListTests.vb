@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>[Forms-B] through DataList: a 1099-LTC, 1099-MISC, 1099-PATR, 1099-R and 5498 entered, saved, reopened and deleted on the data-entry window.</summary>
+''' <summary>Through DataList: a 1099-LTC, 1099-MISC, 1099-PATR, 1099-R and 5498 entered, saved, reopened and deleted on the data-entry window.</summary>
 Public Class FormsBDataListTests
 
     Private Shared Sub Click(ByVal dl As DataList, ByVal handler As String, ByVal grid As DataGridView, ByVal row As Integer)

@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 Imports LanraNix.TaxSoftware.ViewModel.Validation
 
-''' <summary>[Forms-B]: 1099-LTC, 1099-MISC, 1099-PATR, 1099-R and 5498 saved, read back, deleted and refused through their view models.</summary>
+''' <summary>1099-LTC, 1099-MISC, 1099-PATR, 1099-R and 5498 saved, read back, deleted and refused through their view models.</summary>
 Public Class FormsBTests
 
     ''' <summary>A payer with one recipient; returns the payer's id and the recipient's id.</summary>

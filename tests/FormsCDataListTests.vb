@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>[Forms-C] through DataList: a W-2, a W-2G and a W-2C entered, saved, reopened, refused and deleted; the W-3 of a filing method.</summary>
+''' <summary>Through DataList: a W-2, a W-2G and a W-2C entered, saved, reopened, refused and deleted; the W-3 of a filing method.</summary>
 Public Class FormsCDataListTests
 
     Private Shared Sub Click(ByVal dl As DataList, ByVal handler As String, ByVal grid As DataGridView, ByVal row As Integer)

@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 Imports LanraNix.TaxSoftware.ViewModel.Validation
 
-''' <summary>[Forms-C]: W-2, W-2G and W-2C saved, read back and deleted through their view models; the W-3's totals; their refusals.</summary>
+''' <summary>W-2, W-2G and W-2C saved, read back and deleted through their view models; the W-3's totals; their refusals.</summary>
 Public Class FormsCTests
 
     ''' <summary>A payer (EIN, name) and one recipient (SSN, first, last) of it; returns the payer's and the recipient's ids.</summary>

@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 Imports LanraNix.TaxSoftware.ViewModel.Validation
 
-''' <summary>[Forms-core]: a form saved, read, edited and deleted through its view model; the data-entry window's lists.</summary>
+''' <summary>A form saved, read, edited and deleted through its view model; the data-entry window's lists.</summary>
 Public Class FormsCoreTests
 
     ''' <summary>A payer and its recipients (TIN, first, last, company); returns the payer's id and the recipients' ids.</summary>

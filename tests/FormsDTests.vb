@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 Imports LanraNix.TaxSoftware.ViewModel.Validation
 
-''' <summary>[Forms-D]: 1095-C and 1095-B saved and read back through their view models; the 1094-B, 1094-C and W-3C totals of a payer; their refusals.</summary>
+''' <summary>1095-C and 1095-B saved and read back through their view models; the 1094-B, 1094-C and W-3C totals of a payer; their refusals.</summary>
 Public Class FormsDTests
 
     ''' <summary>A payer (Employer Inc, EIN 12-3456789) and one recipient (SSN, first, last) of it; returns the payer's and the recipient's ids.</summary>

@@ -2,7 +2,7 @@ Imports System.Data.SQLite
 Imports LanraNix.TaxSoftware.ViewModel.Validation
 
 ''' <summary>
-''' [Forms-E]: the 1098, 1098-E, 1099-A, -C, -CAP, -OID, -Q, -S, -SA, 3921, 3922, 5498-ESA and
+''' The 1098, 1098-E, 1099-A, -C, -CAP, -OID, -Q, -S, -SA, 3921, 3922, 5498-ESA and
 ''' 5498-SA saved, read back and deleted through their view models, and refused by their validators.
 ''' </summary>
 Public Class FormsETests

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>[Help]: the Help and Utilities items of the main window.</summary>
+''' <summary>The Help and Utilities items of the main window.</summary>
 Public Class HelpMenuTests
 
     Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T

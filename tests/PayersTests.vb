@@ -1,6 +1,6 @@
 Imports LanraNix.TaxSoftware.ViewModel
 
-''' <summary>[Payers]: payers and recipients kept through ManagePayersAndRecipients, the Filer and StateId dialogs.</summary>
+''' <summary>Payers and recipients kept through ManagePayersAndRecipients, the Filer and StateId dialogs.</summary>
 Public Class PayersTests
 
     Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T

@@ -1,4 +1,4 @@
-''' <summary>[Start]: the licence check at start, on an unregistered copy as shipped (no product key).</summary>
+''' <summary>The licence check at start, on an unregistered copy as shipped (no product key).</summary>
 Public Class RegistrationTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports System.Data.SQLite
 
-''' <summary>[Reports]: each report opened as the Reports menu opens it, read back from the viewer.</summary>
+''' <summary>Each report opened as the Reports menu opens it, read back from the viewer.</summary>
 Public Class ReportTests
 
     <Fact>

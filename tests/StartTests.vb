@@ -1,4 +1,4 @@
-''' <summary>[Start]: the main window's start and exit.</summary>
+''' <summary>The main window's start and exit.</summary>
 Public Class StartTests
 
     <Fact>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' [Print]: the print screen as the program opens it, on forms the test saves. A printed job goes
+''' The print screen as the program opens it, on forms the test saves. A printed job goes
 ''' to the default printer: a cups-pdf queue (.ci/run) writes it as a PDF in ~/PDF, read back with
 ''' pdftotext.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports LanraNix.TaxSoftware.ViewModel
 
 ''' <summary>
-''' [Print]: confirms printing page 1 of Form 1094-C for the employer RecipId: it tells whether
+''' Confirms printing page 1 of Form 1094-C for the employer RecipId: it tells whether
 ''' the employer's 1094-C entries are saved. MsgResult is True when the user goes on.
 ''' </summary>
 Public Class Print1094Cmsg

@@ -1,4 +1,4 @@
-''' <summary>[Print]: what the print screen asks of the main window's state.</summary>
+''' <summary>What the print screen asks of the main window's state.</summary>
 Partial Public Class MdiHostVm
     ''' <summary>The user guide's topic the print screen's Help button opens.</summary>
     Public ReadOnly Property PrintHelpTopic As String = "PrintTaxForms.htm"

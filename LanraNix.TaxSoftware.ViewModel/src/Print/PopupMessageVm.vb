@@ -1,4 +1,4 @@
-''' <summary>[Print]: whether the print screen shows its test-print advice (the preparer's IsTestPrint option).</summary>
+''' <summary>Whether the print screen shows its test-print advice (the preparer's IsTestPrint option).</summary>
 Public Class PopupMessageVm
     Public Function CheckTestPrint() As Boolean
         Dim value = DbUtils.ExecuteSqLiteScalar(BaseVm.ConnectionString, "SELECT IsTestPrint FROM Preparer ORDER BY Id LIMIT 1;")

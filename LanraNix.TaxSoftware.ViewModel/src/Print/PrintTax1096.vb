@@ -1,5 +1,5 @@
 ''' <summary>
-''' [Print]: the 1096 that sends a payer's forms of one table to the IRS. The totals come from
+''' The 1096 that sends a payer's forms of one table to the IRS. The totals come from
 ''' QueryBuilder.Get1096DataForPrint.
 ''' </summary>
 Public Class PrintTax1096

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' [Print]: the 1095 forms, one a page. A continuation prints only the covered individuals past
+''' The 1095 forms, one a page. A continuation prints only the covered individuals past
 ''' the first page's lines (1095-B from line 29, 1095-C from line 23).
 ''' </summary>
 Public MustInherit Class PrintTaxAca
@@ -100,7 +100,7 @@ Public Class PrintTax1095C
 End Class
 
 ''' <summary>
-''' [Print]: the 1094 transmittals. Their lists are the payer's 1095 forms they transmit; a
+''' The 1094 transmittals. Their lists are the payer's 1095 forms they transmit; a
 ''' printed transmittal marks those forms printed. The 1094 entries come from IrsFormData1094x.
 ''' </summary>
 Public MustInherit Class PrintTax1094

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Imports System.Windows.Forms
 
 ''' <summary>
-''' [Print]: what the per-form print view models (PrintTax1098 ... PrintTaxW3C) share. A form's
+''' What the per-form print view models (PrintTax1098 ... PrintTaxW3C) share. A form's
 ''' row is read from its table IrsFormData&lt;form&gt; with its payer and recipient; Prepare adds
 ''' it to the batch, Print draws the batch for one copy on pages (2 or 3 forms a sheet), shows
 ''' them in a print preview ("View") or sends them to the printer ("Print"), then empties it.

@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-''' <summary>[Print]: W-2 forms: 2 a sheet, or one employee's copies B, C and 2 on one sheet (3-up, 4-up).</summary>
+''' <summary>W-2 forms: 2 a sheet, or one employee's copies B, C and 2 on one sheet (3-up, 4-up).</summary>
 Public Class PrintTaxW2
     Inherits PrintTaxBase
 
@@ -51,7 +51,7 @@ Public Class PrintTaxW2
     End Sub
 End Class
 
-''' <summary>[Print]: W-2C forms of one corrected year.</summary>
+''' <summary>W-2C forms of one corrected year.</summary>
 Public Class PrintTaxW2C
     Inherits PrintTaxBase
 
@@ -90,7 +90,7 @@ Public Class PrintTaxW2C
 End Class
 
 ''' <summary>
-''' [Print]: the W-3 of a payer (or of one state): QueryBuilder.GetW3DataForPrint totals the
+''' The W-3 of a payer (or of one state): QueryBuilder.GetW3DataForPrint totals the
 ''' finished W-2s with the W-3 entries copied into TempW3.
 ''' </summary>
 Public Class PrintTaxW3
@@ -183,7 +183,7 @@ Public Class PrintTaxW3
     End Sub
 End Class
 
-''' <summary>[Print]: the W-3C of a payer's W-2C forms of one corrected year, by state.</summary>
+''' <summary>The W-3C of a payer's W-2C forms of one corrected year, by state.</summary>
 Public Class PrintTaxW3C
     Inherits PrintTaxSummary
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' [Print]: the print screen's captions and the form alignments the user saves. An alignment is
+''' The print screen's captions and the form alignments the user saves. An alignment is
 ''' kept per form name ("1099-INT", "1096" ...) as "form;line;column;form2" in FormAlignment.txt
 ''' beside the database.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' [Print]: the print view models of the 1098, 1099, 3921, 3922, 5498 and W-2G forms. Each reads
+''' The print view models of the 1098, 1099, 3921, 3922, 5498 and W-2G forms. Each reads
 ''' its form table, prints 2 or 3 forms a sheet (PrintTaxBase) and keeps the names the print screen
 ''' calls.
 ''' </summary>

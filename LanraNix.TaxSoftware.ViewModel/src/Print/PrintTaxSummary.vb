@@ -1,7 +1,7 @@
 Imports System.Drawing
 
 ''' <summary>
-''' [Print]: a transmittal or summary form (W-3, W-3C, 1096, 1094-B, 1094-C): one page of captioned
+''' A transmittal or summary form (W-3, W-3C, 1096, 1094-B, 1094-C): one page of captioned
 ''' boxes for the payer, drawn at the alignment offsets.
 ''' </summary>
 Public MustInherit Class PrintTaxSummary
