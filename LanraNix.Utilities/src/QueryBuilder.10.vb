@@ -6,11 +6,10 @@ Partial Public Class QueryBuilder
     ''' </summary>
     Public Shared Function CreateView1099G() As String
         ' Every script here has the same shape: a DROP VIEW without IF EXISTS, then CREATE VIEW.
-        ' The view must therefore already exist, or SQLite fails at the drop. All joins are INNER,
-        ' so a form appears only when its recipient, the recipient's BusinessEntity, the filer,
-        ' the filer's BusinessEntity and a lkupCountry row matching the recipient's
-        ' AddressCountryCode all exist. A null or unmatched country code hides the form even
-        ' though no lkupCountry column is selected. A code listed twice in lkupCountry would list
+        ' The view must therefore already exist, or SQLite fails at the drop. The joins are INNER,
+        ' so a form appears only when its recipient, the recipient's BusinessEntity, the filer and
+        ' the filer's BusinessEntity all exist. lkupCountry alone is LEFT joined, so a null or
+        ' unlisted country code still lists the form. A code listed twice in lkupCountry would list
         ' each matching form twice.
         Return "Drop View viewForm1099gPerRecipientPerFiler;
             CREATE VIEW viewForm1099gPerRecipientPerFiler AS
@@ -29,7 +28,7 @@ Partial Public Class QueryBuilder
             FROM BusinessEntity AS RecipientEntity INNER JOIN
              Recipient ON RecipientEntity.Id = Recipient.RecipientEntityId INNER JOIN
              Filer ON Recipient.FilerId = Filer.Id INNER JOIN
-             BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id INNER JOIN
+             BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT JOIN
              lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code INNER JOIN
              IrsFormData1099G AS g99 ON Recipient.Id = g99.RecipientId
             WHERE (g99.IsFinished = 1)
@@ -84,7 +83,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1099Int AS i99 ON Recipient.Id = i99.RecipientId
@@ -144,7 +143,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1099Misc AS Misc ON Recipient.Id = Misc.RecipientId
@@ -184,7 +183,7 @@ Partial Public Class QueryBuilder
                Filer ON Recipient.FilerId = Filer.Id
                INNER JOIN
                BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-               INNER JOIN
+               LEFT JOIN
                lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
                INNER JOIN
                IrsFormData1099Patr AS p99 ON Recipient.Id = p99.RecipientId
@@ -198,10 +197,9 @@ Partial Public Class QueryBuilder
     ''' <summary>
     ''' Builds the per-filer totals for finished 1099-PATR forms. This query joins only Filer,
     ''' Recipient, the filer's BusinessEntity and IrsFormData1099Patr. It skips the recipient's
-    ''' BusinessEntity and lkupCountry, which the detail view requires. A form whose recipient has
-    ''' no BusinessEntity row, or whose country code has no lkupCountry match, is summed here but
-    ''' missing from viewForm1099PatrPerRecipientPerFiler. The two views need not add up to the same
-    ''' amounts.
+    ''' BusinessEntity, which the detail view requires. A form whose recipient has no
+    ''' BusinessEntity row is summed here but missing from viewForm1099PatrPerRecipientPerFiler.
+    ''' The two views need not add up to the same amounts.
     ''' </summary>
     Public Shared Function CreateView1099PatrTotals() As String
         ' The LEFT OUTER JOIN does not keep filers without forms. HAVING Patr.IsFinished = 1 drops
@@ -270,7 +268,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1099R AS r99 ON Recipient.Id = r99.RecipientId
@@ -315,7 +313,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1099S AS s99 ON Recipient.Id = s99.RecipientId
@@ -362,7 +360,7 @@ Partial Public Class QueryBuilder
             Filer ON Recipient.FilerId = Filer.Id
             INNER JOIN
             BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-            INNER JOIN
+            LEFT JOIN
             lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
             INNER JOIN
             IrsFormDataW2g AS w2g ON Recipient.Id = w2g.RecipientId
@@ -415,7 +413,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormDataW2 AS W2 ON Recipient.Id = W2.RecipientId

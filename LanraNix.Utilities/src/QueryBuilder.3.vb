@@ -37,9 +37,9 @@ Partial Public Class QueryBuilder
     End Function
     Public Shared Function CreateView1099Ltc() As String
         ' This is a batch of two statements. DROP VIEW without IF EXISTS errors when the view is
-        ' absent, so the view must already exist. Every join is INNER, so a form is listed only
-        ' when its recipient, filer, filer entity and a lkupCountry row matching the recipient's
-        ' country code all exist. Only forms with IsFinished = 1 appear. FilerZip and RecZip join
+        ' absent, so the view must already exist. Every join but lkupCountry's is INNER, so a form
+        ' is listed only when its recipient, filer and filer entity exist, whatever its
+        ' recipient's country code. Only forms with IsFinished = 1 appear. FilerZip and RecZip join
         ' the country code, a comma, two spaces and the postal code, e.g. 'US' and '10001' give
         ' 'US,  10001'; if either part is NULL the whole value is NULL. DateCertified comes back
         ' as '' instead of NULL.
@@ -71,7 +71,7 @@ Partial Public Class QueryBuilder
                        Filer ON Recipient.FilerId = Filer.Id
                        INNER JOIN
                        BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-                       INNER JOIN
+                       LEFT JOIN
                        lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
                        INNER JOIN
                        IrsFormData1099Ltc AS L99 ON Recipient.Id = L99.RecipientId

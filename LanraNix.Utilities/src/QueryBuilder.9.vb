@@ -201,7 +201,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1098 AS t1098 ON Recipient.Id = t1098.RecipientId
@@ -279,7 +279,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1098t AS t1098t ON Recipient.Id = t1098t.RecipientId
@@ -331,7 +331,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1099b AS b99 ON Recipient.Id = b99.RecipientId
@@ -375,7 +375,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1099c AS c99 ON Recipient.Id = c99.RecipientId
@@ -426,7 +426,7 @@ Partial Public Class QueryBuilder
            Filer ON Recipient.FilerId = Filer.Id
            INNER JOIN
            BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id
-           INNER JOIN
+           LEFT JOIN
            lkupCountry AS RecipientCountry ON RecipientEntity.AddressCountryCode = RecipientCountry.Code
            INNER JOIN
            IrsFormData1099Div AS d99 ON Recipient.Id = d99.RecipientId
