@@ -231,11 +231,12 @@ Public Class TaxPrintTests
 
     <Fact>
     Public Sub W3SummaryTotalsThePayersPrintedW2s()
-        Using db As New TestDatabase(), started As New StartedHost(db), dialogs As New Dialogs(DialogResult.OK, DialogResult.OK)
+        Using db As New TestDatabase(), started As New StartedHost(db), dialogs As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK)
             Call New DbUpdateVm().Update()
             SavePayer(db)
             db.Execute("INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, AmtSSWages, AmtStateIncome1, ClientId, IsFinished, IsPrinted)
-                VALUES (101, 40000, 4000, 40000, 1200, '01', 1, 1), (102, 25000.5, 2500, 25000.5, 800, '01', 1, 1);")
+                VALUES (101, 40000, 4000, 40000, 1200, '01', 1, 1), (102, 25000.5, 2500, 25000.5, 800, '01', 1, 1);
+                UPDATE BusinessEntity SET AddressCountryCode = 'CA' WHERE Id = 3;")
             Dim screen = OpenPrintScreen(started, "W-3")
             Assert.Equal("2", screen.txtCount.Text)
             Assert.Equal("65,000.50", screen.txtAmt.Text)
@@ -246,9 +247,22 @@ Public Class TaxPrintTests
             Dim text = PrintedText(since)
             Assert.Contains("65,000.50", text)
             Assert.Contains("6,500.00", text)
-            ' Box 17 sums the first state's income tax; no W-2 has a second state.
+            ' Box 17 sums the first state's income tax; no W-2 has a second state. Mary Jones, in
+            ' Canada, counts too, though lkupCountry lists only the US.
             Assert.Contains("2,000.00", text)
             Assert.Contains(PayerName, text)
+
+            ' The W-3 of NY alone takes only the slots that name NY: John's NJ tax stays out.
+            db.Execute("UPDATE IrsFormDataW2 SET StateCode1 = 'NY', StateCode2 = 'NJ', AmtStateIncome2 = 300 WHERE RecipientId = 101;")
+            screen.cboTaxForm.SelectedIndex = 0
+            screen.cboTaxForm.SelectedIndex = screen.cboTaxForm.FindStringExact("W-3")
+            screen.cboState.SelectedIndex = screen.cboState.FindStringExact("NY")
+            Application.DoEvents()
+            since = DateTime.UtcNow
+            Click(screen.cmdPrint)
+            text = PrintedText(since)
+            Assert.Contains("1,200.00", text)
+            Assert.DoesNotContain("1,500.00", text)
         End Using
     End Sub
 

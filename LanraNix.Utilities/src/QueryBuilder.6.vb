@@ -12,7 +12,8 @@ Partial Public Class QueryBuilder
 
     ''' <summary>
     ''' Returns query text only and runs nothing. A two-character statecode limits every total to
-    ''' W-2s naming that state in either state slot; any other length gives all-state totals. A
+    ''' W-2s naming that state in either state slot, and the state and local totals to the slots
+    ''' naming it, which the caller passes as @State; any other length gives all-state totals. A
     ''' Nothing statecode throws on Length. The query yields no row when the filer has no matching
     ''' W-2 rows.
     ''' </summary>
@@ -30,10 +31,16 @@ Partial Public Class QueryBuilder
             sqlQuery &= "'" & Replace(statecode, "'", "''") & "' as StateCode, '" & Replace(stateid, "'", "''") & "' as StateId, "
         End If
 
-        ' filerId is an Integer, so it can only render as digits and needs no quoting. A W-2
-        ' matched through either state slot adds both of its slot amounts to the state and local
-        ' totals. SUM of an all-NULL column is NULL, so each slot sum counts as zero when the
-        ' slot is empty.
+        ' filerId is an Integer, so it can only render as digits and needs no quoting. With a
+        ' state chosen, a slot's state and local amounts count only when the slot names that
+        ' state. SUM of an all-NULL column is NULL, so each slot sum counts as zero when the slot
+        ' is empty.
+        Dim slot1 As String = "", slot2 As String = "", slotEnd As String = ""
+        If statecode.Length = 2 Then
+            slot1 = "CASE WHEN w2.StateCode1 = @State THEN "
+            slot2 = "CASE WHEN w2.StateCode2 = @State THEN "
+            slotEnd = " END"
+        End If
         sqlQuery &= "SUM(w2.Wages) as SumWages, 
                 SUM(w2.FEDTX_WH) as SumFedIncomeTWH, 
                 SUM(w2.SS_WAGES) as SumSSWages, 
@@ -44,10 +51,10 @@ Partial Public Class QueryBuilder
                 SUM(w2.ALLOC_TIPS) as SumAllocatedTips, 
                 SUM(w2.DEP_BENF) as SumDependentCareBenefits, 
                 SUM(w2.NON_PLAN) as SumNonqualifiedPlans, 
-                IFNULL(SUM(w2.AmtStateIncome1), 0) + IFNULL(SUM(w2.AmtStateIncome2), 0) as SumStateIncome, 
-                IFNULL(SUM(w2.AmtStateWages1), 0) + IFNULL(SUM(w2.AmtStateWages2), 0) as SumStateWages, 
-                IFNULL(SUM(w2.AmtLocalWages1), 0) + IFNULL(SUM(w2.AmtLocalWages2), 0) as SumLocalWages, 
-                IFNULL(SUM(w2.AmtLocalIncome1), 0) + IFNULL(SUM(w2.AmtLocalIncome2), 0) as SumLocalincome     
+                IFNULL(SUM(" & slot1 & "w2.AmtStateIncome1" & slotEnd & "), 0) + IFNULL(SUM(" & slot2 & "w2.AmtStateIncome2" & slotEnd & "), 0) as SumStateIncome, 
+                IFNULL(SUM(" & slot1 & "w2.AmtStateWages1" & slotEnd & "), 0) + IFNULL(SUM(" & slot2 & "w2.AmtStateWages2" & slotEnd & "), 0) as SumStateWages, 
+                IFNULL(SUM(" & slot1 & "w2.AmtLocalWages1" & slotEnd & "), 0) + IFNULL(SUM(" & slot2 & "w2.AmtLocalWages2" & slotEnd & "), 0) as SumLocalWages, 
+                IFNULL(SUM(" & slot1 & "w2.AmtLocalIncome1" & slotEnd & "), 0) + IFNULL(SUM(" & slot2 & "w2.AmtLocalIncome2" & slotEnd & "), 0) as SumLocalincome     
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 
                 inner join viewFormW2PerRecipientPerFiler w2 on r.Id = w2.PERSID where f.Id = " & filerId
 

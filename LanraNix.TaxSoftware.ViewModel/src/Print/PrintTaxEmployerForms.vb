@@ -154,7 +154,7 @@ Public Class PrintTaxW3
         DbUtils.ExecuteSqLiteNonQuery(BaseVm.ConnectionString, "INSERT INTO TempW3 SELECT * FROM IrsFormDataW3 WHERE FilerId = @FilerId;",
             New SQLiteParameter() {Param("@FilerId", filerId)})
         Dim code = If(stateCode, ""), id = If(stateId, "")
-        Dim data = Query(QueryBuilder.GetW3DataForPrint(filerId, code, id))
+        Dim data = Query(QueryBuilder.GetW3DataForPrint(filerId, code, id), Param("@State", code))
         If data.Rows.Count = 0 Then Return
         Dim w3 = data.Rows(0)
         AddPayerBoxes(PayerRow(comp))
