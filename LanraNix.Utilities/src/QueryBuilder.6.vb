@@ -26,21 +26,18 @@ Partial Public Class QueryBuilder
 
         ' StateCode and StateId columns exist only in filtered output, so readers of the result
         ' must tolerate their absence. Doubling single quotes keeps the values inside their SQL
-        ' literals.
-        If statecode.Length = 2 Then
-            sqlQuery &= "'" & Replace(statecode, "'", "''") & "' as StateCode, '" & Replace(stateid, "'", "''") & "' as StateId, "
-        End If
-
-        ' filerId is an Integer, so it can only render as digits and needs no quoting. With a
-        ' state chosen, a slot's state and local amounts count only when the slot names that
-        ' state. SUM of an all-NULL column is NULL, so each slot sum counts as zero when the slot
-        ' is empty.
+        ' literals. With a state chosen, a slot's state and local amounts count only when the slot
+        ' names that state.
         Dim slot1 As String = "", slot2 As String = "", slotEnd As String = ""
         If statecode.Length = 2 Then
+            sqlQuery &= "'" & Replace(statecode, "'", "''") & "' as StateCode, '" & Replace(stateid, "'", "''") & "' as StateId, "
             slot1 = "CASE WHEN w2.StateCode1 = @State THEN "
             slot2 = "CASE WHEN w2.StateCode2 = @State THEN "
             slotEnd = " END"
         End If
+
+        ' filerId is an Integer, so it can only render as digits and needs no quoting. SUM of an
+        ' all-NULL column is NULL, so each slot sum counts as zero when the slot is empty.
         sqlQuery &= "SUM(w2.Wages) as SumWages, 
                 SUM(w2.FEDTX_WH) as SumFedIncomeTWH, 
                 SUM(w2.SS_WAGES) as SumSSWages, 
